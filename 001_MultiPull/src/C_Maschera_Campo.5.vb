@@ -1,0 +1,13 @@
+Imports System.Data.SqlTypes
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports log4net
+Imports Ionic
+Imports System.Windows.Forms
+Imports Multi_Pull.C_Setting
+
+
+Partial Public Class C_Maschera_Campo
+    Inherits System.Windows.Forms.UserControl
+
+    Public Delegate Sub apri_F_G_Risultati_FITASCEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
+End Class

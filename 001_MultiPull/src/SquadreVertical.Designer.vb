@@ -1,0 +1,407 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class SquadreVertical
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify using the code editor.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader1 As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter1 As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(SquadreVertical))
+        Me.PageHeader1 = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Shape2 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Picture13 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Picture1 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtsquadra = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.SquadreSubRep = New GrapeCity.ActiveReports.SectionReportModel.SubReport()
+        Me.PageFooter1 = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.Picture4 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture5 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture6 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture7 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture9 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture10 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture11 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture12 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture3 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.Picture2 = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.SponsorUnico = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        CType(Me.ReportInfo2,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Label3,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Label5,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture13,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Label6,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture1,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Label1,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.txtsquadra,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.ReportInfo1,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture4,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture5,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture6,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture7,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture9,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture10,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture11,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture12,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture3,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.Picture2,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.SponsorUnico,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me,System.ComponentModel.ISupportInitialize).BeginInit
+        '
+        'PageHeader1
+        '
+        Me.PageHeader1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo2, Me.Label3, Me.Label5, Me.Shape2, Me.Picture13, Me.Label6, Me.Picture1})
+        Me.PageHeader1.Height = 1.259843!
+        Me.PageHeader1.Name = "PageHeader1"
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "Page {PageNumber} of {PageCount}"
+        Me.ReportInfo2.Height = 0.2!
+        Me.ReportInfo2.Left = 6.372835!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 6.75pt"
+        Me.ReportInfo2.Top = 1.057874!
+        Me.ReportInfo2.Width = 0.8767716!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.2!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 0!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = ""
+        Me.Label3.Text = "I tiratori evidenziati in verde appartengono ad un team"
+        Me.Label3.Top = 1.057874!
+        Me.Label3.Width = 7.111021!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.3149606!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 0.3937007!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "font-size: 14.25pt; font-weight: bold; text-align: center; vertical-align: middle"
+        Me.Label5.Text = "Nome della gara"
+        Me.Label5.Top = 0.7381889!
+        Me.Label5.Width = 6.323623!
+        '
+        'Shape2
+        '
+        Me.Shape2.Height = 0.3149606!
+        Me.Shape2.Left = 0!
+        Me.Shape2.Name = "Shape2"
+        Me.Shape2.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!,System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+        Me.Shape2.Top = 0.7381889!
+        Me.Shape2.Width = 7.165354!
+        '
+        'Picture13
+        '
+        Me.Picture13.Height = 0.6496062!
+        Me.Picture13.HyperLink = Nothing
+        Me.Picture13.ImageData = Nothing
+        Me.Picture13.Left = 6.545276!
+        Me.Picture13.Name = "Picture13"
+        Me.Picture13.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture13.Top = 0!
+        Me.Picture13.Width = 0.6496062!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.648!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 0.6641732!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "font-size: 18pt; font-weight: bold; text-align: center; ddo-char-set: 0"
+        Me.Label6.Text = "FEDERATION INTERNATIONALE DE TIR AUX ARMES SPORTIVES DE CHASSE"
+        Me.Label6.Top = 0!
+        Me.Label6.Width = 5.807087!
+        '
+        'Picture1
+        '
+        Me.Picture1.Height = 0.6397638!
+        Me.Picture1.HyperLink = Nothing
+        Me.Picture1.ImageData = Nothing
+        Me.Picture1.Left = 0!
+        Me.Picture1.Name = "Picture1"
+        Me.Picture1.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture1.Top = 0!
+        Me.Picture1.Width = 0.565748!
+        '
+        'Detail1
+        '
+        Me.Detail1.ColumnCount = 2
+        Me.Detail1.ColumnDirection = GrapeCity.ActiveReports.SectionReportModel.ColumnDirection.AcrossDown
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.txtsquadra, Me.SquadreSubRep})
+        Me.Detail1.Height = 8.382299!
+        Me.Detail1.Name = "Detail1"
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.1968504!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "font-size: 9.75pt; font-weight: bold; text-align: right"
+        Me.Label1.Text = "Squadra:"
+        Me.Label1.Top = 0!
+        Me.Label1.Width = 0.8118111!
+        '
+        'txtsquadra
+        '
+        Me.txtsquadra.DataField = "squadra"
+        Me.txtsquadra.Height = 0.1968504!
+        Me.txtsquadra.Left = 0.9102361!
+        Me.txtsquadra.Name = "txtsquadra"
+        Me.txtsquadra.Style = "font-size: 9.75pt; font-weight: bold"
+        Me.txtsquadra.Text = "txtsquadra"
+        Me.txtsquadra.Top = 0!
+        Me.txtsquadra.Width = 0.8614174!
+        '
+        'SquadreSubRep
+        '
+        Me.SquadreSubRep.CloseBorder = False
+        Me.SquadreSubRep.Height = 8.031496!
+        Me.SquadreSubRep.Left = 0.1181102!
+        Me.SquadreSubRep.Name = "SquadreSubRep"
+        Me.SquadreSubRep.Report = Nothing
+        Me.SquadreSubRep.ReportName = "SubReport1"
+        Me.SquadreSubRep.Top = 0.1968504!
+        Me.SquadreSubRep.Width = 3.149606!
+        '
+        'PageFooter1
+        '
+        Me.PageFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line1, Me.ReportInfo1, Me.Picture4, Me.Picture5, Me.Picture6, Me.Picture7, Me.Picture9, Me.Picture10, Me.Picture11, Me.Picture12, Me.Picture3, Me.Picture2, Me.SponsorUnico})
+        Me.PageFooter1.Height = 0.6673229!
+        Me.PageFooter1.Name = "PageFooter1"
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0!
+        Me.Line1.Left = 0!
+        Me.Line1.LineWeight = 1.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0!
+        Me.Line1.Width = 7.165354!
+        Me.Line1.X1 = 0!
+        Me.Line1.X2 = 7.165354!
+        Me.Line1.Y1 = 0!
+        Me.Line1.Y2 = 0!
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "{RunDateTime:dd/MM/yyyy  HH:mm}"
+        Me.ReportInfo1.Height = 0.2!
+        Me.ReportInfo1.Left = 0!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 6.75pt"
+        Me.ReportInfo1.Top = 0.4429134!
+        Me.ReportInfo1.Width = 1.402362!
+        '
+        'Picture4
+        '
+        Me.Picture4.Height = 0.511811!
+        Me.Picture4.HyperLink = Nothing
+        Me.Picture4.ImageData = Nothing
+        Me.Picture4.Left = 1.574803!
+        Me.Picture4.Name = "Picture4"
+        Me.Picture4.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture4.Top = 0.09842521!
+        Me.Picture4.Width = 0.511811!
+        '
+        'Picture5
+        '
+        Me.Picture5.Height = 0.511811!
+        Me.Picture5.HyperLink = Nothing
+        Me.Picture5.ImageData = Nothing
+        Me.Picture5.Left = 2.214567!
+        Me.Picture5.Name = "Picture5"
+        Me.Picture5.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture5.Top = 0.09842521!
+        Me.Picture5.Width = 0.511811!
+        '
+        'Picture6
+        '
+        Me.Picture6.Height = 0.511811!
+        Me.Picture6.HyperLink = Nothing
+        Me.Picture6.ImageData = Nothing
+        Me.Picture6.Left = 2.854331!
+        Me.Picture6.Name = "Picture6"
+        Me.Picture6.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture6.Top = 0.09842521!
+        Me.Picture6.Width = 0.511811!
+        '
+        'Picture7
+        '
+        Me.Picture7.Height = 0.511811!
+        Me.Picture7.HyperLink = Nothing
+        Me.Picture7.ImageData = Nothing
+        Me.Picture7.Left = 3.494095!
+        Me.Picture7.Name = "Picture7"
+        Me.Picture7.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture7.Top = 0.09842521!
+        Me.Picture7.Width = 0.511811!
+        '
+        'Picture9
+        '
+        Me.Picture9.Height = 0.511811!
+        Me.Picture9.HyperLink = Nothing
+        Me.Picture9.ImageData = Nothing
+        Me.Picture9.Left = 4.158268!
+        Me.Picture9.Name = "Picture9"
+        Me.Picture9.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture9.Top = 0.09842521!
+        Me.Picture9.Width = 0.511811!
+        '
+        'Picture10
+        '
+        Me.Picture10.Height = 0.511811!
+        Me.Picture10.HyperLink = Nothing
+        Me.Picture10.ImageData = Nothing
+        Me.Picture10.Left = 4.798032!
+        Me.Picture10.Name = "Picture10"
+        Me.Picture10.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture10.Top = 0.09842521!
+        Me.Picture10.Width = 0.511811!
+        '
+        'Picture11
+        '
+        Me.Picture11.Height = 0.511811!
+        Me.Picture11.HyperLink = Nothing
+        Me.Picture11.ImageData = Nothing
+        Me.Picture11.Left = 5.437796!
+        Me.Picture11.Name = "Picture11"
+        Me.Picture11.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture11.Top = 0.09842521!
+        Me.Picture11.Width = 0.511811!
+        '
+        'Picture12
+        '
+        Me.Picture12.Height = 0.511811!
+        Me.Picture12.HyperLink = Nothing
+        Me.Picture12.ImageData = Nothing
+        Me.Picture12.Left = 6.077559!
+        Me.Picture12.Name = "Picture12"
+        Me.Picture12.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture12.Top = 0.09842521!
+        Me.Picture12.Width = 0.511811!
+        '
+        'Picture3
+        '
+        Me.Picture3.Height = 0.511811!
+        Me.Picture3.HyperLink = Nothing
+        Me.Picture3.ImageData = Nothing
+        Me.Picture3.Left = 6.692914!
+        Me.Picture3.Name = "Picture3"
+        Me.Picture3.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.Picture3.Top = 0.09842521!
+        Me.Picture3.Width = 0.511811!
+        '
+        'Picture2
+        '
+        Me.Picture2.Height = 0.3110236!
+        Me.Picture2.HyperLink = Nothing
+        Me.Picture2.ImageData = Nothing
+        Me.Picture2.Left = 0!
+        Me.Picture2.Name = "Picture2"
+        Me.Picture2.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom
+        Me.Picture2.Top = 0.1181102!
+        Me.Picture2.Width = 1.377953!
+        '
+        'SponsorUnico
+        '
+        Me.SponsorUnico.Height = 0.511811!
+        Me.SponsorUnico.HyperLink = Nothing
+        Me.SponsorUnico.ImageData = Nothing
+        Me.SponsorUnico.Left = 1.692914!
+        Me.SponsorUnico.Name = "SponsorUnico"
+        Me.SponsorUnico.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
+        Me.SponsorUnico.Top = 0.07795276!
+        Me.SponsorUnico.Visible = false
+        Me.SponsorUnico.Width = 4.626!
+        '
+        'SquadreVertical
+        '
+        Me.MasterReport = false
+        Me.PageSettings.DefaultPaperSize = false
+        Me.PageSettings.Margins.Bottom = 0.511811!
+        Me.PageSettings.Margins.Left = 0.472441!
+        Me.PageSettings.Margins.Right = 0.472441!
+        Me.PageSettings.Margins.Top = 0.5905512!
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.267716!
+        Me.PrintWidth = 7.25632!
+        Me.Sections.Add(Me.PageHeader1)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.PageFooter1)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; f"& _ 
+            "ont-size: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: ita"& _ 
+            "lic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.ReportInfo2,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Label3,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Label5,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture13,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Label6,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture1,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Label1,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.txtsquadra,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.ReportInfo1,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture4,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture5,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture6,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture7,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture9,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture10,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture11,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture12,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture3,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.Picture2,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.SponsorUnico,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me,System.ComponentModel.ISupportInitialize).EndInit
+
+End Sub
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents Picture4 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture5 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture6 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture7 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture9 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture10 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture11 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture12 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture3 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Picture2 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtsquadra As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape2 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Picture13 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Picture1 As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents SquadreSubRep As GrapeCity.ActiveReports.SectionReportModel.SubReport
+    Private WithEvents SponsorUnico As GrapeCity.ActiveReports.SectionReportModel.Picture
+End Class

@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class TimeTable2013_Hor
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

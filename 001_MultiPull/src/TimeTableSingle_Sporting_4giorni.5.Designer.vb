@@ -1,0 +1,49 @@
+Partial Public Class TimeTableSingle_Sporting_4giorni
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox11 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox12 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox14 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox15 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox17 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox18 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox20 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox21 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox23 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox24 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox25 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox26 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox27 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox28 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox29 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox30 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox31 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox32 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox33 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox34 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox35 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape5 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape6 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape7 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape8 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape9 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents TextBox36 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape10 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape21 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape22 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape23 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape24 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape25 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape26 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape27 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape28 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape29 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape30 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape31 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape32 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents SponsorUnico As GrapeCity.ActiveReports.SectionReportModel.Picture
+End Class

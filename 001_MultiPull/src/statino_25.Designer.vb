@@ -1,0 +1,1257 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Statino_25
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Statino_25))
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.txtnome1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtbib1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtnaz1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label11 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label16 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label19 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label20 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label21 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label22 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label23 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label24 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label25 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label26 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Shape2 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape4 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.txtcat1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtqualifica1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Shape5 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape6 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape7 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape8 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape9 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape10 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape11 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape12 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape13 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape14 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape15 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape16 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape17 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape18 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape19 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape20 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape21 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape22 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape23 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape24 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape25 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape26 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape27 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape28 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape1 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape29 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape30 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape31 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape32 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape33 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape34 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape35 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape36 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape37 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape38 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape39 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape40 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape41 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape42 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape43 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape44 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape45 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape46 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape47 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape48 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape49 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape50 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape51 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape52 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape53 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape55 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line4 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line5 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line6 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Shape72 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Line7 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line8 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line9 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line10 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        CType(Me.txtnome1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtbib1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtnaz1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtcat1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtqualifica1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail1
+        '
+        Me.Detail1.ColumnSpacing = 0!
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtnome1, Me.txtbib1, Me.txtnaz1, Me.Label2, Me.Label3, Me.Label4, Me.Label5, Me.Label6, Me.Label7, Me.Label8, Me.Label9, Me.Label10, Me.Label11, Me.Label12, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label17, Me.Label18, Me.Label19, Me.Label20, Me.Label21, Me.Label22, Me.Label23, Me.Label24, Me.Label25, Me.Label26, Me.Shape2, Me.Shape4, Me.txtcat1, Me.txtqualifica1, Me.Shape5, Me.Shape6, Me.Shape7, Me.Shape8, Me.Shape9, Me.Shape10, Me.Shape11, Me.Shape12, Me.Shape13, Me.Shape14, Me.Shape15, Me.Shape16, Me.Shape17, Me.Shape18, Me.Shape19, Me.Shape20, Me.Shape21, Me.Shape22, Me.Shape23, Me.Shape24, Me.Shape25, Me.Shape26, Me.Shape27, Me.Shape28, Me.Shape1, Me.Shape29, Me.Shape30, Me.Shape31, Me.Shape32, Me.Shape33, Me.Shape34, Me.Shape35, Me.Shape36, Me.Shape37, Me.Shape38, Me.Shape39, Me.Shape40, Me.Shape41, Me.Shape42, Me.Shape43, Me.Shape44, Me.Shape45, Me.Shape46, Me.Shape47, Me.Shape48, Me.Shape49, Me.Shape50, Me.Shape51, Me.Shape52, Me.Shape53, Me.Shape55, Me.Line1, Me.Line2, Me.Line3, Me.Line4, Me.Line5, Me.Line6, Me.Shape72, Me.Line7, Me.Line8, Me.Line9, Me.Line10})
+        Me.Detail1.Height = 0.5511811!
+        Me.Detail1.Name = "Detail1"
+        '
+        'txtnome1
+        '
+        Me.txtnome1.DataField = "nome"
+        Me.txtnome1.Height = 0.2755905!
+        Me.txtnome1.Left = 0.07874016!
+        Me.txtnome1.MultiLine = False
+        Me.txtnome1.Name = "txtnome1"
+        Me.txtnome1.Style = "font-size: 12pt; vertical-align: middle"
+        Me.txtnome1.Text = "txtnome1lungho, nomelunghissimo"
+        Me.txtnome1.Top = 0!
+        Me.txtnome1.Width = 2.874016!
+        '
+        'txtbib1
+        '
+        Me.txtbib1.DataField = "bib"
+        Me.txtbib1.Height = 0.2755905!
+        Me.txtbib1.Left = 0.2362205!
+        Me.txtbib1.MultiLine = False
+        Me.txtbib1.Name = "txtbib1"
+        Me.txtbib1.Style = "font-size: 12pt; font-weight: bold; vertical-align: middle"
+        Me.txtbib1.Text = "tbib"
+        Me.txtbib1.Top = 0.2755905!
+        Me.txtbib1.Width = 0.6692914!
+        '
+        'txtnaz1
+        '
+        Me.txtnaz1.DataField = "naz"
+        Me.txtnaz1.Height = 0.2755905!
+        Me.txtnaz1.Left = 0.9055118!
+        Me.txtnaz1.MultiLine = False
+        Me.txtnaz1.Name = "txtnaz1"
+        Me.txtnaz1.Style = "font-size: 12pt; vertical-align: middle"
+        Me.txtnaz1.Text = "tnaz"
+        Me.txtnaz1.Top = 0.2755905!
+        Me.txtnaz1.Width = 0.6299213!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.1968504!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 2.952756!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label2.Text = "1"
+        Me.Label2.Top = 0!
+        Me.Label2.Width = 0.1968504!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.1968504!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 3.149606!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label3.Text = "2"
+        Me.Label3.Top = 0!
+        Me.Label3.Width = 0.1968504!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.1968504!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 3.346457!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label4.Text = "3"
+        Me.Label4.Top = 0!
+        Me.Label4.Width = 0.1968504!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.1968504!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 3.543307!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label5.Text = "4"
+        Me.Label5.Top = 0!
+        Me.Label5.Width = 0.1968504!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1968504!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 3.740158!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label6.Text = "5"
+        Me.Label6.Top = 0!
+        Me.Label6.Width = 0.1968504!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1968504!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 3.937008!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label7.Text = "6"
+        Me.Label7.Top = 0!
+        Me.Label7.Width = 0.1968504!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1968504!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 4.133858!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label8.Text = "7"
+        Me.Label8.Top = 0!
+        Me.Label8.Width = 0.1968504!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1968504!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 4.330709!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label9.Text = "8"
+        Me.Label9.Top = 0!
+        Me.Label9.Width = 0.1968504!
+        '
+        'Label10
+        '
+        Me.Label10.Height = 0.1968504!
+        Me.Label10.HyperLink = Nothing
+        Me.Label10.Left = 4.527559!
+        Me.Label10.Name = "Label10"
+        Me.Label10.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label10.Text = "9"
+        Me.Label10.Top = 0!
+        Me.Label10.Width = 0.1968504!
+        '
+        'Label11
+        '
+        Me.Label11.Height = 0.1968504!
+        Me.Label11.HyperLink = Nothing
+        Me.Label11.Left = 4.72441!
+        Me.Label11.Name = "Label11"
+        Me.Label11.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label11.Text = "10"
+        Me.Label11.Top = 0!
+        Me.Label11.Width = 0.1968504!
+        '
+        'Label12
+        '
+        Me.Label12.Height = 0.1968504!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 4.92126!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label12.Text = "11"
+        Me.Label12.Top = 0!
+        Me.Label12.Width = 0.1968504!
+        '
+        'Label13
+        '
+        Me.Label13.Height = 0.1968504!
+        Me.Label13.HyperLink = Nothing
+        Me.Label13.Left = 5.11811!
+        Me.Label13.Name = "Label13"
+        Me.Label13.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label13.Text = "12"
+        Me.Label13.Top = 0!
+        Me.Label13.Width = 0.1968504!
+        '
+        'Label14
+        '
+        Me.Label14.Height = 0.1968504!
+        Me.Label14.HyperLink = Nothing
+        Me.Label14.Left = 5.31496!
+        Me.Label14.Name = "Label14"
+        Me.Label14.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label14.Text = "13"
+        Me.Label14.Top = 0!
+        Me.Label14.Width = 0.1968504!
+        '
+        'Label15
+        '
+        Me.Label15.Height = 0.1968504!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 5.511811!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label15.Text = "14"
+        Me.Label15.Top = 0!
+        Me.Label15.Width = 0.1968504!
+        '
+        'Label16
+        '
+        Me.Label16.Height = 0.1968504!
+        Me.Label16.HyperLink = Nothing
+        Me.Label16.Left = 5.708662!
+        Me.Label16.Name = "Label16"
+        Me.Label16.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label16.Text = "15"
+        Me.Label16.Top = 0!
+        Me.Label16.Width = 0.1968504!
+        '
+        'Label17
+        '
+        Me.Label17.Height = 0.1968504!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 5.905512!
+        Me.Label17.Name = "Label17"
+        Me.Label17.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label17.Text = "16"
+        Me.Label17.Top = 0!
+        Me.Label17.Width = 0.1968504!
+        '
+        'Label18
+        '
+        Me.Label18.Height = 0.1968504!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 6.102362!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label18.Text = "17"
+        Me.Label18.Top = 0!
+        Me.Label18.Width = 0.1968504!
+        '
+        'Label19
+        '
+        Me.Label19.Height = 0.1968504!
+        Me.Label19.HyperLink = Nothing
+        Me.Label19.Left = 6.299212!
+        Me.Label19.Name = "Label19"
+        Me.Label19.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label19.Text = "18"
+        Me.Label19.Top = 0!
+        Me.Label19.Width = 0.1968504!
+        '
+        'Label20
+        '
+        Me.Label20.Height = 0.1968504!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 6.496063!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label20.Text = "19"
+        Me.Label20.Top = 0!
+        Me.Label20.Width = 0.1968504!
+        '
+        'Label21
+        '
+        Me.Label21.Height = 0.1968504!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 6.692914!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label21.Text = "20"
+        Me.Label21.Top = 0!
+        Me.Label21.Width = 0.1968504!
+        '
+        'Label22
+        '
+        Me.Label22.Height = 0.1968504!
+        Me.Label22.HyperLink = Nothing
+        Me.Label22.Left = 6.889764!
+        Me.Label22.Name = "Label22"
+        Me.Label22.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label22.Text = "21"
+        Me.Label22.Top = 0!
+        Me.Label22.Width = 0.1968504!
+        '
+        'Label23
+        '
+        Me.Label23.Height = 0.1968504!
+        Me.Label23.HyperLink = Nothing
+        Me.Label23.Left = 7.086614!
+        Me.Label23.Name = "Label23"
+        Me.Label23.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label23.Text = "22"
+        Me.Label23.Top = 0!
+        Me.Label23.Width = 0.1968504!
+        '
+        'Label24
+        '
+        Me.Label24.Height = 0.1968504!
+        Me.Label24.HyperLink = Nothing
+        Me.Label24.Left = 7.283465!
+        Me.Label24.Name = "Label24"
+        Me.Label24.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label24.Text = "23"
+        Me.Label24.Top = 0!
+        Me.Label24.Width = 0.1968504!
+        '
+        'Label25
+        '
+        Me.Label25.Height = 0.1968504!
+        Me.Label25.HyperLink = Nothing
+        Me.Label25.Left = 7.480315!
+        Me.Label25.Name = "Label25"
+        Me.Label25.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label25.Text = "24"
+        Me.Label25.Top = 0!
+        Me.Label25.Width = 0.1968504!
+        '
+        'Label26
+        '
+        Me.Label26.Height = 0.1968504!
+        Me.Label26.HyperLink = Nothing
+        Me.Label26.Left = 7.677166!
+        Me.Label26.Name = "Label26"
+        Me.Label26.Style = "font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label26.Text = "25"
+        Me.Label26.Top = 0!
+        Me.Label26.Width = 0.1968504!
+        '
+        'Shape2
+        '
+        Me.Shape2.Height = 0.5511811!
+        Me.Shape2.Left = 7.874016!
+        Me.Shape2.Name = "Shape2"
+        Me.Shape2.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape2.Top = 0!
+        Me.Shape2.Width = 0.7874016!
+        '
+        'Shape4
+        '
+        Me.Shape4.Height = 0.5511811!
+        Me.Shape4.Left = 8.661418!
+        Me.Shape4.Name = "Shape4"
+        Me.Shape4.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape4.Top = 0!
+        Me.Shape4.Width = 1.417323!
+        '
+        'txtcat1
+        '
+        Me.txtcat1.DataField = "cat"
+        Me.txtcat1.Height = 0.2755905!
+        Me.txtcat1.Left = 1.535433!
+        Me.txtcat1.MultiLine = False
+        Me.txtcat1.Name = "txtcat1"
+        Me.txtcat1.Style = "font-size: 12pt; vertical-align: middle"
+        Me.txtcat1.Text = "tcat/qua"
+        Me.txtcat1.Top = 0.2755905!
+        Me.txtcat1.Width = 0.7874016!
+        '
+        'txtqualifica1
+        '
+        Me.txtqualifica1.DataField = "qualifica"
+        Me.txtqualifica1.Height = 0.2755905!
+        Me.txtqualifica1.Left = 2.322835!
+        Me.txtqualifica1.MultiLine = False
+        Me.txtqualifica1.Name = "txtqualifica1"
+        Me.txtqualifica1.Style = "font-size: 12pt; font-weight: bold; text-align: center; vertical-align: middle"
+        Me.txtqualifica1.Text = "t125"
+        Me.txtqualifica1.Top = 0.2755905!
+        Me.txtqualifica1.Width = 0.6299213!
+        '
+        'Shape5
+        '
+        Me.Shape5.Height = 0.3543307!
+        Me.Shape5.Left = 3.149606!
+        Me.Shape5.Name = "Shape5"
+        Me.Shape5.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape5.Top = 0.1968504!
+        Me.Shape5.Width = 0.1968504!
+        '
+        'Shape6
+        '
+        Me.Shape6.Height = 0.3543307!
+        Me.Shape6.Left = 3.346457!
+        Me.Shape6.Name = "Shape6"
+        Me.Shape6.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape6.Top = 0.1968504!
+        Me.Shape6.Width = 0.1968504!
+        '
+        'Shape7
+        '
+        Me.Shape7.Height = 0.3543307!
+        Me.Shape7.Left = 3.543307!
+        Me.Shape7.Name = "Shape7"
+        Me.Shape7.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape7.Top = 0.1968504!
+        Me.Shape7.Width = 0.1968504!
+        '
+        'Shape8
+        '
+        Me.Shape8.Height = 0.3543307!
+        Me.Shape8.Left = 3.740158!
+        Me.Shape8.Name = "Shape8"
+        Me.Shape8.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape8.Top = 0.1968504!
+        Me.Shape8.Width = 0.1968504!
+        '
+        'Shape9
+        '
+        Me.Shape9.Height = 0.3543307!
+        Me.Shape9.Left = 3.937008!
+        Me.Shape9.Name = "Shape9"
+        Me.Shape9.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape9.Top = 0.1968504!
+        Me.Shape9.Width = 0.1968504!
+        '
+        'Shape10
+        '
+        Me.Shape10.Height = 0.3543307!
+        Me.Shape10.Left = 4.133859!
+        Me.Shape10.Name = "Shape10"
+        Me.Shape10.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape10.Top = 0.1968504!
+        Me.Shape10.Width = 0.1968504!
+        '
+        'Shape11
+        '
+        Me.Shape11.Height = 0.3543307!
+        Me.Shape11.Left = 4.330709!
+        Me.Shape11.Name = "Shape11"
+        Me.Shape11.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape11.Top = 0.1968504!
+        Me.Shape11.Width = 0.1968504!
+        '
+        'Shape12
+        '
+        Me.Shape12.Height = 0.3543307!
+        Me.Shape12.Left = 4.527559!
+        Me.Shape12.Name = "Shape12"
+        Me.Shape12.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape12.Top = 0.1968504!
+        Me.Shape12.Width = 0.1968504!
+        '
+        'Shape13
+        '
+        Me.Shape13.Height = 0.3543307!
+        Me.Shape13.Left = 4.72441!
+        Me.Shape13.Name = "Shape13"
+        Me.Shape13.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape13.Top = 0.1968504!
+        Me.Shape13.Width = 0.1968504!
+        '
+        'Shape14
+        '
+        Me.Shape14.Height = 0.3543307!
+        Me.Shape14.Left = 4.92126!
+        Me.Shape14.Name = "Shape14"
+        Me.Shape14.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape14.Top = 0.1968504!
+        Me.Shape14.Width = 0.1968504!
+        '
+        'Shape15
+        '
+        Me.Shape15.Height = 0.3543307!
+        Me.Shape15.Left = 5.118111!
+        Me.Shape15.Name = "Shape15"
+        Me.Shape15.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape15.Top = 0.1968504!
+        Me.Shape15.Width = 0.1968504!
+        '
+        'Shape16
+        '
+        Me.Shape16.Height = 0.3543307!
+        Me.Shape16.Left = 5.314961!
+        Me.Shape16.Name = "Shape16"
+        Me.Shape16.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape16.Top = 0.1968504!
+        Me.Shape16.Width = 0.1968504!
+        '
+        'Shape17
+        '
+        Me.Shape17.Height = 0.3543307!
+        Me.Shape17.Left = 5.511811!
+        Me.Shape17.Name = "Shape17"
+        Me.Shape17.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape17.Top = 0.1968504!
+        Me.Shape17.Width = 0.1968504!
+        '
+        'Shape18
+        '
+        Me.Shape18.Height = 0.3543307!
+        Me.Shape18.Left = 5.708662!
+        Me.Shape18.Name = "Shape18"
+        Me.Shape18.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape18.Top = 0.1968504!
+        Me.Shape18.Width = 0.1968504!
+        '
+        'Shape19
+        '
+        Me.Shape19.Height = 0.3543307!
+        Me.Shape19.Left = 5.905512!
+        Me.Shape19.Name = "Shape19"
+        Me.Shape19.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape19.Top = 0.1968504!
+        Me.Shape19.Width = 0.1968504!
+        '
+        'Shape20
+        '
+        Me.Shape20.Height = 0.3543307!
+        Me.Shape20.Left = 6.102363!
+        Me.Shape20.Name = "Shape20"
+        Me.Shape20.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape20.Top = 0.1968504!
+        Me.Shape20.Width = 0.1968504!
+        '
+        'Shape21
+        '
+        Me.Shape21.Height = 0.3543307!
+        Me.Shape21.Left = 6.299213!
+        Me.Shape21.Name = "Shape21"
+        Me.Shape21.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape21.Top = 0.1968504!
+        Me.Shape21.Width = 0.1968504!
+        '
+        'Shape22
+        '
+        Me.Shape22.Height = 0.3543307!
+        Me.Shape22.Left = 6.496063!
+        Me.Shape22.Name = "Shape22"
+        Me.Shape22.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape22.Top = 0.1968504!
+        Me.Shape22.Width = 0.1968504!
+        '
+        'Shape23
+        '
+        Me.Shape23.Height = 0.3543307!
+        Me.Shape23.Left = 6.692914!
+        Me.Shape23.Name = "Shape23"
+        Me.Shape23.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape23.Top = 0.1968504!
+        Me.Shape23.Width = 0.1968504!
+        '
+        'Shape24
+        '
+        Me.Shape24.Height = 0.3543307!
+        Me.Shape24.Left = 6.889764!
+        Me.Shape24.Name = "Shape24"
+        Me.Shape24.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape24.Top = 0.1968504!
+        Me.Shape24.Width = 0.1968504!
+        '
+        'Shape25
+        '
+        Me.Shape25.Height = 0.3543307!
+        Me.Shape25.Left = 7.086615!
+        Me.Shape25.Name = "Shape25"
+        Me.Shape25.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape25.Top = 0.1968504!
+        Me.Shape25.Width = 0.1968504!
+        '
+        'Shape26
+        '
+        Me.Shape26.Height = 0.3543307!
+        Me.Shape26.Left = 7.283465!
+        Me.Shape26.Name = "Shape26"
+        Me.Shape26.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape26.Top = 0.1968504!
+        Me.Shape26.Width = 0.1968504!
+        '
+        'Shape27
+        '
+        Me.Shape27.Height = 0.3543307!
+        Me.Shape27.Left = 7.480316!
+        Me.Shape27.Name = "Shape27"
+        Me.Shape27.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape27.Top = 0.1968504!
+        Me.Shape27.Width = 0.1968504!
+        '
+        'Shape28
+        '
+        Me.Shape28.Height = 0.3543307!
+        Me.Shape28.Left = 7.677166!
+        Me.Shape28.Name = "Shape28"
+        Me.Shape28.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape28.Top = 0.1968504!
+        Me.Shape28.Width = 0.1968504!
+        '
+        'Shape1
+        '
+        Me.Shape1.Height = 0.3543307!
+        Me.Shape1.Left = 2.952756!
+        Me.Shape1.Name = "Shape1"
+        Me.Shape1.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape1.Top = 0.1968504!
+        Me.Shape1.Width = 0.1968504!
+        '
+        'Shape29
+        '
+        Me.Shape29.Height = 0.1968504!
+        Me.Shape29.Left = 2.952756!
+        Me.Shape29.Name = "Shape29"
+        Me.Shape29.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape29.Top = 0!
+        Me.Shape29.Width = 0.1968504!
+        '
+        'Shape30
+        '
+        Me.Shape30.Height = 0.1968504!
+        Me.Shape30.Left = 3.149606!
+        Me.Shape30.Name = "Shape30"
+        Me.Shape30.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape30.Top = 0!
+        Me.Shape30.Width = 0.1968504!
+        '
+        'Shape31
+        '
+        Me.Shape31.Height = 0.1968504!
+        Me.Shape31.Left = 3.346457!
+        Me.Shape31.Name = "Shape31"
+        Me.Shape31.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape31.Top = 0!
+        Me.Shape31.Width = 0.1968504!
+        '
+        'Shape32
+        '
+        Me.Shape32.Height = 0.1968504!
+        Me.Shape32.Left = 3.543307!
+        Me.Shape32.Name = "Shape32"
+        Me.Shape32.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape32.Top = 0!
+        Me.Shape32.Width = 0.1968504!
+        '
+        'Shape33
+        '
+        Me.Shape33.Height = 0.1968504!
+        Me.Shape33.Left = 3.740158!
+        Me.Shape33.Name = "Shape33"
+        Me.Shape33.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape33.Top = 0!
+        Me.Shape33.Width = 0.1968504!
+        '
+        'Shape34
+        '
+        Me.Shape34.Height = 0.1968504!
+        Me.Shape34.Left = 3.937008!
+        Me.Shape34.Name = "Shape34"
+        Me.Shape34.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape34.Top = 0!
+        Me.Shape34.Width = 0.1968504!
+        '
+        'Shape35
+        '
+        Me.Shape35.Height = 0.1968504!
+        Me.Shape35.Left = 4.133859!
+        Me.Shape35.Name = "Shape35"
+        Me.Shape35.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape35.Top = 0!
+        Me.Shape35.Width = 0.1968504!
+        '
+        'Shape36
+        '
+        Me.Shape36.Height = 0.1968504!
+        Me.Shape36.Left = 4.330709!
+        Me.Shape36.Name = "Shape36"
+        Me.Shape36.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape36.Top = 0!
+        Me.Shape36.Width = 0.1968504!
+        '
+        'Shape37
+        '
+        Me.Shape37.Height = 0.1968504!
+        Me.Shape37.Left = 4.527559!
+        Me.Shape37.Name = "Shape37"
+        Me.Shape37.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape37.Top = 0!
+        Me.Shape37.Width = 0.1968504!
+        '
+        'Shape38
+        '
+        Me.Shape38.Height = 0.1968504!
+        Me.Shape38.Left = 4.72441!
+        Me.Shape38.Name = "Shape38"
+        Me.Shape38.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape38.Top = 0!
+        Me.Shape38.Width = 0.1968504!
+        '
+        'Shape39
+        '
+        Me.Shape39.Height = 0.1968504!
+        Me.Shape39.Left = 4.92126!
+        Me.Shape39.Name = "Shape39"
+        Me.Shape39.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape39.Top = 0!
+        Me.Shape39.Width = 0.1968504!
+        '
+        'Shape40
+        '
+        Me.Shape40.Height = 0.1968504!
+        Me.Shape40.Left = 5.118111!
+        Me.Shape40.Name = "Shape40"
+        Me.Shape40.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape40.Top = 0!
+        Me.Shape40.Width = 0.1968504!
+        '
+        'Shape41
+        '
+        Me.Shape41.Height = 0.1968504!
+        Me.Shape41.Left = 5.314961!
+        Me.Shape41.Name = "Shape41"
+        Me.Shape41.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape41.Top = 0!
+        Me.Shape41.Width = 0.1968504!
+        '
+        'Shape42
+        '
+        Me.Shape42.Height = 0.1968504!
+        Me.Shape42.Left = 5.511811!
+        Me.Shape42.Name = "Shape42"
+        Me.Shape42.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape42.Top = 0!
+        Me.Shape42.Width = 0.1968504!
+        '
+        'Shape43
+        '
+        Me.Shape43.Height = 0.1968504!
+        Me.Shape43.Left = 5.708662!
+        Me.Shape43.Name = "Shape43"
+        Me.Shape43.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape43.Top = 0!
+        Me.Shape43.Width = 0.1968504!
+        '
+        'Shape44
+        '
+        Me.Shape44.Height = 0.1968504!
+        Me.Shape44.Left = 5.905512!
+        Me.Shape44.Name = "Shape44"
+        Me.Shape44.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape44.Top = 0!
+        Me.Shape44.Width = 0.1968504!
+        '
+        'Shape45
+        '
+        Me.Shape45.Height = 0.1968504!
+        Me.Shape45.Left = 6.102363!
+        Me.Shape45.Name = "Shape45"
+        Me.Shape45.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape45.Top = 0!
+        Me.Shape45.Width = 0.1968504!
+        '
+        'Shape46
+        '
+        Me.Shape46.Height = 0.1968504!
+        Me.Shape46.Left = 6.299213!
+        Me.Shape46.Name = "Shape46"
+        Me.Shape46.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape46.Top = 0!
+        Me.Shape46.Width = 0.1968504!
+        '
+        'Shape47
+        '
+        Me.Shape47.Height = 0.1968504!
+        Me.Shape47.Left = 6.496063!
+        Me.Shape47.Name = "Shape47"
+        Me.Shape47.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape47.Top = 0!
+        Me.Shape47.Width = 0.1968504!
+        '
+        'Shape48
+        '
+        Me.Shape48.Height = 0.1968504!
+        Me.Shape48.Left = 6.692914!
+        Me.Shape48.Name = "Shape48"
+        Me.Shape48.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape48.Top = 0!
+        Me.Shape48.Width = 0.1968504!
+        '
+        'Shape49
+        '
+        Me.Shape49.Height = 0.1968504!
+        Me.Shape49.Left = 6.889764!
+        Me.Shape49.Name = "Shape49"
+        Me.Shape49.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape49.Top = 0!
+        Me.Shape49.Width = 0.1968504!
+        '
+        'Shape50
+        '
+        Me.Shape50.Height = 0.1968504!
+        Me.Shape50.Left = 7.086615!
+        Me.Shape50.Name = "Shape50"
+        Me.Shape50.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape50.Top = 0!
+        Me.Shape50.Width = 0.1968504!
+        '
+        'Shape51
+        '
+        Me.Shape51.Height = 0.1968504!
+        Me.Shape51.Left = 7.283465!
+        Me.Shape51.Name = "Shape51"
+        Me.Shape51.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape51.Top = 0!
+        Me.Shape51.Width = 0.1968504!
+        '
+        'Shape52
+        '
+        Me.Shape52.Height = 0.1968504!
+        Me.Shape52.Left = 7.480316!
+        Me.Shape52.Name = "Shape52"
+        Me.Shape52.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape52.Top = 0!
+        Me.Shape52.Width = 0.1968504!
+        '
+        'Shape53
+        '
+        Me.Shape53.Height = 0.1968504!
+        Me.Shape53.Left = 7.677166!
+        Me.Shape53.Name = "Shape53"
+        Me.Shape53.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape53.Top = 0!
+        Me.Shape53.Width = 0.1968504!
+        '
+        'Shape55
+        '
+        Me.Shape55.Height = 0.5511811!
+        Me.Shape55.Left = 0!
+        Me.Shape55.Name = "Shape55"
+        Me.Shape55.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape55.Top = 0!
+        Me.Shape55.Width = 2.952756!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.5511811!
+        Me.Line1.Left = 3.937008!
+        Me.Line1.LineWeight = 4.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0!
+        Me.Line1.Width = 0!
+        Me.Line1.X1 = 3.937008!
+        Me.Line1.X2 = 3.937008!
+        Me.Line1.Y1 = 0!
+        Me.Line1.Y2 = 0.5511811!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0.551181!
+        Me.Line2.Left = 4.92126!
+        Me.Line2.LineWeight = 4.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0!
+        Me.Line2.Width = 0!
+        Me.Line2.X1 = 4.92126!
+        Me.Line2.X2 = 4.92126!
+        Me.Line2.Y1 = 0!
+        Me.Line2.Y2 = 0.551181!
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0.551181!
+        Me.Line3.Left = 5.905512!
+        Me.Line3.LineWeight = 4.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Top = 0!
+        Me.Line3.Width = 0!
+        Me.Line3.X1 = 5.905512!
+        Me.Line3.X2 = 5.905512!
+        Me.Line3.Y1 = 0!
+        Me.Line3.Y2 = 0.551181!
+        '
+        'Line4
+        '
+        Me.Line4.Height = 0.551181!
+        Me.Line4.Left = 6.889764!
+        Me.Line4.LineWeight = 4.0!
+        Me.Line4.Name = "Line4"
+        Me.Line4.Top = 0!
+        Me.Line4.Width = 0!
+        Me.Line4.X1 = 6.889764!
+        Me.Line4.X2 = 6.889764!
+        Me.Line4.Y1 = 0!
+        Me.Line4.Y2 = 0.551181!
+        '
+        'Line5
+        '
+        Me.Line5.Height = 0.551181!
+        Me.Line5.Left = 7.874016!
+        Me.Line5.LineWeight = 4.0!
+        Me.Line5.Name = "Line5"
+        Me.Line5.Top = 0!
+        Me.Line5.Width = 0!
+        Me.Line5.X1 = 7.874016!
+        Me.Line5.X2 = 7.874016!
+        Me.Line5.Y1 = 0!
+        Me.Line5.Y2 = 0.551181!
+        '
+        'Line6
+        '
+        Me.Line6.Height = 0!
+        Me.Line6.Left = 2.952756!
+        Me.Line6.LineWeight = 1.0!
+        Me.Line6.Name = "Line6"
+        Me.Line6.Top = 0.3740157!
+        Me.Line6.Width = 4.92126!
+        Me.Line6.X1 = 2.952756!
+        Me.Line6.X2 = 7.874016!
+        Me.Line6.Y1 = 0.3740157!
+        Me.Line6.Y2 = 0.3740157!
+        '
+        'Shape72
+        '
+        Me.Shape72.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Shape72.Height = 0.07874014!
+        Me.Shape72.Left = 0.05905512!
+        Me.Shape72.Name = "Shape72"
+        Me.Shape72.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
+        Me.Shape72.Top = 0.3688977!
+        Me.Shape72.Width = 0.07874014!
+        '
+        'Line7
+        '
+        Me.Line7.Height = 0!
+        Me.Line7.Left = 2.952756!
+        Me.Line7.LineWeight = 1.0!
+        Me.Line7.Name = "Line7"
+        Me.Line7.Top = 0.3740157!
+        Me.Line7.Width = 2.952756!
+        Me.Line7.X1 = 2.952756!
+        Me.Line7.X2 = 5.905512!
+        Me.Line7.Y1 = 0.3740157!
+        Me.Line7.Y2 = 0.3740157!
+        '
+        'Line8
+        '
+        Me.Line8.Height = 0.551181!
+        Me.Line8.Left = 0!
+        Me.Line8.LineWeight = 4.0!
+        Me.Line8.Name = "Line8"
+        Me.Line8.Top = 0!
+        Me.Line8.Width = 0!
+        Me.Line8.X1 = 0!
+        Me.Line8.X2 = 0!
+        Me.Line8.Y1 = 0!
+        Me.Line8.Y2 = 0.551181!
+        '
+        'Line9
+        '
+        Me.Line9.Height = 0.551181!
+        Me.Line9.Left = 0!
+        Me.Line9.LineWeight = 4.0!
+        Me.Line9.Name = "Line9"
+        Me.Line9.Top = 0!
+        Me.Line9.Width = 0!
+        Me.Line9.X1 = 0!
+        Me.Line9.X2 = 0!
+        Me.Line9.Y1 = 0!
+        Me.Line9.Y2 = 0.551181!
+        '
+        'Line10
+        '
+        Me.Line10.Height = 0.551181!
+        Me.Line10.Left = 0!
+        Me.Line10.LineWeight = 4.0!
+        Me.Line10.Name = "Line10"
+        Me.Line10.Top = 0!
+        Me.Line10.Width = 0!
+        Me.Line10.X1 = 0!
+        Me.Line10.X2 = 0!
+        Me.Line10.Y1 = 0!
+        Me.Line10.Y2 = 0.551181!
+        '
+        'Statino_25
+        '
+        Me.MasterReport = False
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0!
+        Me.PageSettings.Margins.Left = 0!
+        Me.PageSettings.Margins.Right = 0!
+        Me.PageSettings.Margins.Top = 0!
+        Me.PageSettings.PaperHeight = 0.5511811!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.Custom
+        Me.PageSettings.PaperName = "Custom paper"
+        Me.PageSettings.PaperWidth = 10.23606!
+        Me.PrintWidth = 10.09268!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.Detail1)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: nor" &
+            "mal; font-size: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: ita" &
+            "lic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.txtnome1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtbib1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtnaz1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtcat1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtqualifica1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents txtnome1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtbib1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtnaz1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape1 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape2 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents txtcat1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtqualifica1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape5 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape6 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape7 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape8 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape9 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape10 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape11 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape12 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape13 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape14 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape15 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape16 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape17 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape18 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape19 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape20 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape21 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape22 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape23 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape24 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape25 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape26 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape27 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape28 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape29 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape30 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape31 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape32 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape33 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape34 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape35 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape36 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape37 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape38 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape39 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape40 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape41 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape42 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape43 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape44 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape45 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape46 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape47 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape48 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape49 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape50 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape51 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape52 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape53 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape55 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Shape72 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+End Class

@@ -1,0 +1,86 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class statino_dt_F
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents txtnome1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtbib1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtnaz1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtcat1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Shape1 As Shape
+	Private WithEvents Shape55 As Shape
+	Private WithEvents Line1 As Line
+	Private WithEvents Shape3 As Shape
+	Private WithEvents Shape20 As Shape
+	Private WithEvents Shape21 As Shape
+	Private WithEvents Shape22 As Shape
+	Private WithEvents Shape23 As Shape
+	Private WithEvents Shape2 As Shape
+	Private WithEvents Shape4 As Shape
+	Private WithEvents Shape5 As Shape
+	Private WithEvents Shape6 As Shape
+	Private WithEvents Shape8 As Shape
+	Private WithEvents Shape9 As Shape
+	Private WithEvents Shape10 As Shape
+	Private WithEvents Shape11 As Shape
+	Private WithEvents Shape12 As Shape
+	Private WithEvents Shape18 As Shape
+	Private WithEvents Shape25 As Shape
+	Private WithEvents Shape26 As Shape
+	Private WithEvents Shape27 As Shape
+	Private WithEvents Shape28 As Shape
+	Private WithEvents Shape29 As Shape
+	Private WithEvents Shape30 As Shape
+	Private WithEvents Shape31 As Shape
+	Private WithEvents Shape32 As Shape
+	Private WithEvents Shape33 As Shape
+	Private WithEvents Shape34 As Shape
+	Private WithEvents Shape35 As Shape
+	Private WithEvents Shape36 As Shape
+	Private WithEvents Shape37 As Shape
+	Private WithEvents Shape38 As Shape
+	Private WithEvents Shape39 As Shape
+	Private WithEvents Shape40 As Shape
+	Private WithEvents Shape41 As Shape
+	Private WithEvents Shape42 As Shape
+	Private WithEvents Shape43 As Shape
+	Private WithEvents Shape44 As Shape
+	Private WithEvents Shape45 As Shape
+	Private WithEvents Shape46 As Shape
+	Private WithEvents Shape47 As Shape
+	Private WithEvents Shape48 As Shape
+	Private WithEvents Shape49 As Shape
+	Private WithEvents Shape50 As Shape
+	Private WithEvents Shape51 As Shape
+	Private WithEvents Shape52 As Shape
+	Private WithEvents Shape53 As Shape
+	Private WithEvents Shape54 As Shape
+	Private WithEvents Shape57 As Shape
+	Private WithEvents Shape19 As Shape
+    Private WithEvents Shape62 As Shape
+    Private WithEvents Shape63 As Shape
+    Private WithEvents Shape64 As Shape
+    Private WithEvents Shape65 As Shape
+    Private WithEvents Shape66 As Shape
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape7 As Shape
+    Private WithEvents Shape89 As Shape
+    Private WithEvents Shape94 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape95 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape96 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape97 As GrapeCity.ActiveReports.SectionReportModel.Shape
+End Class
