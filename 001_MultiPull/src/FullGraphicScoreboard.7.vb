@@ -81,7 +81,7 @@ Partial Public Class FullGraphicScoreboard
                 rmLock = New RemoteMessage With {
                         .code = 18UI,
                         .contentType = 9,
-                        .content = RemoteMessageContentType.serializedGenObject(App)
+                        .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(App)
                         }
                 If tipo_collegamento = 0 Then
                     GestioneFgs.getRMC().sendCommandMonitor(appo, rmLock)
@@ -119,7 +119,7 @@ Partial Public Class FullGraphicScoreboard
             }
             If saveBackupFileDialog.ShowDialog() = DialogResult.OK Then
                 Dim fileNamePath = saveBackupFileDialog.FileName
-                File.WriteAllBytes(fileNamePath, RemoteMessageContentType.serializedGenObject(
+                File.WriteAllBytes(fileNamePath, MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(
                               GestioneFgs.GenerateSimpleStoryboard(tabella, appo1)))
             End If
         End If

@@ -83,7 +83,7 @@ namespace MultiPullObjectModelSpotLight.console
             MeshWorker.DoWork += new DoWorkEventHandler(MeshWorkerDo);
             MeshWorker.RunWorkerAsync();
             MF = new MessageFactoryAsync(4, -1, true);
-            MF.onReceiveMessage += new EventHandler<ReceiveMessageEventArgs>(GenerateInternalMessage);
+            MF.onReceiveMessage += new EventHandler<MultiPullMessage.ReceiveMessageEventArgs>(GenerateInternalMessage);
         }
         /// <summary>
         /// Disopnse USB-MESH
@@ -996,7 +996,7 @@ namespace MultiPullObjectModelSpotLight.console
             }
 
         }
-        private void GenerateInternalMessage(object sender, ReceiveMessageEventArgs e)
+        private void GenerateInternalMessage(object sender, MultiPullMessage.ReceiveMessageEventArgs e)
         {
             if (e == null) return;
             if (e.message != null)

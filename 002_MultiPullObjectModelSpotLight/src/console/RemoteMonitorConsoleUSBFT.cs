@@ -13,6 +13,7 @@ using System.Reflection;
 using System.Text;
 using System.Threading;
 using System.Windows.Forms;
+using Message = MultiPullMessage.model.Message;
 
 namespace MultiPullObjectModelSpotLight.console
 {

@@ -1,4 +1,6 @@
 #region Using Directives
+using System.Collections.Generic;
+using System.Drawing;
 using System.Security.Cryptography;
 using System.Drawing.Imaging;
 using MHTMLHelpers;
@@ -51,5 +53,27 @@ namespace MultiPullObjectModelSpotLight.helpers
         public const string uncover = "uncover";
         public const string ipe = "ipe";
         public const string zoom = "zoom";
+    }
+
+    /// <summary>
+    /// Prepares shooter slides for the monitors.
+    /// </summary>
+    public class SlideManager
+    {
+        /// <summary>
+        /// One slide for each shooter whose ISSF photo is found (not the ISSF "no image" picture),
+        /// named after the ISSF id and the profile code; shooters without one are left out.
+        /// </summary>
+        public List<ShuttleShooterInfo> makeListOfShooters(List<shooter> shooters)
+        {
+            var list = new List<ShuttleShooterInfo>();
+            foreach (shooter s in shooters)
+            {
+                Bitmap photo = ImageBitmapRetriever.LoadPicture(s.ISSF_ID);
+                if (photo == null || ImageBitmapRetriever.CompareBitmaps(photo)) continue;
+                list.Add(new ShuttleShooterInfo { issf_id = s.ISSF_ID, name = s.ISSF_ID + "_" + s.INFO_FED });
+            }
+            return list;
+        }
     }
 }

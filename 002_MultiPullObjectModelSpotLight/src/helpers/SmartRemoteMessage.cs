@@ -4,6 +4,7 @@ using System.Linq;
 using System.Text;
 using MultiPullObjectModelSpotLight.model;
 using MultiPullObjectModelSpotLight.console;
+using RemoteMessageContentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType;
 
 namespace MultiPullObjectModelSpotLight.helpers
 {

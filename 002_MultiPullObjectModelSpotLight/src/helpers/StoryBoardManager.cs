@@ -1,5 +1,6 @@
 using MultiPullObjectModelSpotLight.model;
 using MultiPullObjectModelSpotLight.console;
+using RemoteMessageContentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType;
 using System;
 using System.Collections.Generic;
 using System.Linq;
