@@ -10,4 +10,8 @@ Partial Public Class C_Maschera_Campo
     Inherits System.Windows.Forms.UserControl
 
     Public Delegate Sub apri_F_G_Risultati_FITASCEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    Private components As System.ComponentModel.IContainer
+    Private dt_estrai_risultati As DataTable
+    Private label_giorno As String
 End Class

@@ -574,4 +574,19 @@ Public Class C_Mask
             _tipo = value
         End Set
     End Property
+    ''' <summary>
+    ''' Names of tipo values that some designers set. None of them selects a case in
+    ''' MaskedTextBox1_Leave, so such a box only pads its digits.
+    ''' </summary>
+    Public Enum TipoMaschera
+        Solo_numero_intero
+        Solo_numero_interno_obbligatorio
+    End Enum
+    Public Enum Tipo_Mask
+        Numero_Intero
+        Intero1
+    End Enum
+    Public Enum Tipo_gruppo
+        num_ro
+    End Enum
 End Class

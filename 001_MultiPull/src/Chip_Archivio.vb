@@ -102,7 +102,7 @@ Public Class Chip_Archivio
 				ComboBox1.Items.Add(dt_tipol.Rows(riga).Item("tipologia"))
 			Next
 		End If
-		ComboBox1.SelectedItem = 0
+		If ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
 	End Sub
 
     Private Sub car_iscritti()

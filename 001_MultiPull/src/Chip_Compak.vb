@@ -219,8 +219,8 @@ Public Class Chip_Compak
                 ' Mid returns an empty or shortened piece when the string is shorter than the
                 ' field, and Val of that is 0, so a short string leaves the missing stands at 0.
                 ' The argument order (piatt1, piatt2, delay1, delay2, delayafter) must match what
-                ' Button2_Click reads back: piatt1 comes from ComboBox2, piatt2 from ComboBox3,
-                ' delay1 from ComboBox1 and delay2 from ComboBox4.
+                ' Button2_Click reads back: piatt1 comes from ComboBox1, piatt2 from ComboBox3,
+                ' delay1 from ComboBox2, delay2 from ComboBox4 and delayafter from ComboBox7.
                 Compak_sel1.aggiorna_compak_singolo(Val(Mid(giropiatt1, 1, 2)), Val(Mid(giropiatt2, 1, 2)), Val(Mid(girodelay1, 1, 2)), Val(Mid(girodelay2, 1, 2)), Val(Mid(girodelayafter, 1, 2)))
                 Compak_sel2.aggiorna_compak_singolo(Val(Mid(giropiatt1, 3, 2)), Val(Mid(giropiatt2, 3, 2)), Val(Mid(girodelay1, 3, 2)), Val(Mid(girodelay2, 3, 2)), Val(Mid(girodelayafter, 3, 2)))
                 Compak_sel3.aggiorna_compak_singolo(Val(Mid(giropiatt1, 5, 2)), Val(Mid(giropiatt2, 5, 2)), Val(Mid(girodelay1, 5, 2)), Val(Mid(girodelay2, 5, 2)), Val(Mid(girodelayafter, 5, 2)))
@@ -353,38 +353,38 @@ Public Class Chip_Compak
         Dim giro5delayafter As String = "0000000000"
 
         'GIRO 1
-        If Compak_sel1.ComboBox2.SelectedIndex < 10 Then
+        If Compak_sel1.ComboBox1.SelectedIndex < 10 Then
             ' Each index is written as two digits at position 2s - 1 for stand s. Index 7 becomes
             ' "07", and index 12 is written as "12". If nothing is selected, SelectedIndex is -1:
             ' "0-1" is cut to two characters and "0-" is stored. An index of 100 or more would be
             ' cut to its first two digits.
-            Mid(giro1piatt1, 1, 2) = "0" & Compak_sel1.ComboBox2.SelectedIndex
+            Mid(giro1piatt1, 1, 2) = "0" & Compak_sel1.ComboBox1.SelectedIndex
         Else
-            Mid(giro1piatt1, 1, 2) = Compak_sel1.ComboBox2.SelectedIndex
+            Mid(giro1piatt1, 1, 2) = Compak_sel1.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel2.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1piatt1, 3, 2) = "0" & Compak_sel2.ComboBox2.SelectedIndex
+        If Compak_sel2.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro1piatt1, 3, 2) = "0" & Compak_sel2.ComboBox1.SelectedIndex
         Else
-            Mid(giro1piatt1, 3, 2) = Compak_sel2.ComboBox2.SelectedIndex
+            Mid(giro1piatt1, 3, 2) = Compak_sel2.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel3.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1piatt1, 5, 2) = "0" & Compak_sel3.ComboBox2.SelectedIndex
+        If Compak_sel3.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro1piatt1, 5, 2) = "0" & Compak_sel3.ComboBox1.SelectedIndex
         Else
-            Mid(giro1piatt1, 5, 2) = Compak_sel3.ComboBox2.SelectedIndex
+            Mid(giro1piatt1, 5, 2) = Compak_sel3.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel4.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1piatt1, 7, 2) = "0" & Compak_sel4.ComboBox2.SelectedIndex
+        If Compak_sel4.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro1piatt1, 7, 2) = "0" & Compak_sel4.ComboBox1.SelectedIndex
         Else
-            Mid(giro1piatt1, 7, 2) = Compak_sel4.ComboBox2.SelectedIndex
+            Mid(giro1piatt1, 7, 2) = Compak_sel4.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel5.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1piatt1, 9, 2) = "0" & Compak_sel5.ComboBox2.SelectedIndex
+        If Compak_sel5.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro1piatt1, 9, 2) = "0" & Compak_sel5.ComboBox1.SelectedIndex
         Else
-            Mid(giro1piatt1, 9, 2) = Compak_sel5.ComboBox2.SelectedIndex
+            Mid(giro1piatt1, 9, 2) = Compak_sel5.ComboBox1.SelectedIndex
         End If
 
 
@@ -420,35 +420,35 @@ Public Class Chip_Compak
         End If
 
 
-        ' delay1 comes from ComboBox1.
-        If Compak_sel1.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro1delay1, 1, 2) = "0" & Compak_sel1.ComboBox1.SelectedIndex
+        ' delay1 comes from ComboBox2.
+        If Compak_sel1.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro1delay1, 1, 2) = "0" & Compak_sel1.ComboBox2.SelectedIndex
         Else
-            Mid(giro1delay1, 1, 2) = Compak_sel1.ComboBox1.SelectedIndex
+            Mid(giro1delay1, 1, 2) = Compak_sel1.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel2.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro1delay1, 3, 2) = "0" & Compak_sel2.ComboBox1.SelectedIndex
+        If Compak_sel2.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro1delay1, 3, 2) = "0" & Compak_sel2.ComboBox2.SelectedIndex
         Else
-            Mid(giro1delay1, 3, 2) = Compak_sel2.ComboBox1.SelectedIndex
+            Mid(giro1delay1, 3, 2) = Compak_sel2.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel3.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro1delay1, 5, 2) = "0" & Compak_sel3.ComboBox1.SelectedIndex
+        If Compak_sel3.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro1delay1, 5, 2) = "0" & Compak_sel3.ComboBox2.SelectedIndex
         Else
-            Mid(giro1delay1, 5, 2) = Compak_sel3.ComboBox1.SelectedIndex
+            Mid(giro1delay1, 5, 2) = Compak_sel3.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel4.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro1delay1, 7, 2) = "0" & Compak_sel4.ComboBox1.SelectedIndex
+        If Compak_sel4.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro1delay1, 7, 2) = "0" & Compak_sel4.ComboBox2.SelectedIndex
         Else
-            Mid(giro1delay1, 7, 2) = Compak_sel4.ComboBox1.SelectedIndex
+            Mid(giro1delay1, 7, 2) = Compak_sel4.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel5.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro1delay1, 9, 2) = "0" & Compak_sel5.ComboBox1.SelectedIndex
+        If Compak_sel5.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro1delay1, 9, 2) = "0" & Compak_sel5.ComboBox2.SelectedIndex
         Else
-            Mid(giro1delay1, 9, 2) = Compak_sel5.ComboBox1.SelectedIndex
+            Mid(giro1delay1, 9, 2) = Compak_sel5.ComboBox2.SelectedIndex
         End If
 
         ' delay2 comes from ComboBox4.
@@ -482,67 +482,67 @@ Public Class Chip_Compak
             Mid(giro1delay2, 9, 2) = Compak_sel5.ComboBox4.SelectedIndex
         End If
 
-        If Compak_sel1.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1delayafter, 1, 2) = "0" & Compak_sel1.ComboBox2.SelectedIndex
+        If Compak_sel1.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro1delayafter, 1, 2) = "0" & Compak_sel1.ComboBox7.SelectedIndex
         Else
-            Mid(giro1delayafter, 1, 2) = Compak_sel1.ComboBox2.SelectedIndex
+            Mid(giro1delayafter, 1, 2) = Compak_sel1.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel2.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1delayafter, 3, 2) = "0" & Compak_sel2.ComboBox2.SelectedIndex
+        If Compak_sel2.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro1delayafter, 3, 2) = "0" & Compak_sel2.ComboBox7.SelectedIndex
         Else
-            Mid(giro1delayafter, 3, 2) = Compak_sel2.ComboBox2.SelectedIndex
+            Mid(giro1delayafter, 3, 2) = Compak_sel2.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel3.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1delayafter, 5, 2) = "0" & Compak_sel3.ComboBox2.SelectedIndex
+        If Compak_sel3.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro1delayafter, 5, 2) = "0" & Compak_sel3.ComboBox7.SelectedIndex
         Else
-            Mid(giro1delayafter, 5, 2) = Compak_sel3.ComboBox2.SelectedIndex
+            Mid(giro1delayafter, 5, 2) = Compak_sel3.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel4.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1delayafter, 7, 2) = "0" & Compak_sel4.ComboBox2.SelectedIndex
+        If Compak_sel4.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro1delayafter, 7, 2) = "0" & Compak_sel4.ComboBox7.SelectedIndex
         Else
-            Mid(giro1delayafter, 7, 2) = Compak_sel4.ComboBox2.SelectedIndex
+            Mid(giro1delayafter, 7, 2) = Compak_sel4.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel5.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro1delayafter, 9, 2) = "0" & Compak_sel5.ComboBox2.SelectedIndex
+        If Compak_sel5.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro1delayafter, 9, 2) = "0" & Compak_sel5.ComboBox7.SelectedIndex
         Else
-            Mid(giro1delayafter, 9, 2) = Compak_sel5.ComboBox2.SelectedIndex
+            Mid(giro1delayafter, 9, 2) = Compak_sel5.ComboBox7.SelectedIndex
         End If
 
         'GIRO 2
-        If Compak_sel6.ComboBox2.SelectedIndex < 10 Then
+        If Compak_sel6.ComboBox1.SelectedIndex < 10 Then
             ' Round 2 reads Compak_sel6 to 10 into positions 1, 3, 5, 7 and 9 of its strings.
             ' Rounds 3, 4 and 5 follow the same pattern with the next five controls each.
-            Mid(giro2piatt1, 1, 2) = "0" & Compak_sel6.ComboBox2.SelectedIndex
+            Mid(giro2piatt1, 1, 2) = "0" & Compak_sel6.ComboBox1.SelectedIndex
         Else
-            Mid(giro2piatt1, 1, 2) = Compak_sel6.ComboBox2.SelectedIndex
+            Mid(giro2piatt1, 1, 2) = Compak_sel6.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel7.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2piatt1, 3, 2) = "0" & Compak_sel7.ComboBox2.SelectedIndex
+        If Compak_sel7.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro2piatt1, 3, 2) = "0" & Compak_sel7.ComboBox1.SelectedIndex
         Else
-            Mid(giro2piatt1, 3, 2) = Compak_sel7.ComboBox2.SelectedIndex
+            Mid(giro2piatt1, 3, 2) = Compak_sel7.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel8.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2piatt1, 5, 2) = "0" & Compak_sel8.ComboBox2.SelectedIndex
+        If Compak_sel8.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro2piatt1, 5, 2) = "0" & Compak_sel8.ComboBox1.SelectedIndex
         Else
-            Mid(giro2piatt1, 5, 2) = Compak_sel8.ComboBox2.SelectedIndex
+            Mid(giro2piatt1, 5, 2) = Compak_sel8.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel9.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2piatt1, 7, 2) = "0" & Compak_sel9.ComboBox2.SelectedIndex
+        If Compak_sel9.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro2piatt1, 7, 2) = "0" & Compak_sel9.ComboBox1.SelectedIndex
         Else
-            Mid(giro2piatt1, 7, 2) = Compak_sel9.ComboBox2.SelectedIndex
+            Mid(giro2piatt1, 7, 2) = Compak_sel9.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel10.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2piatt1, 9, 2) = "0" & Compak_sel10.ComboBox2.SelectedIndex
+        If Compak_sel10.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro2piatt1, 9, 2) = "0" & Compak_sel10.ComboBox1.SelectedIndex
         Else
-            Mid(giro2piatt1, 9, 2) = Compak_sel10.ComboBox2.SelectedIndex
+            Mid(giro2piatt1, 9, 2) = Compak_sel10.ComboBox1.SelectedIndex
         End If
 
 
@@ -577,34 +577,34 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel6.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro2delay1, 1, 2) = "0" & Compak_sel6.ComboBox1.SelectedIndex
+        If Compak_sel6.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro2delay1, 1, 2) = "0" & Compak_sel6.ComboBox2.SelectedIndex
         Else
-            Mid(giro2delay1, 1, 2) = Compak_sel6.ComboBox1.SelectedIndex
+            Mid(giro2delay1, 1, 2) = Compak_sel6.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel7.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro2delay1, 3, 2) = "0" & Compak_sel7.ComboBox1.SelectedIndex
+        If Compak_sel7.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro2delay1, 3, 2) = "0" & Compak_sel7.ComboBox2.SelectedIndex
         Else
-            Mid(giro2delay1, 3, 2) = Compak_sel7.ComboBox1.SelectedIndex
+            Mid(giro2delay1, 3, 2) = Compak_sel7.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel8.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro2delay1, 5, 2) = "0" & Compak_sel8.ComboBox1.SelectedIndex
+        If Compak_sel8.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro2delay1, 5, 2) = "0" & Compak_sel8.ComboBox2.SelectedIndex
         Else
-            Mid(giro2delay1, 5, 2) = Compak_sel8.ComboBox1.SelectedIndex
+            Mid(giro2delay1, 5, 2) = Compak_sel8.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel9.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro2delay1, 7, 2) = "0" & Compak_sel9.ComboBox1.SelectedIndex
+        If Compak_sel9.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro2delay1, 7, 2) = "0" & Compak_sel9.ComboBox2.SelectedIndex
         Else
-            Mid(giro2delay1, 7, 2) = Compak_sel9.ComboBox1.SelectedIndex
+            Mid(giro2delay1, 7, 2) = Compak_sel9.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel10.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro2delay1, 9, 2) = "0" & Compak_sel10.ComboBox1.SelectedIndex
+        If Compak_sel10.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro2delay1, 9, 2) = "0" & Compak_sel10.ComboBox2.SelectedIndex
         Else
-            Mid(giro2delay1, 9, 2) = Compak_sel10.ComboBox1.SelectedIndex
+            Mid(giro2delay1, 9, 2) = Compak_sel10.ComboBox2.SelectedIndex
         End If
 
         If Compak_sel6.ComboBox4.SelectedIndex < 10 Then
@@ -638,66 +638,66 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel6.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2delayafter, 1, 2) = "0" & Compak_sel6.ComboBox2.SelectedIndex
+        If Compak_sel6.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro2delayafter, 1, 2) = "0" & Compak_sel6.ComboBox7.SelectedIndex
         Else
-            Mid(giro2delayafter, 1, 2) = Compak_sel6.ComboBox2.SelectedIndex
+            Mid(giro2delayafter, 1, 2) = Compak_sel6.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel7.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2delayafter, 3, 2) = "0" & Compak_sel7.ComboBox2.SelectedIndex
+        If Compak_sel7.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro2delayafter, 3, 2) = "0" & Compak_sel7.ComboBox7.SelectedIndex
         Else
-            Mid(giro2delayafter, 3, 2) = Compak_sel7.ComboBox2.SelectedIndex
+            Mid(giro2delayafter, 3, 2) = Compak_sel7.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel8.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2delayafter, 5, 2) = "0" & Compak_sel8.ComboBox2.SelectedIndex
+        If Compak_sel8.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro2delayafter, 5, 2) = "0" & Compak_sel8.ComboBox7.SelectedIndex
         Else
-            Mid(giro2delayafter, 5, 2) = Compak_sel8.ComboBox2.SelectedIndex
+            Mid(giro2delayafter, 5, 2) = Compak_sel8.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel9.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2delayafter, 7, 2) = "0" & Compak_sel9.ComboBox2.SelectedIndex
+        If Compak_sel9.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro2delayafter, 7, 2) = "0" & Compak_sel9.ComboBox7.SelectedIndex
         Else
-            Mid(giro2delayafter, 7, 2) = Compak_sel9.ComboBox2.SelectedIndex
+            Mid(giro2delayafter, 7, 2) = Compak_sel9.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel10.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro2delayafter, 9, 2) = "0" & Compak_sel10.ComboBox2.SelectedIndex
+        If Compak_sel10.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro2delayafter, 9, 2) = "0" & Compak_sel10.ComboBox7.SelectedIndex
         Else
-            Mid(giro2delayafter, 9, 2) = Compak_sel10.ComboBox2.SelectedIndex
+            Mid(giro2delayafter, 9, 2) = Compak_sel10.ComboBox7.SelectedIndex
         End If
 
         'GIRO 3
-        If Compak_sel11.ComboBox2.SelectedIndex < 10 Then
+        If Compak_sel11.ComboBox1.SelectedIndex < 10 Then
             ' Round 3 covers Compak_sel11 to 15.
-            Mid(giro3piatt1, 1, 2) = "0" & Compak_sel11.ComboBox2.SelectedIndex
+            Mid(giro3piatt1, 1, 2) = "0" & Compak_sel11.ComboBox1.SelectedIndex
         Else
-            Mid(giro3piatt1, 1, 2) = Compak_sel11.ComboBox2.SelectedIndex
+            Mid(giro3piatt1, 1, 2) = Compak_sel11.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel12.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3piatt1, 3, 2) = "0" & Compak_sel12.ComboBox2.SelectedIndex
+        If Compak_sel12.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro3piatt1, 3, 2) = "0" & Compak_sel12.ComboBox1.SelectedIndex
         Else
-            Mid(giro3piatt1, 3, 2) = Compak_sel12.ComboBox2.SelectedIndex
+            Mid(giro3piatt1, 3, 2) = Compak_sel12.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel13.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3piatt1, 5, 2) = "0" & Compak_sel13.ComboBox2.SelectedIndex
+        If Compak_sel13.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro3piatt1, 5, 2) = "0" & Compak_sel13.ComboBox1.SelectedIndex
         Else
-            Mid(giro3piatt1, 5, 2) = Compak_sel13.ComboBox2.SelectedIndex
+            Mid(giro3piatt1, 5, 2) = Compak_sel13.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel14.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3piatt1, 7, 2) = "0" & Compak_sel14.ComboBox2.SelectedIndex
+        If Compak_sel14.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro3piatt1, 7, 2) = "0" & Compak_sel14.ComboBox1.SelectedIndex
         Else
-            Mid(giro3piatt1, 7, 2) = Compak_sel14.ComboBox2.SelectedIndex
+            Mid(giro3piatt1, 7, 2) = Compak_sel14.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel15.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3piatt1, 9, 2) = "0" & Compak_sel15.ComboBox2.SelectedIndex
+        If Compak_sel15.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro3piatt1, 9, 2) = "0" & Compak_sel15.ComboBox1.SelectedIndex
         Else
-            Mid(giro3piatt1, 9, 2) = Compak_sel15.ComboBox2.SelectedIndex
+            Mid(giro3piatt1, 9, 2) = Compak_sel15.ComboBox1.SelectedIndex
         End If
 
 
@@ -732,34 +732,34 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel11.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro3delay1, 1, 2) = "0" & Compak_sel11.ComboBox1.SelectedIndex
+        If Compak_sel11.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro3delay1, 1, 2) = "0" & Compak_sel11.ComboBox2.SelectedIndex
         Else
-            Mid(giro3delay1, 1, 2) = Compak_sel11.ComboBox1.SelectedIndex
+            Mid(giro3delay1, 1, 2) = Compak_sel11.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel12.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro3delay1, 3, 2) = "0" & Compak_sel12.ComboBox1.SelectedIndex
+        If Compak_sel12.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro3delay1, 3, 2) = "0" & Compak_sel12.ComboBox2.SelectedIndex
         Else
-            Mid(giro3delay1, 3, 2) = Compak_sel12.ComboBox1.SelectedIndex
+            Mid(giro3delay1, 3, 2) = Compak_sel12.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel13.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro3delay1, 5, 2) = "0" & Compak_sel13.ComboBox1.SelectedIndex
+        If Compak_sel13.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro3delay1, 5, 2) = "0" & Compak_sel13.ComboBox2.SelectedIndex
         Else
-            Mid(giro3delay1, 5, 2) = Compak_sel13.ComboBox1.SelectedIndex
+            Mid(giro3delay1, 5, 2) = Compak_sel13.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel14.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro3delay1, 7, 2) = "0" & Compak_sel14.ComboBox1.SelectedIndex
+        If Compak_sel14.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro3delay1, 7, 2) = "0" & Compak_sel14.ComboBox2.SelectedIndex
         Else
-            Mid(giro3delay1, 7, 2) = Compak_sel14.ComboBox1.SelectedIndex
+            Mid(giro3delay1, 7, 2) = Compak_sel14.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel15.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro3delay1, 9, 2) = "0" & Compak_sel15.ComboBox1.SelectedIndex
+        If Compak_sel15.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro3delay1, 9, 2) = "0" & Compak_sel15.ComboBox2.SelectedIndex
         Else
-            Mid(giro3delay1, 9, 2) = Compak_sel15.ComboBox1.SelectedIndex
+            Mid(giro3delay1, 9, 2) = Compak_sel15.ComboBox2.SelectedIndex
         End If
 
 
@@ -793,66 +793,66 @@ Public Class Chip_Compak
             Mid(giro3delay2, 9, 2) = Compak_sel15.ComboBox4.SelectedIndex
         End If
 
-        If Compak_sel11.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3delayafter, 1, 2) = "0" & Compak_sel11.ComboBox2.SelectedIndex
+        If Compak_sel11.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro3delayafter, 1, 2) = "0" & Compak_sel11.ComboBox7.SelectedIndex
         Else
-            Mid(giro3delayafter, 1, 2) = Compak_sel11.ComboBox2.SelectedIndex
+            Mid(giro3delayafter, 1, 2) = Compak_sel11.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel12.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3delayafter, 3, 2) = "0" & Compak_sel12.ComboBox2.SelectedIndex
+        If Compak_sel12.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro3delayafter, 3, 2) = "0" & Compak_sel12.ComboBox7.SelectedIndex
         Else
-            Mid(giro3delayafter, 3, 2) = Compak_sel12.ComboBox2.SelectedIndex
+            Mid(giro3delayafter, 3, 2) = Compak_sel12.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel13.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3delayafter, 5, 2) = "0" & Compak_sel13.ComboBox2.SelectedIndex
+        If Compak_sel13.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro3delayafter, 5, 2) = "0" & Compak_sel13.ComboBox7.SelectedIndex
         Else
-            Mid(giro3delayafter, 5, 2) = Compak_sel13.ComboBox2.SelectedIndex
+            Mid(giro3delayafter, 5, 2) = Compak_sel13.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel14.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3delayafter, 7, 2) = "0" & Compak_sel14.ComboBox2.SelectedIndex
+        If Compak_sel14.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro3delayafter, 7, 2) = "0" & Compak_sel14.ComboBox7.SelectedIndex
         Else
-            Mid(giro3delayafter, 7, 2) = Compak_sel14.ComboBox2.SelectedIndex
+            Mid(giro3delayafter, 7, 2) = Compak_sel14.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel15.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro3delayafter, 9, 2) = "0" & Compak_sel15.ComboBox2.SelectedIndex
+        If Compak_sel15.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro3delayafter, 9, 2) = "0" & Compak_sel15.ComboBox7.SelectedIndex
         Else
-            Mid(giro3delayafter, 9, 2) = Compak_sel15.ComboBox2.SelectedIndex
+            Mid(giro3delayafter, 9, 2) = Compak_sel15.ComboBox7.SelectedIndex
         End If
 
         'GIRO 4
-        If Compak_sel16.ComboBox2.SelectedIndex < 10 Then
+        If Compak_sel16.ComboBox1.SelectedIndex < 10 Then
             ' Round 4 covers Compak_sel16 to 20.
-            Mid(giro4piatt1, 1, 2) = "0" & Compak_sel16.ComboBox2.SelectedIndex
+            Mid(giro4piatt1, 1, 2) = "0" & Compak_sel16.ComboBox1.SelectedIndex
         Else
-            Mid(giro4piatt1, 1, 2) = Compak_sel16.ComboBox2.SelectedIndex
+            Mid(giro4piatt1, 1, 2) = Compak_sel16.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel17.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4piatt1, 3, 2) = "0" & Compak_sel17.ComboBox2.SelectedIndex
+        If Compak_sel17.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro4piatt1, 3, 2) = "0" & Compak_sel17.ComboBox1.SelectedIndex
         Else
-            Mid(giro4piatt1, 3, 2) = Compak_sel17.ComboBox2.SelectedIndex
+            Mid(giro4piatt1, 3, 2) = Compak_sel17.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel18.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4piatt1, 5, 2) = "0" & Compak_sel18.ComboBox2.SelectedIndex
+        If Compak_sel18.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro4piatt1, 5, 2) = "0" & Compak_sel18.ComboBox1.SelectedIndex
         Else
-            Mid(giro4piatt1, 5, 2) = Compak_sel18.ComboBox2.SelectedIndex
+            Mid(giro4piatt1, 5, 2) = Compak_sel18.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel19.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4piatt1, 7, 2) = "0" & Compak_sel19.ComboBox2.SelectedIndex
+        If Compak_sel19.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro4piatt1, 7, 2) = "0" & Compak_sel19.ComboBox1.SelectedIndex
         Else
-            Mid(giro4piatt1, 7, 2) = Compak_sel19.ComboBox2.SelectedIndex
+            Mid(giro4piatt1, 7, 2) = Compak_sel19.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel20.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4piatt1, 9, 2) = "0" & Compak_sel20.ComboBox2.SelectedIndex
+        If Compak_sel20.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro4piatt1, 9, 2) = "0" & Compak_sel20.ComboBox1.SelectedIndex
         Else
-            Mid(giro4piatt1, 9, 2) = Compak_sel20.ComboBox2.SelectedIndex
+            Mid(giro4piatt1, 9, 2) = Compak_sel20.ComboBox1.SelectedIndex
         End If
 
 
@@ -887,34 +887,34 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel16.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro4delay1, 1, 2) = "0" & Compak_sel16.ComboBox1.SelectedIndex
+        If Compak_sel16.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro4delay1, 1, 2) = "0" & Compak_sel16.ComboBox2.SelectedIndex
         Else
-            Mid(giro4delay1, 1, 2) = Compak_sel16.ComboBox1.SelectedIndex
+            Mid(giro4delay1, 1, 2) = Compak_sel16.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel17.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro4delay1, 3, 2) = "0" & Compak_sel17.ComboBox1.SelectedIndex
+        If Compak_sel17.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro4delay1, 3, 2) = "0" & Compak_sel17.ComboBox2.SelectedIndex
         Else
-            Mid(giro4delay1, 3, 2) = Compak_sel17.ComboBox1.SelectedIndex
+            Mid(giro4delay1, 3, 2) = Compak_sel17.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel18.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro4delay1, 5, 2) = "0" & Compak_sel18.ComboBox1.SelectedIndex
+        If Compak_sel18.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro4delay1, 5, 2) = "0" & Compak_sel18.ComboBox2.SelectedIndex
         Else
-            Mid(giro4delay1, 5, 2) = Compak_sel18.ComboBox1.SelectedIndex
+            Mid(giro4delay1, 5, 2) = Compak_sel18.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel19.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro4delay1, 7, 2) = "0" & Compak_sel19.ComboBox1.SelectedIndex
+        If Compak_sel19.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro4delay1, 7, 2) = "0" & Compak_sel19.ComboBox2.SelectedIndex
         Else
-            Mid(giro4delay1, 7, 2) = Compak_sel19.ComboBox1.SelectedIndex
+            Mid(giro4delay1, 7, 2) = Compak_sel19.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel20.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro4delay1, 9, 2) = "0" & Compak_sel20.ComboBox1.SelectedIndex
+        If Compak_sel20.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro4delay1, 9, 2) = "0" & Compak_sel20.ComboBox2.SelectedIndex
         Else
-            Mid(giro4delay1, 9, 2) = Compak_sel20.ComboBox1.SelectedIndex
+            Mid(giro4delay1, 9, 2) = Compak_sel20.ComboBox2.SelectedIndex
         End If
 
 
@@ -949,66 +949,66 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel16.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4delayafter, 1, 2) = "0" & Compak_sel16.ComboBox2.SelectedIndex
+        If Compak_sel16.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro4delayafter, 1, 2) = "0" & Compak_sel16.ComboBox7.SelectedIndex
         Else
-            Mid(giro4delayafter, 1, 2) = Compak_sel16.ComboBox2.SelectedIndex
+            Mid(giro4delayafter, 1, 2) = Compak_sel16.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel17.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4delayafter, 3, 2) = "0" & Compak_sel17.ComboBox2.SelectedIndex
+        If Compak_sel17.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro4delayafter, 3, 2) = "0" & Compak_sel17.ComboBox7.SelectedIndex
         Else
-            Mid(giro4delayafter, 3, 2) = Compak_sel17.ComboBox2.SelectedIndex
+            Mid(giro4delayafter, 3, 2) = Compak_sel17.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel18.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4delayafter, 5, 2) = "0" & Compak_sel18.ComboBox2.SelectedIndex
+        If Compak_sel18.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro4delayafter, 5, 2) = "0" & Compak_sel18.ComboBox7.SelectedIndex
         Else
-            Mid(giro4delayafter, 5, 2) = Compak_sel18.ComboBox2.SelectedIndex
+            Mid(giro4delayafter, 5, 2) = Compak_sel18.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel19.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4delayafter, 7, 2) = "0" & Compak_sel19.ComboBox2.SelectedIndex
+        If Compak_sel19.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro4delayafter, 7, 2) = "0" & Compak_sel19.ComboBox7.SelectedIndex
         Else
-            Mid(giro4delayafter, 7, 2) = Compak_sel19.ComboBox2.SelectedIndex
+            Mid(giro4delayafter, 7, 2) = Compak_sel19.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel20.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro4delayafter, 9, 2) = "0" & Compak_sel20.ComboBox2.SelectedIndex
+        If Compak_sel20.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro4delayafter, 9, 2) = "0" & Compak_sel20.ComboBox7.SelectedIndex
         Else
-            Mid(giro4delayafter, 9, 2) = Compak_sel20.ComboBox2.SelectedIndex
+            Mid(giro4delayafter, 9, 2) = Compak_sel20.ComboBox7.SelectedIndex
         End If
 
         'GIRO 5
-        If Compak_sel21.ComboBox2.SelectedIndex < 10 Then
+        If Compak_sel21.ComboBox1.SelectedIndex < 10 Then
             ' Round 5 covers Compak_sel21 to 25.
-            Mid(giro5piatt1, 1, 2) = "0" & Compak_sel21.ComboBox2.SelectedIndex
+            Mid(giro5piatt1, 1, 2) = "0" & Compak_sel21.ComboBox1.SelectedIndex
         Else
-            Mid(giro5piatt1, 1, 2) = Compak_sel21.ComboBox2.SelectedIndex
+            Mid(giro5piatt1, 1, 2) = Compak_sel21.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel22.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5piatt1, 3, 2) = "0" & Compak_sel22.ComboBox2.SelectedIndex
+        If Compak_sel22.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro5piatt1, 3, 2) = "0" & Compak_sel22.ComboBox1.SelectedIndex
         Else
-            Mid(giro5piatt1, 3, 2) = Compak_sel22.ComboBox2.SelectedIndex
+            Mid(giro5piatt1, 3, 2) = Compak_sel22.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel23.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5piatt1, 5, 2) = "0" & Compak_sel23.ComboBox2.SelectedIndex
+        If Compak_sel23.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro5piatt1, 5, 2) = "0" & Compak_sel23.ComboBox1.SelectedIndex
         Else
-            Mid(giro5piatt1, 5, 2) = Compak_sel23.ComboBox2.SelectedIndex
+            Mid(giro5piatt1, 5, 2) = Compak_sel23.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel24.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5piatt1, 7, 2) = "0" & Compak_sel24.ComboBox2.SelectedIndex
+        If Compak_sel24.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro5piatt1, 7, 2) = "0" & Compak_sel24.ComboBox1.SelectedIndex
         Else
-            Mid(giro5piatt1, 7, 2) = Compak_sel24.ComboBox2.SelectedIndex
+            Mid(giro5piatt1, 7, 2) = Compak_sel24.ComboBox1.SelectedIndex
         End If
 
-        If Compak_sel25.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5piatt1, 9, 2) = "0" & Compak_sel25.ComboBox2.SelectedIndex
+        If Compak_sel25.ComboBox1.SelectedIndex < 10 Then
+            Mid(giro5piatt1, 9, 2) = "0" & Compak_sel25.ComboBox1.SelectedIndex
         Else
-            Mid(giro5piatt1, 9, 2) = Compak_sel25.ComboBox2.SelectedIndex
+            Mid(giro5piatt1, 9, 2) = Compak_sel25.ComboBox1.SelectedIndex
         End If
 
 
@@ -1043,34 +1043,34 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel21.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro5delay1, 1, 2) = "0" & Compak_sel21.ComboBox1.SelectedIndex
+        If Compak_sel21.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro5delay1, 1, 2) = "0" & Compak_sel21.ComboBox2.SelectedIndex
         Else
-            Mid(giro5delay1, 1, 2) = Compak_sel21.ComboBox1.SelectedIndex
+            Mid(giro5delay1, 1, 2) = Compak_sel21.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel22.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro5delay1, 3, 2) = "0" & Compak_sel22.ComboBox1.SelectedIndex
+        If Compak_sel22.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro5delay1, 3, 2) = "0" & Compak_sel22.ComboBox2.SelectedIndex
         Else
-            Mid(giro5delay1, 3, 2) = Compak_sel22.ComboBox1.SelectedIndex
+            Mid(giro5delay1, 3, 2) = Compak_sel22.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel23.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro5delay1, 5, 2) = "0" & Compak_sel23.ComboBox1.SelectedIndex
+        If Compak_sel23.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro5delay1, 5, 2) = "0" & Compak_sel23.ComboBox2.SelectedIndex
         Else
-            Mid(giro5delay1, 5, 2) = Compak_sel23.ComboBox1.SelectedIndex
+            Mid(giro5delay1, 5, 2) = Compak_sel23.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel24.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro5delay1, 7, 2) = "0" & Compak_sel24.ComboBox1.SelectedIndex
+        If Compak_sel24.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro5delay1, 7, 2) = "0" & Compak_sel24.ComboBox2.SelectedIndex
         Else
-            Mid(giro5delay1, 7, 2) = Compak_sel24.ComboBox1.SelectedIndex
+            Mid(giro5delay1, 7, 2) = Compak_sel24.ComboBox2.SelectedIndex
         End If
 
-        If Compak_sel25.ComboBox1.SelectedIndex < 10 Then
-            Mid(giro5delay1, 9, 2) = "0" & Compak_sel25.ComboBox1.SelectedIndex
+        If Compak_sel25.ComboBox2.SelectedIndex < 10 Then
+            Mid(giro5delay1, 9, 2) = "0" & Compak_sel25.ComboBox2.SelectedIndex
         Else
-            Mid(giro5delay1, 9, 2) = Compak_sel25.ComboBox1.SelectedIndex
+            Mid(giro5delay1, 9, 2) = Compak_sel25.ComboBox2.SelectedIndex
         End If
 
 
@@ -1105,34 +1105,34 @@ Public Class Chip_Compak
         End If
 
 
-        If Compak_sel21.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5delayafter, 1, 2) = "0" & Compak_sel21.ComboBox2.SelectedIndex
+        If Compak_sel21.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro5delayafter, 1, 2) = "0" & Compak_sel21.ComboBox7.SelectedIndex
         Else
-            Mid(giro5delayafter, 1, 2) = Compak_sel21.ComboBox2.SelectedIndex
+            Mid(giro5delayafter, 1, 2) = Compak_sel21.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel22.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5delayafter, 3, 2) = "0" & Compak_sel22.ComboBox2.SelectedIndex
+        If Compak_sel22.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro5delayafter, 3, 2) = "0" & Compak_sel22.ComboBox7.SelectedIndex
         Else
-            Mid(giro5delayafter, 3, 2) = Compak_sel22.ComboBox2.SelectedIndex
+            Mid(giro5delayafter, 3, 2) = Compak_sel22.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel23.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5delayafter, 5, 2) = "0" & Compak_sel23.ComboBox2.SelectedIndex
+        If Compak_sel23.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro5delayafter, 5, 2) = "0" & Compak_sel23.ComboBox7.SelectedIndex
         Else
-            Mid(giro5delayafter, 5, 2) = Compak_sel23.ComboBox2.SelectedIndex
+            Mid(giro5delayafter, 5, 2) = Compak_sel23.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel24.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5delayafter, 7, 2) = "0" & Compak_sel24.ComboBox2.SelectedIndex
+        If Compak_sel24.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro5delayafter, 7, 2) = "0" & Compak_sel24.ComboBox7.SelectedIndex
         Else
-            Mid(giro5delayafter, 7, 2) = Compak_sel24.ComboBox2.SelectedIndex
+            Mid(giro5delayafter, 7, 2) = Compak_sel24.ComboBox7.SelectedIndex
         End If
 
-        If Compak_sel25.ComboBox2.SelectedIndex < 10 Then
-            Mid(giro5delayafter, 9, 2) = "0" & Compak_sel25.ComboBox2.SelectedIndex
+        If Compak_sel25.ComboBox7.SelectedIndex < 10 Then
+            Mid(giro5delayafter, 9, 2) = "0" & Compak_sel25.ComboBox7.SelectedIndex
         Else
-            Mid(giro5delayafter, 9, 2) = Compak_sel25.ComboBox2.SelectedIndex
+            Mid(giro5delayafter, 9, 2) = Compak_sel25.ComboBox7.SelectedIndex
         End If
 
 

@@ -266,7 +266,7 @@ Public Class Chip_Reports
         If dt_reports.Rows.Count > 0 Then
             cavo_date(0, da_anno, da_mese, da_giorno, a_anno, a_mese, a_giorno, da_report, a_report)
             ' Prints whatever the last extraction left in dt_reports and the balance fields.
-            Dim rptv As New ReportViewer("report_chip", 0, da_report, a_report, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "totali_si", CsvUtil.aggiusta_euro(saldo_bonus), last_setup, CsvUtil.aggiusta_euro(balance_chip_letto), dt_reports)
+            Dim rptv As New ReportViewer("report_chip", 0, da_report, a_report, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "totali_si", CsvUtil.aggiusta_euro(saldo_bonus), last_setup, CsvUtil.aggiusta_euro(balance_chip_letto), dt_reports, Nothing)
             rptv.ShowDialog()
         Else
             MsgBox("No Data")
@@ -517,7 +517,7 @@ Public Class Chip_Reports
 
             Next
 
-            rptv = New ReportViewer("report_chip", 0, da_report, a_report, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "da_a", CsvUtil.aggiusta_euro(saldo_bonus), "", "", dt_stampa)
+            rptv = New ReportViewer("report_chip", 0, da_report, a_report, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "da_a", CsvUtil.aggiusta_euro(saldo_bonus), "", "", dt_stampa, Nothing)
             rptv.ShowDialog()
         Else
             MsgBox("No Data")
@@ -543,7 +543,7 @@ Public Class Chip_Reports
                 ' The loop stops at the first member, in table order, whose extraction returns
                 ' rows, so at most one report is shown.
                 If dt_reports.Rows.Count > 0 Then
-                    Dim rptv As New ReportViewer("report_chip_generale", 0, "", "", "", "", "", "", "", "", dt_reports)
+                    Dim rptv As New ReportViewer("report_chip_generale", 0, "", "", "", "", "", "", "", "", dt_reports, Nothing)
                     rptv.ShowDialog()
                     Exit For
 
@@ -653,7 +653,7 @@ Public Class Chip_Reports
 
             If dt_in_stampa.Rows.Count > 0 Then
                 ' The print time is passed where the other reports pass the period start.
-                Dim rptv As New ReportViewer("report_chip", 0, giorno_report, a_data, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "saldi_chip", CsvUtil.aggiusta_euro(saldo_bonus), "", "", dt_in_stampa)
+                Dim rptv As New ReportViewer("report_chip", 0, giorno_report, a_data, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "saldi_chip", CsvUtil.aggiusta_euro(saldo_bonus), "", "", dt_in_stampa, Nothing)
                 rptv.ShowDialog()
             End If
         Else
@@ -829,7 +829,7 @@ Public Class Chip_Reports
                 End If
             Next
 
-            rptv = New ReportViewer("report_chip", 0, da_report, a_report, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "disciplina", CsvUtil.aggiusta_euro(saldo_bonus), "", "", dt_stampa)
+            rptv = New ReportViewer("report_chip", 0, da_report, a_report, CsvUtil.aggiusta_euro(saldo_chip), CsvUtil.aggiusta_euro(saldo_cassa), "disciplina", CsvUtil.aggiusta_euro(saldo_bonus), "", "", dt_stampa, Nothing)
             rptv.ShowDialog()
         Else
             MsgBox("No Data")

@@ -1,6 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 Public Class F_DC_Risultati
+    Private n_campo As Integer = 1
     Private _serialportDC1 As IO.Ports.SerialPort
     Private _serialportDC2 As IO.Ports.SerialPort
     ''' <summary>
@@ -18,19 +19,19 @@ Public Class F_DC_Risultati
         Button4.Image = Immagine_Pulsante_Help(CStr(Button4.Width), CStr(Button4.Height))
         ' The menu timer is paused while this form is open and resumed in FormClosing.
         epmenu.Timer1.Enabled = False
-        Me.Text = "Data Concentrator - " & Resources.Master.stringhe.F_Setup_load44
-        Label1.Text = "N. " & Resources.Master.stringhe.Generic_Campo & ":"
-        Label2.Text = "N. " & Resources.Master.stringhe.Generic_Batteria & ":"
-        Button1.Text = Resources.Master.stringhe.Generic_Invio
-        GroupBox1.Text = Resources.Master.stringhe.DC_Risult_load1
+        Me.Text = "Data Concentrator - " & Resources.Master.Resources.stringhe.F_Setup_load44
+        Label1.Text = "N. " & Resources.Master.Resources.stringhe.Generic_Campo & ":"
+        Label2.Text = "N. " & Resources.Master.Resources.stringhe.Generic_Batteria & ":"
+        Button1.Text = Resources.Master.Resources.stringhe.Generic_Invio
+        GroupBox1.Text = Resources.Master.Resources.stringhe.DC_Risult_load1
 
         If vg_tools = 1 Then
-            ToolTip1.SetToolTip(C_Mask1, Resources.Master.stringhe.DC_Risult_load2)
-            ToolTip1.SetToolTip(C_Mask2, Resources.Master.stringhe.DC_Risult_load3)
-            ToolTip1.SetToolTip(Button1, Resources.Master.stringhe.DC_Risult_load4)
-            ToolTip1.SetToolTip(GroupBox1, Resources.Master.stringhe.DC_Risult_load5)
-            ToolTip1.SetToolTip(Button7, Resources.Master.stringhe.DC_Risult_load6)
-            ToolTip1.SetToolTip(Button8, Resources.Master.stringhe.DC_Risult_load6)
+            ToolTip1.SetToolTip(C_Mask1, Resources.Master.Resources.stringhe.DC_Risult_load2)
+            ToolTip1.SetToolTip(C_Mask2, Resources.Master.Resources.stringhe.DC_Risult_load3)
+            ToolTip1.SetToolTip(Button1, Resources.Master.Resources.stringhe.DC_Risult_load4)
+            ToolTip1.SetToolTip(GroupBox1, Resources.Master.Resources.stringhe.DC_Risult_load5)
+            ToolTip1.SetToolTip(Button7, Resources.Master.Resources.stringhe.DC_Risult_load6)
+            ToolTip1.SetToolTip(Button8, Resources.Master.Resources.stringhe.DC_Risult_load6)
         End If
 
         Select Case vg_lingua
@@ -56,6 +57,11 @@ Public Class F_DC_Risultati
         If vg_gestigare = 2 Then
             Me.ClientSize = New System.Drawing.Size(236, 482)
             GroupBox1.Visible = True
+            DataGridView3.Columns.Clear()
+            ' These column names are the same as the DataTable columns built in
+            ' ricerca_risultati_acquisiti.
+            crea_colonne(DataGridView3, 1, "batteria;acquisito_sino", Resources.Master.Resources.stringhe.Generic_Batteria & ";" & Resources.Master.Resources.stringhe.intest_ris, "50;80", 1)
+            ricerca_risultati_acquisiti()
         Else
             Me.ClientSize = New System.Drawing.Size(236, 198)
             GroupBox1.Visible = False
@@ -71,7 +77,7 @@ Public Class F_DC_Risultati
 
         ' Field and squad must both be non-empty and non-zero.
         If Val(C_Mask1.MaskedTextBox1.Text) = 0 Or C_Mask1.MaskedTextBox1.Text = "" Or Val(C_Mask2.MaskedTextBox1.Text) = 0 Or C_Mask2.MaskedTextBox1.Text = "" Then
-            MsgBox(Resources.Master.stringhe.DC_Risult_msg1, vbInformation, "Multi-Pull")
+            MsgBox(Resources.Master.Resources.stringhe.DC_Risult_msg1, vbInformation, "Multi-Pull")
             If C_Mask1.MaskedTextBox1.CanSelect Then
                 C_Mask1.MaskedTextBox1.Select()
                 Exit Sub
@@ -83,7 +89,7 @@ Public Class F_DC_Risultati
         ' Highest field allowed per vg_config_campi: 6 for config 0, 8 for config 2, 12 for
         ' configs 1, 3 and 11. And binds tighter than Or, so each config pairs with its own limit.
         If (vg_config_campi = 0) And (Val(C_Mask1.MaskedTextBox1.Text) > 6) Or (vg_config_campi = 2) And (Val(C_Mask1.MaskedTextBox1.Text) > 8) Or ((vg_config_campi = 3) Or (vg_config_campi = 1) Or (vg_config_campi = 11)) And (Val(C_Mask1.MaskedTextBox1.Text) > 12) Then
-            MsgBox(Resources.Master.stringhe.DC_Risult_msg2, vbInformation, "Multi-Pull")
+            MsgBox(Resources.Master.Resources.stringhe.DC_Risult_msg2, vbInformation, "Multi-Pull")
 
             If C_Mask1.MaskedTextBox1.CanSelect Then
                 C_Mask1.MaskedTextBox1.Select()
@@ -96,7 +102,7 @@ Public Class F_DC_Risultati
 
         ' Squad numbers above 42 are rejected.
         If Val(C_Mask2.MaskedTextBox1.Text) > 42 Then
-            MsgBox(Resources.Master.stringhe.DC_Risult_msg3, vbInformation, "Multi-Pull")
+            MsgBox(Resources.Master.Resources.stringhe.DC_Risult_msg3, vbInformation, "Multi-Pull")
 
             If C_Mask1.MaskedTextBox1.CanSelect Then
                 C_Mask1.MaskedTextBox1.Select()
@@ -137,8 +143,8 @@ Public Class F_DC_Risultati
             ' 98/99 means no answer to STX. 1 is the go-ahead for the results request.
             Select Case flag_scambio_concentratore
                 Case 98, 99
-                    epmenu.SetText(Resources.Master.stringhe.Com_noresponse & " STX")
-                    epmenu.Setlog(Resources.Master.stringhe.Com_noresponse & " STX")
+                    epmenu.SetText(Resources.Master.Resources.stringhe.Com_noresponse & " STX")
+                    epmenu.Setlog(Resources.Master.Resources.stringhe.Com_noresponse & " STX")
                 Case 1
                     flag_scambio_concentratore = 0
                     Dim campo_a As String = ""
@@ -148,10 +154,13 @@ Public Class F_DC_Risultati
                     If Len(batteria_a) < 2 Then
                         batteria_a = "0" & batteria_a
                     End If
+                    If Len(campo_a) < 2 Then
+                        campo_a = "0" & campo_a
+                    End If
                     tipo_emiss = Space(6)
-                    ' Request frame: 0x0B, "0", field, squad padded to two digits, 0x04. Example:
-                    ' field 3, squad 7 → 0x0B "0307" 0x04.
-                    tipo_emiss = ChrW(11) & "0" & campo_a & batteria_a & ChrW(4)
+                    ' Request frame: 0x0B, field and squad padded to two digits, 0x04. Example:
+                    ' field 3, squad 7 → 0x0B "0307" 0x04; field 11, squad 7 → 0x0B "1107" 0x04.
+                    tipo_emiss = ChrW(11) & campo_a & batteria_a & ChrW(4)
 
 
                     Dim send_messageinit() As Byte = System.Text.Encoding.ASCII.GetBytes(tipo_emiss)
@@ -171,18 +180,19 @@ Public Class F_DC_Risultati
                     ' message as an unrecognized frame, and anything else is a timeout.
                     Select Case flag_scambio_concentratore
                         Case 1
-                            epmenu.SetText(Resources.Master.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
-                            epmenu.Setlog(Resources.Master.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
+                            epmenu.SetText(Resources.Master.Resources.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
+                            epmenu.Setlog(Resources.Master.Resources.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
+                            agg_risultati()
                         Case 2
-                            epmenu.SetText(Resources.Master.stringhe.DC_Risult_msg6)
-                            epmenu.Setlog(Resources.Master.stringhe.DC_Risult_msg6)
+                            epmenu.SetText(Resources.Master.Resources.stringhe.DC_Risult_msg6)
+                            epmenu.Setlog(Resources.Master.Resources.stringhe.DC_Risult_msg6)
                         Case Else
-                            epmenu.SetText(Resources.Master.stringhe.Com_noresponse & " RESULTS")
-                            epmenu.Setlog(Resources.Master.stringhe.Com_noresponse & " RESULTS")
+                            epmenu.SetText(Resources.Master.Resources.stringhe.Com_noresponse & " RESULTS")
+                            epmenu.Setlog(Resources.Master.Resources.stringhe.Com_noresponse & " RESULTS")
                     End Select
                 Case Else
-                    epmenu.SetText(Resources.Master.stringhe.Com_errore)
-                    epmenu.Setlog(Resources.Master.stringhe.Com_errore)
+                    epmenu.SetText(Resources.Master.Resources.stringhe.Com_errore)
+                    epmenu.Setlog(Resources.Master.Resources.stringhe.Com_errore)
             End Select
 
             abilit_com()
@@ -266,8 +276,8 @@ Public Class F_DC_Risultati
                 ' buttons are re-enabled and flag_oncomm cleared here, because this exit skips the
                 ' common tail.
                 If comm1a = 0 Or attesa_elab >= 100 Then
-                    epmenu.SetText(Resources.Master.stringhe.DC_Risult_msg4)
-                    epmenu.Setlog(Resources.Master.stringhe.DC_Risult_msg4)
+                    epmenu.SetText(Resources.Master.Resources.stringhe.DC_Risult_msg4)
+                    epmenu.Setlog(Resources.Master.Resources.stringhe.DC_Risult_msg4)
                     abilit_com()
                     flag_oncomm = 0
                     Exit Sub
@@ -401,17 +411,18 @@ Public Class F_DC_Risultati
 
 
                 If tipo_messaggio_ricevuto = 1 Or tipo_messaggio_ricevuto = 2 Or tipo_messaggio_ricevuto = 3 Then
-                    epmenu.SetText(Resources.Master.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
-                    epmenu.Setlog(Resources.Master.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
+                    epmenu.SetText(Resources.Master.Resources.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
+                    epmenu.Setlog(Resources.Master.Resources.stringhe.DC_Risult_msg5 & Val(C_Mask1.MaskedTextBox1.Text) & "-" & Val(C_Mask2.MaskedTextBox1.Text))
                     aggiorno_risultati(buffer_in, tipo_messaggio_ricevuto)
+                    agg_risultati()
                 Else
-                    epmenu.SetText(Resources.Master.stringhe.DC_Risult_msg6)
-                    epmenu.Setlog(Resources.Master.stringhe.DC_Risult_msg6)
+                    epmenu.SetText(Resources.Master.Resources.stringhe.DC_Risult_msg6)
+                    epmenu.Setlog(Resources.Master.Resources.stringhe.DC_Risult_msg6)
                 End If
 
             Else
-                epmenu.SetText(Resources.Master.stringhe.DC_Risult_msg7)
-                epmenu.Setlog(Resources.Master.stringhe.DC_Risult_msg7)
+                epmenu.SetText(Resources.Master.Resources.stringhe.DC_Risult_msg7)
+                epmenu.Setlog(Resources.Master.Resources.stringhe.DC_Risult_msg7)
             End If
             ' A 1 s pause before the buttons come back, even after a failed exchange.
             Threading.Thread.Sleep(1000)
@@ -749,13 +760,22 @@ Public Class F_DC_Risultati
 
 
         Next chiave_cat_tiro
-        ' Refreshes the display masks for the field just stored.
+        ' Refreshes the display masks for the field just stored, and the full-graphic boards
+        ' showing this field and squad as a final.
         U_OpenDB.aggiorno_maschere(Val(C_Mask1.MaskedTextBox1.Text), 0)
+        GestioneFgs.aggiorna_FGS_tiro(Val(C_Mask1.MaskedTextBox1.Text), batteria_ris, 0)
 
 
     End Sub
+    ''' <summary>
+    ''' After an acquisition the acquired-results group shows the field just asked for.
+    ''' </summary>
     Function agg_risultati()
-
+        If vg_gestigare = 2 Then
+            n_campo = Val(C_Mask1.MaskedTextBox1.Text)
+            ricerca_risultati_acquisiti()
+        End If
+        Return Nothing
     End Function
     Function analisi_disciplina()
 
@@ -764,35 +784,94 @@ Public Class F_DC_Risultati
 
 
     End Sub
+    ''' <summary>
+    ''' Lists squads 1 to 42 of field n_campo, marking those whose results are stored in
+    ''' tab_ep_risultati (flag = 1), as F_DC_Squadre lists the squads sent.
+    ''' </summary>
     Private Sub ricerca_risultati_acquisiti()
+        Dim dsRisultato As New DataTable
+        GroupBox1.Text = Resources.Master.Resources.stringhe.DC_Risult_load1 & " - " & Resources.Master.Resources.stringhe.Generic_Campo & " " & n_campo
+        dsRisultato = GetTable("SELECT DISTINCT batteria FROM tab_ep_risultati WHERE flag=1 AND n_campo=" & n_campo)
 
+        Dim d_t_squadre As New DataTable
+        d_t_squadre.Columns.Add("batteria", Type.GetType("System.Int32"))
+        d_t_squadre.Columns.Add("acquisito_sino")
+
+        For i = 1 To 42
+            Dim myRow As DataRow = d_t_squadre.NewRow
+            myRow("batteria") = i
+            myRow("acquisito_sino") = Resources.Master.Resources.stringhe.DC_Squadre_msg4
+            d_t_squadre.Rows.Add(myRow)
+            d_t_squadre.AcceptChanges()
+        Next
+
+        For riga_ris = 0 To dsRisultato.Rows.Count - 1
+            Dim row_trovate As DataRow() = d_t_squadre.Select("batteria=" & dsRisultato.Rows(riga_ris).Item("batteria"))
+            If row_trovate.Length > 0 Then
+                row_trovate(0).Item("acquisito_sino") = Resources.Master.Resources.stringhe.DC_Squadre_msg5
+            End If
+        Next
+
+        DataGridView3.DataSource = d_t_squadre
+
+        For Each row As DataGridViewRow In DataGridView3.Rows
+            If row.Cells(1).Value = Resources.Master.Resources.stringhe.DC_Squadre_msg5 Then
+                row.Cells(0).Selected = False
+                row.Cells(1).Selected = False
+                row.Cells(0).Style.BackColor = Color.Aquamarine
+                row.Cells(1).Style.BackColor = Color.Aquamarine
+            End If
+        Next
+        DataGridView3.Refresh()
+    End Sub
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        If n_campo > 1 Then
+            n_campo = n_campo - 1
+            ricerca_risultati_acquisiti()
+        End If
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        If n_campo < 8 Then
+            n_campo = n_campo + 1
+            ricerca_risultati_acquisiti()
+        End If
     End Sub
     Private Sub carico_campo1()
-
+        n_campo = 1
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo2()
-
+        n_campo = 2
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo3()
-
+        n_campo = 3
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo4()
-
+        n_campo = 4
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo5()
-
+        n_campo = 5
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo6()
-
+        n_campo = 6
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo7()
-
+        n_campo = 7
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo8()
-
+        n_campo = 8
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub carico_campo9()
-
+        n_campo = 9
+        ricerca_risultati_acquisiti()
     End Sub
     Private Sub Command17_Click()
         carico_campo1()

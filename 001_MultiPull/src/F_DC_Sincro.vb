@@ -19,7 +19,7 @@ Public Class F_DC_Sincro
         Me.InitializeComponent()
 
         _serialportDC1 = SerialportDC1
-        _serialportDC2 = SerialportDC1
+        _serialportDC2 = SerialportDC21
 
     End Sub
 

@@ -7,7 +7,7 @@ Public Class F_DC_Squadre
 
         InitializeComponent()
         _serialportDC1 = SerialportDC1
-        _serialportDC2 = SerialportDC1
+        _serialportDC2 = SerialportDC21
 
     End Sub
     Private Sub F_DC_Squadre_Load(sender As Object, e As EventArgs) Handles Me.Load

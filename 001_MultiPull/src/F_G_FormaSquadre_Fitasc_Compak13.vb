@@ -23,7 +23,7 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
         Me.ToolTip1.SetToolTip(Me.C_Mask2, Resources.Master.Resources.stringhe.F_G_Eval_load15)
 
         Select Case Module1.vg_lingua
-            Case Multi_Pull.E_Lingua.italiano
+            Case Lingue.ITA
                 ' The help file is wired to F1 only if it exists. Without it, pressing F1 on the
                 ' form shows nothing from this provider.
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ITA.chm"))) Then
@@ -164,19 +164,19 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
         aggiorno_tutto()
     End Sub
     Sub salvo_serie()
-        Dim risultato As New Multi_Pull.parametri_operate_db
+        Dim risultato As New Multi_Pull.U_OpenDB.parametri_operate_db
 
         risultato.query_operate = "UPDATE tab_gare_giorni SET serie = " & C_Mask1.MaskedTextBox1.Text & " WHERE gara =" & vg_gara_sel & " AND giorno= " & giorno_lavorazione
-        Multi_Pull.operate_db_multi(risultato)
+        Multi_Pull.U_OpenDB.operate_db_multi(risultato)
         controllo_serie()
     End Sub
     Private Sub salva_rotazione()
         ' Series and both cuts go in a single statement. If either cut field is blank, the series
         ' count is not saved either.
         If C_Mask6.MaskedTextBox1.Text <> "" And C_Mask5.MaskedTextBox1.Text <> "" Then
-            Dim risultato As New Multi_Pull.parametri_operate_db
+            Dim risultato As New Multi_Pull.U_OpenDB.parametri_operate_db
             risultato.query_operate = "UPDATE tab_gare_giorni SET serie = " & C_Mask1.MaskedTextBox1.Text & ", rot1=" & C_Mask6.MaskedTextBox1.Text & ", rot2=" & C_Mask5.MaskedTextBox1.Text & " WHERE gara =" & vg_gara_sel & " AND giorno= " & giorno_lavorazione
-            Multi_Pull.operate_db_multi(risultato)
+            Multi_Pull.U_OpenDB.operate_db_multi(risultato)
         End If
     End Sub
 
@@ -191,7 +191,7 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Select Case Module1.vg_lingua
-            Case Multi_Pull.E_Lingua.italiano
+            Case Lingue.ITA
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ITA.chm"))) Then
                     Dim nTopic As String = CStr(465)
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ITA.chm")), HelpNavigator.TopicId, nTopic)

@@ -572,7 +572,7 @@ Partial Public Class F_G_Gare_Fitasc
                 SpecialiToolStripMenuItem.Visible = False
             Else
                 StandardToolStripMenuItem1.Visible = True
-                SpecialiToolStripMenuItem.Enabled = False
+                SpecialiToolStripMenuItem.Visible = True
             End If
         End If
     End Sub
@@ -596,7 +596,7 @@ Partial Public Class F_G_Gare_Fitasc
         F_G_Gare_Class_Team_Naz.ShowDialog()
     End Sub
     Private Sub SpecialiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SpecialiToolStripMenuItem.Click
-
+        F_G_Gare_Class_Team_Naz_Speciali.ShowDialog()
     End Sub
 
     Private Sub EvaluationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EvaluationToolStripMenuItem.Click

@@ -6,7 +6,6 @@ Imports System.ComponentModel
 Imports LomaCons.InstallKey.ClientSide
 Imports System.Windows
 Imports MultiPullObjectModelSpotLight
-Imports Resources = Multi_Pull.My.Resources.Resources_Generale
 Imports System.Data.OleDb
 Imports System.Data.Sql
 Imports System.Data.SqlClient
@@ -35,7 +34,7 @@ Partial Public Class F_G_Gare_Fitasc
     Friend WithEvents Da100ToolStripMenuItem3 As ToolStripMenuItem
     Friend WithEvents Da1000ToolStripMenuItem3 As ToolStripMenuItem
     Friend WithEvents Button1 As Button
-    Friend WithEvents CheckBox4 As CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
 
     ''' <summary>
     ''' All three are String and start as Nothing, not as empty strings, so any check on them must

@@ -580,7 +580,7 @@ ricerca_nome:
         codice_sh_singolo(3) = ""
         codice_sh_singolo(4) = ""
     End Sub
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
             ricerca_tiratore(0)
         End If

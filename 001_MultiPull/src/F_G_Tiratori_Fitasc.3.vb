@@ -22,13 +22,13 @@ Partial Public Class F_G_Tiratori_Fitasc
     Friend WithEvents PictureBox3 As PictureBox
 
     Dim vista_iscrizione As Integer
-    Dim data_griglia_generica() As DataTable
-    Dim serie_iniziale As Integer
+    Dim data_griglia_generica(4) As DataTable
+    Dim serie_iniziale As Integer = 1
     ''' <summary>
     ''' These are lock flags for the four grids, at indexes 1 to 4. A value of 1 means that squad is
     ''' locked and its padlock image was found.
     ''' </summary>
-    Dim picturebox_lucchetto() As Integer
+    Dim picturebox_lucchetto(4) As Integer
 
     ''' <summary>
     ''' Rebuilds the four grids for squads n_squadra_su_griglie to n_squadra_su_griglie + 3 in

@@ -6,7 +6,7 @@ Partial Public Class F_G_Tiratori_Fitasc
 
     Private vista_criteri As Integer
     Private numero_di_serie As Integer
-    Private criterio_tiratore() As String
+    Private criterio_tiratore(8) As String
     Private dt_team As DataTable
     Private dt_class_team As DataTable
     ''' <summary>

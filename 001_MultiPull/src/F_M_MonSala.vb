@@ -18,7 +18,7 @@ Public Class F_M_MonSala
     End Sub
     Private Sub F_M_MonSala_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' epmenu.Timer1 is stopped when this dialog loads, and this form never turns it back on.
+        ' epmenu.Timer1 is stopped while this dialog is open and turned back on in FormClosing.
         epmenu.Timer1.Enabled = False
         ProgressBar1.Visible = False
         Me.Icon = My.Resources.cerchi_new
@@ -225,7 +225,8 @@ Public Class F_M_MonSala
 
                     tmp_par_analizza_ack_nack.messaggio_positivo = "MONITOR OK"
                     tmp_par_analizza_ack_nack.messaggio_negativo = "MONITOR NO-OK"
-                    tmp_par_analizza_ack_nack.n_seriale_1_o_2 = 1
+                    ' The answer is read on the line the command went to.
+                    tmp_par_analizza_ack_nack.n_seriale_1_o_2 = If(vg_config_campi = 0 Or vg_config_campi = 2 And Val(C_Mask2.MaskedTextBox1.Text) < 5, 1, 2)
                     tmp_par_analizza_ack_nack.barra_delay = ProgressBar1
                     Dim serialiDC2 As New seriali_analizza
                     serialiDC2.seriale1 = _serialportDC1
@@ -242,6 +243,7 @@ Public Class F_M_MonSala
     End Sub
 
     Private Sub F_M_MonSala_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        epmenu.Timer1.Enabled = True
         Me.Dispose()
     End Sub
 End Class

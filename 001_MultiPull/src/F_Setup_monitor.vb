@@ -529,7 +529,7 @@ Public Class F_Setup_monitor
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim appo As String()
         appo = Split(Trim(ComboBox1.SelectedItem), "-")
@@ -636,7 +636,7 @@ Public Class F_Setup_monitor
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim appo As String()
         appo = Split(Trim(ComboBox1.SelectedItem), "-")
         If appo.Length = 2 Then

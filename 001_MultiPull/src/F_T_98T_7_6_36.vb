@@ -1,5 +1,5 @@
 Imports System.IO.Ports
-Imports Resources.Master
+Imports Resources.Master.Resources
 
 Public Class F_T_98T_7_6_36
 

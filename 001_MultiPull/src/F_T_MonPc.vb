@@ -16,7 +16,7 @@ Public Class F_T_MonPc
         InitializeComponent()
         _indice_aggiuntivo = Indice_Aggiuntivo
         _serialportDC1 = SerialportDC1
-        _serialportDC2 = SerialportDC1
+        _serialportDC2 = SerialportDC21
         _config = config
     End Sub
     Private Sub F_T_MonPc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -894,10 +894,10 @@ Public Class F_T_MonPc
                 End Select
             Else
                 Dim msg1 As String = Chr(&H2)
-                Dim p_scambio1 As parametri_scambio_conc_new
+                Dim p_scambio1 As New parametri_scambio_conc_new
                 p_scambio1.msg_da_spedire = msg1
                 p_scambio1.n_seriale_1_o_2 = n_seriale
-                Dim s_1 As seriali
+                Dim s_1 As New seriali
                 s_1.seriale1 = _serialportDC1
                 s_1.seriale2 = _serialportDC2
 
@@ -905,7 +905,8 @@ Public Class F_T_MonPc
                 ' frame is written only if the concentrator answered with flag 1.
                 scambio_conc_new(p_scambio1, s_1)
                 If flag_scambio_concentratore = 1 Then
-                    If vg_config_campi = 0 Or (vg_config_campi = 2 And Val(C_Mask1.MaskedTextBox1.Text) < 5) Then
+                    ' The frame and its answer go on the line that took the STX.
+                    If n_seriale = 1 Then
                         _serialportDC1.Write(cmd, 0, l_invio)
                     Else
                         _serialportDC2.Write(cmd, 0, l_invio)
@@ -917,7 +918,7 @@ Public Class F_T_MonPc
                     End If
                     p.messaggio_positivo = "MONITOR OK"
                     p.messaggio_negativo = "MONITOR NO-OK"
-                    p.n_seriale_1_o_2 = 1
+                    p.n_seriale_1_o_2 = n_seriale
                     p.barra_delay = ProgressBar1
                     Dim s As New seriali_analizza
                     s.seriale1 = _serialportDC1

@@ -387,6 +387,14 @@ Public Class FullGraphicScoreboardManual
         invioDatiAlRemoto(2)
 
     End Sub
+
+    ''' <summary>
+    ''' A target or a whole row changed on one of the six rows: the results go to the board at once,
+    ''' as the results button sends them.
+    ''' </summary>
+    Private Sub aggiornamentoPiazzola(ByVal sender As Object, ByVal e As C_Targets25_FGS.aggiornoPiazzolaFGSArgs)
+        invioDatiAlRemoto(2)
+    End Sub
     Private Sub enable_group_control()
 
         Me.GroupBox1.Enabled = True

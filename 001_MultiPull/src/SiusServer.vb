@@ -51,8 +51,8 @@ Friend Class SiusServer
         End If
     End Function
     Public Function getClientConnectIp() As String
-        If Not client Is Nothing AndAlso Not client.LocalEndPoint Is Nothing Then
-            Return DirectCast(client.LocalEndPoint, IPEndPoint).Address.ToString()
+        If Not client Is Nothing AndAlso Not client.RemoteEndPoint Is Nothing Then
+            Return DirectCast(client.RemoteEndPoint, IPEndPoint).Address.ToString()
         Else
             Return "N.A."
         End If

@@ -219,20 +219,20 @@ Public Class TimeTableSingle_Compak_2giorni
 
         ' The captions come from the localized string set. Label12, the large box above the bib,
         ' and Label16, the small bib caption, both get the same text.
-        lbl1_1.Text = Master.stringhe.Generic_Pettorale
-        lbl1_3.Text = Master.stringhe.Generic_Pettorale
-        lbl1_2.Text = Master.stringhe.Generic_Nome
-        lbl1_4.Text = Master.stringhe.intest_cat
-        lbl1_6.Text = Master.stringhe.intest_naz
-        lbl1_8.Text = Master.stringhe.Generic_Campo
-        lbl1_9.Text = Master.stringhe.Generic_Orario
-        lbl1_10.Text = Master.stringhe.Report_orario0
+        lbl1_1.Text = Resources.Master.Resources.stringhe.Generic_Pettorale
+        lbl1_3.Text = Resources.Master.Resources.stringhe.Generic_Pettorale
+        lbl1_2.Text = Resources.Master.Resources.stringhe.Generic_Nome
+        lbl1_4.Text = Resources.Master.Resources.stringhe.intest_cat
+        lbl1_6.Text = Resources.Master.Resources.stringhe.intest_naz
+        lbl1_8.Text = Resources.Master.Resources.stringhe.Generic_Campo
+        lbl1_9.Text = Resources.Master.Resources.stringhe.Generic_Orario
+        lbl1_10.Text = Resources.Master.Resources.stringhe.Report_orario0
 
         ' Produces, for example, "<day word> 1:" above the day-1 block and " 2:" above the day-2
         ' block.
-        lbl2_1.Text = Master.stringhe.Generic_Giorno & " 1:"
-        lbl2_2.Text = Master.stringhe.Generic_Giorno & " 2:"
-        lbl3_1.Text = Master.stringhe.F_C_Report71
+        lbl2_1.Text = Resources.Master.Resources.stringhe.Generic_Giorno & " 1:"
+        lbl2_2.Text = Resources.Master.Resources.stringhe.Generic_Giorno & " 2:"
+        lbl3_1.Text = Resources.Master.Resources.stringhe.F_C_Report71
         ' These second date boxes repeat data1/data2 beside the second round row. They are hidden
         ' so each day's date prints once.
         txtgiorno1a.Visible = False

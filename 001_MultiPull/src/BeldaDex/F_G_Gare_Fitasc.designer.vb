@@ -1,5 +1,5 @@
 Imports Multi_Pull
-Namespace Global.BeldaDex
+Namespace Global.Multi_Pull
 Partial Class F_G_Gare_Fitasc
     Inherits System.Windows.Forms.Form
 
@@ -115,21 +115,21 @@ Partial Class F_G_Gare_Fitasc
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Label15 = New System.Windows.Forms.Label
         Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.C_Mask2 = New BeldaDex.C_Mask
-        Me.C_Mask1 = New BeldaDex.C_Mask
+        Me.C_Mask2 = New C_Mask
+        Me.C_Mask1 = New C_Mask
         Me.Label3 = New System.Windows.Forms.Label
         Me.Button3 = New System.Windows.Forms.Button
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
-        Me.C_Mask12 = New BeldaDex.C_Mask
-        Me.C_Mask11 = New BeldaDex.C_Mask
-        Me.C_Mask10 = New BeldaDex.C_Mask
-        Me.C_Mask9 = New BeldaDex.C_Mask
-        Me.C_Mask8 = New BeldaDex.C_Mask
-        Me.C_Mask7 = New BeldaDex.C_Mask
-        Me.C_Mask6 = New BeldaDex.C_Mask
-        Me.C_Mask5 = New BeldaDex.C_Mask
-        Me.C_Mask4 = New BeldaDex.C_Mask
-        Me.C_Mask3 = New BeldaDex.C_Mask
+        Me.C_Mask12 = New C_Mask
+        Me.C_Mask11 = New C_Mask
+        Me.C_Mask10 = New C_Mask
+        Me.C_Mask9 = New C_Mask
+        Me.C_Mask8 = New C_Mask
+        Me.C_Mask7 = New C_Mask
+        Me.C_Mask6 = New C_Mask
+        Me.C_Mask5 = New C_Mask
+        Me.C_Mask4 = New C_Mask
+        Me.C_Mask3 = New C_Mask
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.CheckBox4 = New System.Windows.Forms.CheckBox

@@ -1,5 +1,5 @@
 Imports Multi_Pull
-Namespace Global.BeldaDex
+Namespace Global.Multi_Pull
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class F_Setup_system
     Inherits System.Windows.Forms.Form
@@ -90,19 +90,19 @@ Partial Class F_Setup_system
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
         Me.Button5 = New System.Windows.Forms.Button()
-        Me.C_Mask1 = New BeldaDex.C_Mask()
-        Me.C_Combo_Setup_Tab3 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab10 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab11 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab5 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab2 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab4 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab7 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab9 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab1 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab8 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab12 = New BeldaDex.C_Combo_Setup_Tab()
-        Me.C_Combo_Setup_Tab6 = New BeldaDex.C_Combo_Setup_Tab()
+        Me.C_Mask1 = New C_Mask()
+        Me.C_Combo_Setup_Tab3 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab10 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab11 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab5 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab2 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab4 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab7 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab9 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab1 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab8 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab12 = New C_Combo_Setup_Tab()
+        Me.C_Combo_Setup_Tab6 = New C_Combo_Setup_Tab()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox5.SuspendLayout()

@@ -2,7 +2,7 @@ Imports Multi_Pull
 Imports System.IO
 Imports System.IO.Ports
 Imports log4net
-Namespace Global.BeldaDex
+Namespace Global.Multi_Pull
 Public Class F_Setup_system
     ''' <summary>
     ''' 0 shows tabs 1 to 6, and any other value shows tabs 7 to 12. Button8 toggles it.
@@ -109,20 +109,20 @@ Public Class F_Setup_system
         Select Case vg_lingua
             Case Is = 1
                 If File.Exists( _
-                            Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ITA.chm") _
+                            Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm") _
                         ) Then
                     Me.HelpProvider1.HelpNamespace = _
-                        Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ITA.chm")
+                        Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm")
                     Me.HelpProvider1.SetHelpNavigator(Me, HelpNavigator.TopicId)
                     topic_ita = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_IMPOSTAZIONI_SISTEMA 'HELP_IMPOSTAZIONI_SISTEMA
                     Me.HelpProvider1.SetHelpKeyword(Me, topic_ita)
                 End If
             Case Else
                 If File.Exists( _
-                    Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ENG.chm") _
+                    Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm") _
                         ) Then
                     Me.HelpProvider1.HelpNamespace = _
-                        Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ENG.chm")
+                        Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm")
                     Me.HelpProvider1.SetHelpNavigator(Me, HelpNavigator.TopicId)
                     topic_eng = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_SYSTEM_SETUP 'HELP_SYSTEM_SETUP
                     Me.HelpProvider1.SetHelpKeyword(Me, topic_eng)
@@ -1436,21 +1436,21 @@ Public Class F_Setup_system
         'non modificare help_page = pagina dell'helpHTML
         If vg_lingua = 1 Then
             If File.Exists( _
-                            Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ITA.chm") _
+                            Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm") _
                         ) Then
 
                 ' Topic id passed to ShowHelp; the same id is used for both languages.
                 help_page = 120 'pagina dell'helpHTML
-                Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ITA.chm"), HelpNavigator.TopicId, help_page)
+                Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, help_page)
 
             End If
         Else
             If File.Exists( _
-                        Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ENG.chm") _
+                        Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm") _
                         ) Then
 
                 help_page = 120 'pagina dell'helpHTML
-                Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\BeldaDexHelp-ENG.chm"), HelpNavigator.TopicId, help_page)
+                Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, help_page)
 
             End If
         End If

@@ -9,11 +9,11 @@ Imports MySql.Data.MySqlClient
 Imports Ionic.Zip
 Imports System.Reflection
 Imports BeldaDexObjectModelSpotLight.Models.online_web
-Imports BeldaDex.proxy
-Imports BeldaDexObjectModelSpotLight.console
-Imports BeldaDexObjectModelSpotLight.Models
+Imports Multi_Pull.proxy
+Imports MultiPullObjectModelSpotLight.console
+Imports MultiPullObjectModelSpotLight.model
 
-Namespace Global.BeldaDex
+Namespace Global.Multi_Pull
 Module Module1
 
     Public vg_porta1 As Integer = 4

@@ -28,6 +28,8 @@ Public NotInheritable Class MulticastReceiver
 
     Private _list_udp_client As New List(Of UdpClient)
 
+    Private Shared ReadOnly su_unix As Boolean = Environment.OSVersion.Platform = PlatformID.Unix
+
 
     Private Sub New()
     End Sub
@@ -66,7 +68,8 @@ Public NotInheritable Class MulticastReceiver
 
             For Each udpClient As UdpClient In Me._list_udp_client
                 Try
-                    udpClient.Client.Shutdown(SocketShutdown.Both)
+                    ' Linux refuses a shutdown of a socket with no peer, which would skip the close.
+                    If Not su_unix Then udpClient.Client.Shutdown(SocketShutdown.Both)
                     udpClient.Client.Close()
                     udpClient.Client.Dispose()
                     udpClient.Close()
@@ -94,13 +97,17 @@ Public NotInheritable Class MulticastReceiver
 
             Dim properties As IPInterfaceProperties = adapter.GetIPProperties()
 
-            If adapter.GetIPProperties().MulticastAddresses.Any() Then
+            ' Mono lists no multicast addresses, and on Linux the loopback has neither the multicast
+            ' flag nor the Up state though multicast runs on it; Windows lists it as an up multicast
+            ' adapter.
+            Dim loopback As Boolean = adapter.NetworkInterfaceType = NetworkInterfaceType.Loopback
+            If adapter.GetIPProperties().MulticastAddresses.Any() OrElse su_unix Then
 
-                If Not adapter.SupportsMulticast Then
+                If Not adapter.SupportsMulticast AndAlso Not loopback Then
                     Continue For
                 End If
 
-                If Not OperationalStatus.Up = adapter.OperationalStatus Then
+                If Not OperationalStatus.Up = adapter.OperationalStatus AndAlso Not loopback Then
                     Continue For
                 End If
 
@@ -156,16 +163,23 @@ Public NotInheritable Class MulticastReceiver
         Dim groupAddress As System.Net.IPAddress = System.Net.IPAddress.Parse(chip_mc_group)
 
 
+        Dim udp_client As UdpClient = Nothing
         For Each ip As IPAddress In GetAvailableIPAddress()
-            Dim udp_client As New UdpClient(AddressFamily.InterNetwork)
-            Me._list_udp_client.Add(udp_client)
+            ' On Linux a socket bound to a unicast address gets no multicast, and sockets bound to
+            ' the port would each get every datagram: there one socket joins on every interface.
+            If udp_client Is Nothing OrElse Not su_unix Then
+                udp_client = New UdpClient(AddressFamily.InterNetwork)
+                Me._list_udp_client.Add(udp_client)
 
-            udp_client.Client.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
-            udp_client.AllowNatTraversal(True)
-            udp_client.Client.Bind(New IPEndPoint(ip, Me.chip_mc_port))
-            udp_client.JoinMulticastGroup(groupAddress, ip)
-            udp_client.BeginReceive(AddressOf OnReceiveSink, New Object() {udp_client, New IPEndPoint(ip, DirectCast(udp_client.Client.LocalEndPoint, IPEndPoint).Port)})
-
+                udp_client.Client.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
+                ' A Windows socket option, which Mono refuses.
+                If Not su_unix Then udp_client.AllowNatTraversal(True)
+                udp_client.Client.Bind(New IPEndPoint(If(su_unix, IPAddress.Any, ip), Me.chip_mc_port))
+                udp_client.JoinMulticastGroup(groupAddress, ip)
+                udp_client.BeginReceive(AddressOf OnReceiveSink, New Object() {udp_client, New IPEndPoint(ip, DirectCast(udp_client.Client.LocalEndPoint, IPEndPoint).Port)})
+            Else
+                udp_client.JoinMulticastGroup(groupAddress, ip)
+            End If
         Next
 
         log.Debug("MulticastReceiver : Avviato su " & chip_mc_group & ":" & chip_mc_port)

@@ -1,0 +1,26 @@
+''' <summary>
+''' Message with a single OK button. grandezza picks the window size (1 small, 2 medium, 3 large)
+''' for the length of the text; nota is a second, smaller line under the message.
+''' </summary>
+Public Class U_MsgBox_ok
+
+    Public Sub New(ByVal titolo As String, ByVal grandezza As Integer, ByVal messaggio As String, ByVal nota As String)
+        InitializeComponent()
+        Me.Text = titolo
+        Label1.Text = messaggio
+        Label2.Text = nota
+        Select Case grandezza
+            Case 1
+                Me.ClientSize = New Size(400, 170)
+            Case 2
+                Me.ClientSize = New Size(500, 220)
+            Case Else
+                Me.ClientSize = New Size(600, 280)
+        End Select
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Close()
+    End Sub
+
+End Class

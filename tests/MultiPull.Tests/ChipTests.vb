@@ -1,0 +1,389 @@
+Imports System.Data
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports Newtonsoft.Json.Linq
+Imports Xunit
+
+' The program's state (settings, connections, the local database folder) is global, so the tests
+' of this assembly run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Jobs 35 to 40, the chip-card system: each screen as the Chip menu opens it, after the program's
+''' start, on the MariaDB database db_chip at 127.0.0.1 (scripts/start-mariadb.sh). Test rows use
+''' codes from 990000 and the surname PROVACHIP.
+''' </summary>
+Public Class ChipTests
+
+    Private Shared ReadOnly Module1 As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.Module1")
+
+    Private Shared Function Globale(nome As String) As Object
+        Return Module1.GetField(nome).GetValue(Nothing)
+    End Function
+
+    Private Shared Sub Imposta(nome As String, valore As Object)
+        Module1.GetField(nome).SetValue(Nothing, valore)
+    End Sub
+
+    Private Shared Function Comando(sql As String, valori() As Object) As MySqlCommand
+        Dim cmd As New MySqlCommand(sql, DirectCast(Globale("MySQL_conn_chipdb"), MySqlConnection))
+        For k As Integer = 0 To valori.Length - 1
+            cmd.Parameters.AddWithValue("@p" & k, valori(k))
+        Next
+        Return cmd
+    End Function
+
+    Private Shared Sub Esegui(sql As String, ParamArray valori() As Object)
+        Using cmd = Comando(sql, valori)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Leggi(sql As String, ParamArray valori() As Object) As DataTable
+        Dim dt As New DataTable
+        Using cmd = Comando(sql, valori)
+            dt.Load(cmd.ExecuteReader())
+        End Using
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' The program started as a user starts it: the main window on a fresh local database, which
+    ''' opens the chip database named by the settings (localhost).
+    ''' </summary>
+    Private Shared Sub ConProgramma(prova As Action)
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_chip_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
+        Dim principale As New Multi_Pull.epmenu()
+        Try
+            principale.Show()
+            Application.DoEvents()
+            Assert.Equal(1, CInt(Globale("chip_DB_ok")))
+            Esegui("DELETE FROM chip_tab_iscritti WHERE codice >= 990000 OR cognome = @p0", "PROVACHIP")
+            Esegui("DELETE FROM chip_tab_banditi WHERE codice >= 990000")
+            Esegui("DELETE FROM chip_tab_report WHERE codice >= 990000")
+            prova()
+        Finally
+            principale.Close()
+            AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        End Try
+    End Sub
+
+    Private Shared Function Controllo(Of T As Control)(f As Control, nome As String) As T
+        Return DirectCast(f.Controls.Find(nome, True)(0), T)
+    End Function
+
+    Private Shared Function Attendi(condizione As Func(Of Boolean), Optional ogni As Action = Nothing) As Boolean
+        Dim limite As DateTime = DateTime.Now.AddSeconds(10)
+        Do Until condizione() OrElse DateTime.Now > limite
+            If ogni IsNot Nothing Then ogni()
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Return condizione()
+    End Function
+
+    ''' <summary>
+    ''' Runs azione while a timer, which keeps ticking inside modal dialogs, offers every open form
+    ''' to risposta.
+    ''' </summary>
+    Private Shared Sub ConRisposte(azione As Action, risposta As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   risposta(f)
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            azione()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Sub DoppioClic(griglia As DataGridView, riga As Integer)
+        Dim cella As DataGridViewCell = griglia.Rows(riga).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        griglia.CurrentCell = cella
+        Dim args As New DataGridViewCellMouseEventArgs(cella.ColumnIndex, riga, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {args})
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function RigaDiCodice(griglia As DataGridView, codice As Integer) As Integer
+        For i As Integer = 0 To griglia.Rows.Count - 1
+            If CInt(DirectCast(griglia.Rows(i).DataBoundItem, DataRowView)("codice")) = codice Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Shared Function PortaLibera() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim porta As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return porta
+    End Function
+
+    ' Job 35: with the proxy in server mode, Chip_Setup starts ProxyServer, which passes what a
+    ' charging unit multicasts on to a ProxyClient on another PC.
+    <Fact>
+    Public Sub Setup_in_server_mode_passes_a_units_message_to_the_proxy_client()
+        ConProgramma(
+            Sub()
+                Dim porta As Integer = PortaLibera()
+                Dim cfg As New Multi_Pull.U_OpenDB.parametri_operate_db
+                cfg.query_operate = "UPDATE tab_cfg SET chip_mc_group='230.0.0.35', chip_mc_port=4435, chip_mc_enabled=1 WHERE riga_buona=1"
+                Multi_Pull.U_OpenDB.operate_db_multi(cfg)
+                Multi_Pull.proxy.MulticastReceiver.Instance.Start()
+                Imposta("vg_chipserverclient_connect", 11)
+                Imposta("vg_chipserverclient_port", porta)
+
+                Dim setup As New Multi_Pull.Chip_Setup(New IO.Ports.SerialPort())
+                Dim client As New Multi_Pull.proxy.ProxyClient()
+                Dim ricevuto As MultiPullMessage.model.Message = Nothing
+                AddHandler client.ProxyMessageReceive, Sub(m) ricevuto = m
+                Try
+                    setup.Show()
+                    Application.DoEvents()
+                    client.Start("127.0.0.1", porta)
+                    Using unita As New ChargingUnit.Unit("AG5W-35", "u35", "230.0.0.35", 4435)
+                        Assert.True(Attendi(Function() ricevuto IsNot Nothing,
+                                            Sub() unita.SendProxy(35, New JObject From {{"name", "chip35"}, {"mclass", 3}})))
+                    End Using
+                    Assert.Equal("chip35", ricevuto.name)
+                    Assert.Equal(3, ricevuto.mclass)
+                Finally
+                    client.Stop()
+                    DirectCast(Globale("ProxyServer"), Multi_Pull.proxy.ProxyServer).Stop()
+                    Multi_Pull.proxy.MulticastReceiver.Instance.Stop()
+                    Imposta("vg_chipserverclient_connect", 10)
+                    setup.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    ' Job 36: a customer saved with the first customer type, found by surname, deleted behind the
+    ' delete password.
+    <Fact>
+    Public Sub Register_adds_finds_and_deletes_a_customer()
+        ConProgramma(
+            Sub()
+                Esegui("UPDATE chip_tab_setup SET del_chip=@p0", "12345678")
+                Dim tipo As DataRow = DirectCast(Multi_Pull.GenericChip.apri_tab_chip("SELECT * FROM chip_tab_tipologie"), DataTable).Rows(0)
+                Dim f As New Multi_Pull.Chip_Archivio()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of TextBox)(f, "TextBox5").Text = "PROVACHIP"
+                    Controllo(Of TextBox)(f, "TextBox1").Text = "Mario"
+                    Controllo(Of Button)(f, "Button1").PerformClick()
+
+                    Dim salvato As DataTable = Leggi("SELECT * FROM chip_tab_iscritti WHERE cognome=@p0", "PROVACHIP")
+                    Assert.Equal(1, salvato.Rows.Count)
+                    Assert.Equal(tipo("tipologia"), salvato.Rows(0)("tipologia"))
+                    Assert.Equal(tipo("codice"), salvato.Rows(0)("cod_tip"))
+
+                    Controllo(Of TextBox)(f, "TextBox5").Text = "PROVACH"
+                    Controllo(Of Button)(f, "Button7").PerformClick()
+                    Dim griglia As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                    Assert.Equal(1, griglia.Rows.Count)
+                    Assert.Equal("1", Controllo(Of Label)(f, "Label18").Text)
+
+                    DoppioClic(griglia, 0)
+                    Assert.Equal(salvato.Rows(0)("codice").ToString(), Controllo(Of Label)(f, "Label5").Text)
+                    ConRisposte(Sub() Controllo(Of Button)(f, "Button2").PerformClick(),
+                                Sub(dialogo)
+                                    If TypeOf dialogo Is Multi_Pull.Chip_canc_password Then
+                                        Controllo(Of TextBox)(dialogo, "TextBox1").Text = "12345678"
+                                        Controllo(Of Button)(dialogo, "Button1").PerformClick()
+                                    ElseIf dialogo IsNot f Then
+                                        For Each b As Button In dialogo.Controls.OfType(Of Button)()
+                                            If b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes" Then b.PerformClick()
+                                        Next
+                                    End If
+                                End Sub)
+                    Assert.Equal(0, Leggi("SELECT * FROM chip_tab_iscritti WHERE cognome=@p0", "PROVACHIP").Rows.Count)
+                Finally
+                    Esegui("UPDATE chip_tab_setup SET del_chip=NULL")
+                    f.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    ' Job 37: a customer double-clicked in the register and then in the black list moves there.
+    <Fact>
+    Public Sub Black_list_takes_a_customer_from_the_register()
+        ConProgramma(
+            Sub()
+                Esegui("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990037, "PROVACHIP", "Nero", "Tipo 1")
+                Dim f As New Multi_Pull.Chip_Banditi()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Dim registro As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                    DoppioClic(registro, RigaDiCodice(registro, 990037))
+                    DoppioClic(Controllo(Of DataGridView)(f, "DataGridView2"), 0)
+
+                    Dim banditi As DataTable = Leggi("SELECT * FROM chip_tab_banditi WHERE codice=@p0", 990037)
+                    Assert.Equal(1, banditi.Rows.Count)
+                    Assert.Equal("PROVACHIP", banditi.Rows(0)("cognome"))
+                    Assert.True(RigaDiCodice(Controllo(Of DataGridView)(f, "DataGridView2"), 990037) >= 0)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    ' Job 38: the price list of a discipline goes to field 1 through the USB mesh, after the
+    ' concentrator answered the start byte, as command 30 with the prices in packed decimal cents.
+    <Fact>
+    Public Sub Price_list_is_packed_for_a_field()
+        Dim adattatore As New SiUsbAdapter()
+        SLUSBXpressDLL.Adapter = adattatore
+        Dim campi As Object() = {Globale("vg_config_campi"), Globale("vg_n_campi"), Globale("vg_campo1"), Globale("vg_campo2")}
+        Try
+            ConProgramma(
+                Sub()
+                    Esegui("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p1 WHERE cod_disc=1", "12,34", "0,50")
+                    Imposta("vg_config_campi", 1)
+                    Imposta("vg_n_campi", 0)
+                    Imposta("vg_campo1", "000000000200")
+                    Imposta("vg_campo2", "000000000000")
+                    Dim f As New Multi_Pull.Chip_Prices_wifi()
+                    Dim pacchetto As Byte() = Nothing
+                    Try
+                        f.Show()
+                        Application.DoEvents()
+                        Controllo(Of ComboBox)(f, "ComboBox3").SelectedIndex = 2
+                        Imposta("appo_num", 0)
+                        ConRisposte(Sub() Controllo(Of Button)(f, "Button3").PerformClick(),
+                                    Sub(dialogo)
+                                        Dim blocco As Byte() = Nothing
+                                        If Not adattatore.Written.TryTake(blocco) Then Exit Sub
+                                        If blocco.Length = 1 AndAlso blocco(0) = 2 Then Imposta("flag_scambio_concentratore", 1)
+                                        If blocco(0) = 30 Then
+                                            pacchetto = blocco
+                                            Imposta("appo_num", 1)
+                                        End If
+                                    End Sub)
+                    Finally
+                        Esegui("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p0 WHERE cod_disc=1", "0,00")
+                        f.Close()
+                    End Try
+                    Assert.NotNull(pacchetto)
+                    Assert.Equal(New Byte() {30, 0, 1, 2, 0, &H12, &H34, 0, 0, &H50}, pacchetto.Take(10).ToArray())
+                    Assert.Equal(&HFF, CInt(pacchetto(34)))
+                End Sub)
+        Finally
+            SLUSBXpressDLL.Adapter = Nothing
+            Imposta("vg_config_campi", campi(0))
+            Imposta("vg_n_campi", campi(1))
+            Imposta("vg_campo1", campi(2))
+            Imposta("vg_campo2", campi(3))
+        End Try
+    End Sub
+
+    ' Job 39: a customer's statement holds the movements of both end days of the period and none
+    ' after it.
+    <Fact>
+    Public Sub Statement_lists_the_movements_of_a_date_range()
+        ConProgramma(
+            Sub()
+                Esegui("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990039, "PROVACHIP", "Rosa", "Tipo 1")
+                Dim movimento As String = "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1)"
+                Esegui(movimento, 990039, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "50,00", "50,00", "50,00", 1)
+                Esegui(movimento, 990039, New DateTime(2024, 3, 5, 23, 0, 0), "AG5W-1", "40,00", "-10,00", "", 2)
+                Esegui(movimento, 990039, New DateTime(2024, 3, 6, 9, 0, 0), "AG5W-1", "30,00", "-10,00", "", 2)
+                Dim f As New Multi_Pull.Chip_Reports()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = New DateTime(2024, 3, 1, 12, 0, 0)
+                    Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
+                    Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                    DoppioClic(clienti, RigaDiCodice(clienti, 990039))
+
+                    Dim movimenti As DataTable = DirectCast(Controllo(Of DataGridView)(f, "DataGridView2").DataSource, DataTable)
+                    Assert.Equal(2, movimenti.Rows.Count)
+                    Assert.Contains("50,00", Controllo(Of Label)(f, "Label30").Text)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    ' Job 39: a unit's report file on a USB stick is imported once: its charge is booked and the
+    ' unknown card gets a customer; importing it again is refused as a duplicate.
+    <Fact>
+    Public Sub Usb_report_file_is_imported_once()
+        Dim chiavetta As String = Path.Combine(Path.GetTempPath(), "mp_usb_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(chiavetta)
+        File.WriteAllText(chiavetta & "MPresponse_1.dat", "{""name"":""report Ag5w"",""from"":""20240301"",""to"":""20240331"",""records"":[" &
+                          "{""device"":""17"",""codice_tiratore"":""990040"",""importo_speso"":""20.00"",""saldo"":""20.00"",""timestamp"":""20240302103000"",""credit_type"":2}]}")
+        ConProgramma(
+            Sub()
+                Dim f As New Multi_Pull.Chip_UsbReport()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of DataGridView)(f, "DataGridView1").DataSource = New List(Of Multi_Pull.Chip_UsbReport.USBinfo) From {New Multi_Pull.Chip_UsbReport.USBinfo With {.VolumeLabel = "USB", .Name = chiavetta}}
+                    Controllo(Of RadioButton)(f, "RadioButton2").Checked = True
+                    Dim file_report As CheckedListBox = Controllo(Of CheckedListBox)(f, "CheckedListBox1")
+                    file_report.Items.Add("MPresponse_1.dat")
+                    file_report.SetItemChecked(0, True)
+                    file_report.SelectedIndex = 0
+                    Dim righe As DataGridView = Controllo(Of DataGridView)(f, "DataGridView2")
+                    Assert.Equal(1, righe.Rows.Count)
+
+                    Controllo(Of Button)(f, "Button3").PerformClick()
+                    Assert.Equal("OK", righe.Rows(0).Cells(6).Value)
+                    Dim movimento As DataTable = Leggi("SELECT * FROM chip_tab_report WHERE codice=@p0", 990040)
+                    Assert.Equal(1, movimento.Rows.Count)
+                    Assert.Equal("AG5W-17", movimento.Rows(0)("device"))
+                    Assert.Equal("20,00", movimento.Rows(0)("importo_cassa"))
+                    Assert.Equal(New DateTime(2024, 3, 2, 10, 30, 0), movimento.Rows(0)("data"))
+                    Assert.Equal("Unknow", Leggi("SELECT * FROM chip_tab_iscritti WHERE codice=@p0", 990040).Rows(0)("cognome"))
+
+                    Controllo(Of Button)(f, "Button3").PerformClick()
+                    Assert.Equal("Duplicated", righe.Rows(0).Cells(6).Value)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    ' Job 40: once the receiver is enabled and saved, a charging unit's alive message lists it.
+    <Fact>
+    Public Sub Charging_unit_alive_message_lists_the_unit()
+        ConProgramma(
+            Sub()
+                Dim f As New Multi_Pull.Chip_charging_unit()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of Control)(f, "multicastGroupReceiverMaskedTextBox").Text = "230.0.0.40"
+                    Controllo(Of TextBox)(f, "multicastPortReceiverTextBox").Text = "4440"
+                    Controllo(Of CheckBox)(f, "enableMultiCastReceiver").Checked = True
+                    Controllo(Of Button)(f, "Button2").PerformClick()
+
+                    Dim unita_attive As DataGridView = Controllo(Of DataGridView)(f, "DataGridView2")
+                    Using unita As New ChargingUnit.Unit("AG5W-40", "u40", "230.0.0.40", 4440)
+                        Assert.True(Attendi(Function() unita_attive.Rows.Count > 0, Sub() unita.SendAlive(3)))
+                    End Using
+                    Dim bean As Multi_Pull.ComponentWrapper = DirectCast(unita_attive.Rows(0).DataBoundItem, Multi_Pull.ComponentWrapper)
+                    Assert.StartsWith("127.0.0.1:", bean.Indirizzo)
+                    Assert.Equal("3", bean.Coda)
+                Finally
+                    Multi_Pull.proxy.MulticastReceiver.Instance.Stop()
+                    f.Close()
+                End Try
+            End Sub)
+    End Sub
+
+End Class
