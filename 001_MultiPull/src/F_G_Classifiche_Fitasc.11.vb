@@ -36,9 +36,10 @@ Partial Public Class F_G_Classifiche_Fitasc
     End Sub
 
     ''' <summary>
-    ''' Prints the ranking shown as approved.
+    ''' Marks the ranking shown as approved: it is kept in tab_classifiche and printed as approved.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        GestioneClassifiche.salvo_classifica_approvata(dt_classifica, vg_gara_sel, vg_code_class_estratta)
         stampa_classifiche(dt_classifica, "1", vg_code_class_estratta, vg_nome_class_estratta, 1000, False)
     End Sub
 

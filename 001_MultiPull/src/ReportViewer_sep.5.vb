@@ -1194,9 +1194,9 @@ Partial Class ReportViewer_sep
 
                         Select Case dt_campo1.Rows(ii).Item("disciplina")
                             Case nome_disciplina(0), nome_disciplina(9), nome_disciplina(15)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo9=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                             Case nome_disciplina(1)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo9=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                         End Select
 
                         Dim rpt0 As New Statino
@@ -1298,9 +1298,9 @@ Partial Class ReportViewer_sep
 
                         Select Case dt_campo1.Rows(ii).Item("disciplina")
                             Case nome_disciplina(0), nome_disciplina(9), nome_disciplina(15)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo10=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                             Case nome_disciplina(1)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo10=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                         End Select
 
                         Dim rpt0 As New Statino
@@ -1404,9 +1404,9 @@ Partial Class ReportViewer_sep
 
                         Select Case dt_campo1.Rows(ii).Item("disciplina")
                             Case nome_disciplina(0), nome_disciplina(9), nome_disciplina(15)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo11=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                             Case nome_disciplina(1)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo11=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                         End Select
 
                         Dim rpt0 As New Statino
@@ -1509,9 +1509,9 @@ Partial Class ReportViewer_sep
 
                         Select Case dt_campo1.Rows(ii).Item("disciplina")
                             Case nome_disciplina(0), nome_disciplina(9), nome_disciplina(15)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo12=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                             Case nome_disciplina(1)
-                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo7=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
+                                U_OpenDB.GetTable_dataset("SELECT * FROM tab_schemi_sporting INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo12=tab_schemi_sporting.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel, dt_appoggio_report)
                         End Select
 
                         Dim rpt0 As New Statino

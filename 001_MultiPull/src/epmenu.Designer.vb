@@ -109,7 +109,7 @@ Partial Class epmenu
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.GareToolStripMenuItem, Me.IscrizioniToolStripMenuItem, Me.FormazioneSquadreToolStripMenuItem, Me.GiornoGaraToolStripMenuItem, Me.RisultatiToolStripMenuItem, Me.ClassificheToolStripMenuItem, Me.StampeToolStripMenuItem, Me.ParataToolStripMenuItem, Me.EmailToolStripMenuItem, Me.ConcentratoreToolStripMenuItem, Me.MonitorsToolStripMenuItem, Me.ChipToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
-        Me.MenuStrip1.Size = New System.Drawing.Size(1040, 24)
+        Me.MenuStrip1.Size = New System.Drawing.Size(1200, 24)
         Me.MenuStrip1.TabIndex = 0
         '
         'ImpostazioniToolStripMenuItem
@@ -384,7 +384,7 @@ Partial Class epmenu
         Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(0, 24)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
-        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(1040, 601)
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(1200, 601)
         Me.FlowLayoutPanel1.TabIndex = 1
         '
         'C_Maschera_Campo1
@@ -489,7 +489,7 @@ Partial Class epmenu
         Me.ListBox1.FormattingEnabled = True
         Me.ListBox1.Location = New System.Drawing.Point(0, 625)
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(1040, 95)
+        Me.ListBox1.Size = New System.Drawing.Size(1200, 95)
         Me.ListBox1.TabIndex = 2
         '
         'ProgressBar1
@@ -497,7 +497,7 @@ Partial Class epmenu
         Me.ProgressBar1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ProgressBar1.Location = New System.Drawing.Point(0, 720)
         Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Size = New System.Drawing.Size(1040, 14)
+        Me.ProgressBar1.Size = New System.Drawing.Size(1200, 14)
         Me.ProgressBar1.TabIndex = 3
         Me.ProgressBar1.Visible = False
         '
@@ -507,7 +507,7 @@ Partial Class epmenu
         Me.Label1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Label1.Location = New System.Drawing.Point(0, 734)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(1040, 22)
+        Me.Label1.Size = New System.Drawing.Size(1200, 22)
         Me.Label1.TabIndex = 4
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -523,7 +523,7 @@ Partial Class epmenu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1040, 756)
+        Me.ClientSize = New System.Drawing.Size(1200, 756)
         Me.Controls.Add(Me.FlowLayoutPanel1)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.ProgressBar1)

@@ -1,0 +1,269 @@
+Imports System.Data
+Imports System.IO
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' Jobs 21 to 27: results, rankings, the report viewers and the menu reports, after the program's
+''' start on a fresh local database holding one competition (three shooters in squad 1, series 1 and
+''' 2 on field 1).
+''' </summary>
+Public Class ResultsRankingTests
+
+    Private Shared ReadOnly Module1 As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.Module1")
+    Private Shared ReadOnly ConfigHelper As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.ConfigHelper")
+
+    Private Shared Function Globale(nome As String) As Object
+        Return Module1.GetField(nome).GetValue(Nothing)
+    End Function
+
+    Private Shared Sub Imposta(nome As String, valore As Object)
+        Module1.GetField(nome).SetValue(Nothing, valore)
+    End Sub
+
+    Private Shared Function Comando(sql As String, valori() As Object) As System.Data.SqlServerCe.SqlCeCommand
+        Dim cmd As New System.Data.SqlServerCe.SqlCeCommand(sql, DirectCast(Globale("connessione_db"), System.Data.SqlServerCe.SqlCeConnection))
+        For k As Integer = 0 To valori.Length - 1
+            cmd.Parameters.AddWithValue("@p" & k, valori(k))
+        Next
+        Return cmd
+    End Function
+
+    Private Shared Sub Esegui(sql As String, ParamArray valori() As Object)
+        Using cmd = Comando(sql, valori)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Leggi(sql As String, ParamArray valori() As Object) As DataTable
+        Dim dt As New DataTable
+        Using cmd = Comando(sql, valori)
+            dt.Load(cmd.ExecuteReader())
+        End Using
+        Return dt
+    End Function
+
+    Private Shared Function Ctl(f As Control, nome As String) As Control
+        Return f.Controls.Find(nome, True)(0)
+    End Function
+
+    ''' <summary>The texts of a run report, as the viewer's export writes them.</summary>
+    Private Shared Function Testi(documento As GrapeCity.ActiveReports.Document.SectionDocument) As String
+        Dim file As String = Path.Combine(Path.GetTempPath(), "mp_rpt_" & Guid.NewGuid().ToString("N") & ".pdf")
+        Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
+        export.Export(documento, file)
+        Return System.IO.File.ReadAllText(file)
+    End Function
+
+    ''' <summary>
+    ''' The program started on a fresh database with competition "Coppa Prova" (trap, two series of
+    ''' 25): ROSSI (bib 1, ITA), BIANCHI (bib 2, FRA) and VERDI (bib 3, ITA) in squad 1 on field 1,
+    ''' selected as the day's competition.
+    ''' </summary>
+    Private Shared Sub ConGara(prova As Action(Of Integer))
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_ris_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
+        Dim principale As New Multi_Pull.epmenu()
+        Try
+            principale.Show()
+            Application.DoEvents()
+            Dim trap As String = DirectCast(Globale("nome_disciplina"), String())(3)
+            Esegui("INSERT INTO tab_gare (desgara, giorni, n_piatt_individuali, n_piatt_serie, discipline_atene, campo1, campo2, campo3, campo4, campo5, campo6, campo7, campo8, campo9, campo10, campo11, campo12, campo_rif, tipo_vis, tipo_team, cod_iscr, cod_team, tipo_odt, tipo_gara) " &
+                   "VALUES ('Coppa Prova', 1, 25, 50, @p0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0)", trap)
+            Dim gara As Integer = CInt(Leggi("SELECT MAX(ID) AS id FROM tab_gare").Rows(0)("id"))
+            Esegui("INSERT INTO tab_gare_giorni (gara, giorno, data_num, serie) VALUES (@p0, 1, '15062026', 2)", gara)
+            Dim tiratori = {({"ROSSI MARIO", "ITA"}), ({"BIANCHI LUCA", "FRA"}), ({"VERDI ANNA", "ITA"})}
+            For i As Integer = 1 To 3
+                Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, attributo, pagato_iscriz, pagato_cauzione, team) VALUES (@p0, @p1, 'SEN', '1', @p2, @p3, @p3, 'Entry', '50', '10', '')", gara, tiratori(i - 1)(0), tiratori(i - 1)(1), i)
+                For serie As Integer = 1 To 2
+                    Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, @p1, 1, @p2, @p2, '', @p3, '', 0, 9999)", gara, CStr(serie), i, tiratori(i - 1)(1))
+                Next
+            Next
+            For serie As Integer = 1 To 2
+                Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, @p1, 1, 1, @p2, 32400, 1800)", gara, serie, CStr(serie))
+            Next
+            Imposta("vg_ddg", "15062026")
+            Imposta("vg_gara_sel", gara)
+            ConfigHelper.GetMethod("setto_giorno").Invoke(Nothing, Nothing)
+            ConfigHelper.GetMethod("setto_gara").Invoke(Nothing, Nothing)
+            prova(gara)
+        Finally
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If f IsNot principale Then f.Close()
+            Next
+            principale.Close()
+            AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>A series of a shooter saved as the program saves it (the squad result screen's writer).</summary>
+    Private Shared Sub Serie(gara As Integer, pettorale As Integer, serie As String, colpiti As Integer)
+        Dim piattelli As String = New String("1"c, colpiti) & New String("0"c, 25 - colpiti) & New String("2"c, 25)
+        Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, pettorale, serie, piattelli, CStr(Globale("macchine_vuota")), CStr(Globale("delay_vuota")),
+                                                                                 CStr(Globale("rt_vuota")), CStr(Globale("rt_vuota")), 82, 0, 0, "normale", 0, 1, "", 9999)
+    End Sub
+
+    ''' <summary>The open ranking (code 0) of the competition up to serie_finale (1000 = all series).</summary>
+    Private Shared Function Classifica(gara As Integer, serie_finale As Integer) As DataTable
+        Return DirectCast(GetType(Multi_Pull.GestioneClassifiche).GetMethod("estrai_classifica").Invoke(Nothing, {0, gara, serie_finale, "", "Open"}), DataTable)
+    End Function
+
+    ''' <summary>
+    ''' Job 21: a squad's results typed on the squad result screen (series hits of stand 1) are saved
+    ''' for that shooter and series, and show again when the squad is read back.
+    ''' </summary>
+    <Fact>
+    Public Sub Squad_results_typed_on_the_screen_are_saved_and_read_back()
+        ConGara(Sub(gara)
+                    Imposta("squadra_setting", 1)
+                    Imposta("serie_setting", "2")
+                    Serie(gara, 1, "1", 20)
+                    Dim schermo As Multi_Pull.F_G_Risultati_Fitasc = Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc()
+                    schermo.Show()
+                    Application.DoEvents()
+                    Assert.Equal("ROSSI MARIO", Ctl(schermo, "LabelNome1").Text)
+                    Assert.Equal("20", Ctl(schermo, "Label15").Text)
+
+                    Dim casella As Control = Ctl(Ctl(schermo, "C_Mask3"), "MaskedTextBox1")
+                    casella.Text = "23"
+                    GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(casella, {EventArgs.Empty})
+                    Assert.Equal("43", Ctl(schermo, "Label25").Text)
+
+                    Dim salvato As DataTable = Leggi("SELECT totale, flag FROM tab_risultati WHERE gara=@p0 AND pettorale=1 AND serie='2'", gara)
+                    Assert.Equal(1, salvato.Rows.Count)
+                    Assert.Equal("23", salvato.Rows(0)("totale").ToString)
+                    Assert.Equal(1, CInt(salvato.Rows(0)("flag")))
+
+                    schermo.disabilito_risultati_squadra()
+                    schermo.ricerca_squadra()
+                    Assert.Equal("23", Ctl(Ctl(schermo, "C_Mask3"), "MaskedTextBox1").Text)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Job 22: the open ranking puts the best total first; up to series 1 only, the order follows the
+    ''' first series.
+    ''' </summary>
+    <Fact>
+    Public Sub Ranking_orders_by_total_and_up_to_a_series()
+        ConGara(Sub(gara)
+                    Risultati(gara)
+                    Dim tutte As DataTable = Classifica(gara, 1000)
+                    Dim ordine = tutte.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("posizione"))).Select(Function(r) r("nome").ToString).ToList()
+                    Assert.Equal({"BIANCHI LUCA", "ROSSI MARIO", "VERDI ANNA"}, ordine)
+                    Assert.Equal(48, CInt(tutte.Select("nome='BIANCHI LUCA'")(0)("totale")))
+
+                    Dim prima As DataTable = Classifica(gara, 1)
+                    Assert.Equal("VERDI ANNA", prima.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("posizione"))).First()("nome").ToString)
+                End Sub)
+    End Sub
+
+    Private Shared Function Privato(oggetto As Object, nome As String) As Reflection.MethodInfo
+        Return oggetto.GetType().GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    End Function
+
+    Private Shared Function Campo(oggetto As Object, nome As String) As Object
+        Return oggetto.GetType().GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(oggetto)
+    End Function
+
+    ''' <summary>The three shooters' series 1 and 2: ROSSI 20+25, BIANCHI 24+24, VERDI 25+19.</summary>
+    Private Shared Sub Risultati(gara As Integer)
+        Serie(gara, 1, "1", 20) : Serie(gara, 1, "2", 25)
+        Serie(gara, 2, "1", 24) : Serie(gara, 2, "2", 24)
+        Serie(gara, 3, "1", 25) : Serie(gara, 3, "2", 19)
+    End Sub
+
+    ''' <summary>
+    ''' Job 23: a best-of ranking over an approved ranking (rule 0: sum of totals) ranks the shooters
+    ''' by their totals.
+    ''' </summary>
+    <Fact>
+    Public Sub Best_of_ranking_sums_the_approved_rankings()
+        ConGara(Sub(gara)
+                    Risultati(gara)
+                    Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Classifica(gara, 1000), gara, 0)
+                    Esegui("INSERT INTO tab_best_classifiche (codice_best, codice_class, gara_class, regola) VALUES (7, 0, @p0, 0)", gara)
+                    Dim best As New Multi_Pull.F_R_Best()
+                    best.GetType().GetField("valore_codice", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(best, 7)
+                    Ctl(best, "Label1").Text = "Best"
+                    Privato(best, "calcolo_class_speciale").Invoke(best, Nothing)
+                    Dim righe As DataTable = Leggi("SELECT nome, totale, rank FROM tab_best WHERE codice=7 ORDER BY posizione")
+                    Assert.Equal({"BIANCHI LUCA", "ROSSI MARIO", "VERDI ANNA"}, righe.Rows.Cast(Of DataRow).Select(Function(r) r("nome").ToString).ToArray())
+                    Assert.Equal(1, CInt(righe.Rows(0)("rank")))
+                    best.Dispose()
+                End Sub)
+    End Sub
+
+    ''' <summary>Job 24: a shooter's performance of a series is the targets saved for it, on its field.</summary>
+    <Fact>
+    Public Sub Performance_of_a_series_reads_the_saved_targets()
+        ConGara(Sub(gara)
+                    Risultati(gara)
+                    Dim perfo As New Multi_Pull.F_R_Performances()
+                    Dim argomenti() As Object = {3, "2", "", "", 0, "", "", "", "", "", "", "", ""}
+                    Privato(perfo, "estraggo_perfo_serie").Invoke(perfo, argomenti)
+                    Assert.StartsWith(New String("1"c, 19) & "000000", CStr(argomenti(7)))
+                    Assert.Contains(": 1 /", CStr(argomenti(2)))
+                    perfo.Dispose()
+                End Sub)
+    End Sub
+
+    ''' <summary>Job 25: the print centre's entry list (one group) lists the competition's shooters.</summary>
+    <Fact>
+    Public Sub Print_centre_entry_list_lists_the_shooters()
+        ConGara(Sub(gara)
+                    Dim centro As New Multi_Pull.ReportViewer_sep("Tavoli", 0, "")
+                    centro.Show()
+                    Application.DoEvents()
+                    Ctl(Ctl(centro, "C_Mask2"), "MaskedTextBox1").Text = "1"
+                    Ctl(Ctl(centro, "C_Mask3"), "MaskedTextBox1").Text = "1"
+                    DirectCast(Ctl(centro, "Button4"), Button).PerformClick()
+                    Dim testo As String = Testi(DirectCast(Ctl(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document)
+                    Assert.Contains("ROSSI MARIO", testo)
+                    Assert.Contains("VERDI ANNA", testo)
+                    centro.Close()
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Job 26: the report viewer runs a ranking through its layout and exports it by the file name
+    ''' typed: names in ranking order with their totals.
+    ''' </summary>
+    <Fact>
+    Public Sub Report_viewer_prints_and_exports_a_ranking()
+        ConGara(Sub(gara)
+                    Risultati(gara)
+                    Dim dt As DataTable = Classifica(gara, 1000)
+                    Dim modello = Multi_Pull.RankingModelFactory.generateModel("Open", dt, 1)
+                    Dim viewer As New Multi_Pull.ReportViewer("classifica", 1, "Open", "1", "0", "", "", "", "", "", dt, modello, 0, False)
+                    viewer.Show()
+                    Application.DoEvents()
+                    Dim file As String = Path.Combine(Path.GetTempPath(), "mp_class_" & Guid.NewGuid().ToString("N") & ".pdf")
+                    DirectCast(Campo(viewer, "SaveFileDialog1"), SaveFileDialog).FileName = file
+                    Privato(viewer, "SaveFileDialog1_FileOk").Invoke(viewer, {Nothing, New System.ComponentModel.CancelEventArgs()})
+                    Dim testo As String = System.IO.File.ReadAllText(file)
+                    Assert.True(testo.IndexOf("BIANCHI LUCA") < testo.IndexOf("ROSSI MARIO") AndAlso testo.IndexOf("ROSSI MARIO") < testo.IndexOf("VERDI ANNA"))
+                    Assert.Contains("48", testo)
+                    viewer.Close()
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Job 27: the target statistics of the main menu put each counted series on its field: field 1,
+    ''' category SEN, 137 targets of 150 in 6 series.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu_target_statistics_count_the_fields_targets()
+        ConGara(Sub(gara)
+                    Risultati(gara)
+                    Dim testo As String = Testi(Multi_Pull.epmenu.report_statistica_piattelli().Document)
+                    Assert.Contains("91", testo)
+                    Assert.Contains("SEN", testo)
+                    Dim righe As DataTable = DirectCast(Globale("dt_appoggio_report"), DataTable)
+                    Assert.Equal(137, CInt(righe.Rows(0)("risultati_fatti")))
+                    Assert.Equal(6, CInt(righe.Rows(0)("numero_risultati")))
+                End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,285 @@
+Imports System.Data
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Multi_Pull
+Imports Multi_Pull.Module1
+Imports Xunit
+
+''' <summary>
+''' Jobs 8 to 20: competition set-up, registration, squads, the shooting order and the day, each
+''' through the screens' own code on the SQLite database. Confirmation dialogs are answered with
+''' their first button, as a user who agrees would.
+''' </summary>
+Public Class SetupRegistrationTests
+
+#Region "Helpers"
+
+    ''' <summary>
+    ''' Opens the program's database (made from DBMulti.sql in a temporary folder when no test has
+    ''' opened one yet) and loads the settings, as epmenu does at start.
+    ''' </summary>
+    Friend Shared Sub Preparo()
+        If connessione_db.State <> ConnectionState.Open Then
+            Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_setup_" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(cartella)
+            AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
+            connessione_db.ConnectionString = connessione_db.ConnectionString
+            Multi_Pull.My.MyProject.Forms.epmenu.apro_database()
+        End If
+        Multi_Pull.My.MyProject.Forms.epmenu.carico_configurazione()
+        If nome_disciplina Is Nothing Then nome_disciplina = Split(nomi_discipline_ENG, ";")
+        vg_ddg = Date.Today.ToString("ddMMyyyy")
+    End Sub
+
+    ''' <summary>
+    ''' A one-day competition of the day on ranges 1 to 3, saved by ConfigHelper as F_G_Gare_Fitasc
+    ''' saves it, and selected.
+    ''' </summary>
+    Friend Shared Function NuovaGara(nome As String, tipo_gara As Integer, piattelli As Integer) As Integer
+        vg_gara_sel = 0
+        vg_desgara = nome & " " & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        vg_discipline_atene = nome_disciplina(0)
+        vg_giorni = 1
+        vg_n_piatt_ind = 25
+        vg_n_piatt_serie = piattelli
+        vg_tipo_gara = tipo_gara
+        vg_flag_vis = 0
+        vg_tipo_team = 0
+        vg_campo_odt_usato1 = 1 : vg_campo_odt_usato2 = 2 : vg_campo_odt_usato3 = 3
+        ConfigHelper.salvo_gara(ConfigHelper.HT_salva_gara())
+        vg_gara_sel = CInt(U_OpenDB.GetTable("SELECT MAX(ID) AS id FROM tab_gare").Rows(0)("id"))
+        Esegui("INSERT INTO tab_gare_giorni (gara, giorno, data_num, serie, rot1, rot2, rot3, rot4, rot5, rot6, serie_giorno_diversi) VALUES (" &
+               vg_gara_sel & ", 1, '" & vg_ddg & "', " & piattelli \ 25 & ", 1, 2, 3, 4, 5, 6, 0)")
+        ConfigHelper.setto_gara()
+        ConfigHelper.setto_giorno()
+        Return vg_gara_sel
+    End Function
+
+    Friend Shared Sub Esegui(sql As String)
+        Dim p As New U_OpenDB.parametri_operate_db
+        p.query_operate = sql
+        U_OpenDB.operate_db_multi(p)
+    End Sub
+
+    Friend Shared Function Conta(sql As String) As Integer
+        Return U_OpenDB.GetTable(sql).Rows.Count
+    End Function
+
+    ''' <summary>
+    ''' Calls a handler or method of a screen by name, as the control that owns it would.
+    ''' </summary>
+    Friend Shared Function Chiamo(oggetto As Object, metodo As String, ParamArray argomenti() As Object) As Object
+        Dim m As MethodInfo = oggetto.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Try
+            Return m.Invoke(oggetto, argomenti)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' While it lives, every modal dialog that opens is answered with its first button.
+    ''' </summary>
+    Friend Shared Function RispondoSi() As IDisposable
+        Return New Risponditore()
+    End Function
+
+    Private Class Risponditore
+        Implements IDisposable
+        Private ReadOnly orologio As New Timer With {.Interval = 50}
+        Public Sub New()
+            AddHandler orologio.Tick, AddressOf Rispondo
+            orologio.Start()
+        End Sub
+        Private Sub Rispondo(sender As Object, e As EventArgs)
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If f.Modal Then
+                    Dim primo As Control() = f.Controls.Find("Button1", True)
+                    If primo.Length > 0 Then
+                        CType(primo(0), Button).PerformClick()
+                    Else
+                        f.Close()
+                    End If
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            orologio.Stop()
+            orologio.Dispose()
+        End Sub
+    End Class
+
+    Private Shared Sub Iscrivo(form As F_G_Tiratori_Fitasc, cognome As String, nome As String, categoria As String, quota As String)
+        Chiamo(form, "pulisci_nuova_iscrizione")
+        form.TextBox1.Text = cognome
+        form.TextBox2.Text = nome
+        form.TextBox4.Text = cognome.Substring(0, 3) & "1"
+        Chiamo(form, "aggiorno_listino_iscrizione", "", "", 0, 0)
+        form.DataGridView4.DataSource = U_OpenDB.GetTable("SELECT criterio, descrizione FROM tab_gare_criteri WHERE tipo_criterio='CAT'")
+        form.DataGridView4.CurrentCell = form.DataGridView4.Rows(0).Cells(0)
+        Chiamo(form, "DataGridView4_DoubleClick", form.DataGridView4, EventArgs.Empty)
+        If quota <> "" Then form.C_Mask1.MaskedTextBox1.Text = quota
+        Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
+    End Sub
+
+#End Region
+
+    ''' <summary>Job 8: a competition created on the competition screen is copied into a new one.</summary>
+    <Fact>
+    Public Sub Competition_created_on_screen_is_copied_with_its_days()
+        Preparo()
+        Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
+        Dim form As New F_G_Gare_Fitasc()
+        Using RispondoSi()
+            form.Show()
+            Application.DoEvents()
+            Chiamo(form, "nuova_gara")
+            form.TextBox1.Text = "COPIA " & originale
+            Chiamo(form, "TextBox1_Leave", form.TextBox1, EventArgs.Empty)
+            Dim nuova As Integer = vg_gara_sel
+            Assert.NotEqual(originale, nuova)
+            Assert.Equal(1, Conta("SELECT * FROM tab_gare WHERE ID=" & nuova & " AND desgara='COPIA " & originale & "'"))
+
+            vg_copia_gara = originale
+            GestioneClassifiche.copio_tab("tab_gare_giorni", "data_num", "giorno;serie;rot1;rot2;rot3;rot4;rot5;rot6;serie_giorno_diversi")
+            form.Close()
+            Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
+        End Using
+    End Sub
+
+    ''' <summary>Job 9: a Compak scheme edited for range 2 is saved, given to the range and read back.</summary>
+    <Fact>
+    Public Sub Range_scheme_saved_for_a_range_is_read_back()
+        Preparo()
+        NuovaGara("SCHEMI", 0, 50)
+        appo_num = 2
+        Dim form As F_G_Gare_Ranges_Schemi = Multi_Pull.My.MyProject.Forms.F_G_Gare_Ranges_Schemi
+        Using RispondoSi()
+            form.Show()
+            Application.DoEvents()
+            Chiamo(form, "nuovo_schema")
+            form.TextBox1.Text = "PROVA"
+            form.C_Schema1_1.valore_piattello = "B"
+            form.C_Schema1_1.numero_lancio = 3
+            form.aggiorno_tutti_i_controlli_in_base_alle_proprieta()
+            Chiamo(form, "Button3_Click", form.Button3, EventArgs.Empty)
+        End Using
+        Assert.Equal("PROVA", appo)
+        Dim campo2 As DataTable = U_OpenDB.GetTable("SELECT tab_schemi_compak.* FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo2=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel)
+        Assert.Equal("B", campo2.Rows(0)("piattello1").ToString())
+        Assert.Equal(3, CInt(campo2.Rows(0)("tipo_lancio1")))
+    End Sub
+
+    ''' <summary>Job 13: the class name typed in the new-class dialog comes back in appo, Cancel empties it.</summary>
+    <Fact>
+    Public Sub New_class_dialog_answers_the_typed_name_or_nothing()
+        Preparo()
+        Dim dialogo As New F_G_Gare_Class_New("New Individual Classification")
+        dialogo.Show()
+        dialogo.TextBox1.Text = "  Juniores "
+        dialogo.Button1.PerformClick()
+        Assert.Equal("Juniores", appo)
+        dialogo = New F_G_Gare_Class_New("New Individual Classification")
+        dialogo.Show()
+        dialogo.TextBox1.Text = "Ladies"
+        dialogo.Button2.PerformClick()
+        Assert.Equal("", appo)
+    End Sub
+
+    ''' <summary>Job 15: a shooter registered with a category and a paid fee is saved in the competition.</summary>
+    <Fact>
+    Public Sub Shooter_registered_with_fee_and_category_is_saved()
+        Preparo()
+        Dim gara As Integer = NuovaGara("ISCRIZIONI", 0, 50)
+        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'JUN', 'Junior')")
+        Dim form As New F_G_Tiratori_Fitasc()
+        Using RispondoSi()
+            form.Show()
+            Application.DoEvents()
+            Iscrivo(form, "ROSSI", "Mario", "JUN", "40")
+            form.Close()
+        End Using
+        Dim tiratore As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_tiratori WHERE gara=" & gara)
+        Assert.Equal(1, tiratore.Rows.Count)
+        Assert.Equal("ROSSI, Mario", tiratore.Rows(0)("nome"))
+        Assert.Equal(1, CInt(tiratore.Rows(0)("pettorale")))
+        Assert.Equal(40.0, Val(tiratore.Rows(0)("pagato_iscriz")))
+        Assert.False(String.IsNullOrEmpty(tiratore.Rows(0)("cat").ToString()))
+    End Sub
+
+    ''' <summary>Job 15, rolling competitions: each new entry takes the next station of the open squad.</summary>
+    <Fact>
+    Public Sub Rolling_entries_fill_the_open_squad_station_by_station()
+        Preparo()
+        Dim gara As Integer = NuovaGara("SCORRERE", 2, 50)
+        vg_posizioni_scorrere = "1;1;4;1;3;5;1;3;5;6;1;2;3;4;5;1;2;3;4;5;6"
+        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
+        Dim form As New F_G_Tiratori_Fitasc()
+        Using RispondoSi()
+            form.Show()
+            Application.DoEvents()
+            Iscrivo(form, "BIANCHI", "Luca", "SEN", "")
+            Iscrivo(form, "VERDI", "Anna", "SEN", "")
+            form.Close()
+        End Using
+        Dim squadra As DataTable = U_OpenDB.GetTable("SELECT pettorale, squadra, pedana FROM tab_squadre WHERE gara=" & gara & " AND serie='1' ORDER BY pettorale")
+        Assert.Equal(2, squadra.Rows.Count)
+        Assert.Equal(1, CInt(squadra.Rows(0)("squadra")))
+        Assert.Equal(1, CInt(squadra.Rows(1)("squadra")))
+        Assert.Equal(1, CInt(squadra.Rows(0)("pedana")))
+        Assert.Equal(4, CInt(squadra.Rows(1)("pedana")))
+    End Sub
+
+    ''' <summary>
+    ''' Jobs 18 to 20: squads drawn for the registered shooters, the shooting order built for the
+    ''' day, and the day's squads sent to the field panels (tab_ep_nomi).
+    ''' </summary>
+    <Fact>
+    Public Sub Squads_drawn_then_shooting_order_built_then_the_day_sent_to_the_fields()
+        Preparo()
+        Dim gara As Integer = NuovaGara("GIORNATA", 0, 50)
+        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'VET', 'Veteran')")
+        Dim iscrizioni As New F_G_Tiratori_Fitasc()
+        Using RispondoSi()
+            iscrizioni.Show()
+            Application.DoEvents()
+            For Each cognome As String In {"ALFA", "BETA", "GAMMA", "DELTA", "EPSILON", "ZETA", "ETA", "TETA"}
+                Iscrivo(iscrizioni, cognome, "Test", "VET", "")
+            Next
+            iscrizioni.Close()
+
+            Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
+            squadre.Show()
+            Application.DoEvents()
+            Chiamo(squadre, "Button2_Click", squadre.Button2, EventArgs.Empty)
+            squadre.Close()
+            Assert.Equal(8, Conta("SELECT DISTINCT pettorale FROM tab_squadre WHERE gara=" & gara & " AND serie='1'"))
+            Assert.Equal(8, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='2'"))
+
+            Dim odt As F_G_ODT_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_ODT_Fitasc
+            odt.Show()
+            Application.DoEvents()
+            odt.C_Mask2.MaskedTextBox1.Text = "9"
+            odt.C_Mask3.MaskedTextBox1.Text = "0"
+            odt.C_Mask4.MaskedTextBox1.Text = "20"
+            Chiamo(odt, "Button1_Click", odt.Button1, EventArgs.Empty)
+            odt.Close()
+        End Using
+
+        Dim n_squadre As Integer = Conta("SELECT DISTINCT squadra FROM tab_squadre WHERE gara=" & gara)
+        Dim ordine As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_odt WHERE gara=" & gara & " AND giorno=1 ORDER BY time")
+        Assert.Equal(n_squadre * 2, ordine.Rows.Count)
+        Assert.Equal(9 * 3600, CInt(ordine.Rows(0)("time")))
+        Dim squadra1 As DataRow() = ordine.Select("squadra=1", "serie")
+        Assert.NotEqual(squadra1(0)("campo"), squadra1(1)("campo"))
+
+        Dim giorno As F_G_ProgramDate = Multi_Pull.My.MyProject.Forms.F_G_ProgramDate
+        giorno.Show()
+        flag_barra_estrai = 1
+        U_OpenDB.estrai_tutto()
+        giorno.Close()
+        Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
+    End Sub
+
+End Class
