@@ -92,9 +92,10 @@ Public Class Chip_Compak
         'il primo lo leggo dal database
         Dim dt As DataTable = GetTable("SELECT * FROM tab_schemi_compak WHERE codice=" & 1)
 
-        ' If no row exists for scheme 1, the else branch shows an empty grid with 4 rounds instead
+        ' If no row exists for scheme 1, or its rounds were never laid out here (a scheme loaded
+        ' from Compak.csv has no n_giri), the else branch shows an empty grid with 4 rounds instead
         ' of failing.
-        If dt.Rows.Count > 0 Then
+        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0).Item("n_giri")) Then
 
             ' This applies the stored round count to the grid's enabled state only. NumericUpDown3
             ' is not changed here.

@@ -157,6 +157,7 @@ Partial Class F_G_FormaSquadre_Fitasc
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Text = "1"
         '
         'Button4
         '

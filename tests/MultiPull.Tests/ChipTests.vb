@@ -107,11 +107,16 @@ Public Class ChipTests
         End Try
     End Sub
 
-    Private Shared Sub DoppioClic(griglia As DataGridView, riga As Integer)
-        Dim cella As DataGridViewCell = griglia.Rows(riga).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-        griglia.CurrentCell = cella
-        Dim args As New DataGridViewCellMouseEventArgs(cella.ColumnIndex, riga, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {args})
+    ''' <summary>
+    ''' A double click on row riga of the grid, or on the grid itself when riga is -1.
+    ''' </summary>
+    Private Shared Sub DoppioClic(griglia As DataGridView, Optional riga As Integer = -1)
+        If riga >= 0 Then
+            Dim cella As DataGridViewCell = griglia.Rows(riga).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+            griglia.CurrentCell = cella
+            Dim args As New DataGridViewCellMouseEventArgs(cella.ColumnIndex, riga, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+            GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {args})
+        End If
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {EventArgs.Empty})
     End Sub
 
@@ -228,7 +233,7 @@ Public Class ChipTests
                     Application.DoEvents()
                     Dim registro As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
                     DoppioClic(registro, RigaDiCodice(registro, 990037))
-                    DoppioClic(Controllo(Of DataGridView)(f, "DataGridView2"), 0)
+                    DoppioClic(Controllo(Of DataGridView)(f, "DataGridView2"))
 
                     Dim banditi As DataTable = Leggi("SELECT * FROM chip_tab_banditi WHERE codice=@p0", 990037)
                     Assert.Equal(1, banditi.Rows.Count)

@@ -20,12 +20,21 @@ Public Class SetupRegistrationTests
     ''' opened one yet) and loads the settings, as epmenu does at start.
     ''' </summary>
     Friend Shared Sub Preparo()
+        ' The screens join their files to the program folder as BaseDirectory & "Miscellaneus\...",
+        ' which needs the trailing separator the test host leaves out.
+        Dim cartella_programma As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim impostazioni As PropertyInfo = GetType(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.Instance Or BindingFlags.NonPublic)
+        If Not cartella_programma.EndsWith(Path.DirectorySeparatorChar) And impostazioni IsNot Nothing Then
+            CType(impostazioni.GetValue(AppDomain.CurrentDomain), AppDomainSetup).ApplicationBase = cartella_programma & Path.DirectorySeparatorChar
+        End If
         If connessione_db.State <> ConnectionState.Open Then
             Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_setup_" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(cartella)
             AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
             connessione_db.ConnectionString = connessione_db.ConnectionString
-            Multi_Pull.My.MyProject.Forms.epmenu.apro_database()
+            Using RispondoSi()
+                Multi_Pull.My.MyProject.Forms.epmenu.apro_database()
+            End Using
         End If
         Multi_Pull.My.MyProject.Forms.epmenu.carico_configurazione()
         If nome_disciplina Is Nothing Then nome_disciplina = Split(nomi_discipline_ENG, ";")
@@ -85,6 +94,9 @@ Public Class SetupRegistrationTests
         Return New Risponditore()
     End Function
 
+    ''' <summary>Type names of the dialogs answered, in order.</summary>
+    Friend Shared ReadOnly Risposte As New List(Of String)
+
     Private Class Risponditore
         Implements IDisposable
         Private ReadOnly orologio As New Timer With {.Interval = 50}
@@ -95,6 +107,8 @@ Public Class SetupRegistrationTests
         Private Sub Rispondo(sender As Object, e As EventArgs)
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 If f.Modal Then
+                    Risposte.Add(f.GetType().Name)
+                    IO.File.AppendAllText("/tmp/w5/dialogs.log", f.GetType().Name & ": " & f.Text & " | " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & If(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance) IsNot Nothing, CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)), "") & " @ " & Environment.StackTrace.Split(vbLf).Where(Function(l) l.Contains("Multi_Pull.")).Take(4).Aggregate("", Function(a, b) a & " <- " & b.Trim().Split(" "c)(1)) & vbLf) 'DEBUGW5
                     Dim primo As Control() = f.Controls.Find("Button1", True)
                     If primo.Length > 0 Then
                         CType(primo(0), Button).PerformClick()
@@ -115,10 +129,14 @@ Public Class SetupRegistrationTests
         form.TextBox1.Text = cognome
         form.TextBox2.Text = nome
         form.TextBox4.Text = cognome.Substring(0, 3) & "1"
-        Chiamo(form, "aggiorno_listino_iscrizione", "", "", 0, 0)
-        form.DataGridView4.DataSource = U_OpenDB.GetTable("SELECT criterio, descrizione FROM tab_gare_criteri WHERE tipo_criterio='CAT'")
-        form.DataGridView4.CurrentCell = form.DataGridView4.Rows(0).Cells(0)
-        Chiamo(form, "DataGridView4_DoubleClick", form.DataGridView4, EventArgs.Empty)
+        If categoria <> "" Then
+            Dim riga As Integer = -1
+            For Each r As DataGridViewRow In form.DataGridView4.Rows
+                If CStr(r.Cells(0).Value) = categoria Then riga = r.Index
+            Next
+            form.DataGridView4.CurrentCell = form.DataGridView4.Rows(riga).Cells(0)
+            Chiamo(form, "DataGridView4_DoubleClick", form.DataGridView4, EventArgs.Empty)
+        End If
         If quota <> "" Then form.C_Mask1.MaskedTextBox1.Text = quota
         Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
     End Sub
@@ -171,6 +189,111 @@ Public Class SetupRegistrationTests
         Assert.Equal(3, CInt(campo2.Rows(0)("tipo_lancio1")))
     End Sub
 
+    ''' <summary>Job 10: a single-price fee list made with the wizard is saved and becomes the competition's.</summary>
+    <Fact>
+    Public Sub Fee_list_made_with_the_wizard_is_saved_for_the_competition()
+        Preparo()
+        NuovaGara("LISTINO", 0, 50)
+        Dim nome As String = "LISTINO " & vg_gara_sel
+        Dim wizard As New W_1("Economical")
+        wizard.Show()
+        wizard.RadioButton1.Checked = True
+        wizard.Button1.PerformClick()
+        wizard.TextBox1.Text = nome
+        wizard.Button1.PerformClick()
+        wizard.RadioButton1.Checked = True
+        wizard.Button1.PerformClick()
+        wizard.TextBox2.Text = "60"
+        wizard.TextBox3.Text = "50"
+        wizard.Button1.PerformClick()
+        Dim listino As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_iscrizioni WHERE tipologia='" & nome & "'")
+        Assert.Equal(1, listino.Rows.Count)
+        Assert.Equal("60", listino.Rows(0)("iscrizione"))
+        Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
+    End Sub
+
+    ''' <summary>Job 11: a category typed in the criteria list is stored with its description.</summary>
+    <Fact>
+    Public Sub Category_typed_in_the_criteria_list_is_stored()
+        Preparo()
+        NuovaGara("CRITERI", 0, 50)
+        appo_num = 1
+        Dim criteri As New F_G_Gare_catqua()
+        criteri.Show()
+        Application.DoEvents()
+        criteri.TextBox1.Text = "ladies"
+        Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
+        criteri.TextBox2.Text = "lady shooters"
+        Chiamo(criteri, "TextBox2_Leave", criteri.TextBox2, EventArgs.Empty)
+        criteri.Close()
+        Dim riga As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE n=1 AND criterio='LAD'")
+        Assert.Equal(1, riga.Rows.Count)
+        Assert.Equal("Lady Shooters", riga.Rows(0)("descrizione"))
+    End Sub
+
+    ''' <summary>Job 12: the sponsors set on the sponsor screen are saved with the competition.</summary>
+    <Fact>
+    Public Sub Sponsors_set_on_screen_are_saved_with_the_competition()
+        Preparo()
+        Dim gara As Integer = NuovaGara("SPONSOR", 0, 50)
+        Dim sponsor As New F_G_Gare_Sponsors()
+        Using RispondoSi()
+            sponsor.Show()
+            Application.DoEvents()
+            sponsor.TextBox5.Text = "Miscellaneus/sponsor1.png"
+            sponsor.Close()
+        End Using
+        Assert.Equal("Miscellaneus/sponsor1.png", U_OpenDB.GetTable("SELECT sponsor1 FROM tab_gare WHERE ID=" & gara).Rows(0)(0))
+    End Sub
+
+    ''' <summary>Job 14: the evaluation asks for the shooters first, then shows the evaluation report.</summary>
+    <Fact>
+    Public Sub Evaluation_needs_shooters_then_shows_its_report()
+        Preparo()
+        NuovaGara("VALUTAZIONE", 0, 50)
+        Risposte.Clear()
+        Dim valutazione As New F_G_Gare_Evaluation_Fitasc("1", "25", "50")
+        Using RispondoSi()
+            valutazione.Show()
+            Application.DoEvents()
+            Assert.Equal("3", valutazione.Label5.Text)
+            valutazione.C_Mask7.MaskedTextBox1.Text = ""
+            valutazione.Button1.PerformClick()
+            Assert.Equal({"U_MsgBox_ok"}, Risposte.ToArray())
+            valutazione.C_Mask7.MaskedTextBox1.Text = "60"
+            valutazione.Button1.PerformClick()
+            valutazione.Close()
+        End Using
+        Assert.Equal("ReportViewer_eva", Risposte.Last())
+    End Sub
+
+    ''' <summary>Job 17: a team's fee is recorded for a category in an international competition.</summary>
+    <Fact>
+    Public Sub Team_fee_is_recorded_for_a_category()
+        Preparo()
+        Dim gara As Integer = NuovaGara("SQUADRE", 0, 50)
+        vg_flag_vis = 3
+        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('NOC', 'ITA', 'Italy')")
+        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
+        Dim squadre As New F_G_Tiratori_Fitasc_Team()
+        squadre.Show()
+        Application.DoEvents()
+        For Each r As DataGridViewRow In squadre.DataGridView4.Rows
+            If CStr(r.Cells(0).Value) = "SEN" Then squadre.DataGridView4.CurrentCell = r.Cells(0)
+        Next
+        Chiamo(squadre, "DataGridView4_DoubleClick", squadre.DataGridView4, EventArgs.Empty)
+        For Each r As DataGridViewRow In squadre.DataGridView3.Rows
+            If CStr(r.Cells(0).Value) = "ITA" Then squadre.DataGridView3.CurrentCell = r.Cells(0)
+        Next
+        Chiamo(squadre, "DataGridView3_DoubleClick", squadre.DataGridView3, EventArgs.Empty)
+        squadre.C_Mask1.MaskedTextBox1.Text = "120"
+        squadre.Button1.PerformClick()
+        squadre.Close()
+        vg_flag_vis = 0
+        Dim quota As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_iscriz_team WHERE gara=" & gara & " AND team='ITA' AND cat='SEN'")
+        Assert.Equal("120", quota.Rows(0)("pagato_iscrizione"))
+    End Sub
+
     ''' <summary>Job 13: the class name typed in the new-class dialog comes back in appo, Cancel empties it.</summary>
     <Fact>
     Public Sub New_class_dialog_answers_the_typed_name_or_nothing()
@@ -187,7 +310,10 @@ Public Class SetupRegistrationTests
         Assert.Equal("", appo)
     End Sub
 
-    ''' <summary>Job 15: a shooter registered with a category and a paid fee is saved in the competition.</summary>
+    ''' <summary>
+    ''' Jobs 15 and 16: a shooter registered with a category and a paid fee is saved in the
+    ''' competition and in the shooter archive.
+    ''' </summary>
     <Fact>
     Public Sub Shooter_registered_with_fee_and_category_is_saved()
         Preparo()
@@ -205,7 +331,8 @@ Public Class SetupRegistrationTests
         Assert.Equal("ROSSI, Mario", tiratore.Rows(0)("nome"))
         Assert.Equal(1, CInt(tiratore.Rows(0)("pettorale")))
         Assert.Equal(40.0, Val(tiratore.Rows(0)("pagato_iscriz")))
-        Assert.False(String.IsNullOrEmpty(tiratore.Rows(0)("cat").ToString()))
+        Assert.Equal("JUN", tiratore.Rows(0)("cat"))
+        Assert.Equal(1, Conta("SELECT * FROM tab_tiratori_db WHERE nome='ROSSI, Mario' AND tessera='ROS1'"))
     End Sub
 
     ''' <summary>Job 15, rolling competitions: each new entry takes the next station of the open squad.</summary>
@@ -214,13 +341,12 @@ Public Class SetupRegistrationTests
         Preparo()
         Dim gara As Integer = NuovaGara("SCORRERE", 2, 50)
         vg_posizioni_scorrere = "1;1;4;1;3;5;1;3;5;6;1;2;3;4;5;1;2;3;4;5;6"
-        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
         Dim form As New F_G_Tiratori_Fitasc()
         Using RispondoSi()
             form.Show()
             Application.DoEvents()
-            Iscrivo(form, "BIANCHI", "Luca", "SEN", "")
-            Iscrivo(form, "VERDI", "Anna", "SEN", "")
+            Iscrivo(form, "BIANCHI", "Luca", "", "")
+            Iscrivo(form, "VERDI", "Anna", "", "")
             form.Close()
         End Using
         Dim squadra As DataTable = U_OpenDB.GetTable("SELECT pettorale, squadra, pedana FROM tab_squadre WHERE gara=" & gara & " AND serie='1' ORDER BY pettorale")
