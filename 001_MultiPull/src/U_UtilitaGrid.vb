@@ -11,7 +11,7 @@ Public Class U_UtilitaGrid
             Dim GridColumn As New DataGridViewTextBoxColumn
             GridColumn.HeaderText = CurrentColonna.intestazione_colonna
             GridColumn.DataPropertyName = CurrentColonna.nome_della_colonna
-            GridColumn.Width = CurrentColonna.Size
+            GridColumn.Width = Math.Max(CurrentColonna.Size, GridColumn.MinimumWidth)
 
             If CurrentColonna.modo_sort = 0 Then GridColumn.SortMode = DataGridViewColumnSortMode.NotSortable
             If CurrentColonna.modo_sort = 1 Then GridColumn.SortMode = DataGridViewColumnSortMode.Automatic
