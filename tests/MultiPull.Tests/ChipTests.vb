@@ -69,6 +69,7 @@ Public Class ChipTests
             prova()
         Finally
             principale.Close()
+            Multi_Pull.GenericChip.chiudo_db_chip()
             AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
         End Try
     End Sub

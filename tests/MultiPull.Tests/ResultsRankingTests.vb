@@ -61,6 +61,12 @@ Public Class ResultsRankingTests
     ''' selected as the day's competition.
     ''' </summary>
     Private Shared Sub ConGara(prova As Action(Of Integer))
+        ' The program joins file names to its folder as BaseDirectory & name; the test host gives that
+        ' folder without the closing separator the program's own start gives it.
+        If Not AppDomain.CurrentDomain.BaseDirectory.EndsWith(Path.DirectorySeparatorChar) Then
+            Dim setup As Object = GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
+            setup.GetType().GetProperty("ApplicationBase").SetValue(setup, AppDomain.CurrentDomain.BaseDirectory & Path.DirectorySeparatorChar)
+        End If
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_ris_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
         AppDomain.CurrentDomain.SetData("DataDirectory", cartella)

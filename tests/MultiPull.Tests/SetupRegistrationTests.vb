@@ -88,7 +88,8 @@ Public Class SetupRegistrationTests
     End Function
 
     ''' <summary>
-    ''' While it lives, every modal dialog that opens is answered with its first button.
+    ''' While it lives, every message box that opens is answered with its first button (yes, OK)
+    ''' and any other dialog is closed.
     ''' </summary>
     Friend Shared Function RispondoSi() As IDisposable
         Return New Risponditore()
@@ -96,6 +97,9 @@ Public Class SetupRegistrationTests
 
     ''' <summary>Type names of the dialogs answered, in order.</summary>
     Friend Shared ReadOnly Risposte As New List(Of String)
+
+    ''' <summary>What the user does in a dialog that is not a message box, before it is closed.</summary>
+    Friend Shared Scelgo As Action(Of Form)
 
     Private Class Risponditore
         Implements IDisposable
@@ -108,12 +112,12 @@ Public Class SetupRegistrationTests
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 If f.Modal Then
                     Risposte.Add(f.GetType().Name)
-                    IO.File.AppendAllText("/tmp/w5/dialogs.log", f.GetType().Name & ": " & f.Text & " | " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & If(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance) IsNot Nothing, CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)), "") & " @ " & Environment.StackTrace.Split(vbLf).Where(Function(l) l.Contains("Multi_Pull.")).Take(4).Aggregate("", Function(a, b) a & " <- " & b.Trim().Split(" "c)(1)) & vbLf) 'DEBUGW5
                     Dim primo As Control() = f.Controls.Find("Button1", True)
-                    If primo.Length > 0 Then
+                    If primo.Length > 0 And (TypeOf f Is U_MsgBox_ok Or TypeOf f Is U_MsgBox_sino Or TypeOf f Is F_G_FormaSquadre_Fitasc_MsgBox) Then
                         CType(primo(0), Button).PerformClick()
                     Else
-                        f.Close()
+                        If Scelgo IsNot Nothing Then Scelgo(f)
+                        If Not f.IsDisposed Then f.Close()
                     End If
                 End If
             Next
@@ -149,21 +153,30 @@ Public Class SetupRegistrationTests
         Preparo()
         Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
         Dim form As New F_G_Gare_Fitasc()
+        Dim nuova As Integer
         Using RispondoSi()
             form.Show()
             Application.DoEvents()
             Chiamo(form, "nuova_gara")
             form.TextBox1.Text = "COPIA " & originale
             Chiamo(form, "TextBox1_Leave", form.TextBox1, EventArgs.Empty)
-            Dim nuova As Integer = vg_gara_sel
+            nuova = vg_gara_sel
             Assert.NotEqual(originale, nuova)
             Assert.Equal(1, Conta("SELECT * FROM tab_gare WHERE ID=" & nuova & " AND desgara='COPIA " & originale & "'"))
 
-            vg_copia_gara = originale
-            GestioneClassifiche.copio_tab("tab_gare_giorni", "data_num", "giorno;serie;rot1;rot2;rot3;rot4;rot5;rot6;serie_giorno_diversi")
+            Scelgo = Sub(dialogo)
+                         Dim elenco As DataGridView = CType(dialogo.Controls.Find("DataGridView1", True)(0), DataGridView)
+                         For Each r As DataGridViewRow In elenco.Rows
+                             If CInt(r.Cells(0).Value) = originale Then elenco.CurrentCell = r.Cells(0)
+                         Next
+                         Chiamo(dialogo, "DataGridView1_DoubleClick", elenco, EventArgs.Empty)
+                     End Sub
+            Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
+            Scelgo = Nothing
             form.Close()
-            Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
         End Using
+        Assert.Equal(50, CInt(U_OpenDB.GetTable("SELECT n_piatt_serie FROM tab_gare WHERE ID=" & nuova).Rows(0)(0)))
+        Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
     End Sub
 
     ''' <summary>Job 9: a Compak scheme edited for range 2 is saved, given to the range and read back.</summary>
@@ -197,12 +210,25 @@ Public Class SetupRegistrationTests
         Dim nome As String = "LISTINO " & vg_gara_sel
         Dim wizard As New W_1("Economical")
         wizard.Show()
-        wizard.RadioButton1.Checked = True
-        wizard.Button1.PerformClick()
+        Dim passo As Action =
+            Sub()
+                Dim limite As Date = Date.Now.AddSeconds(10)
+                Do While wizard.Timer1.Enabled And Date.Now < limite
+                    Application.DoEvents()
+                Loop
+            End Sub
+        passo()
+        If flag_wizard = 1 Then
+            wizard.RadioButton1.Checked = True
+            wizard.Button1.PerformClick()
+            passo()
+        End If
         wizard.TextBox1.Text = nome
         wizard.Button1.PerformClick()
+        passo()
         wizard.RadioButton1.Checked = True
         wizard.Button1.PerformClick()
+        passo()
         wizard.TextBox2.Text = "60"
         wizard.TextBox3.Text = "50"
         wizard.Button1.PerformClick()
