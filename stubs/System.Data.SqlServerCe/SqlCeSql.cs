@@ -21,8 +21,8 @@ namespace System.Data.SqlServerCe
         private static readonly Regex Identity = new Regex(
             @"^\s*ALTER\s+TABLE\s+\[?(\w+)\]?\s+ALTER\s+COLUMN\s+\[?\w+\]?\s+IDENTITY\s*\(\s*(\d+)\s*,\s*\d+\s*\)\s*;?\s*$",
             RegexOptions.IgnoreCase);
-        private static readonly Regex InsertWithoutInto = new Regex(@"^(\s*INSERT)\s+(?!INTO\b)", RegexOptions.IgnoreCase);
-        private static readonly Regex DeleteWithoutFrom = new Regex(@"^(\s*DELETE)\s+(?!FROM\b)", RegexOptions.IgnoreCase);
+        private static readonly Regex InsertWithoutInto = new Regex(@"^(\s*INSERT)(?>\s+)(?!INTO\b)", RegexOptions.IgnoreCase);
+        private static readonly Regex DeleteWithoutFrom = new Regex(@"^(\s*DELETE)(?>\s+)(?!FROM\b)", RegexOptions.IgnoreCase);
         private static readonly Regex NumberRunIntoWord = new Regex(@"(?<![\w.])(\d+(?:\.\d+)?)(?=[A-Za-z_])");
         private static readonly Regex DataNumAsNumber = new Regex(@"\b((?:\w+\.)?data_num)\s*(=|<>)\s*(?=\d)", RegexOptions.IgnoreCase);
         private static readonly Regex CreateTable = new Regex(@"^(\s*--[^\n]*\n)*\s*CREATE\s+TABLE\b", RegexOptions.IgnoreCase);
