@@ -381,7 +381,8 @@ Public Class Chip_Archivio
 
 				.ActiveCell.Worksheet.SaveAs(salvataggio)
 			End With
-			System.Runtime.InteropServices.Marshal.ReleaseComObject(app47)
+			' Only a COM Excel is released; the Excel.Application stand-in is a plain object.
+			If System.Runtime.InteropServices.Marshal.IsComObject(app47) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(app47)
 			app47 = Nothing
 		Catch e As Exception
 			MsgBox(e.Message)

@@ -210,7 +210,7 @@ Public Class Chip_UsbReport
             With co11
                 ' This hidden, unnamed column carries credit_type. Button3_Click is the only place
                 ' that reads it.
-                .Width = 0
+                ' Mono refuses a width below MinimumWidth, which .NET raises to it.
                 .MinimumWidth = 30
                 .Name = ""
                 .ReadOnly = True

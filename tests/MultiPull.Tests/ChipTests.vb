@@ -143,9 +143,8 @@ Public Class ChipTests
         ConProgramma(
             Sub()
                 Dim porta As Integer = PortaLibera()
-                Dim cfg As New Multi_Pull.U_OpenDB.parametri_operate_db
-                cfg.query_operate = "UPDATE tab_cfg SET chip_mc_group='230.0.0.35', chip_mc_port=4435, chip_mc_enabled=1 WHERE riga_buona=1"
-                Multi_Pull.U_OpenDB.operate_db_multi(cfg)
+                Module1.Assembly.GetType("Multi_Pull.ConfigHelper").GetMethod("aggiorna_tab_cfg").Invoke(Nothing,
+                    {New Hashtable From {{"chip_mc_group", "230.0.0.35"}, {"chip_mc_port", 4435}, {"chip_mc_enabled", 1}}})
                 Multi_Pull.proxy.MulticastReceiver.Instance.Start()
                 Imposta("vg_chipserverclient_connect", 11)
                 Imposta("vg_chipserverclient_port", porta)

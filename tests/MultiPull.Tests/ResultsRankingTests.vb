@@ -70,7 +70,15 @@ Public Class ResultsRankingTests
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_ris_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
         AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
+        ' The connection names its file when it is made; each test starts on its own folder.
+        Dim connessione As System.Data.SqlServerCe.SqlCeConnection = DirectCast(Globale("connessione_db"), System.Data.SqlServerCe.SqlCeConnection)
+        connessione.ConnectionString = connessione.ConnectionString
         Dim principale As New Multi_Pull.epmenu()
+        ' As at the program's start, the main window is the default epmenu that the screens reach.
+        Dim progetto As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.My.MyProject")
+        Dim forms As Object = progetto.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
+        Dim principale_campo As Reflection.FieldInfo = forms.GetType().GetField("m_epmenu", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        principale_campo.SetValue(forms, principale)
         Try
             principale.Show()
             Application.DoEvents()
@@ -99,6 +107,7 @@ Public Class ResultsRankingTests
                 If f IsNot principale Then f.Close()
             Next
             principale.Close()
+            principale_campo.SetValue(forms, Nothing)
             AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
         End Try
     End Sub
@@ -117,7 +126,8 @@ Public Class ResultsRankingTests
 
     ''' <summary>
     ''' Job 21: a squad's results typed on the squad result screen (series hits of stand 1) are saved
-    ''' for that shooter and series, and show again when the squad is read back.
+    ''' for that shooter and series, and show again when the squad is read back. The screen's squad
+    ''' search is called as its Load calls it.
     ''' </summary>
     <Fact>
     Public Sub Squad_results_typed_on_the_screen_are_saved_and_read_back()
@@ -126,8 +136,7 @@ Public Class ResultsRankingTests
                     Imposta("serie_setting", "2")
                     Serie(gara, 1, "1", 20)
                     Dim schermo As Multi_Pull.F_G_Risultati_Fitasc = Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc()
-                    schermo.Show()
-                    Application.DoEvents()
+                    schermo.ricerca_squadra()
                     Assert.Equal("ROSSI MARIO", Ctl(schermo, "LabelNome1").Text)
                     Assert.Equal("20", Ctl(schermo, "Label15").Text)
 
@@ -169,8 +178,9 @@ Public Class ResultsRankingTests
         Return oggetto.GetType().GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     End Function
 
+    ''' <summary>A WithEvents control of a form (a property in VB).</summary>
     Private Shared Function Campo(oggetto As Object, nome As String) As Object
-        Return oggetto.GetType().GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(oggetto)
+        Return oggetto.GetType().GetProperty(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(oggetto)
     End Function
 
     ''' <summary>The three shooters' series 1 and 2: ROSSI 20+25, BIANCHI 24+24, VERDI 25+19.</summary>
@@ -206,12 +216,12 @@ Public Class ResultsRankingTests
     Public Sub Performance_of_a_series_reads_the_saved_targets()
         ConGara(Sub(gara)
                     Risultati(gara)
-                    Dim perfo As New Multi_Pull.F_R_Performances()
+                    ' The extraction reads only the competition tables, so the screen is not laid out.
+                    Dim perfo As Object = Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(Multi_Pull.F_R_Performances))
                     Dim argomenti() As Object = {3, "2", "", "", 0, "", "", "", "", "", "", "", ""}
                     Privato(perfo, "estraggo_perfo_serie").Invoke(perfo, argomenti)
                     Assert.StartsWith(New String("1"c, 19) & "000000", CStr(argomenti(7)))
                     Assert.Contains(": 1 /", CStr(argomenti(2)))
-                    perfo.Dispose()
                 End Sub)
     End Sub
 

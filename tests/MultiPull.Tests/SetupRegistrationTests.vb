@@ -36,7 +36,9 @@ Public Class SetupRegistrationTests
                 Multi_Pull.My.MyProject.Forms.epmenu.apro_database()
             End Using
         End If
-        Multi_Pull.My.MyProject.Forms.epmenu.carico_configurazione()
+        Using RispondoSi()
+            Multi_Pull.My.MyProject.Forms.epmenu.carico_configurazione()
+        End Using
         If nome_disciplina Is Nothing Then nome_disciplina = Split(nomi_discipline_ENG, ";")
         vg_ddg = Date.Today.ToString("ddMMyyyy")
     End Sub
@@ -205,56 +207,60 @@ Public Class SetupRegistrationTests
     ''' <summary>Job 10: a single-price fee list made with the wizard is saved and becomes the competition's.</summary>
     <Fact>
     Public Sub Fee_list_made_with_the_wizard_is_saved_for_the_competition()
-        Preparo()
-        NuovaGara("LISTINO", 0, 50)
-        Dim nome As String = "LISTINO " & vg_gara_sel
-        Dim wizard As New W_1("Economical")
-        wizard.Show()
-        Dim passo As Action =
-            Sub()
-                Dim limite As Date = Date.Now.AddSeconds(10)
-                Do While wizard.Timer1.Enabled And Date.Now < limite
-                    Application.DoEvents()
-                Loop
-            End Sub
-        passo()
-        If flag_wizard = 1 Then
+        Using RispondoSi()
+            Preparo()
+            NuovaGara("LISTINO", 0, 50)
+            Dim nome As String = "LISTINO " & vg_gara_sel
+            Dim wizard As New W_1("Economical")
+            wizard.Show()
+            Dim passo As Action =
+                Sub()
+                    Dim limite As Date = Date.Now.AddSeconds(10)
+                    Do While wizard.Timer1.Enabled And Date.Now < limite
+                        Application.DoEvents()
+                    Loop
+                End Sub
+            passo()
+            If flag_wizard = 1 Then
+                wizard.RadioButton1.Checked = True
+                wizard.Button1.PerformClick()
+                passo()
+            End If
+            wizard.TextBox1.Text = nome
+            wizard.Button1.PerformClick()
+            passo()
             wizard.RadioButton1.Checked = True
             wizard.Button1.PerformClick()
             passo()
-        End If
-        wizard.TextBox1.Text = nome
-        wizard.Button1.PerformClick()
-        passo()
-        wizard.RadioButton1.Checked = True
-        wizard.Button1.PerformClick()
-        passo()
-        wizard.TextBox2.Text = "60"
-        wizard.TextBox3.Text = "50"
-        wizard.Button1.PerformClick()
-        Dim listino As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_iscrizioni WHERE tipologia='" & nome & "'")
-        Assert.Equal(1, listino.Rows.Count)
-        Assert.Equal("60", listino.Rows(0)("iscrizione"))
-        Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
+            wizard.TextBox2.Text = "60"
+            wizard.TextBox3.Text = "50"
+            wizard.Button1.PerformClick()
+            Dim listino As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_iscrizioni WHERE tipologia='" & nome & "'")
+            Assert.Equal(1, listino.Rows.Count)
+            Assert.Equal("60", listino.Rows(0)("iscrizione"))
+            Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
+        End Using
     End Sub
 
     ''' <summary>Job 11: a category typed in the criteria list is stored with its description.</summary>
     <Fact>
     Public Sub Category_typed_in_the_criteria_list_is_stored()
-        Preparo()
-        NuovaGara("CRITERI", 0, 50)
-        appo_num = 1
-        Dim criteri As New F_G_Gare_catqua()
-        criteri.Show()
-        Application.DoEvents()
-        criteri.TextBox1.Text = "ladies"
-        Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
-        criteri.TextBox2.Text = "lady shooters"
-        Chiamo(criteri, "TextBox2_Leave", criteri.TextBox2, EventArgs.Empty)
-        criteri.Close()
-        Dim riga As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE n=1 AND criterio='LAD'")
-        Assert.Equal(1, riga.Rows.Count)
-        Assert.Equal("Lady Shooters", riga.Rows(0)("descrizione"))
+        Using RispondoSi()
+            Preparo()
+            NuovaGara("CRITERI", 0, 50)
+            appo_num = 1
+            Dim criteri As New F_G_Gare_catqua()
+            criteri.Show()
+            Application.DoEvents()
+            criteri.TextBox1.Text = "ladies"
+            Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
+            criteri.TextBox2.Text = "lady shooters"
+            Chiamo(criteri, "TextBox2_Leave", criteri.TextBox2, EventArgs.Empty)
+            criteri.Close()
+            Dim riga As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE n=1 AND criterio='LAD'")
+            Assert.Equal(1, riga.Rows.Count)
+            Assert.Equal("Lady Shooters", riga.Rows(0)("descrizione"))
+        End Using
     End Sub
 
     ''' <summary>Job 12: the sponsors set on the sponsor screen are saved with the competition.</summary>
@@ -296,44 +302,48 @@ Public Class SetupRegistrationTests
     ''' <summary>Job 17: a team's fee is recorded for a category in an international competition.</summary>
     <Fact>
     Public Sub Team_fee_is_recorded_for_a_category()
-        Preparo()
-        Dim gara As Integer = NuovaGara("SQUADRE", 0, 50)
-        vg_flag_vis = 3
-        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('NOC', 'ITA', 'Italy')")
-        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
-        Dim squadre As New F_G_Tiratori_Fitasc_Team()
-        squadre.Show()
-        Application.DoEvents()
-        For Each r As DataGridViewRow In squadre.DataGridView4.Rows
-            If CStr(r.Cells(0).Value) = "SEN" Then squadre.DataGridView4.CurrentCell = r.Cells(0)
-        Next
-        Chiamo(squadre, "DataGridView4_DoubleClick", squadre.DataGridView4, EventArgs.Empty)
-        For Each r As DataGridViewRow In squadre.DataGridView3.Rows
-            If CStr(r.Cells(0).Value) = "ITA" Then squadre.DataGridView3.CurrentCell = r.Cells(0)
-        Next
-        Chiamo(squadre, "DataGridView3_DoubleClick", squadre.DataGridView3, EventArgs.Empty)
-        squadre.C_Mask1.MaskedTextBox1.Text = "120"
-        squadre.Button1.PerformClick()
-        squadre.Close()
-        vg_flag_vis = 0
-        Dim quota As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_iscriz_team WHERE gara=" & gara & " AND team='ITA' AND cat='SEN'")
-        Assert.Equal("120", quota.Rows(0)("pagato_iscrizione"))
+        Using RispondoSi()
+            Preparo()
+            Dim gara As Integer = NuovaGara("SQUADRE", 0, 50)
+            vg_flag_vis = 3
+            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('NOC', 'ITA', 'Italy')")
+            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
+            Dim squadre As New F_G_Tiratori_Fitasc_Team()
+            squadre.Show()
+            Application.DoEvents()
+            For Each r As DataGridViewRow In squadre.DataGridView4.Rows
+                If CStr(r.Cells(0).Value) = "SEN" Then squadre.DataGridView4.CurrentCell = r.Cells(0)
+            Next
+            Chiamo(squadre, "DataGridView4_DoubleClick", squadre.DataGridView4, EventArgs.Empty)
+            For Each r As DataGridViewRow In squadre.DataGridView3.Rows
+                If CStr(r.Cells(0).Value) = "ITA" Then squadre.DataGridView3.CurrentCell = r.Cells(0)
+            Next
+            Chiamo(squadre, "DataGridView3_DoubleClick", squadre.DataGridView3, EventArgs.Empty)
+            squadre.C_Mask1.MaskedTextBox1.Text = "120"
+            squadre.Button1.PerformClick()
+            squadre.Close()
+            vg_flag_vis = 0
+            Dim quota As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_iscriz_team WHERE gara=" & gara & " AND team='ITA' AND cat='SEN'")
+            Assert.Equal("120", quota.Rows(0)("pagato_iscrizione"))
+        End Using
     End Sub
 
     ''' <summary>Job 13: the class name typed in the new-class dialog comes back in appo, Cancel empties it.</summary>
     <Fact>
     Public Sub New_class_dialog_answers_the_typed_name_or_nothing()
-        Preparo()
-        Dim dialogo As New F_G_Gare_Class_New("New Individual Classification")
-        dialogo.Show()
-        dialogo.TextBox1.Text = "  Juniores "
-        dialogo.Button1.PerformClick()
-        Assert.Equal("Juniores", appo)
-        dialogo = New F_G_Gare_Class_New("New Individual Classification")
-        dialogo.Show()
-        dialogo.TextBox1.Text = "Ladies"
-        dialogo.Button2.PerformClick()
-        Assert.Equal("", appo)
+        Using RispondoSi()
+            Preparo()
+            Dim dialogo As New F_G_Gare_Class_New("New Individual Classification")
+            dialogo.Show()
+            dialogo.TextBox1.Text = "  Juniores "
+            dialogo.Button1.PerformClick()
+            Assert.Equal("Juniores", appo)
+            dialogo = New F_G_Gare_Class_New("New Individual Classification")
+            dialogo.Show()
+            dialogo.TextBox1.Text = "Ladies"
+            dialogo.Button2.PerformClick()
+            Assert.Equal("", appo)
+        End Using
     End Sub
 
     ''' <summary>
@@ -426,11 +436,13 @@ Public Class SetupRegistrationTests
         Dim squadra1 As DataRow() = ordine.Select("squadra=1", "serie")
         Assert.NotEqual(squadra1(0)("campo"), squadra1(1)("campo"))
 
-        Dim giorno As F_G_ProgramDate = Multi_Pull.My.MyProject.Forms.F_G_ProgramDate
-        giorno.Show()
-        flag_barra_estrai = 1
-        U_OpenDB.estrai_tutto()
-        giorno.Close()
+        Using RispondoSi()
+            Dim giorno As F_G_ProgramDate = Multi_Pull.My.MyProject.Forms.F_G_ProgramDate
+            giorno.Show()
+            flag_barra_estrai = 1
+            U_OpenDB.estrai_tutto()
+            giorno.Close()
+        End Using
         Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
     End Sub
 
