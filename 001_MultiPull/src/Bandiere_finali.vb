@@ -184,7 +184,7 @@ Public Class Bandiere_finali
         Logo_multipull = Me.Sections("PageFooter1").Controls("Picture2")
         ' The product logo is read from the Miscellaneus folder under the application base
         ' directory.
-        Dim Logo_Path As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim Logo_Path As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(Logo_Path) Then
             Logo_multipull.Visible = True
             Logo_multipull.Image = New Bitmap(Logo_Path)

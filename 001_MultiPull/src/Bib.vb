@@ -172,7 +172,7 @@ Partial Public Class Bib
         mioFooter2 = Me.Sections("PageFooter1").Controls("Picture2")
         ' The logo path is relative to the application folder. If the file is absent, the slot is
         ' hidden instead of failing.
-        Dim path_logo As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim path_logo As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(path_logo) Then
             mioFooter2.Visible = True
             mioFooter2.Image = New System.Drawing.Bitmap(path_logo)

@@ -174,7 +174,7 @@ Public Class BibA5
 
         ' Path.Combine with one argument returns it unchanged, so the path comes from plain
         ' concatenation and needs BaseDirectory to end with a separator.
-        Dim myfileDJ = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim myfileDJ = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If File.Exists(myfileDJ) Then
             myPictureCytarix.Visible = True
             myPictureCytarix.Image = New Bitmap(myfileDJ)

@@ -182,7 +182,7 @@ Partial Public Class Cauzioni
         sca_multipull = Me.Sections("PageFooter1").Controls.Item("Picture2")
         ' This logo is read from the Miscellaneus folder under the application base directory. If
         ' it is absent, the picture is hidden.
-        Dim Stringa_logoMP As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim Stringa_logoMP As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(Stringa_logoMP) Then
             sca_multipull.Visible = True
             sca_multipull.Image = New System.Drawing.Bitmap(Stringa_logoMP)

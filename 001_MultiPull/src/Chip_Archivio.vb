@@ -60,9 +60,9 @@ Public Class Chip_Archivio
 		ImportaDaCsvToolStripMenuItem.Text = Resources.Master.Resources.stringhe.chip_importa & " " & Resources.Master.Resources.stringhe.Generic_Archivio & " .csv"
 
 		Dim percors_img_ex As String = ""
-		percors_img_ex = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\telefono.jpg")
+		percors_img_ex = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/telefono.jpg")
 		PictureBox1.Image = System.Drawing.Bitmap.FromFile(percors_img_ex)
-		percors_img_ex = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\email.ico")
+		percors_img_ex = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/email.ico")
 		PictureBox2.Image = System.Drawing.Bitmap.FromFile(percors_img_ex)
 
 		ToolTip1.SetToolTip(Button1, Resources.Master.Resources.stringhe.Generic_Salva)

@@ -232,7 +232,7 @@ Public Class Chip_Banditi_wifi
         ' one exists.
         If ComboBox2.Items.Count > 0 Then ComboBox2.SelectedIndex = 0
 
-        Dim filePath As String = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\freccia_dx.png")
+        Dim filePath As String = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/freccia_dx.png")
         ' A missing image file only leaves the arrow blank. Image.FromFile keeps the file open
         ' while the image is in use.
         If File.Exists(filePath) Then PictureBox1.Image = Image.FromFile(filePath)

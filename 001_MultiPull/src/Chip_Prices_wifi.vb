@@ -228,7 +228,7 @@ Public Class Chip_Prices_wifi
         Next
         ComboBox3.SelectedIndex = 0
 
-        Dim filename As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\freccia_dx.png")
+        Dim filename As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/freccia_dx.png")
 
         Dim i = filename
 

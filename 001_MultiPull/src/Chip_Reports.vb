@@ -66,20 +66,20 @@ Public Class Chip_Reports
         RapportoEstrattoDelClienteToolStripMenuItem.Text = Resources.Master.Resources.stringhe.chip_rapporto
         ' Image.FromFile throws if a file is missing, so these images must exist under
         ' Miscellaneus in the base directory.
-        RapportoEstrattoDelClienteToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\report.ico"))
+        RapportoEstrattoDelClienteToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/report.ico"))
 
         RapportoDelGiornoToolStripMenuItem.Text = Resources.Master.Resources.stringhe.chip_rapporto_da_a
-        RapportoDelGiornoToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\dateofcompetition.ico"))
+        RapportoDelGiornoToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/dateofcompetition.ico"))
 
         ReportGeneraleToolStripMenuItem.Text = Resources.Master.Resources.stringhe.Generic_Generale
-        ReportGeneraleToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\File.ico"))
+        ReportGeneraleToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/File.ico"))
 
         ResiduoSuChipToolStripMenuItem.Text = Resources.Master.Resources.stringhe.chip_residuo_chip
-        ResiduoSuChipToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\denaro.jpg"))
+        ResiduoSuChipToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/denaro.jpg"))
 
 
         DisciplineToolStripMenuItem.Text = Resources.Master.Resources.stringhe.Generic_Disciplina
-        DisciplineToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\fucile.ico"))
+        DisciplineToolStripMenuItem.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/fucile.ico"))
 
 
         USBReportsToolStripMenuItem.Text = "USB - " & Resources.Master.Resources.stringhe.chip_rapporto

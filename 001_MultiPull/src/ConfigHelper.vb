@@ -1646,7 +1646,7 @@ Module ConfigHelper
                                        "'PG01', " + _
                                        "'Multi-Pull', " + _
                                        "'Via Esempio, 1 - Esempio', " + _
-                                       "'" + IO.Directory.GetCurrentDirectory() + "\Media\Logo\logo.png', " + _
+                                       "'" + IO.Directory.GetCurrentDirectory() + "/Media/Logo/logo.png', " + _
                                        1.ToString + ", " + _
                                         1.ToString + ", " + _
                                         1.ToString + ", " + _

@@ -514,11 +514,11 @@ Public Class Diploma_Generico
         If vg_discipline_atene = nome_disciplina(0) Or vg_discipline_atene = nome_disciplina(1) Or vg_discipline_atene = nome_disciplina(2) Or vg_discipline_atene = nome_disciplina(9) Or vg_discipline_atene = nome_disciplina(15) Then
             ' The existence check keeps Image.FromFile from throwing; if the file is missing, no
             ' watermark is set.
-            If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\" + "fitasc transparent chiaro.JPG")) Then
+            If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/" + "fitasc transparent chiaro.JPG")) Then
                 Me.Watermark = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/fitasc transparent chiaro.JPG"))
             End If
         Else
-            If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\" + "issf_logo_trasparente.jpg")) Then
+            If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/" + "issf_logo_trasparente.jpg")) Then
                 Me.Watermark = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/issf_logo_trasparente.jpg"))
             End If
             Label10.Visible = False
@@ -679,7 +679,7 @@ Public Class Diploma_Generico
         Dim picto2 As GrapeCity.ActiveReports.SectionReportModel.Picture
         picto2 = New GrapeCity.ActiveReports.SectionReportModel.Picture
         picto2 = DirectCast(Me.Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
-        Dim vl_picto2 As String = IO.Path.Combine(New String() {AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\" + "LanvoMex1.png"})
+        Dim vl_picto2 As String = IO.Path.Combine(New String() {AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/" + "LanvoMex1.png"})
 
         If IO.File.Exists(vl_picto2) Then
             picto2.Visible = True
@@ -689,7 +689,7 @@ Public Class Diploma_Generico
         End If
         Dim firmaD As GrapeCity.ActiveReports.SectionReportModel.Picture = New GrapeCity.ActiveReports.SectionReportModel.Picture
         firmaD = DirectCast(Me.Sections("Detail1").Controls("Picture14"), GrapeCity.ActiveReports.SectionReportModel.Picture)
-        Dim firmaDiploma As String = IO.Path.Combine(New String() {AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\" + "signature-durantel.png"})
+        Dim firmaDiploma As String = IO.Path.Combine(New String() {AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/" + "signature-durantel.png"})
         If IO.File.Exists(firmaDiploma) Then
             firmaD.Visible = True
             firmaD.Image = New System.Drawing.Bitmap(firmaDiploma)

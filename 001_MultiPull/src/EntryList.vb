@@ -198,7 +198,7 @@ Public Class EntryList
         Dim percorsoDelLogo As String
         ' The logo path is taken from the application folder, so a missing file only hides the
         ' picture.
-        percorsoDelLogo = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        percorsoDelLogo = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
 
         If IO.File.Exists(percorsoDelLogo) Then
             picture2.Visible = True

@@ -192,7 +192,7 @@ Public Class EntryList_chip
         Dim BrateriaFilePath As String
         ' The file name is appended to the application folder, so the image must ship beside the
         ' executable.
-        BrateriaFilePath = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        BrateriaFilePath = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If (System.IO.File.Exists(BrateriaFilePath)) Then
 
             Logo3.Visible = True

@@ -169,7 +169,7 @@ Public Class EntryNations
 
         ' Path.Combine gets one argument and returns it unchanged, so the separator must come from
         ' BaseDirectory.
-        pathLogoApp = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\LanvoMex1.png")
+        pathLogoApp = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/LanvoMex1.png")
 
         If System.IO.File.Exists(pathLogoApp) Then
             currLogoApp.Visible = True

@@ -216,7 +216,7 @@ Partial Public Class Evaluation
 
         ' The logo is expected in the Miscellaneus folder beside the executable. If it is missing,
         ' the control is hidden.
-        Dim ImageFilename As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim ImageFilename As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(ImageFilename) = True Then
             pb0.Visible = True
             pb0.Image = New Bitmap(ImageFilename)

@@ -9,7 +9,7 @@ Public Class F_G_FormaSquadre_Fitasc_Exc
 
         Button4.Image = Immagine_Pulsante_Help(Button4.Width, Button4.Height)
 
-        PictureBox1.Image = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\refresh.ico"))
+        PictureBox1.Image = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/refresh.ico"))
 
         Label1.Text = Global.Resources.Master.Resources.stringhe.F_G_FormaSquadre_load21
 

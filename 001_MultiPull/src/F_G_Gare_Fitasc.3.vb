@@ -21,14 +21,14 @@ Partial Public Class F_G_Gare_Fitasc
         ' Image.FromFile has no existence check on these paths. A missing file raises
         ' FileNotFoundException and the rest of Load does not run. The file also stays locked
         ' while the image is in use.
-        WizardToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\cappello trasparenza.png"))
-        IndividualiToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\competition_classification.ico"))
-        TeamToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\competition_classification.ico"))
-        StandardToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\competition_classification.ico"))
-        ClassaltreToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\special class.ico"))
-        ReservedPricesToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\denaro.jpg"))
-        StandardToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\competition_classification.ico"))
-        SpecialiToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\special class.ico"))
+        WizardToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/cappello trasparenza.png"))
+        IndividualiToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/competition_classification.ico"))
+        TeamToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/competition_classification.ico"))
+        StandardToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/competition_classification.ico"))
+        ClassaltreToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/special class.ico"))
+        ReservedPricesToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/denaro.jpg"))
+        StandardToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/competition_classification.ico"))
+        SpecialiToolStripMenuItem.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/special class.ico"))
 
         GaraToolStripMenuItem.Text = Resources.Master.Resources.stringhe.Generic_Gara
         InternazionaleDorsaleAutomaticToolStripMenuItem.Text = Resources.Master.Resources.stringhe.Generic_Internazionale

@@ -156,13 +156,13 @@ Public Class F_G_Parata
                 If Not dt_nazioni.Columns.Contains("bandiera") Then dt_nazioni.Columns.Add("bandiera", GetType(System.Byte()))
                 If Not dt_nazioni.Columns.Contains("chk") Then dt_nazioni.Columns.Add("chk", GetType(System.Byte()))
 
-                Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\")
+                Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/")
                 ' Every row starts with the unticked image. DoubleClick swaps in checksi.jpg for
                 ' the chosen nation, so the column shows which nations were already picked.
                 Dim ImmaginePresente As String = Folder & "checkno.jpg"
                 Dim FolderBandiere As String = ""
                 If dt_nazioni.Rows.Count > 0 Then
-                    FolderBandiere = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                    FolderBandiere = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                     Dim ImmagineMancante As String = FolderBandiere & "blank.jpg"
 
                     For i = 0 To dt_nazioni.Rows.Count - 1
@@ -312,11 +312,11 @@ Public Class F_G_Parata
 
                 If Not dt_N.Columns.Contains("chk") Then dt_N.Columns.Add("chk", GetType(System.Byte()))
 
-                Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\")
+                Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/")
                 Dim ImmaginePresente As String = Folder & "checkno.jpg"
                 Dim FolderBandiere As String = ""
                 If dt_N.Rows.Count > 0 Then
-                    FolderBandiere = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                    FolderBandiere = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                     Dim ImmagineMancante As String = FolderBandiere & "blank.jpg"
 
                     For i = 0 To dt_N.Rows.Count - 1
@@ -380,7 +380,7 @@ Public Class F_G_Parata
             PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/blank.jpg"))
         End If
 
-        Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\")
+        Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/")
         Dim ImmaginePresente As String = Folder & "checksi.jpg"
         For i = 0 To dt_nazioni_ordered.Rows.Count - 1
             If dt_nazioni_ordered.Rows(i).Item("naz") = codice_nazione_da_suonare Then

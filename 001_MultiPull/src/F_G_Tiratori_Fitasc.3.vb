@@ -229,8 +229,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         picturebox_lucchetto(1) = 0
         PictureBox9.Visible = False
 
-        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png")) Then
-            PictureBox2.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png"))
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png")) Then
+            PictureBox2.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png"))
             PictureBox2.Visible = True
         Else
             PictureBox2.Visible = False
@@ -241,14 +241,14 @@ Partial Public Class F_G_Tiratori_Fitasc
         If dr1.Length > 0 Then
             If Not IsDBNull(dr1(0)("scorrere_chiusa")) Then
                 If dr1(0)("scorrere_chiusa") = 1 Then
-                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png")) Then
-                        PictureBox2.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png"))
+                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png")) Then
+                        PictureBox2.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png"))
                         PictureBox2.Visible = True
                         ' The flag is set only when the lock image file exists. A locked squad
                         ' whose image is missing keeps the flag at 0.
                         picturebox_lucchetto(1) = 1
-                        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\statino.png")) Then
-                            PictureBox9.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\statino.png"))
+                        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/statino.png")) Then
+                            PictureBox9.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/statino.png"))
                             PictureBox9.Visible = True
                         Else
                             PictureBox9.Visible = False
@@ -292,8 +292,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         Label47.Text = ""
         picturebox_lucchetto(2) = 0
         PictureBox10.Visible = False
-        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png")) Then
-            PictureBox3.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png"))
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png")) Then
+            PictureBox3.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png"))
             PictureBox3.Visible = True
         Else
             PictureBox3.Visible = False
@@ -302,8 +302,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         If dr1.Length > 0 Then
             If Not IsDBNull(dr1(0)("scorrere_chiusa")) Then
                 If dr1(0)("scorrere_chiusa") = 1 Then
-                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png")) Then
-                        PictureBox3.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png"))
+                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png")) Then
+                        PictureBox3.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png"))
                         PictureBox3.Visible = True
                         picturebox_lucchetto(2) = 1
                         ' Unlike the first squad, this report icon gets no image loaded here. It
@@ -339,8 +339,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         Label48.Text = ""
         picturebox_lucchetto(3) = 0
         PictureBox11.Visible = False
-        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png")) Then
-            PictureBox4.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png"))
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png")) Then
+            PictureBox4.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png"))
             PictureBox4.Visible = True
         Else
             PictureBox4.Visible = False
@@ -349,8 +349,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         If dr1.Length > 0 Then
             If Not IsDBNull(dr1(0)("scorrere_chiusa")) Then
                 If dr1(0)("scorrere_chiusa") = 1 Then
-                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png")) Then
-                        PictureBox4.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png"))
+                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png")) Then
+                        PictureBox4.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png"))
                         PictureBox4.Visible = True
                         picturebox_lucchetto(3) = 1
                         PictureBox11.Visible = True
@@ -383,8 +383,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         Label49.Text = ""
         picturebox_lucchetto(4) = 0
         PictureBox12.Visible = False
-        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png")) Then
-            PictureBox5.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_unlock.png"))
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png")) Then
+            PictureBox5.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_unlock.png"))
             PictureBox5.Visible = True
         Else
             PictureBox5.Visible = False
@@ -393,8 +393,8 @@ Partial Public Class F_G_Tiratori_Fitasc
         If dr1.Length > 0 Then
             If Not IsDBNull(dr1(0)("scorrere_chiusa")) Then
                 If dr1(0)("scorrere_chiusa") = 1 Then
-                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png")) Then
-                        PictureBox5.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\lock_lock.png"))
+                    If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png")) Then
+                        PictureBox5.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/lock_lock.png"))
                         PictureBox5.Visible = True
                         picturebox_lucchetto(4) = 1
                         PictureBox12.Visible = True

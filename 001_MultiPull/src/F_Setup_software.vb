@@ -239,15 +239,15 @@ Public Class F_Setup_software
 
         Dim fileName As String = ""
 
-        fileName = IO.Path.Combine({AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\" + "issf_logo.jpg"})
+        fileName = IO.Path.Combine({AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/" + "issf_logo.jpg"})
         ' Image.FromFile throws if the file is missing and keeps the file open while the image is
         ' in use.
         PictureBox1.Image = Image.FromFile(fileName)
 
-        fileName = IO.Path.Combine({AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\" + "fitasc transparent.png"})
+        fileName = IO.Path.Combine({AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/" + "fitasc transparent.png"})
         PictureBox2.Image = Image.FromFile(fileName)
 
-        fileName = IO.Path.Combine({AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\" + "FEDECAT Logo.jpg"})
+        fileName = IO.Path.Combine({AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/" + "FEDECAT Logo.jpg"})
         PictureBox3.Image = Image.FromFile(fileName)
 
         PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage

@@ -69,7 +69,7 @@ Public Class F_T_wifi
         Label4.Text = "PC " & Resources.Master.Resources.stringhe.Generic_Orario & ": "
         Label3.Text = Resources.Master.Resources.stringhe.Generic_Campo & ": " & _indice_aggiuntivo_campo & " - " & Resources.Master.Resources.stringhe.Generic_Orario & ": "
         Label2.Text = ""
-        Button3.Image = System.Drawing.Image.FromFile(Path.Combine({AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\refresh.ico"}))
+        Button3.Image = System.Drawing.Image.FromFile(Path.Combine({AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/refresh.ico"}))
         Button2.Text = Resources.Master.Resources.stringhe.Generic_Aggiornamento
 
         GroupBox2.Text = Resources.Master.Resources.stringhe.fiforeset
@@ -79,7 +79,7 @@ Public Class F_T_wifi
         Label7.Text = Resources.Master.Resources.stringhe.wifi_squad_remota
         Label8.Text = Resources.Master.Resources.stringhe.wifi_squad_locale
         Button8.Text = Resources.Master.Resources.stringhe.Generic_Aggiornamento
-        Button8.Image = System.Drawing.Image.FromFile(Path.Combine({AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\refresh.ico"}))
+        Button8.Image = System.Drawing.Image.FromFile(Path.Combine({AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/refresh.ico"}))
         Button8.ImageAlign = ContentAlignment.MiddleRight
         DateTimePicker1.Format = DateTimePickerFormat.Custom
         DateTimePicker1.CustomFormat = "ddd dd  MMM yyyy"

@@ -85,9 +85,9 @@ Public Class F_T_wifi_AG2W
         Label4.Text = "PC " + stringhe.Generic_Orario + ": "
         Label3.Text = stringhe.Generic_Campo + ": " + _indice_aggiuntivo_campo.ToString + " - " + stringhe.Generic_Orario + ": "
         Label2.Text = ""
-        Button3.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\", "refresh.ico"))
-        Button4.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\", "refresh.ico"))
-        Button5.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\", "refresh.ico"))
+        Button3.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/", "refresh.ico"))
+        Button4.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/", "refresh.ico"))
+        Button5.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/", "refresh.ico"))
         Button2.Text = stringhe.Generic_Aggiornamento
 
         GroupBox2.Text = stringhe.fiforeset
@@ -108,7 +108,7 @@ Public Class F_T_wifi_AG2W
         Label7.Text = stringhe.wifi_squad_remota
         Label8.Text = stringhe.wifi_squad_locale
         Button8.Text = stringhe.Generic_Aggiornamento
-        Button8.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\", "refresh.ico"))
+        Button8.Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/", "refresh.ico"))
         Button8.ImageAlign = ContentAlignment.MiddleRight
 
         DateTimePicker1.Format = DateTimePickerFormat.Custom

@@ -173,7 +173,7 @@ Public Class Frontespizio_Reports
     vl_logo_footer = Me.Sections("PageFooter1").Controls("Picture2")
     Dim sAppPath As String = AppDomain.CurrentDomain.BaseDirectory  '7/2/2017  
     ' The file is looked up under the application folder. If it is absent, the logo is hidden.
-    Dim vl_image_path_footer As String = System.IO.Path.Combine(sAppPath & "Miscellaneus\MultiPullbyEP1.png")
+    Dim vl_image_path_footer As String = System.IO.Path.Combine(sAppPath & "Miscellaneus/MultiPullbyEP1.png")
     If System.IO.File.Exists(vl_image_path_footer) Then
       vl_logo_footer.Visible = True
       vl_logo_footer.Image = New Bitmap(vl_image_path_footer)

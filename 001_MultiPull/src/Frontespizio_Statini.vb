@@ -146,7 +146,7 @@ Public Class Frontespizio_Statini
         picFondo = Me.Sections("PageFooter1").Controls("Picture2")
         ' The image is looked up under the Miscellaneus folder of the application base directory.
         ' If it is absent, the bottom-left footer image is hidden.
-        Dim PathFondo As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim PathFondo As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(PathFondo) Then
             picFondo.Visible = True
             picFondo.Image = New Bitmap(PathFondo)

@@ -220,7 +220,7 @@ Public Class GenericRankingReport
             Multipulllogo = CType(Sections("PageFooter1").Controls("Picture2"), Picture)
             ' The path is built from the application base directory, so the logo must ship beside
             ' the executable.
-            Dim _Multipulllogo As String = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+            Dim _Multipulllogo As String = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
 
             If IO.File.Exists(_Multipulllogo) Then
                 Multipulllogo.Visible = True

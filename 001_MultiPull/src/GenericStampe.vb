@@ -24,26 +24,26 @@ Public Class GenericStampe
             Select Case conv
                 ' Types 1 and 3 share the same logo.
                 Case 1, 3
-                    directory_img = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\fitasc transparent.png"
+                    directory_img = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/fitasc transparent.png"
                     exist_img = IO.File.Exists(IO.Path.Combine(directory_img))
                     If exist_img = True Then
-                        img_path = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\fitasc transparent.png"
+                        img_path = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/fitasc transparent.png"
                     Else
                         img_path = ""
                     End If
                 Case 0
-                    directory_img = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\issf_logo.jpg"
+                    directory_img = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/issf_logo.jpg"
                     exist_img = IO.File.Exists(IO.Path.Combine(directory_img))
                     If exist_img = True Then
-                        img_path = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\issf_logo.jpg"
+                        img_path = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/issf_logo.jpg"
                     Else
                         img_path = ""
                     End If
                 Case 2
-                    directory_img = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\FEDECAT Logo.jpg"
+                    directory_img = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/FEDECAT Logo.jpg"
                     exist_img = IO.File.Exists(IO.Path.Combine(directory_img))
                     If exist_img = True Then
-                        img_path = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\FEDECAT Logo.jpg"
+                        img_path = AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/FEDECAT Logo.jpg"
                     Else
                         img_path = ""
                     End If

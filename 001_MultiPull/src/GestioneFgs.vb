@@ -645,7 +645,7 @@ Public Class GestioneFgs
 
                     ' The flag is looked up as Flags\<naz>.jpg under the application folder,
                     ' falling back to blank.jpg in the same folder.
-                    Dim pathdirFlags As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                    Dim pathdirFlags As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                     Dim pathFlag As Object = pathdirFlags & rw(0)("naz") & ".jpg"
                     Dim NoFlag = pathdirFlags & "blank.jpg"
 

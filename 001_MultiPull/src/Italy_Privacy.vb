@@ -9,7 +9,7 @@ Public Class Italy_Privacy
         ' The lookup uses the Name strings set in the designer, so renaming the section or picture
         ' there breaks it.
         lg = Sections("PageFooter").Controls("Picture2")
-        Dim logoPath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim logoPath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If File.Exists(logoPath) Then
             lg.Visible = True
             lg.Image = New System.Drawing.Bitmap(logoPath)

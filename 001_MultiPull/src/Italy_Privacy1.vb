@@ -9,7 +9,7 @@ Public Class Italy_Privacy1
         ' Found by the designer name "Picture2", so renaming that control in the designer breaks
         ' this lookup.
         pb_Multipull_logo = Me.Sections("PageFooter").Controls("Picture2")
-        Dim str_image As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim str_image As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If (File.Exists(str_image)) Then
             pb_Multipull_logo.Visible = True
             pb_Multipull_logo.Image = New Bitmap(str_image)

@@ -8,7 +8,7 @@ Public Class Italy_ricevuta
         mio_logo = DirectCast(Me.Sections.Item("PageFooter").Controls.Item("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
 
         Dim path_fin As String = ""
-        path_fin = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\LanvoMex1.png")
+        path_fin = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/LanvoMex1.png")
 
         ' When the file is missing the picture is hidden, so the footer prints without that logo.
         If System.IO.File.Exists(path_fin) Then

@@ -14,7 +14,7 @@ Public Class Italy_ricevuta1
         ' the designer breaks this lookup.
         pictObj = DirectCast(Me.Sections("PageFooter").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         ' Set image full path+filename
-        Dim fileName As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim fileName As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         ' If file exist show on report 
         If File.Exists(fileName) Then
             pictObj.Visible = True

@@ -176,7 +176,7 @@ Partial Public Class Medals
         pic_Bottom = CType(Me.Sections("PageFooter1").Controls("Picture2"), SectionReportModel.Picture)
         ' This image is looked up under the application's base folder. If it is not deployed, the
         ' bottom picture is simply hidden.
-        Dim appoggioBot As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim appoggioBot As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If File.Exists(appoggioBot) Then
             pic_Bottom.Visible = True
             pic_Bottom.Image = New Bitmap(appoggioBot)

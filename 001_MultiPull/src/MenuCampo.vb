@@ -215,7 +215,7 @@ Public Class MenuCampo
         Dim filelogodatiman As String
         ' This fixed logo is read from the Miscellaneus folder under the application base
         ' directory, and the picture is hidden when the file is missing.
-        filelogodatiman = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\LanvoMex1.png")
+        filelogodatiman = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/LanvoMex1.png")
         If System.IO.File.Exists(filelogodatiman) Then
             piclogodatiman.Visible = True
             Dim imglogo = New System.Drawing.Bitmap(filelogodatiman)

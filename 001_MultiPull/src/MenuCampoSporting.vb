@@ -618,7 +618,7 @@ Imports System.IO
 
         ' The logo is read from the Miscellaneus folder under the application base directory. If
         ' it is absent, the footer picture is hidden.
-        Dim logoMultiPull As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim logoMultiPull As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
 
         If File.Exists(logoMultiPull) Then
             Pic2.Visible = True

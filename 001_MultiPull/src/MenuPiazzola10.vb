@@ -174,7 +174,7 @@ Public Class MenuPiazzola10
         Dim LogoPull As New GrapeCity.ActiveReports.SectionReportModel.Picture
         LogoPull = Sections("PageFooter1").Controls("Picture2")
         Dim logopullfound As String
-        logopullfound = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\LanvoMex1.png")
+        logopullfound = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/LanvoMex1.png")
         If IO.File.Exists(logopullfound) = True Then
             LogoPull.Visible = True
             LogoPull.Image = New Bitmap(logopullfound)

@@ -158,7 +158,7 @@ Public Class MenuPiazzola3
 
         Dim pic2 As New Picture
         pic2 = CType(Me.Sections("PageFooter1").Controls("Picture2"), Picture)
-        Dim s5 As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\LanvoMex1.png")
+        Dim s5 As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/LanvoMex1.png")
         If IO.File.Exists(s5) Then
             pic2.Visible = True
             pic2.Image = New Bitmap(s5)

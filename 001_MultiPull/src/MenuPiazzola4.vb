@@ -151,7 +151,7 @@ Public Class MenuPiazzola4
         photo_logoasta = Me.Sections("PageFooter1").Controls("Picture2")
         ' The program logo is read from the Miscellaneus folder under the application base
         ' directory.
-        Dim file_logoasta As String = IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim file_logoasta As String = IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If IO.File.Exists(file_logoasta) Then
             photo_logoasta.Visible = True
             photo_logoasta.Image = New Bitmap(file_logoasta)

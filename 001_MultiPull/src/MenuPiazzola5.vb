@@ -180,7 +180,7 @@ Public Class MenuPiazzola5
         pictureControl2 = CType(Me.Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         ' The product logo is read from the Miscellaneus folder under the application directory;
         ' if the file is absent the picture is hidden.
-        Dim years2 As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory() + "Miscellaneus\LanvoMex1.png")
+        Dim years2 As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory() + "Miscellaneus/LanvoMex1.png")
         If System.IO.File.Exists(years2) Then
             pictureControl2.Visible = True
             pictureControl2.Image = New System.Drawing.Bitmap(years2)

@@ -156,7 +156,7 @@ Public Class MenuPiazzola6
 
         ' BaseDirectory is concatenated directly with the relative path, so the file is looked for
         ' in the Miscellaneus folder under the application base directory.
-        Dim scelta_logo_mp As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim scelta_logo_mp As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(scelta_logo_mp) = True Then
             logomultipull.Visible = True
             logomultipull.Image = New Bitmap(scelta_logo_mp)

@@ -160,7 +160,7 @@ Partial Public Class MenuPiazzola7
     ' Combine is given a single element, so the path is built by the concatenation alone. The
     ' separator before "Miscellaneus" has to come from BaseDirectory.
     Dim vl_path_logo_multipull As String = System.IO.Path.Combine(New String() _
-                 {System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyMELRITRA.png"})
+                 {System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyMELRITRA.png"})
     If System.IO.File.Exists(vl_path_logo_multipull) Then
       vl_immagine12.Visible = True
       vl_immagine12.Image = New System.Drawing.Bitmap(vl_path_logo_multipull)

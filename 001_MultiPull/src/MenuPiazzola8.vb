@@ -172,7 +172,7 @@ Public Class MenuPiazzola8
         picture0 = DirectCast(Me.Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         ' The product mark is read from the Miscellaneus folder beside the executable. If the file
         ' is missing, only this picture is hidden.
-        Dim path_img As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim path_img As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(path_img) Then
             picture0.Visible = True
             picture0.Image = New System.Drawing.Bitmap(path_img)

@@ -162,7 +162,7 @@ Public Class MenuPiazzola9
         PictureClubFoot8 = CType(Me.Sections("PageFooter1").Controls.Item("Picture2"), ActiveReports.SectionReportModel.Picture)
         ' The logo path is built from the application base directory, so the Miscellaneus folder
         ' has to sit beside the executable.
-        Dim MultiPullbyEP1 As String = System.IO.Path.Combine(New String() {System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png"})
+        Dim MultiPullbyEP1 As String = System.IO.Path.Combine(New String() {System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png"})
         If System.IO.File.Exists(MultiPullbyEP1) Then
             PictureClubFoot8.Visible = True
             PictureClubFoot8.Image = New Bitmap(MultiPullbyEP1)

@@ -177,7 +177,7 @@ Partial Public Class Performance
         Logo404 = Me.Sections("PageFooter1").Controls("Picture2")
         ' The application logo is looked up under the program's base directory and is hidden if it
         ' is not there.
-        Dim pathLogo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim pathLogo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If IO.File.Exists(pathLogo) Then
             Logo404.Visible = True
             Logo404.Image = New Bitmap(pathLogo)

@@ -156,7 +156,7 @@ Public Class Premi
         Dim pic_ftr_mp1 As New GrapeCity.ActiveReports.SectionReportModel.Picture
         pic_ftr_mp1 = CType(Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         ' Looked up under the application's base folder. If it is missing, the picture is hidden.
-        s_percorso = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        s_percorso = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(s_percorso) Then
             pic_ftr_mp1.Visible = True
             pic_ftr_mp1.Image = New Bitmap(s_percorso)

@@ -32,7 +32,7 @@ Public Class Prezzi_Chip
         Dim img1 As New GrapeCity.ActiveReports.SectionReportModel.Picture
         img1 = Me.Sections.Item("PageFooter").Controls.Item("Picture2")
         ' Resolved from the application's base directory, not the working directory.
-        Dim imm1 = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\LanvoMex1.png")
+        Dim imm1 = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/LanvoMex1.png")
         If File.Exists(imm1) Then
             img1.Visible = True
             img1.Image = New Bitmap(imm1)

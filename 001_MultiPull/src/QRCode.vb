@@ -41,7 +41,7 @@ Public Class QRCode
         Dim logopath2 As String
 
         ' Resolved against the application folder, not the working directory.
-        logopath2 = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        logopath2 = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
 
         If File.Exists(logopath2) Then
             CType(Pict2, GrapeCity.ActiveReports.SectionReportModel.ARControl).Visible = True

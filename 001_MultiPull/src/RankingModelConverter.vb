@@ -576,7 +576,7 @@ Public Class RankingModelConverter
                                 ' In the grid both "F" and "L" cells read from the Flags folder
                                 ' under the application directory. A missing file leaves an empty
                                 ' image cell.
-                                Dim path_flag = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                                Dim path_flag = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                                 Dim tmpPath = path_flag + rd.Text + ".jpg"
                                 If System.IO.File.Exists(tmpPath) Then
                                     imagecell.Value = System.Drawing.Image.FromFile(tmpPath)
@@ -781,7 +781,7 @@ resultError:
                                 dsCurrent.Sections.Item("Detail1").Controls.Item("P" + col.Id.ToString).Visible = False
                             Else
                                 If (rd.DataType = "F") Then
-                                    Dim path_flag = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                                    Dim path_flag = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                                     Dim tmpPath = path_flag + rd.Text + ".jpg"
                                     If (System.IO.File.Exists(tmpPath)) Then
                                         CType(dsCurrent.Sections.Item("Detail1").Controls.Item("P" + col.Id.ToString), Picture).Image = System.Drawing.Image.FromFile(tmpPath)
@@ -846,7 +846,7 @@ resultError:
                                 dsCurrent.Sections.Item("Detail1").Controls.Item("P" + col.Id.ToString).Visible = False
                             Else
                                 If (rd.DataType = "F") Then
-                                    Dim path_flag = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                                    Dim path_flag = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                                     Dim tmpPath = path_flag + rd.Text + ".jpg"
                                     If (System.IO.File.Exists(tmpPath)) Then
                                         CType(dsCurrent.Sections.Item("Detail1").Controls.Item("P" + col.Id.ToString), Picture).Image = System.Drawing.Image.FromFile(tmpPath)

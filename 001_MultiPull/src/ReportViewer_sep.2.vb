@@ -980,7 +980,7 @@ Partial Public Class ReportViewer_sep
                         End If
                         '*******
                         If dtselnaz.Rows.Count > 0 Then
-                            Dim imagePath As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+                            Dim imagePath As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
                             Dim imagePath_blank As String = imagePath & "blank.jpg"
                             For ix = 0 To dtselnaz.Rows.Count - 1
                                 ' The code goes into the filter in single quotes, so it must not

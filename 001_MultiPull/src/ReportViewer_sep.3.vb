@@ -123,7 +123,7 @@ Partial Public Class ReportViewer_sep
             End If
 
 
-            Dim DirectoryBandiere As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags\")
+            Dim DirectoryBandiere As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Flags/")
             For Each riga As DataSet_mp.tab_tiratoriRow In ds_tiratori_ATT.Rows
                 ' The flag is read from Flags\<naz>.jpg under the application folder. With no such
                 ' file, bandiera is left unset.

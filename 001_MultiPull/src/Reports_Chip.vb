@@ -31,7 +31,7 @@ Public Class Reports_Chip
         Dim imgmp As New GrapeCity.ActiveReports.SectionReportModel.Picture
         imgmp = CType(Me.Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         ' The file name is joined with &, so this relies on BaseDirectory ending with a separator.
-        Dim pathmp As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\LanvoMex1.png")
+        Dim pathmp As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/LanvoMex1.png")
 
 
         'check esistenza del file

@@ -186,7 +186,7 @@ Public Class ResocontoEconomico
         Dim V1_NomeFile_mp As String
         ' The file is looked up under the application's base directory. If it is absent, the
         ' footer picture is hidden.
-        V1_NomeFile_mp = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        V1_NomeFile_mp = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(V1_NomeFile_mp) = True Then
             V1_Logo_mp.Visible = True
             V1_Logo_mp.Image = New System.Drawing.Bitmap(V1_NomeFile_mp)

@@ -190,7 +190,7 @@ Public Class RiassuntoCampi2013
         Dim sfondo As String
         ' Path.Combine is given a single, already concatenated string. The result therefore
         ' depends on BaseDirectory ending with a separator.
-        sfondo = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        sfondo = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
 
         If System.IO.File.Exists(sfondo) = True Then
             pic2.Visible = True

@@ -212,7 +212,7 @@ Public Class RiassuntoCampi2013orizz
 
         ' The fixed footer image is looked up under the application's base directory. If the file
         ' is absent, the picture is hidden.
-        Dim titolo_Pic2 As String = System.IO.Path.Combine((System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\LanvoMex1.png"))
+        Dim titolo_Pic2 As String = System.IO.Path.Combine((System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/LanvoMex1.png"))
 
         If File.Exists(titolo_Pic2) Then
             Pic2.Visible = True

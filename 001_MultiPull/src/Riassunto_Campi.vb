@@ -181,7 +181,7 @@ Public Class Riassunto_Campi
         'Logo Multipull in piè stampa
         Dim rptImage_lMP_pie As New GrapeCity.ActiveReports.SectionReportModel.Picture
         rptImage_lMP_pie = Me.Sections("PageFooter1").Controls("Picture2")
-        Dim rptImageFileName_MP As String = IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim rptImageFileName_MP As String = IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(rptImageFileName_MP) Then
             rptImage_lMP_pie.Visible = True
             rptImage_lMP_pie.Image = New Bitmap(rptImageFileName_MP)

@@ -174,7 +174,7 @@ Public Class Ricevuta_Iscrizione
         Res_logo_footer_multipull = DirectCast(Sections("PageFooter1").Controls.Item("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         ' BaseDirectory normally ends with a separator, so the concatenation alone builds the full
         ' path. Combine with one argument returns it unchanged.
-        Dim path_logo_footer_multipull As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim path_logo_footer_multipull As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If (System.IO.File.Exists(path_logo_footer_multipull)) Then
             Res_logo_footer_multipull.Visible = True
             Res_logo_footer_multipull.Image = New Bitmap(path_logo_footer_multipull)

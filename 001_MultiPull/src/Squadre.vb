@@ -229,7 +229,7 @@ Partial Public Class Squadre
         Dim PicLogoMPP As New GrapeCity.ActiveReports.SectionReportModel.Picture
         PicLogoMPP = DirectCast(Me.Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         Dim appdir As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim percorso_logoMPP As String = IO.Path.Combine(appdir & "Miscellaneus\MultiPullbyEP1.png")
+        Dim percorso_logoMPP As String = IO.Path.Combine(appdir & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(percorso_logoMPP) = True Then
             PicLogoMPP.Visible = True
             PicLogoMPP.Image = New Bitmap(percorso_logoMPP)

@@ -220,7 +220,7 @@ Public Class SquadreVertical
 
         Dim PictureMultiPull As New GrapeCity.ActiveReports.SectionReportModel.Picture
         PictureMultiPull = Me.Sections("PageFooter1").Controls("Picture2")
-        Dim directory_logo_multipull_1 As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim directory_logo_multipull_1 As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(directory_logo_multipull_1) Then
             PictureMultiPull.Visible = True
             PictureMultiPull.Image = New System.Drawing.Bitmap(directory_logo_multipull_1)

@@ -707,7 +707,7 @@ Public Class Statino
         Dim logo2 As New GrapeCity.ActiveReports.SectionReportModel.Picture
         logo2 = CType(Me.Sections("PageFooter1").Controls("Picture2"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         Dim percorso_logo2 As String
-        percorso_logo2 = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        percorso_logo2 = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(percorso_logo2) = True Then
             logo2.Visible = True
             logo2.Image = New Bitmap(percorso_logo2)

@@ -161,20 +161,20 @@ Partial Public Class StatinoMedals
 
         ' Disciplines 0, 1, 2, 9 and 15 get the FITASC logo. All others get the ISSF logo.
         If appo1 = nome_disciplina(0) Or appo1 = nome_disciplina(1) Or appo1 = nome_disciplina(2) Or appo1 = nome_disciplina(9) Or appo1 = nome_disciplina(15) Then
-            Dim pathfile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\fitasc transparent.png")
+            Dim pathfile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/fitasc transparent.png")
             ' A missing logo file hides the picture, so the report still prints.
             If IO.File.Exists(pathfile) = True Then
                 pic.Visible = True
-                pic.Image = New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\fitasc transparent.png"))
+                pic.Image = New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/fitasc transparent.png"))
             Else
                 pic.Visible = False
             End If
 
         Else
-            Dim pathfile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\issf_logo.jpg")
+            Dim pathfile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/issf_logo.jpg")
             If IO.File.Exists(pathfile) = True Then
                 pic.Visible = True
-                pic.Image = New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\issf_logo.jpg"))
+                pic.Image = New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/issf_logo.jpg"))
             Else
                 pic.Visible = False
             End If
@@ -356,7 +356,7 @@ Partial Public Class StatinoMedals
 
         ' The footer product logo is loaded from the application folder and is hidden if the file
         ' is absent.
-        Dim logoPathSyrelin = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim logoPathSyrelin = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         Dim existsFileSyrelin = IO.File.Exists(logoPathSyrelin)
         If existsFileSyrelin = True Then
             Piclogoepoll.Visible = True

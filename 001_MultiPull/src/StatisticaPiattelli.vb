@@ -192,7 +192,7 @@ Public Class StatisticaPiattelli
         ' ---------------------------------------------------------------
         Dim MpLogotipoR As New GrapeCity.ActiveReports.SectionReportModel.Picture
         MpLogotipoR = Me.Sections("PageFooter1").Controls("Picture2")
-        Dim MpNomeFileR As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim MpNomeFileR As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(MpNomeFileR) Then
             MpLogotipoR.Visible = True
             MpLogotipoR.Image = New System.Drawing.Bitmap(MpNomeFileR)

@@ -232,7 +232,7 @@ Partial Public Class TimeTable
         ' The path is joined by string concatenation, so it relies on BaseDirectory ending with a
         ' directory separator. The image is looked up in the Miscellaneus folder under the
         ' application folder and is hidden if absent.
-        Dim app8 = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim app8 = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
 
         If System.IO.File.Exists(app8) Then
             ar8.Visible = True

@@ -173,7 +173,7 @@ Partial Public Class TimeTable2013
         Image_13 = Me.Sections("PageFooter1").Controls("Picture2")
         ' The image is looked up under the application folder. If the file is not there, the
         ' footer slot is hidden instead of the report failing.
-        Dim logoimage13 As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory() + "Miscellaneus\MultiPullbyEP1.png")
+        Dim logoimage13 As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory() + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(logoimage13) Then
             Image_13.Visible = True
             Image_13.Image = New Bitmap(logoimage13)

@@ -194,7 +194,7 @@ Partial Public Class TimeTable2013_Hor
         ' relies on BaseDirectory ending with a separator. The folder name is used exactly as
         ' written, so the folder shipped beside the program must carry the same name. If the file
         ' is absent, the picture is hidden.
-        Dim sourcePath1 = Path.Combine(AppDomain.CurrentDomain.BaseDirectory() & "Miscellaneus\LanvoMex1.png")
+        Dim sourcePath1 = Path.Combine(AppDomain.CurrentDomain.BaseDirectory() & "Miscellaneus/LanvoMex1.png")
         If File.Exists(sourcePath1) Then
             pic123.Visible = True
             pic123.Image = CType(New Bitmap(sourcePath1), Image)

@@ -170,7 +170,7 @@ Public Class TimeTableSingle_Compak_1giorni
         image18 = Me.Sections("PageFooter1").Controls("Picture2")
         ' The path is built from the application folder, so the image must ship next to the
         ' executable. When it is absent the picture is hidden.
-        Dim pathsponsor18 As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim pathsponsor18 As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(pathsponsor18) Then
             image18.Visible = True
             image18.Image = New Bitmap(pathsponsor18)

@@ -157,7 +157,7 @@ Public Class TimeTableSingle_Compak_3giorni
         vl_foraggio = Sections("PageFooter1").Controls("Picture2")
         ' The file is looked up under Miscellaneus in the application base directory, and the
         ' picture is hidden if it is absent.
-        Dim vl_path_foraggio As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        Dim vl_path_foraggio As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(vl_path_foraggio) Then
             vl_foraggio.Visible = True
             vl_foraggio.Image = New Bitmap(vl_path_foraggio)

@@ -204,7 +204,7 @@ Public Class TimeTableSingle_Compak_4giorni
         Dim myfilepic_logo_by As String
         ' The pieces are joined before Combine is called, so the result is BaseDirectory followed
         ' by Miscellaneus\MultiPullbyEP1.png.
-        myfilepic_logo_by = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\" + _
+        myfilepic_logo_by = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/" + _
                                       "MultiPullbyEP1.png")
 
         'controllo che ci sia effettivamente il logo del club  e in caso positivo lo carico

@@ -1656,7 +1656,7 @@ Public Class TimeTableSingle_ISSF_1giorno_3serie
         Dim percorsoLogoRaldavel As String
         ' The file is looked up under the application's base directory. If it is absent, the
         ' footer corner logo is hidden.
-        percorsoLogoRaldavel = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        percorsoLogoRaldavel = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If File.Exists(percorsoLogoRaldavel) Then
             testlogopie.Visible = True
             testlogopie.Image = New System.Drawing.Bitmap(percorsoLogoRaldavel)

@@ -162,7 +162,7 @@ Partial Public Class TimeTableSingle_ISSF_1giorno_5serie
         picEP = Me.Sections("PageFooter1").Controls.Item("Picture2")
         ' Combine gets one argument, so the path is just BaseDirectory joined to the relative part
         ' by plain concatenation.
-        Dim clogoEP1 As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim clogoEP1 As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If IO.File.Exists(clogoEP1) Then
             picEP.Visible = True
             picEP.Image = New System.Drawing.Bitmap(clogoEP1)

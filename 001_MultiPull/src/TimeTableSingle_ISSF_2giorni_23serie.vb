@@ -236,7 +236,7 @@ Public Class TimeTableSingle_ISSF_2giorni_23serie
         Dim logoclub11 As String
         ' The image is read from the Miscellaneus folder next to the executable; if it is absent
         ' the footer picture is hidden.
-        logoclub11 = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png") 'uso una immagine presente in esecutibile
+        logoclub11 = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png") 'uso una immagine presente in esecutibile
         If IO.File.Exists(logoclub11) Then
 
             img11.Visible = True

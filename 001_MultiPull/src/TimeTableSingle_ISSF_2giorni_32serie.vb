@@ -211,7 +211,7 @@ Public Class TimeTableSingle_ISSF_2giorni_32serie
         Dim imageFile As String
         '
         '
-        imageFile = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus\MultiPullbyEP1.png")
+        imageFile = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
         ' The path is built by concatenation, so it depends on BaseDirectory ending with a
         ' separator. Combine with a single argument adds nothing.
         If System.IO.File.Exists(imageFile) Then

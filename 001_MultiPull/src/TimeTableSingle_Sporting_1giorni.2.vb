@@ -221,7 +221,7 @@ Partial Public Class TimeTableSingle_Sporting_1giorni
 
         ' Path.Combine with a single argument returns it unchanged, so the path is just the base
         ' directory joined by concatenation with the relative file name.
-        Dim logoImage As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim logoImage As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(logoImage) Then
             pullFoot.Visible = True
             pullFoot.Image = New System.Drawing.Bitmap(logoImage)

@@ -181,7 +181,7 @@ Partial Public Class TimeTableSingle_Sporting_2giorni
         Dim percorso_spons9 As String
         ' The one-argument Combine returns the concatenated string unchanged, so this path relies
         ' on BaseDirectory ending with a directory separator.
-        percorso_spons9 = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        percorso_spons9 = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(percorso_spons9) Then
             Picture2.Visible = True
             Picture2.Image = New Bitmap(percorso_spons9)

@@ -251,7 +251,7 @@ Partial Public Class TimeTableSingle_Sporting_3giorni
 
         ' The footer badge is read from the Miscellaneus folder under the application base
         ' directory. If the file is not installed, the picture is hidden.
-        Dim fileNamePathwhite As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim fileNamePathwhite As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If System.IO.File.Exists(fileNamePathwhite) Then
             imgLogowhite.Visible = True
             imgLogowhite.Image = New System.Drawing.Bitmap(fileNamePathwhite)

@@ -174,7 +174,7 @@ Partial Public Class TimeTableSingle_Sporting_4giorni
         ' The image is looked up under the program folder, not the current directory. This depends
         ' on BaseDirectory ending with a separator, because the folder name is joined by plain
         ' concatenation.
-        Dim logosponsor9 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus\MultiPullbyEP1.png")
+        Dim logosponsor9 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If File.Exists(logosponsor9) Then
             pic2.Visible = True
             pic2.Image = New Bitmap(logosponsor9)

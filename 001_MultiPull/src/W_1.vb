@@ -38,7 +38,7 @@ Public Class W_1
         Button3.Text = Resources.Master.Resources.stringhe.Generic_Esci
 
         Dim s As String = ""
-        s = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus\wizard.gif")
+        s = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/wizard.gif")
         PictureBox1.Image = Image.FromFile(s)
 
         ' vg_lingua 1 uses the Italian help file and any other value the English one. If the file

@@ -531,8 +531,10 @@ Partial Class epmenu
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "epmenu"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Location = New System.Drawing.Point(0, 0)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Multi-Pull"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.FlowLayoutPanel1.ResumeLayout(False)
