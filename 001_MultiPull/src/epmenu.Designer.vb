@@ -34,8 +34,10 @@ Partial Class epmenu
         Me.TiratoriToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ArchivioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FormazioneSquadreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OrdineTiroToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GiornoGaraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RisultatiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RisultatiSquadraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RisultatiSingoloToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShootOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClassificheToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -57,6 +59,7 @@ Partial Class epmenu
         Me.ReportNazioniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportPresidenteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportJuryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AperturaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParataFinaleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -106,7 +109,7 @@ Partial Class epmenu
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.GareToolStripMenuItem, Me.IscrizioniToolStripMenuItem, Me.FormazioneSquadreToolStripMenuItem, Me.GiornoGaraToolStripMenuItem, Me.RisultatiToolStripMenuItem, Me.ClassificheToolStripMenuItem, Me.StampeToolStripMenuItem, Me.ParataToolStripMenuItem, Me.EmailToolStripMenuItem, Me.ConcentratoreToolStripMenuItem, Me.MonitorsToolStripMenuItem, Me.ChipToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.GareToolStripMenuItem, Me.IscrizioniToolStripMenuItem, Me.FormazioneSquadreToolStripMenuItem, Me.OrdineTiroToolStripMenuItem, Me.GiornoGaraToolStripMenuItem, Me.RisultatiToolStripMenuItem, Me.ClassificheToolStripMenuItem, Me.StampeToolStripMenuItem, Me.ParataToolStripMenuItem, Me.EmailToolStripMenuItem, Me.ConcentratoreToolStripMenuItem, Me.MonitorsToolStripMenuItem, Me.ChipToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1200, 24)
@@ -176,14 +179,22 @@ Partial Class epmenu
         '
         Me.FormazioneSquadreToolStripMenuItem.Name = "FormazioneSquadreToolStripMenuItem"
         '
+        'OrdineTiroToolStripMenuItem
+        '
+        Me.OrdineTiroToolStripMenuItem.Name = "OrdineTiroToolStripMenuItem"
+        '
         'GiornoGaraToolStripMenuItem
         '
         Me.GiornoGaraToolStripMenuItem.Name = "GiornoGaraToolStripMenuItem"
         '
         'RisultatiToolStripMenuItem
         '
-        Me.RisultatiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RisultatiSingoloToolStripMenuItem, Me.ShootOffToolStripMenuItem})
+        Me.RisultatiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RisultatiSquadraToolStripMenuItem, Me.RisultatiSingoloToolStripMenuItem, Me.ShootOffToolStripMenuItem})
         Me.RisultatiToolStripMenuItem.Name = "RisultatiToolStripMenuItem"
+        '
+        'RisultatiSquadraToolStripMenuItem
+        '
+        Me.RisultatiSquadraToolStripMenuItem.Name = "RisultatiSquadraToolStripMenuItem"
         '
         'RisultatiSingoloToolStripMenuItem
         '
@@ -212,7 +223,7 @@ Partial Class epmenu
         '
         'StampeToolStripMenuItem
         '
-        Me.StampeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DorsaliToolStripMenuItem, Me.TavoliToolStripMenuItem, Me.MenuCampiToolStripMenuItem, Me.StatiniToolStripMenuItem, Me.DiplomaGiudiceToolStripMenuItem, Me.DiplomaTiratoreToolStripMenuItem, Me.DiplomaSponsorToolStripMenuItem, Me.StatinoBiancoToolStripMenuItem, Me.StatinoMedalsToolStripMenuItem, Me.OrariToolStripMenuItem, Me.RiassuntoCampiToolStripMenuItem, Me.ReportNazioniToolStripMenuItem, Me.ReportPresidenteToolStripMenuItem, Me.ReportJuryToolStripMenuItem})
+        Me.StampeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DorsaliToolStripMenuItem, Me.TavoliToolStripMenuItem, Me.MenuCampiToolStripMenuItem, Me.StatiniToolStripMenuItem, Me.DiplomaGiudiceToolStripMenuItem, Me.DiplomaTiratoreToolStripMenuItem, Me.DiplomaSponsorToolStripMenuItem, Me.StatinoBiancoToolStripMenuItem, Me.StatinoMedalsToolStripMenuItem, Me.OrariToolStripMenuItem, Me.RiassuntoCampiToolStripMenuItem, Me.ReportNazioniToolStripMenuItem, Me.ReportPresidenteToolStripMenuItem, Me.ReportJuryToolStripMenuItem, Me.ReportsToolStripMenuItem})
         Me.StampeToolStripMenuItem.Name = "StampeToolStripMenuItem"
         '
         'DorsaliToolStripMenuItem
@@ -284,6 +295,10 @@ Partial Class epmenu
         '
         Me.ReportJuryToolStripMenuItem.Name = "ReportJuryToolStripMenuItem"
         Me.ReportJuryToolStripMenuItem.Tag = "jury"
+        '
+        'ReportsToolStripMenuItem
+        '
+        Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
         '
         'ParataToolStripMenuItem
         '
@@ -558,8 +573,10 @@ Partial Class epmenu
     Friend WithEvents TiratoriToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ArchivioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FormazioneSquadreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrdineTiroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GiornoGaraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RisultatiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RisultatiSquadraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RisultatiSingoloToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShootOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClassificheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -581,6 +598,7 @@ Partial Class epmenu
     Friend WithEvents ReportNazioniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportPresidenteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportJuryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AperturaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParataFinaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -252,10 +252,10 @@ Partial Public Class epmenu
     ''' </summary>
     Public Shared Function report_cauzioni() As SectionReport
         Dim righe As DataTable = ds_tiratori.Clone()
-        righe.Columns.Add("bandiera", GetType(Byte()))
         For Each t As DataRow In ds_tiratori.Select("gara=" & vg_gara_sel, "bib")
             Dim r As DataRow = righe.NewRow
-            r.ItemArray = t.ItemArray.Concat({CObj(bandiera(t("naz").ToString))}).ToArray
+            r.ItemArray = t.ItemArray
+            r("bandiera") = bandiera(t("naz").ToString)
             r("nome") = Replace(t("nome").ToString, "?", "'")
             righe.Rows.Add(r)
         Next

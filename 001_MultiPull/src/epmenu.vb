@@ -140,9 +140,10 @@ Public Class epmenu
     End Sub
 
     ''' <summary>
-    ''' Opens the serial lines named by the settings, the chip database, and creates the USB mesh
-    ''' console. The SIUS server starts when vg_sius_connect is 1, the chip proxy server or client
-    ''' when vg_chipserverclient_connect is 11 or 21.
+    ''' Opens the serial lines named by the settings and the chip database (whose chip_tab_setup gives
+    ''' the top-up limit and the deposit), and creates the USB mesh console. The charging units'
+    ''' multicast receiver starts when tab_cfg.chip_mc_enabled is set, the SIUS server when
+    ''' vg_sius_connect is 1, the chip proxy server or client when vg_chipserverclient_connect is 11 or 21.
     ''' </summary>
     Private Sub avvio_periferiche()
         apro_porta(SerialportDC1, vg_porta1, vg_baud1)
@@ -158,6 +159,14 @@ Public Class epmenu
         Dim dt As DataTable = leggo("SELECT * FROM tab_cfg WHERE riga_buona=@p0", 1)
         GenericChip.apro_db_chip(If(dt.Rows.Count > 0, valore(dt.Rows(0), "dir_dbchip", "localhost"), "localhost"))
         ChipToolStripMenuItem.ForeColor = If(chip_DB_ok = 0, Color.Red, Color.Black)
+        If chip_DB_ok > 0 Then
+            Dim chip_setup As DataTable = GenericChip.apri_tab_chip("SELECT * FROM chip_tab_setup")
+            If chip_setup.Rows.Count > 0 Then
+                vg_chip_massimo = valore(chip_setup.Rows(0), "max_chip", "")
+                vg_chip_cauzione = valore(chip_setup.Rows(0), "cauzione", "")
+            End If
+        End If
+        proxy.MulticastReceiver.Instance.Start()
 
         If vg_sius_connect = 1 Then
             Sserver = New SiusServer()
@@ -195,6 +204,7 @@ Public Class epmenu
         If RMCmesh IsNot Nothing Then RMCmesh.Dispose()
         ProxyClient.Stop()
         If vg_chipserverclient_connect = 11 Then ProxyServer.Stop()
+        GenericChip.chiudo_db_chip()
         connessione_db.Close()
     End Sub
 
@@ -218,8 +228,10 @@ Public Class epmenu
         TiratoriToolStripMenuItem.Text = stringhe.epmenu_ListaIscritti
         ArchivioToolStripMenuItem.Text = stringhe.Generic_Archivio
         FormazioneSquadreToolStripMenuItem.Text = stringhe.epmenu_FormazioneSquadre
+        OrdineTiroToolStripMenuItem.Text = stringhe.Generic_Ordineditiro
         GiornoGaraToolStripMenuItem.Text = stringhe.epmenu_GiornodiGara
         RisultatiToolStripMenuItem.Text = stringhe.Generic_Risultati
+        RisultatiSquadraToolStripMenuItem.Text = stringhe.Generic_Squadra
         RisultatiSingoloToolStripMenuItem.Text = stringhe.Generic_Tiratore
         ShootOffToolStripMenuItem.Text = "Shoot-Off"
         ClassificheToolStripMenuItem.Text = stringhe.Generic_Classifiche
@@ -241,6 +253,17 @@ Public Class epmenu
         ReportNazioniToolStripMenuItem.Text = stringhe.epmenu_ReportperNazioni
         ReportPresidenteToolStripMenuItem.Text = stringhe.epmenu_ReportperPresidente
         ReportJuryToolStripMenuItem.Text = stringhe.epmenu_ReportperJury
+        ReportsToolStripMenuItem.Text = stringhe.epmenu_Reports
+        ReportsToolStripMenuItem.DropDownItems.Clear()
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.Generic_Squadre, Nothing, AddressOf stampa_squadre)
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.epmenu_StatisticaPiattelli, Nothing, AddressOf stampa_statistica_piattelli)
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.epmenu_ResocontoGara, Nothing, AddressOf stampa_resoconto_economico)
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.epmenu_ListadelleNazioni, Nothing, AddressOf stampa_iscritti_nazioni)
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.Generic_Bandiera & " - " & stringhe.Generic_Finale, Nothing, AddressOf stampa_bandiere_finali)
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.Generic_Cauzione, Nothing, AddressOf stampa_cauzioni)
+        ReportsToolStripMenuItem.DropDownItems.Add(stringhe.Generic_Premi, Nothing, AddressOf stampa_premi)
+        ReportsToolStripMenuItem.DropDownItems.Add("QR Code", Nothing, AddressOf stampa_qrcode)
+        ReportsToolStripMenuItem.DropDownItems.Add("Privacy", Nothing, AddressOf stampa_privacy)
         ParataToolStripMenuItem.Text = stringhe.Generic_Parata
         AperturaToolStripMenuItem.Text = stringhe.epmenu_Apertura
         ParataFinaleToolStripMenuItem.Text = stringhe.epmenu_ParataFinale
@@ -379,7 +402,8 @@ Public Class epmenu
 
     Private Sub apro_risultati_squadra(sender As Object, e As EventArgs) Handles C_Maschera_Campo1.apri_F_G_Risultati_FITASC, C_Maschera_Campo2.apri_F_G_Risultati_FITASC, C_Maschera_Campo3.apri_F_G_Risultati_FITASC, C_Maschera_Campo4.apri_F_G_Risultati_FITASC,
         C_Maschera_Campo5.apri_F_G_Risultati_FITASC, C_Maschera_Campo6.apri_F_G_Risultati_FITASC, C_Maschera_Campo7.apri_F_G_Risultati_FITASC, C_Maschera_Campo8.apri_F_G_Risultati_FITASC,
-        C_Maschera_Campo9.apri_F_G_Risultati_FITASC, C_Maschera_Campo10.apri_F_G_Risultati_FITASC, C_Maschera_Campo11.apri_F_G_Risultati_FITASC, C_Maschera_Campo12.apri_F_G_Risultati_FITASC
+        C_Maschera_Campo9.apri_F_G_Risultati_FITASC, C_Maschera_Campo10.apri_F_G_Risultati_FITASC, C_Maschera_Campo11.apri_F_G_Risultati_FITASC, C_Maschera_Campo12.apri_F_G_Risultati_FITASC,
+        RisultatiSquadraToolStripMenuItem.Click
         GenericRisultati.getF_G_Risultati_Fitasc().ShowDialog()
     End Sub
 
@@ -444,6 +468,10 @@ Public Class epmenu
 
     Private Sub FormazioneSquadreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FormazioneSquadreToolStripMenuItem.Click
         F_G_FormaSquadre_Fitasc.ShowDialog()
+    End Sub
+
+    Private Sub OrdineTiroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OrdineTiroToolStripMenuItem.Click
+        F_G_ODT_Fitasc.ShowDialog()
     End Sub
 
     Private Sub GiornoGaraToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GiornoGaraToolStripMenuItem.Click
@@ -836,6 +864,7 @@ Public Class epmenu
                 Case &H15
                     flag_scambio_concentratore = 2
                 Case &H11
+                    If ricevo_squadra_remota(messaggio) Then Continue Do
                     analizza_atr(String.Concat(messaggio.content.Select(Function(b) b.ToString("X2"))), 1)
                     flag_scambio_concentratore = 1
             End Select

@@ -6,10 +6,8 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 Imports Xunit
-
-' The program's state (settings, connections, the local database folder) is global, so the tests
-' of this assembly run one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+Imports MultiPull.Tests.ProgramHost
+Imports M = Multi_Pull.Module1
 
 ''' <summary>
 ''' Jobs 35 to 40, the chip-card system: each screen as the Chip menu opens it, after the program's
@@ -18,31 +16,21 @@ Imports Xunit
 ''' </summary>
 Public Class ChipTests
 
-    Private Shared ReadOnly Module1 As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.Module1")
-
-    Private Shared Function Globale(nome As String) As Object
-        Return Module1.GetField(nome).GetValue(Nothing)
-    End Function
-
-    Private Shared Sub Imposta(nome As String, valore As Object)
-        Module1.GetField(nome).SetValue(Nothing, valore)
-    End Sub
-
     Private Shared Function Comando(sql As String, valori() As Object) As MySqlCommand
-        Dim cmd As New MySqlCommand(sql, DirectCast(Globale("MySQL_conn_chipdb"), MySqlConnection))
+        Dim cmd As New MySqlCommand(sql, M.MySQL_conn_chipdb)
         For k As Integer = 0 To valori.Length - 1
             cmd.Parameters.AddWithValue("@p" & k, valori(k))
         Next
         Return cmd
     End Function
 
-    Private Shared Sub Esegui(sql As String, ParamArray valori() As Object)
+    Private Shared Sub EseguiChip(sql As String, ParamArray valori() As Object)
         Using cmd = Comando(sql, valori)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
 
-    Private Shared Function Leggi(sql As String, ParamArray valori() As Object) As DataTable
+    Private Shared Function LeggiChip(sql As String, ParamArray valori() As Object) As DataTable
         Dim dt As New DataTable
         Using cmd = Comando(sql, valori)
             dt.Load(cmd.ExecuteReader())
@@ -51,74 +39,17 @@ Public Class ChipTests
     End Function
 
     ''' <summary>
-    ''' The program started as a user starts it: the main window on a fresh local database, which
-    ''' opens the chip database named by the settings (localhost).
+    ''' The program started as a user starts it, which opens the chip database named by the settings
+    ''' (localhost); the test rows of an earlier run are removed first.
     ''' </summary>
     Private Shared Sub ConProgramma(prova As Action)
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_chip_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(cartella)
-        AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
-        Dim principale As New Multi_Pull.epmenu()
-        Try
-            principale.Show()
-            Application.DoEvents()
-            Assert.Equal(1, CInt(Globale("chip_DB_ok")))
-            Esegui("DELETE FROM chip_tab_iscritti WHERE codice >= 990000 OR cognome = @p0", "PROVACHIP")
-            Esegui("DELETE FROM chip_tab_banditi WHERE codice >= 990000")
-            Esegui("DELETE FROM chip_tab_report WHERE codice >= 990000")
-            prova()
-        Finally
-            principale.Close()
-            Multi_Pull.GenericChip.chiudo_db_chip()
-            AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        End Try
-    End Sub
-
-    Private Shared Function Controllo(Of T As Control)(f As Control, nome As String) As T
-        Return DirectCast(f.Controls.Find(nome, True)(0), T)
-    End Function
-
-    Private Shared Function Attendi(condizione As Func(Of Boolean), Optional ogni As Action = Nothing) As Boolean
-        Dim limite As DateTime = DateTime.Now.AddSeconds(10)
-        Do Until condizione() OrElse DateTime.Now > limite
-            If ogni IsNot Nothing Then ogni()
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-        Return condizione()
-    End Function
-
-    ''' <summary>
-    ''' Runs azione while a timer, which keeps ticking inside modal dialogs, offers every open form
-    ''' to risposta.
-    ''' </summary>
-    Private Shared Sub ConRisposte(azione As Action, risposta As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   risposta(f)
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            azione()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' A double click on row riga of the grid, or on the grid itself when riga is -1.
-    ''' </summary>
-    Private Shared Sub DoppioClic(griglia As DataGridView, Optional riga As Integer = -1)
-        If riga >= 0 Then
-            Dim cella As DataGridViewCell = griglia.Rows(riga).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-            griglia.CurrentCell = cella
-            Dim args As New DataGridViewCellMouseEventArgs(cella.ColumnIndex, riga, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
-            GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {args})
-        End If
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {EventArgs.Empty})
+        Avvio(Sub(principale)
+                  Assert.Equal(1, M.chip_DB_ok)
+                  EseguiChip("DELETE FROM chip_tab_iscritti WHERE codice >= 990000 OR cognome = @p0", "PROVACHIP")
+                  EseguiChip("DELETE FROM chip_tab_banditi WHERE codice >= 990000")
+                  EseguiChip("DELETE FROM chip_tab_report WHERE codice >= 990000")
+                  prova()
+              End Sub)
     End Sub
 
     Private Shared Function RigaDiCodice(griglia As DataGridView, codice As Integer) As Integer
@@ -143,11 +74,11 @@ Public Class ChipTests
         ConProgramma(
             Sub()
                 Dim porta As Integer = PortaLibera()
-                Module1.Assembly.GetType("Multi_Pull.ConfigHelper").GetMethod("aggiorna_tab_cfg").Invoke(Nothing,
-                    {New Hashtable From {{"chip_mc_group", "230.0.0.35"}, {"chip_mc_port", 4435}, {"chip_mc_enabled", 1}}})
+                Multi_Pull.ConfigHelper.aggiorna_tab_cfg(
+                    New Hashtable From {{"chip_mc_group", "230.0.0.35"}, {"chip_mc_port", 4435}, {"chip_mc_enabled", 1}})
                 Multi_Pull.proxy.MulticastReceiver.Instance.Start()
-                Imposta("vg_chipserverclient_connect", 11)
-                Imposta("vg_chipserverclient_port", porta)
+                M.vg_chipserverclient_connect = 11
+                M.vg_chipserverclient_port = porta
 
                 Dim setup As New Multi_Pull.Chip_Setup(New IO.Ports.SerialPort())
                 Dim client As New Multi_Pull.proxy.ProxyClient()
@@ -165,9 +96,9 @@ Public Class ChipTests
                     Assert.Equal(3, ricevuto.mclass)
                 Finally
                     client.Stop()
-                    DirectCast(Globale("ProxyServer"), Multi_Pull.proxy.ProxyServer).Stop()
+                    DirectCast(M.ProxyServer, Multi_Pull.proxy.ProxyServer).Stop()
                     Multi_Pull.proxy.MulticastReceiver.Instance.Stop()
-                    Imposta("vg_chipserverclient_connect", 10)
+                    M.vg_chipserverclient_connect = 10
                     setup.Close()
                 End Try
             End Sub)
@@ -179,7 +110,7 @@ Public Class ChipTests
     Public Sub Register_adds_finds_and_deletes_a_customer()
         ConProgramma(
             Sub()
-                Esegui("UPDATE chip_tab_setup SET del_chip=@p0", "12345678")
+                EseguiChip("UPDATE chip_tab_setup SET del_chip=@p0", "12345678")
                 Dim tipo As DataRow = DirectCast(Multi_Pull.GenericChip.apri_tab_chip("SELECT * FROM chip_tab_tipologie"), DataTable).Rows(0)
                 Dim f As New Multi_Pull.Chip_Archivio()
                 Try
@@ -189,7 +120,7 @@ Public Class ChipTests
                     Controllo(Of TextBox)(f, "TextBox1").Text = "Mario"
                     Controllo(Of Button)(f, "Button1").PerformClick()
 
-                    Dim salvato As DataTable = Leggi("SELECT * FROM chip_tab_iscritti WHERE cognome=@p0", "PROVACHIP")
+                    Dim salvato As DataTable = LeggiChip("SELECT * FROM chip_tab_iscritti WHERE cognome=@p0", "PROVACHIP")
                     Assert.Equal(1, salvato.Rows.Count)
                     Assert.Equal(tipo("tipologia"), salvato.Rows(0)("tipologia"))
                     Assert.Equal(tipo("codice"), salvato.Rows(0)("cod_tip"))
@@ -202,20 +133,20 @@ Public Class ChipTests
 
                     DoppioClic(griglia, 0)
                     Assert.Equal(salvato.Rows(0)("codice").ToString(), Controllo(Of Label)(f, "Label5").Text)
-                    ConRisposte(Sub() Controllo(Of Button)(f, "Button2").PerformClick(),
-                                Sub(dialogo)
-                                    If TypeOf dialogo Is Multi_Pull.Chip_canc_password Then
-                                        Controllo(Of TextBox)(dialogo, "TextBox1").Text = "12345678"
-                                        Controllo(Of Button)(dialogo, "Button1").PerformClick()
-                                    ElseIf dialogo IsNot f Then
-                                        For Each b As Button In dialogo.Controls.OfType(Of Button)()
-                                            If b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes" Then b.PerformClick()
-                                        Next
-                                    End If
-                                End Sub)
-                    Assert.Equal(0, Leggi("SELECT * FROM chip_tab_iscritti WHERE cognome=@p0", "PROVACHIP").Rows.Count)
+                    Risposta = Function(dialogo)
+                                   If TypeOf dialogo Is Multi_Pull.Chip_canc_password Then
+                                       Controllo(Of TextBox)(dialogo, "TextBox1").Text = "12345678"
+                                       Controllo(Of Button)(dialogo, "Button1").PerformClick()
+                                       Return True
+                                   End If
+                                   Dim si As Button = dialogo.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                   If si IsNot Nothing Then si.PerformClick()
+                                   Return si IsNot Nothing
+                               End Function
+                    Controllo(Of Button)(f, "Button2").PerformClick()
+                    Assert.Equal(0, LeggiChip("SELECT * FROM chip_tab_iscritti WHERE cognome=@p0", "PROVACHIP").Rows.Count)
                 Finally
-                    Esegui("UPDATE chip_tab_setup SET del_chip=NULL")
+                    EseguiChip("UPDATE chip_tab_setup SET del_chip=NULL")
                     f.Close()
                 End Try
             End Sub)
@@ -226,7 +157,7 @@ Public Class ChipTests
     Public Sub Black_list_takes_a_customer_from_the_register()
         ConProgramma(
             Sub()
-                Esegui("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990037, "PROVACHIP", "Nero", "Tipo 1")
+                EseguiChip("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990037, "PROVACHIP", "Nero", "Tipo 1")
                 Dim f As New Multi_Pull.Chip_Banditi()
                 Try
                     f.Show()
@@ -235,7 +166,7 @@ Public Class ChipTests
                     DoppioClic(registro, RigaDiCodice(registro, 990037))
                     DoppioClic(Controllo(Of DataGridView)(f, "DataGridView2"))
 
-                    Dim banditi As DataTable = Leggi("SELECT * FROM chip_tab_banditi WHERE codice=@p0", 990037)
+                    Dim banditi As DataTable = LeggiChip("SELECT * FROM chip_tab_banditi WHERE codice=@p0", 990037)
                     Assert.Equal(1, banditi.Rows.Count)
                     Assert.Equal("PROVACHIP", banditi.Rows(0)("cognome"))
                     Assert.True(RigaDiCodice(Controllo(Of DataGridView)(f, "DataGridView2"), 990037) >= 0)
@@ -249,49 +180,27 @@ Public Class ChipTests
     ' concentrator answered the start byte, as command 30 with the prices in packed decimal cents.
     <Fact>
     Public Sub Price_list_is_packed_for_a_field()
-        Dim adattatore As New SiUsbAdapter()
-        SLUSBXpressDLL.Adapter = adattatore
-        Dim campi As Object() = {Globale("vg_config_campi"), Globale("vg_n_campi"), Globale("vg_campo1"), Globale("vg_campo2")}
-        Try
-            ConProgramma(
-                Sub()
-                    Esegui("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p1 WHERE cod_disc=1", "12,34", "0,50")
-                    Imposta("vg_config_campi", 1)
-                    Imposta("vg_n_campi", 0)
-                    Imposta("vg_campo1", "000000000200")
-                    Imposta("vg_campo2", "000000000000")
-                    Dim f As New Multi_Pull.Chip_Prices_wifi()
-                    Dim pacchetto As Byte() = Nothing
-                    Try
-                        f.Show()
-                        Application.DoEvents()
-                        Controllo(Of ComboBox)(f, "ComboBox3").SelectedIndex = 2
-                        Imposta("appo_num", 0)
-                        ConRisposte(Sub() Controllo(Of Button)(f, "Button3").PerformClick(),
-                                    Sub(dialogo)
-                                        Dim blocco As Byte() = Nothing
-                                        If Not adattatore.Written.TryTake(blocco) Then Exit Sub
-                                        If blocco.Length = 1 AndAlso blocco(0) = 2 Then Imposta("flag_scambio_concentratore", 1)
-                                        If blocco(0) = 30 Then
-                                            pacchetto = blocco
-                                            Imposta("appo_num", 1)
-                                        End If
-                                    End Sub)
-                    Finally
-                        Esegui("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p0 WHERE cod_disc=1", "0,00")
-                        f.Close()
-                    End Try
-                    Assert.NotNull(pacchetto)
-                    Assert.Equal(New Byte() {30, 0, 1, 2, 0, &H12, &H34, 0, 0, &H50}, pacchetto.Take(10).ToArray())
-                    Assert.Equal(&HFF, CInt(pacchetto(34)))
-                End Sub)
-        Finally
-            SLUSBXpressDLL.Adapter = Nothing
-            Imposta("vg_config_campi", campi(0))
-            Imposta("vg_n_campi", campi(1))
-            Imposta("vg_campo1", campi(2))
-            Imposta("vg_campo2", campi(3))
-        End Try
+        AvvioCampi(
+            Sub(principale, dispositivo)
+                Assert.Equal(1, M.chip_DB_ok)
+                EseguiChip("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p1 WHERE cod_disc=1", "12,34", "0,50")
+                M.vg_n_campi = 0
+                M.vg_campo1 = "000000000200"
+                M.vg_campo2 = "000000000000"
+                Dim f As New Multi_Pull.Chip_Prices_wifi()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of ComboBox)(f, "ComboBox3").SelectedIndex = 2
+                    Controllo(Of Button)(f, "Button3").PerformClick()
+                Finally
+                    EseguiChip("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p0 WHERE cod_disc=1", "0,00")
+                End Try
+                Dim pacchetto As Byte() = dispositivo.Ricevuti.FirstOrDefault(Function(b) b(0) = 30)
+                Assert.NotNull(pacchetto)
+                Assert.Equal(New Byte() {30, 0, 1, 2, 0, &H12, &H34, 0, 0, &H50}, pacchetto.Take(10).ToArray())
+                Assert.Equal(&HFF, CInt(pacchetto(34)))
+            End Sub)
     End Sub
 
     ' Job 39: a customer's statement holds the movements of both end days of the period and none
@@ -300,11 +209,11 @@ Public Class ChipTests
     Public Sub Statement_lists_the_movements_of_a_date_range()
         ConProgramma(
             Sub()
-                Esegui("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990039, "PROVACHIP", "Rosa", "Tipo 1")
+                EseguiChip("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990039, "PROVACHIP", "Rosa", "Tipo 1")
                 Dim movimento As String = "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1)"
-                Esegui(movimento, 990039, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "50,00", "50,00", "50,00", 1)
-                Esegui(movimento, 990039, New DateTime(2024, 3, 5, 23, 0, 0), "AG5W-1", "40,00", "-10,00", "", 2)
-                Esegui(movimento, 990039, New DateTime(2024, 3, 6, 9, 0, 0), "AG5W-1", "30,00", "-10,00", "", 2)
+                EseguiChip(movimento, 990039, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "50,00", "50,00", "50,00", 1)
+                EseguiChip(movimento, 990039, New DateTime(2024, 3, 5, 23, 0, 0), "AG5W-1", "40,00", "-10,00", "", 2)
+                EseguiChip(movimento, 990039, New DateTime(2024, 3, 6, 9, 0, 0), "AG5W-1", "30,00", "-10,00", "", 2)
                 Dim f As New Multi_Pull.Chip_Reports()
                 Try
                     f.Show()
@@ -348,12 +257,12 @@ Public Class ChipTests
 
                     Controllo(Of Button)(f, "Button3").PerformClick()
                     Assert.Equal("OK", righe.Rows(0).Cells(6).Value)
-                    Dim movimento As DataTable = Leggi("SELECT * FROM chip_tab_report WHERE codice=@p0", 990040)
+                    Dim movimento As DataTable = LeggiChip("SELECT * FROM chip_tab_report WHERE codice=@p0", 990040)
                     Assert.Equal(1, movimento.Rows.Count)
                     Assert.Equal("AG5W-17", movimento.Rows(0)("device"))
                     Assert.Equal("20,00", movimento.Rows(0)("importo_cassa"))
                     Assert.Equal(New DateTime(2024, 3, 2, 10, 30, 0), movimento.Rows(0)("data"))
-                    Assert.Equal("Unknow", Leggi("SELECT * FROM chip_tab_iscritti WHERE codice=@p0", 990040).Rows(0)("cognome"))
+                    Assert.Equal("Unknow", LeggiChip("SELECT * FROM chip_tab_iscritti WHERE codice=@p0", 990040).Rows(0)("cognome"))
 
                     Controllo(Of Button)(f, "Button3").PerformClick()
                     Assert.Equal("Duplicated", righe.Rows(0).Cells(6).Value)

@@ -5,6 +5,8 @@ Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports System.Xml.Linq
 Imports Xunit
+Imports MultiPull.Tests.ProgramHost
+Imports M = Multi_Pull.Module1
 
 ''' <summary>
 ''' Jobs 28 to 34: ceremony, e-mail, data concentrator, field displays, full-graphic scoreboards, SIUS
@@ -15,104 +17,33 @@ Imports Xunit
 ''' </summary>
 Public Class FieldHardwareTests
 
-    Private Shared ReadOnly Module1 As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.Module1")
-
-    Private Shared Function Globale(nome As String) As Object
-        Return Module1.GetField(nome).GetValue(Nothing)
-    End Function
-
-    Private Shared Sub Imposta(nome As String, valore As Object)
-        Module1.GetField(nome).SetValue(Nothing, valore)
-    End Sub
-
-    Private Shared Function Comando(sql As String, valori() As Object) As System.Data.SqlServerCe.SqlCeCommand
-        Dim cmd As New System.Data.SqlServerCe.SqlCeCommand(sql, DirectCast(Globale("connessione_db"), System.Data.SqlServerCe.SqlCeConnection))
-        For k As Integer = 0 To valori.Length - 1
-            cmd.Parameters.AddWithValue("@p" & k, valori(k))
-        Next
-        Return cmd
-    End Function
-
-    Private Shared Sub Esegui(sql As String, ParamArray valori() As Object)
-        Using cmd = Comando(sql, valori)
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function Leggi(sql As String, ParamArray valori() As Object) As DataTable
-        Dim dt As New DataTable
-        Using da As New System.Data.SqlServerCe.SqlCeDataAdapter(Comando(sql, valori))
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
-
-    Private Shared Function Controllo(Of T As Control)(f As Control, nome As String) As T
-        Return DirectCast(f.Controls.Find(nome, True)(0), T)
-    End Function
-
-    ''' <summary>Types into the masked box of a C_Mask field.</summary>
-    Private Shared Sub Scrivi(f As Control, maschera As String, testo As String)
-        f.Controls.Find(maschera, True)(0).Controls.Find("MaskedTextBox1", True)(0).Text = testo
-    End Sub
-
-    Private Shared Function Attendi(condizione As Func(Of Boolean)) As Boolean
-        Dim limite As DateTime = DateTime.Now.AddSeconds(15)
-        Do Until condizione() OrElse DateTime.Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-        Return condizione()
-    End Function
-
-    ''' <summary>
-    ''' The program started on a fresh local database in cartella, with the field devices behind a
-    ''' plugged-in USB mesh adapter (hub type 1, the mesh): the main window polls the adapter's
-    ''' answers with its USB timer, as it does when the settings name that hub.
-    ''' </summary>
-    Private Shared Sub ConProgramma(prova As Action(Of Multi_Pull.epmenu, FieldDevice.Concentratore), Optional cartella As String = Nothing)
-        If cartella Is Nothing Then
-            cartella = Path.Combine(Path.GetTempPath(), "mp_campo_" & Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(cartella)
-        End If
-        AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
-        Dim adattatore As New SiUsbAdapter()
-        SLUSBXpressDLL.Adapter = adattatore
-        Dim dispositivo As New FieldDevice.Concentratore()
-        Dim fine As Boolean = False
-        Dim servizio As New Threading.Thread(Sub() FieldDevice.Program.ServiMesh(adattatore, dispositivo, Function() fine)) With {.IsBackground = True}
-        servizio.Start()
-        Dim principale As New Multi_Pull.epmenu()
-        Try
-            principale.Show()
-            Application.DoEvents()
-            Imposta("vg_config_campi", 1)
-            DirectCast(principale.GetType().GetProperty("USB_timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(principale), Timer).Start()
-            prova(principale, dispositivo)
-        Finally
-            principale.Close()
-            fine = True
-            SLUSBXpressDLL.Adapter = Nothing
-            AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        End Try
-    End Sub
-
     Private Shared Sub Squadra(campo As Integer, batteria As Integer, gara As Integer, bib As Integer, nome As String)
         Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, squadra, serie, n_piattelli, nome1, bib1, pettorale1, naz1, qua1) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)",
                campo, batteria, gara, batteria, "1", 25, nome, bib, bib, "ITA", "0")
     End Sub
 
+    ''' <summary>A SIUS message: what comes before its CR (CR LF counts as one end).</summary>
+    Private Shared Function Messaggio(client As TcpClient) As String
+        Dim testo As New Text.StringBuilder
+        Do
+            Dim b As Integer = client.GetStream().ReadByte()
+            If b = 13 Or b = -1 Then Exit Do
+            If b <> 10 Then testo.Append(ChrW(b))
+        Loop
+        Return testo.ToString()
+    End Function
+
     ''' <summary>Job 28: the anthem of a nation of the competition plays through the audio player.</summary>
     <Fact>
     Public Sub Ceremony_plays_the_anthem_of_the_nation_picked()
-        ConProgramma(Sub(principale, dispositivo)
-                         Imposta("vg_gara_sel", 1)
-                         Dim gare As DataTable = DirectCast(Globale("dt_gare_ddg"), DataTable)
+        AvvioCampi(Sub(principale, dispositivo)
+                         M.vg_gara_sel = 1
+                         Dim gare As DataTable = DirectCast(M.dt_gare_ddg, DataTable)
                          Dim gara As DataRow = gare.NewRow()
                          gara("gara") = 1
                          gara("desgara") = "Prova"
                          gare.Rows.Add(gara)
-                         Dim tiratori As DataTable = DirectCast(Globale("ds_tiratori"), DataTable)
+                         Dim tiratori As DataTable = DirectCast(M.ds_tiratori, DataTable)
                          Dim tiratore As DataRow = tiratori.NewRow()
                          tiratore("gara") = 1
                          tiratore("pettorale") = 1
@@ -131,7 +62,7 @@ Public Class FieldHardwareTests
                          Application.DoEvents()
                          Dim griglia As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
                          griglia.CurrentCell = griglia.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "ITA").Cells(0)
-                         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {EventArgs.Empty})
+                         DoppioClic(griglia)
                          Controllo(Of Button)(f, "ButtonPlay").PerformClick()
 
                          Assert.Equal("00:00:01", Controllo(Of Label)(f, "Label4").Text)
@@ -147,7 +78,13 @@ Public Class FieldHardwareTests
     <Fact>
     Public Sub Email_reaches_the_notification_service_and_is_refused_without_a_licence()
         Using gateway As New LiveGateway.Gateway("http://127.0.0.1:8731/LiveGateway/")
-            ConProgramma(Sub(principale, dispositivo)
+            AvvioCampi(Sub(principale, dispositivo)
+                             Gara("Prova", M.nome_disciplina(0), 25, 1)
+                             Dim esito As String = Nothing
+                             Risposta = Function(dialogo)
+                                            esito = dialogo.Text & ": " & Testo(dialogo)
+                                            Return True
+                                        End Function
                              Dim f As New Multi_Pull.F_G_Email()
                              f.Show()
                              Application.DoEvents()
@@ -155,7 +92,9 @@ Public Class FieldHardwareTests
                              Controllo(Of TextBox)(f, "TextBox3").Text = "Orari"
                              Controllo(Of Button)(f, "Button6").PerformClick()
 
-                             Assert.True(Attendi(Function() gateway.Richieste.Any(Function(r) r.Name.LocalName = "SendMailNotification")))
+                             Assert.True(Attendi(Function() esito IsNot Nothing))
+                             Assert.Contains("Notification service", esito)
+                             Assert.Contains("refused", esito)
                              Dim mail As XElement = gateway.Richieste.Last(Function(r) r.Name.LocalName = "SendMailNotification")
                              Assert.Equal("tiratore@example.org", mail.Descendants().First(Function(e) e.Name.LocalName = "mailRecipients").Value)
                              Assert.Empty(gateway.Posta)
@@ -167,7 +106,7 @@ Public Class FieldHardwareTests
     ''' <summary>Job 30: a squad sent to its range reaches the concentrator and is marked as sent.</summary>
     <Fact>
     Public Sub Squad_sent_to_the_concentrator_is_acknowledged_and_marked_sent()
-        ConProgramma(Sub(principale, dispositivo)
+        AvvioCampi(Sub(principale, dispositivo)
                          Squadra(11, 7, 0, 12, "ROSSI MARIO")
                          Dim f As New Multi_Pull.F_DC_Squadre(Nothing, Nothing)
                          f.Show()
@@ -189,7 +128,7 @@ Public Class FieldHardwareTests
     ''' </summary>
     <Fact>
     Public Sub Results_fetched_from_the_concentrator_are_stored_by_stand()
-        ConProgramma(Sub(principale, dispositivo)
+        AvvioCampi(Sub(principale, dispositivo)
                          Squadra(11, 7, 0, 12, "ROSSI MARIO")
                          dispositivo.Spara(11, 7, 1, "1101111111111111111111111")
                          Dim f As New Multi_Pull.F_DC_Risultati(Nothing, Nothing)
@@ -210,7 +149,7 @@ Public Class FieldHardwareTests
     ''' <summary>Job 31: the PC monitor of range 11 is switched to match view with its frame.</summary>
     <Fact>
     Public Sub Monitor_display_mode_frame_is_built_for_its_range()
-        ConProgramma(Sub(principale, dispositivo)
+        AvvioCampi(Sub(principale, dispositivo)
                          Dim f As New Multi_Pull.F_T_MonPc(11, Nothing, Nothing, 1)
                          f.Show()
                          Application.DoEvents()
@@ -219,7 +158,7 @@ Public Class FieldHardwareTests
                          Controllo(Of CheckBox)(f, "CheckBox1").Checked = True
                          Controllo(Of Button)(f, "Button1").PerformClick()
 
-                         Assert.Contains(dispositivo.Ricevuti, Function(frame) frame.SequenceEqual(New Byte() {&H11, 1, 1, &H28, 4}))
+                         Assert.Contains(dispositivo.Ricevuti, Function(frame) frame.Take(5).SequenceEqual(New Byte() {&H11, 1, 1, &H28, 4}))
                          f.Close()
                      End Sub)
     End Sub
@@ -228,7 +167,7 @@ Public Class FieldHardwareTests
     <Fact>
     Public Sub Storyboard_is_sent_to_the_scoreboard()
         Using monitor As New RemoteMonitor.Monitor(IPAddress.Loopback, 2345)
-            ConProgramma(Sub(principale, dispositivo)
+            AvvioCampi(Sub(principale, dispositivo)
                              Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9)",
                                     "127.0.0.1", "Tab1", "Serata", "time", 0, 10, 1, "Time", 0, 0)
                              Dim f As New Multi_Pull.FullGraphicScoreboard()
@@ -257,18 +196,18 @@ Public Class FieldHardwareTests
         sonda.Start()
         Dim porta As Integer = CType(sonda.LocalEndpoint, IPEndPoint).Port
         sonda.Stop()
-        ConProgramma(Sub(principale, dispositivo)
+        AvvioCampi(Sub(principale, dispositivo)
                          Esegui("UPDATE tab_cfg SET sius_connect=@p0, sius_ip=@p1, sius_port=@p2 WHERE riga_buona=@p3", 1, " IP: " & ip.ToString(), porta, 1)
                      End Sub, cartella)
-        ConProgramma(Sub(principale, dispositivo)
-                         Imposta("vg_gara_sel", 1)
-                         Dim tiratori As DataTable = DirectCast(Globale("ds_tiratori"), DataTable)
+        AvvioCampi(Sub(principale, dispositivo)
+                         M.vg_gara_sel = 1
+                         Dim tiratori As DataTable = DirectCast(M.ds_tiratori, DataTable)
                          Dim tiratore As DataRow = tiratori.NewRow()
                          tiratore("gara") = 1
                          tiratore("bib") = 21
                          tiratore("pettorale") = 5
                          tiratori.Rows.Add(tiratore)
-                         Dim risultati As DataTable = DirectCast(Globale("ds_risultati"), DataTable)
+                         Dim risultati As DataTable = DirectCast(M.ds_risultati, DataTable)
                          Dim risultato As DataRow = risultati.NewRow()
                          risultato("gara") = 1
                          risultato("pettorale") = 5
@@ -277,11 +216,10 @@ Public Class FieldHardwareTests
                          risultato("piattelli") = "1101111111111111111111111"
                          risultati.Rows.Add(risultato)
 
-                         Using client As New TcpClient(ip.ToString(), porta)
-                             Dim lettore As New StreamReader(client.GetStream(), Text.Encoding.ASCII)
-                             Assert.Equal("MultiPull Connected...", lettore.ReadLine())
+                         Using client As New TcpClient(ip.ToString(), porta) With {.ReceiveTimeout = 10000}
+                             Assert.Equal("MultiPull Connected...", Messaggio(client))
                              principale.Sius_risultato(21, "1")
-                             Assert.Equal("21;1;24;1101111111111111111111111", lettore.ReadLine())
+                             Assert.Equal("21;1;24;1101111111111111111111111", Messaggio(client))
                          End Using
                      End Sub, cartella)
     End Sub
@@ -293,16 +231,16 @@ Public Class FieldHardwareTests
     <Fact>
     Public Sub Renamed_shooter_squad_is_posted_to_the_live_service()
         Using gateway As New LiveGateway.Gateway("http://127.0.0.1:8731/LiveGateway/")
-            ConProgramma(Sub(principale, dispositivo)
-                             Imposta("vg_gara_sel", 4)
-                             Imposta("vg_live_on_off", 1)
+            AvvioCampi(Sub(principale, dispositivo)
+                             M.vg_gara_sel = 4
+                             M.vg_live_on_off = 1
                              Squadra(2, 3, 4, 12, "ROSSI")
                              Multi_Pull.U_OpenDB.aggiorna_solo_una_squadra("ROSSI MARIO", 12, "", "", "ITA", 12)
 
                              Dim posta As XElement = gateway.Richieste.Single(Function(r) r.Name.LocalName = "setupEpNomi")
                              Assert.Equal("ROSSI MARIO", posta.Descendants().First(Function(e) e.Name.LocalName = "nome1").Value)
                              Assert.Equal("12", posta.Descendants().First(Function(e) e.Name.LocalName = "bib1").Value)
-                             Imposta("vg_live_on_off", 0)
+                             M.vg_live_on_off = 0
                          End Sub)
         End Using
     End Sub

@@ -2,6 +2,8 @@ Imports System.Data
 Imports System.IO
 Imports System.Windows.Forms
 Imports Xunit
+Imports MultiPull.Tests.ProgramHost
+Imports M = Multi_Pull.Module1
 
 ''' <summary>
 ''' Jobs 21 to 27: results, rankings, the report viewers and the menu reports, after the program's
@@ -9,43 +11,6 @@ Imports Xunit
 ''' 2 on field 1).
 ''' </summary>
 Public Class ResultsRankingTests
-
-    Private Shared ReadOnly Module1 As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.Module1")
-    Private Shared ReadOnly ConfigHelper As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.ConfigHelper")
-
-    Private Shared Function Globale(nome As String) As Object
-        Return Module1.GetField(nome).GetValue(Nothing)
-    End Function
-
-    Private Shared Sub Imposta(nome As String, valore As Object)
-        Module1.GetField(nome).SetValue(Nothing, valore)
-    End Sub
-
-    Private Shared Function Comando(sql As String, valori() As Object) As System.Data.SqlServerCe.SqlCeCommand
-        Dim cmd As New System.Data.SqlServerCe.SqlCeCommand(sql, DirectCast(Globale("connessione_db"), System.Data.SqlServerCe.SqlCeConnection))
-        For k As Integer = 0 To valori.Length - 1
-            cmd.Parameters.AddWithValue("@p" & k, valori(k))
-        Next
-        Return cmd
-    End Function
-
-    Private Shared Sub Esegui(sql As String, ParamArray valori() As Object)
-        Using cmd = Comando(sql, valori)
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function Leggi(sql As String, ParamArray valori() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cmd = Comando(sql, valori)
-            dt.Load(cmd.ExecuteReader())
-        End Using
-        Return dt
-    End Function
-
-    Private Shared Function Ctl(f As Control, nome As String) As Control
-        Return f.Controls.Find(nome, True)(0)
-    End Function
 
     ''' <summary>The texts of a run report, as the viewer's export writes them.</summary>
     Private Shared Function Testi(documento As GrapeCity.ActiveReports.Document.SectionDocument) As String
@@ -61,67 +26,34 @@ Public Class ResultsRankingTests
     ''' selected as the day's competition.
     ''' </summary>
     Private Shared Sub ConGara(prova As Action(Of Integer))
-        ' The program joins file names to its folder as BaseDirectory & name; the test host gives that
-        ' folder without the closing separator the program's own start gives it.
-        If Not AppDomain.CurrentDomain.BaseDirectory.EndsWith(Path.DirectorySeparatorChar) Then
-            Dim setup As Object = GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
-            setup.GetType().GetProperty("ApplicationBase").SetValue(setup, AppDomain.CurrentDomain.BaseDirectory & Path.DirectorySeparatorChar)
-        End If
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_ris_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(cartella)
-        AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
-        ' The connection names its file when it is made; each test starts on its own folder.
-        Dim connessione As System.Data.SqlServerCe.SqlCeConnection = DirectCast(Globale("connessione_db"), System.Data.SqlServerCe.SqlCeConnection)
-        connessione.ConnectionString = connessione.ConnectionString
-        Dim principale As New Multi_Pull.epmenu()
-        ' As at the program's start, the main window is the default epmenu that the screens reach.
-        Dim progetto As Type = GetType(Multi_Pull.epmenu).Assembly.GetType("Multi_Pull.My.MyProject")
-        Dim forms As Object = progetto.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
-        Dim principale_campo As Reflection.FieldInfo = forms.GetType().GetField("m_epmenu", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
-        principale_campo.SetValue(forms, principale)
-        Try
-            principale.Show()
-            Application.DoEvents()
-            Dim trap As String = DirectCast(Globale("nome_disciplina"), String())(3)
-            Esegui("INSERT INTO tab_gare (desgara, giorni, n_piatt_individuali, n_piatt_serie, discipline_atene, campo1, campo2, campo3, campo4, campo5, campo6, campo7, campo8, campo9, campo10, campo11, campo12, campo_rif, tipo_vis, tipo_team, cod_iscr, cod_team, tipo_odt, tipo_gara) " &
-                   "VALUES ('Coppa Prova', 1, 25, 50, @p0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0)", trap)
-            Dim gara As Integer = CInt(Leggi("SELECT MAX(ID) AS id FROM tab_gare").Rows(0)("id"))
-            Esegui("INSERT INTO tab_gare_giorni (gara, giorno, data_num, serie) VALUES (@p0, 1, '15062026', 2)", gara)
-            Dim tiratori = {({"ROSSI MARIO", "ITA"}), ({"BIANCHI LUCA", "FRA"}), ({"VERDI ANNA", "ITA"})}
-            For i As Integer = 1 To 3
-                Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, attributo, pagato_iscriz, pagato_cauzione, team) VALUES (@p0, @p1, 'SEN', '1', @p2, @p3, @p3, 'Entry', '50', '10', '')", gara, tiratori(i - 1)(0), tiratori(i - 1)(1), i)
-                For serie As Integer = 1 To 2
-                    Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, @p1, 1, @p2, @p2, '', @p3, '', 0, 9999)", gara, CStr(serie), i, tiratori(i - 1)(1))
-                Next
-            Next
-            For serie As Integer = 1 To 2
-                Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, @p1, 1, 1, @p2, 32400, 1800)", gara, serie, CStr(serie))
-            Next
-            Imposta("vg_ddg", "15062026")
-            Imposta("vg_gara_sel", gara)
-            ConfigHelper.GetMethod("setto_giorno").Invoke(Nothing, Nothing)
-            ConfigHelper.GetMethod("setto_gara").Invoke(Nothing, Nothing)
-            prova(gara)
-        Finally
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If f IsNot principale Then f.Close()
-            Next
-            principale.Close()
-            principale_campo.SetValue(forms, Nothing)
-            AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        End Try
+        Avvio(Sub(principale)
+                  Dim gara As Integer = ProgramHost.Gara("Coppa Prova", M.nome_disciplina(3), 50, 2)
+                  Dim tiratori = {({"ROSSI MARIO", "ITA"}), ({"BIANCHI LUCA", "FRA"}), ({"VERDI ANNA", "ITA"})}
+                  For i As Integer = 1 To 3
+                      Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, attributo, pagato_iscriz, pagato_cauzione, team) VALUES (@p0, @p1, 'SEN', '1', @p2, @p3, @p3, 'Entry', '50', '10', '')", gara, tiratori(i - 1)(0), tiratori(i - 1)(1), i)
+                      For serie As Integer = 1 To 2
+                          Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, @p1, 1, @p2, @p2, '', @p3, '', 0, 9999)", gara, CStr(serie), i, tiratori(i - 1)(1))
+                      Next
+                  Next
+                  For serie As Integer = 1 To 2
+                      Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, @p1, 1, 1, @p2, 32400, 1800)", gara, serie, CStr(serie))
+                  Next
+                  Multi_Pull.ConfigHelper.setto_giorno()
+                  Multi_Pull.ConfigHelper.setto_gara()
+                  prova(gara)
+              End Sub)
     End Sub
 
     ''' <summary>A series of a shooter saved as the program saves it (the squad result screen's writer).</summary>
     Private Shared Sub Serie(gara As Integer, pettorale As Integer, serie As String, colpiti As Integer)
         Dim piattelli As String = New String("1"c, colpiti) & New String("0"c, 25 - colpiti) & New String("2"c, 25)
-        Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, pettorale, serie, piattelli, CStr(Globale("macchine_vuota")), CStr(Globale("delay_vuota")),
-                                                                                 CStr(Globale("rt_vuota")), CStr(Globale("rt_vuota")), 82, 0, 0, "normale", 0, 1, "", 9999)
+        Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, pettorale, serie, piattelli, CStr(M.macchine_vuota), CStr(M.delay_vuota),
+                                                                                 CStr(M.rt_vuota), CStr(M.rt_vuota), 82, 0, 0, "normale", 0, 1, "", 9999)
     End Sub
 
     ''' <summary>The open ranking (code 0) of the competition up to serie_finale (1000 = all series).</summary>
     Private Shared Function Classifica(gara As Integer, serie_finale As Integer) As DataTable
-        Return DirectCast(GetType(Multi_Pull.GestioneClassifiche).GetMethod("estrai_classifica").Invoke(Nothing, {0, gara, serie_finale, "", "Open"}), DataTable)
+        Return Multi_Pull.GestioneClassifiche.estrai_classifica(0, gara, serie_finale, "", "Open")
     End Function
 
     ''' <summary>
@@ -132,18 +64,18 @@ Public Class ResultsRankingTests
     <Fact>
     Public Sub Squad_results_typed_on_the_screen_are_saved_and_read_back()
         ConGara(Sub(gara)
-                    Imposta("squadra_setting", 1)
-                    Imposta("serie_setting", "2")
+                    M.squadra_setting = 1
+                    M.serie_setting = "2"
                     Serie(gara, 1, "1", 20)
                     Dim schermo As Multi_Pull.F_G_Risultati_Fitasc = Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc()
                     schermo.ricerca_squadra()
-                    Assert.Equal("ROSSI MARIO", Ctl(schermo, "LabelNome1").Text)
-                    Assert.Equal("20", Ctl(schermo, "Label15").Text)
+                    Assert.Equal("ROSSI MARIO", Controllo(Of Control)(schermo, "LabelNome1").Text)
+                    Assert.Equal("20", Controllo(Of Control)(schermo, "Label15").Text)
 
-                    Dim casella As Control = Ctl(Ctl(schermo, "C_Mask3"), "MaskedTextBox1")
+                    Dim casella As Control = Controllo(Of Control)(Controllo(Of Control)(schermo, "C_Mask3"), "MaskedTextBox1")
                     casella.Text = "23"
-                    GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(casella, {EventArgs.Empty})
-                    Assert.Equal("43", Ctl(schermo, "Label25").Text)
+                    Evento(casella, "OnLeave", EventArgs.Empty)
+                    Assert.Equal("43", Controllo(Of Control)(schermo, "Label25").Text)
 
                     Dim salvato As DataTable = Leggi("SELECT totale, flag FROM tab_risultati WHERE gara=@p0 AND pettorale=1 AND serie='2'", gara)
                     Assert.Equal(1, salvato.Rows.Count)
@@ -152,7 +84,7 @@ Public Class ResultsRankingTests
 
                     schermo.disabilito_risultati_squadra()
                     schermo.ricerca_squadra()
-                    Assert.Equal("23", Ctl(Ctl(schermo, "C_Mask3"), "MaskedTextBox1").Text)
+                    Assert.Equal("23", Controllo(Of Control)(Controllo(Of Control)(schermo, "C_Mask3"), "MaskedTextBox1").Text)
                 End Sub)
     End Sub
 
@@ -174,15 +106,6 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
-    Private Shared Function Privato(oggetto As Object, nome As String) As Reflection.MethodInfo
-        Return oggetto.GetType().GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-    End Function
-
-    ''' <summary>A WithEvents control of a form (a property in VB).</summary>
-    Private Shared Function Campo(oggetto As Object, nome As String) As Object
-        Return oggetto.GetType().GetProperty(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(oggetto)
-    End Function
-
     ''' <summary>The three shooters' series 1 and 2: ROSSI 20+25, BIANCHI 24+24, VERDI 25+19.</summary>
     Private Shared Sub Risultati(gara As Integer)
         Serie(gara, 1, "1", 20) : Serie(gara, 1, "2", 25)
@@ -202,8 +125,8 @@ Public Class ResultsRankingTests
                     Esegui("INSERT INTO tab_best_classifiche (codice_best, codice_class, gara_class, regola) VALUES (7, 0, @p0, 0)", gara)
                     Dim best As New Multi_Pull.F_R_Best()
                     best.GetType().GetField("valore_codice", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(best, 7)
-                    Ctl(best, "Label1").Text = "Best"
-                    Privato(best, "calcolo_class_speciale").Invoke(best, Nothing)
+                    Controllo(Of Control)(best, "Label1").Text = "Best"
+                    Chiamo(best, "calcolo_class_speciale")
                     Dim righe As DataTable = Leggi("SELECT nome, totale, rank FROM tab_best WHERE codice=7 ORDER BY posizione")
                     Assert.Equal({"BIANCHI LUCA", "ROSSI MARIO", "VERDI ANNA"}, righe.Rows.Cast(Of DataRow).Select(Function(r) r("nome").ToString).ToArray())
                     Assert.Equal(1, CInt(righe.Rows(0)("rank")))
@@ -219,7 +142,7 @@ Public Class ResultsRankingTests
                     ' The extraction reads only the competition tables, so the screen is not laid out.
                     Dim perfo As Object = Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(Multi_Pull.F_R_Performances))
                     Dim argomenti() As Object = {3, "2", "", "", 0, "", "", "", "", "", "", "", ""}
-                    Privato(perfo, "estraggo_perfo_serie").Invoke(perfo, argomenti)
+                    Chiamo(perfo, "estraggo_perfo_serie", argomenti)
                     Assert.StartsWith(New String("1"c, 19) & "000000", CStr(argomenti(7)))
                     Assert.Contains(": 1 /", CStr(argomenti(2)))
                 End Sub)
@@ -232,10 +155,10 @@ Public Class ResultsRankingTests
                     Dim centro As New Multi_Pull.ReportViewer_sep("Tavoli", 0, "")
                     centro.Show()
                     Application.DoEvents()
-                    Ctl(Ctl(centro, "C_Mask2"), "MaskedTextBox1").Text = "1"
-                    Ctl(Ctl(centro, "C_Mask3"), "MaskedTextBox1").Text = "1"
-                    DirectCast(Ctl(centro, "Button4"), Button).PerformClick()
-                    Dim testo As String = Testi(DirectCast(Ctl(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document)
+                    Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask2"), "MaskedTextBox1").Text = "1"
+                    Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask3"), "MaskedTextBox1").Text = "1"
+                    DirectCast(Controllo(Of Control)(centro, "Button4"), Button).PerformClick()
+                    Dim testo As String = Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document)
                     Assert.Contains("ROSSI MARIO", testo)
                     Assert.Contains("VERDI ANNA", testo)
                     centro.Close()
@@ -256,8 +179,8 @@ Public Class ResultsRankingTests
                     viewer.Show()
                     Application.DoEvents()
                     Dim file As String = Path.Combine(Path.GetTempPath(), "mp_class_" & Guid.NewGuid().ToString("N") & ".pdf")
-                    DirectCast(Campo(viewer, "SaveFileDialog1"), SaveFileDialog).FileName = file
-                    Privato(viewer, "SaveFileDialog1_FileOk").Invoke(viewer, {Nothing, New System.ComponentModel.CancelEventArgs()})
+                    viewer.SaveFileDialog1.FileName = file
+                    Chiamo(viewer, "SaveFileDialog1_FileOk", Nothing, New System.ComponentModel.CancelEventArgs())
                     Dim testo As String = System.IO.File.ReadAllText(file)
                     Assert.True(testo.IndexOf("BIANCHI LUCA") < testo.IndexOf("ROSSI MARIO") AndAlso testo.IndexOf("ROSSI MARIO") < testo.IndexOf("VERDI ANNA"))
                     Assert.Contains("48", testo)
@@ -276,7 +199,7 @@ Public Class ResultsRankingTests
                     Dim testo As String = Testi(Multi_Pull.epmenu.report_statistica_piattelli().Document)
                     Assert.Contains("91", testo)
                     Assert.Contains("SEN", testo)
-                    Dim righe As DataTable = DirectCast(Globale("dt_appoggio_report"), DataTable)
+                    Dim righe As DataTable = DirectCast(M.dt_appoggio_report, DataTable)
                     Assert.Equal(137, CInt(righe.Rows(0)("risultati_fatti")))
                     Assert.Equal(6, CInt(righe.Rows(0)("numero_risultati")))
                 End Sub)

@@ -5,6 +5,7 @@ Imports System.Windows.Forms
 Imports Multi_Pull
 Imports Multi_Pull.Module1
 Imports Xunit
+Imports MultiPull.Tests.ProgramHost
 
 ''' <summary>
 ''' Jobs 8 to 20: competition set-up, registration, squads, the shooting order and the day, each
@@ -16,32 +17,25 @@ Public Class SetupRegistrationTests
 #Region "Helpers"
 
     ''' <summary>
-    ''' Opens the program's database (made from DBMulti.sql in a temporary folder when no test has
-    ''' opened one yet) and loads the settings, as epmenu does at start.
+    ''' The program started as a user starts it; confirmations are answered yes, and any other dialog
+    ''' gets what Scelgo does, then it is closed.
     ''' </summary>
-    Friend Shared Sub Preparo()
-        ' The screens join their files to the program folder as BaseDirectory & "Miscellaneus\...",
-        ' which needs the trailing separator the test host leaves out.
-        Dim cartella_programma As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim impostazioni As PropertyInfo = GetType(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.Instance Or BindingFlags.NonPublic)
-        If Not cartella_programma.EndsWith(Path.DirectorySeparatorChar) And impostazioni IsNot Nothing Then
-            CType(impostazioni.GetValue(AppDomain.CurrentDomain), AppDomainSetup).ApplicationBase = cartella_programma & Path.DirectorySeparatorChar
-        End If
-        If connessione_db.State <> ConnectionState.Open Then
-            Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_setup_" & Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(cartella)
-            AppDomain.CurrentDomain.SetData("DataDirectory", cartella)
-            connessione_db.ConnectionString = connessione_db.ConnectionString
-            Using RispondoSi()
-                Multi_Pull.My.MyProject.Forms.epmenu.apro_database()
-            End Using
-        End If
-        Using RispondoSi()
-            Multi_Pull.My.MyProject.Forms.epmenu.carico_configurazione()
-        End Using
-        If nome_disciplina Is Nothing Then nome_disciplina = Split(nomi_discipline_ENG, ";")
-        vg_ddg = Date.Today.ToString("ddMMyyyy")
+    Private Shared Sub ConProgramma(prova As Action)
+        Avvio(Sub(principale)
+                  Risposta = AddressOf Rispondo
+                  prova()
+              End Sub)
     End Sub
+
+    ''' <summary>What the user does in a dialog that is not a message box, before it is closed.</summary>
+    Private Shared Scelgo As Action(Of Form)
+
+    Private Shared Function Rispondo(f As Form) As Boolean
+        If Si(f) Then Return True
+        If Scelgo Is Nothing Then Return False
+        Scelgo(f)
+        Return True
+    End Function
 
     ''' <summary>
     ''' A one-day competition of the day on ranges 1 to 3, saved by ConfigHelper as F_G_Gare_Fitasc
@@ -49,6 +43,7 @@ Public Class SetupRegistrationTests
     ''' </summary>
     Friend Shared Function NuovaGara(nome As String, tipo_gara As Integer, piattelli As Integer) As Integer
         vg_gara_sel = 0
+        vg_ddg = Date.Today.ToString("ddMMyyyy")
         vg_desgara = nome & " " & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         vg_discipline_atene = nome_disciplina(0)
         vg_giorni = 1
@@ -67,68 +62,9 @@ Public Class SetupRegistrationTests
         Return vg_gara_sel
     End Function
 
-    Friend Shared Sub Esegui(sql As String)
-        Dim p As New U_OpenDB.parametri_operate_db
-        p.query_operate = sql
-        U_OpenDB.operate_db_multi(p)
-    End Sub
-
     Friend Shared Function Conta(sql As String) As Integer
         Return U_OpenDB.GetTable(sql).Rows.Count
     End Function
-
-    ''' <summary>
-    ''' Calls a handler or method of a screen by name, as the control that owns it would.
-    ''' </summary>
-    Friend Shared Function Chiamo(oggetto As Object, metodo As String, ParamArray argomenti() As Object) As Object
-        Dim m As MethodInfo = oggetto.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        Try
-            Return m.Invoke(oggetto, argomenti)
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
-    End Function
-
-    ''' <summary>
-    ''' While it lives, every message box that opens is answered with its first button (yes, OK)
-    ''' and any other dialog is closed.
-    ''' </summary>
-    Friend Shared Function RispondoSi() As IDisposable
-        Return New Risponditore()
-    End Function
-
-    ''' <summary>Type names of the dialogs answered, in order.</summary>
-    Friend Shared ReadOnly Risposte As New List(Of String)
-
-    ''' <summary>What the user does in a dialog that is not a message box, before it is closed.</summary>
-    Friend Shared Scelgo As Action(Of Form)
-
-    Private Class Risponditore
-        Implements IDisposable
-        Private ReadOnly orologio As New Timer With {.Interval = 50}
-        Public Sub New()
-            AddHandler orologio.Tick, AddressOf Rispondo
-            orologio.Start()
-        End Sub
-        Private Sub Rispondo(sender As Object, e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If f.Modal Then
-                    Risposte.Add(f.GetType().Name)
-                    Dim primo As Control() = f.Controls.Find("Button1", True)
-                    If primo.Length > 0 And (TypeOf f Is U_MsgBox_ok Or TypeOf f Is U_MsgBox_sino Or TypeOf f Is F_G_FormaSquadre_Fitasc_MsgBox) Then
-                        CType(primo(0), Button).PerformClick()
-                    Else
-                        If Scelgo IsNot Nothing Then Scelgo(f)
-                        If Not f.IsDisposed Then f.Close()
-                    End If
-                End If
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            orologio.Stop()
-            orologio.Dispose()
-        End Sub
-    End Class
 
     Private Shared Sub Iscrivo(form As F_G_Tiratori_Fitasc, cognome As String, nome As String, categoria As String, quota As String)
         Chiamo(form, "pulisci_nuova_iscrizione")
@@ -152,198 +88,197 @@ Public Class SetupRegistrationTests
     ''' <summary>Job 8: a competition created on the competition screen is copied into a new one.</summary>
     <Fact>
     Public Sub Competition_created_on_screen_is_copied_with_its_days()
-        Preparo()
-        Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
-        Dim form As New F_G_Gare_Fitasc()
-        Dim nuova As Integer
-        Using RispondoSi()
-            form.Show()
-            Application.DoEvents()
-            Chiamo(form, "nuova_gara")
-            form.TextBox1.Text = "COPIA " & originale
-            Chiamo(form, "TextBox1_Leave", form.TextBox1, EventArgs.Empty)
-            nuova = vg_gara_sel
-            Assert.NotEqual(originale, nuova)
-            Assert.Equal(1, Conta("SELECT * FROM tab_gare WHERE ID=" & nuova & " AND desgara='COPIA " & originale & "'"))
-
-            Scelgo = Sub(dialogo)
-                         Dim elenco As DataGridView = CType(dialogo.Controls.Find("DataGridView1", True)(0), DataGridView)
-                         For Each r As DataGridViewRow In elenco.Rows
-                             If CInt(r.Cells(0).Value) = originale Then elenco.CurrentCell = r.Cells(0)
-                         Next
-                         Chiamo(dialogo, "DataGridView1_DoubleClick", elenco, EventArgs.Empty)
-                     End Sub
-            Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
-            Scelgo = Nothing
-            form.Close()
-        End Using
-        Assert.Equal(50, CInt(U_OpenDB.GetTable("SELECT n_piatt_serie FROM tab_gare WHERE ID=" & nuova).Rows(0)(0)))
-        Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
+        ConProgramma(
+            Sub()
+            Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
+            Dim form As New F_G_Gare_Fitasc()
+            Dim nuova As Integer
+                form.Show()
+                Application.DoEvents()
+                Chiamo(form, "nuova_gara")
+                form.TextBox1.Text = "COPIA " & originale
+                Chiamo(form, "TextBox1_Leave", form.TextBox1, EventArgs.Empty)
+                nuova = vg_gara_sel
+                Assert.NotEqual(originale, nuova)
+                Assert.Equal(1, Conta("SELECT * FROM tab_gare WHERE ID=" & nuova & " AND desgara='COPIA " & originale & "'"))
+    
+                Scelgo = Sub(dialogo)
+                             Dim elenco As DataGridView = CType(dialogo.Controls.Find("DataGridView1", True)(0), DataGridView)
+                             For Each r As DataGridViewRow In elenco.Rows
+                                 If CInt(r.Cells(0).Value) = originale Then elenco.CurrentCell = r.Cells(0)
+                             Next
+                             Chiamo(dialogo, "DataGridView1_DoubleClick", elenco, EventArgs.Empty)
+                         End Sub
+                Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
+                Scelgo = Nothing
+                form.Close()
+            Assert.Equal(50, CInt(U_OpenDB.GetTable("SELECT n_piatt_serie FROM tab_gare WHERE ID=" & nuova).Rows(0)(0)))
+            Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
+            End Sub)
     End Sub
 
     ''' <summary>Job 9: a Compak scheme edited for range 2 is saved, given to the range and read back.</summary>
     <Fact>
     Public Sub Range_scheme_saved_for_a_range_is_read_back()
-        Preparo()
-        NuovaGara("SCHEMI", 0, 50)
-        appo_num = 2
-        Dim form As F_G_Gare_Ranges_Schemi = Multi_Pull.My.MyProject.Forms.F_G_Gare_Ranges_Schemi
-        Using RispondoSi()
-            form.Show()
-            Application.DoEvents()
-            Chiamo(form, "nuovo_schema")
-            form.TextBox1.Text = "PROVA"
-            form.C_Schema1_1.valore_piattello = "B"
-            form.C_Schema1_1.numero_lancio = 3
-            form.aggiorno_tutti_i_controlli_in_base_alle_proprieta()
-            Chiamo(form, "Button3_Click", form.Button3, EventArgs.Empty)
-        End Using
-        Assert.Equal("PROVA", appo)
-        Dim campo2 As DataTable = U_OpenDB.GetTable("SELECT tab_schemi_compak.* FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo2=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel)
-        Assert.Equal("B", campo2.Rows(0)("piattello1").ToString())
-        Assert.Equal(3, CInt(campo2.Rows(0)("tipo_lancio1")))
+        ConProgramma(
+            Sub()
+            NuovaGara("SCHEMI", 0, 50)
+            appo_num = 2
+            Dim form As F_G_Gare_Ranges_Schemi = Multi_Pull.My.MyProject.Forms.F_G_Gare_Ranges_Schemi
+                form.Show()
+                Application.DoEvents()
+                Chiamo(form, "nuovo_schema")
+                form.TextBox1.Text = "PROVA"
+                form.C_Schema1_1.valore_piattello = "B"
+                form.C_Schema1_1.numero_lancio = 3
+                form.aggiorno_tutti_i_controlli_in_base_alle_proprieta()
+                Chiamo(form, "Button3_Click", form.Button3, EventArgs.Empty)
+            Assert.Equal("PROVA", appo)
+            Dim campo2 As DataTable = U_OpenDB.GetTable("SELECT tab_schemi_compak.* FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo2=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel)
+            Assert.Equal("B", campo2.Rows(0)("piattello1").ToString())
+            Assert.Equal(3, CInt(campo2.Rows(0)("tipo_lancio1")))
+            End Sub)
     End Sub
 
     ''' <summary>Job 10: a single-price fee list made with the wizard is saved and becomes the competition's.</summary>
     <Fact>
     Public Sub Fee_list_made_with_the_wizard_is_saved_for_the_competition()
-        Using RispondoSi()
-            Preparo()
-            NuovaGara("LISTINO", 0, 50)
-            Dim nome As String = "LISTINO " & vg_gara_sel
-            Dim wizard As New W_1("Economical")
-            wizard.Show()
-            Dim passo As Action =
-                Sub()
-                    Dim limite As Date = Date.Now.AddSeconds(10)
-                    Do While wizard.Timer1.Enabled And Date.Now < limite
-                        Application.DoEvents()
-                    Loop
-                End Sub
-            passo()
-            If flag_wizard = 1 Then
+        ConProgramma(
+            Sub()
+                NuovaGara("LISTINO", 0, 50)
+                Dim nome As String = "LISTINO " & vg_gara_sel
+                Dim wizard As New W_1("Economical")
+                wizard.Show()
+                Dim passo As Action =
+                    Sub()
+                        Dim limite As Date = Date.Now.AddSeconds(10)
+                        Do While wizard.Timer1.Enabled And Date.Now < limite
+                            Application.DoEvents()
+                        Loop
+                    End Sub
+                passo()
+                If flag_wizard = 1 Then
+                    wizard.RadioButton1.Checked = True
+                    wizard.Button1.PerformClick()
+                    passo()
+                End If
+                wizard.TextBox1.Text = nome
+                wizard.Button1.PerformClick()
+                passo()
                 wizard.RadioButton1.Checked = True
                 wizard.Button1.PerformClick()
                 passo()
-            End If
-            wizard.TextBox1.Text = nome
-            wizard.Button1.PerformClick()
-            passo()
-            wizard.RadioButton1.Checked = True
-            wizard.Button1.PerformClick()
-            passo()
-            wizard.TextBox2.Text = "60"
-            wizard.TextBox3.Text = "50"
-            wizard.Button1.PerformClick()
-            Dim listino As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_iscrizioni WHERE tipologia='" & nome & "'")
-            Assert.Equal(1, listino.Rows.Count)
-            Assert.Equal("60", listino.Rows(0)("iscrizione"))
-            Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
-        End Using
+                wizard.TextBox2.Text = "60"
+                wizard.TextBox3.Text = "50"
+                wizard.Button1.PerformClick()
+                Dim listino As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_iscrizioni WHERE tipologia='" & nome & "'")
+                Assert.Equal(1, listino.Rows.Count)
+                Assert.Equal("60", listino.Rows(0)("iscrizione"))
+                Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
+            End Sub)
     End Sub
 
     ''' <summary>Job 11: a category typed in the criteria list is stored with its description.</summary>
     <Fact>
     Public Sub Category_typed_in_the_criteria_list_is_stored()
-        Using RispondoSi()
-            Preparo()
-            NuovaGara("CRITERI", 0, 50)
-            appo_num = 1
-            Dim criteri As New F_G_Gare_catqua()
-            criteri.Show()
-            Application.DoEvents()
-            criteri.TextBox1.Text = "ladies"
-            Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
-            criteri.TextBox2.Text = "lady shooters"
-            Chiamo(criteri, "TextBox2_Leave", criteri.TextBox2, EventArgs.Empty)
-            criteri.Close()
-            Dim riga As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE n=1 AND criterio='LAD'")
-            Assert.Equal(1, riga.Rows.Count)
-            Assert.Equal("Lady Shooters", riga.Rows(0)("descrizione"))
-        End Using
+        ConProgramma(
+            Sub()
+                NuovaGara("CRITERI", 0, 50)
+                appo_num = 1
+                Dim criteri As New F_G_Gare_catqua()
+                criteri.Show()
+                Application.DoEvents()
+                criteri.TextBox1.Text = "ladies"
+                Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
+                criteri.TextBox2.Text = "lady shooters"
+                Chiamo(criteri, "TextBox2_Leave", criteri.TextBox2, EventArgs.Empty)
+                criteri.Close()
+                Dim riga As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE n=1 AND criterio='LAD'")
+                Assert.Equal(1, riga.Rows.Count)
+                Assert.Equal("Lady Shooters", riga.Rows(0)("descrizione"))
+            End Sub)
     End Sub
 
     ''' <summary>Job 12: the sponsors set on the sponsor screen are saved with the competition.</summary>
     <Fact>
     Public Sub Sponsors_set_on_screen_are_saved_with_the_competition()
-        Preparo()
-        Dim gara As Integer = NuovaGara("SPONSOR", 0, 50)
-        Dim sponsor As New F_G_Gare_Sponsors()
-        Using RispondoSi()
-            sponsor.Show()
-            Application.DoEvents()
-            sponsor.TextBox5.Text = "Miscellaneus/sponsor1.png"
-            sponsor.Close()
-        End Using
-        Assert.Equal("Miscellaneus/sponsor1.png", U_OpenDB.GetTable("SELECT sponsor1 FROM tab_gare WHERE ID=" & gara).Rows(0)(0))
+        ConProgramma(
+            Sub()
+            Dim gara As Integer = NuovaGara("SPONSOR", 0, 50)
+            Dim sponsor As New F_G_Gare_Sponsors()
+                sponsor.Show()
+                Application.DoEvents()
+                sponsor.TextBox5.Text = "Miscellaneus/sponsor1.png"
+                sponsor.Close()
+            Assert.Equal("Miscellaneus/sponsor1.png", U_OpenDB.GetTable("SELECT sponsor1 FROM tab_gare WHERE ID=" & gara).Rows(0)(0))
+            End Sub)
     End Sub
 
     ''' <summary>Job 14: the evaluation asks for the shooters first, then shows the evaluation report.</summary>
     <Fact>
     Public Sub Evaluation_needs_shooters_then_shows_its_report()
-        Preparo()
-        NuovaGara("VALUTAZIONE", 0, 50)
-        Risposte.Clear()
-        Dim valutazione As New F_G_Gare_Evaluation_Fitasc("1", "25", "50")
-        Using RispondoSi()
-            valutazione.Show()
-            Application.DoEvents()
-            Assert.Equal("3", valutazione.Label5.Text)
-            valutazione.C_Mask7.MaskedTextBox1.Text = ""
-            valutazione.Button1.PerformClick()
-            Assert.Equal({"U_MsgBox_ok"}, Risposte.ToArray())
-            valutazione.C_Mask7.MaskedTextBox1.Text = "60"
-            valutazione.Button1.PerformClick()
-            valutazione.Close()
-        End Using
-        Assert.Equal("ReportViewer_eva", Risposte.Last())
+        ConProgramma(
+            Sub()
+            NuovaGara("VALUTAZIONE", 0, 50)
+            Dim valutazione As New F_G_Gare_Evaluation_Fitasc("1", "25", "50")
+                valutazione.Show()
+                Application.DoEvents()
+                Assert.Equal("3", valutazione.Label5.Text)
+                valutazione.C_Mask7.MaskedTextBox1.Text = ""
+                valutazione.Button1.PerformClick()
+                Assert.Equal({"U_MsgBox_ok"}, Risposte.ToArray())
+                valutazione.C_Mask7.MaskedTextBox1.Text = "60"
+                valutazione.Button1.PerformClick()
+                valutazione.Close()
+            Assert.Equal("ReportViewer_eva", Risposte.Last())
+            End Sub)
     End Sub
 
     ''' <summary>Job 17: a team's fee is recorded for a category in an international competition.</summary>
     <Fact>
     Public Sub Team_fee_is_recorded_for_a_category()
-        Using RispondoSi()
-            Preparo()
-            Dim gara As Integer = NuovaGara("SQUADRE", 0, 50)
-            vg_flag_vis = 3
-            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('NOC', 'ITA', 'Italy')")
-            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
-            Dim squadre As New F_G_Tiratori_Fitasc_Team()
-            squadre.Show()
-            Application.DoEvents()
-            For Each r As DataGridViewRow In squadre.DataGridView4.Rows
-                If CStr(r.Cells(0).Value) = "SEN" Then squadre.DataGridView4.CurrentCell = r.Cells(0)
-            Next
-            Chiamo(squadre, "DataGridView4_DoubleClick", squadre.DataGridView4, EventArgs.Empty)
-            For Each r As DataGridViewRow In squadre.DataGridView3.Rows
-                If CStr(r.Cells(0).Value) = "ITA" Then squadre.DataGridView3.CurrentCell = r.Cells(0)
-            Next
-            Chiamo(squadre, "DataGridView3_DoubleClick", squadre.DataGridView3, EventArgs.Empty)
-            squadre.C_Mask1.MaskedTextBox1.Text = "120"
-            squadre.Button1.PerformClick()
-            squadre.Close()
-            vg_flag_vis = 0
-            Dim quota As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_iscriz_team WHERE gara=" & gara & " AND team='ITA' AND cat='SEN'")
-            Assert.Equal("120", quota.Rows(0)("pagato_iscrizione"))
-        End Using
+        ConProgramma(
+            Sub()
+                Dim gara As Integer = NuovaGara("SQUADRE", 0, 50)
+                vg_flag_vis = 3
+                Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('NOC', 'ITA', 'Italy')")
+                Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'SEN', 'Senior')")
+                Dim squadre As New F_G_Tiratori_Fitasc_Team()
+                squadre.Show()
+                Application.DoEvents()
+                For Each r As DataGridViewRow In squadre.DataGridView4.Rows
+                    If CStr(r.Cells(0).Value) = "SEN" Then squadre.DataGridView4.CurrentCell = r.Cells(0)
+                Next
+                Chiamo(squadre, "DataGridView4_DoubleClick", squadre.DataGridView4, EventArgs.Empty)
+                For Each r As DataGridViewRow In squadre.DataGridView3.Rows
+                    If CStr(r.Cells(0).Value) = "ITA" Then squadre.DataGridView3.CurrentCell = r.Cells(0)
+                Next
+                Chiamo(squadre, "DataGridView3_DoubleClick", squadre.DataGridView3, EventArgs.Empty)
+                squadre.C_Mask1.MaskedTextBox1.Text = "120"
+                squadre.Button1.PerformClick()
+                squadre.Close()
+                vg_flag_vis = 0
+                Dim quota As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_iscriz_team WHERE gara=" & gara & " AND team='ITA' AND cat='SEN'")
+                Assert.Equal("120", quota.Rows(0)("pagato_iscrizione"))
+            End Sub)
     End Sub
 
     ''' <summary>Job 13: the class name typed in the new-class dialog comes back in appo, Cancel empties it.</summary>
     <Fact>
     Public Sub New_class_dialog_answers_the_typed_name_or_nothing()
-        Using RispondoSi()
-            Preparo()
-            Dim dialogo As New F_G_Gare_Class_New("New Individual Classification")
-            dialogo.Show()
-            dialogo.TextBox1.Text = "  Juniores "
-            dialogo.Button1.PerformClick()
-            Assert.Equal("Juniores", appo)
-            dialogo = New F_G_Gare_Class_New("New Individual Classification")
-            dialogo.Show()
-            dialogo.TextBox1.Text = "Ladies"
-            dialogo.Button2.PerformClick()
-            Assert.Equal("", appo)
-        End Using
+        ConProgramma(
+            Sub()
+                Dim dialogo As New F_G_Gare_Class_New("New Individual Classification")
+                dialogo.Show()
+                dialogo.TextBox1.Text = "  Juniores "
+                dialogo.Button1.PerformClick()
+                Assert.Equal("Juniores", appo)
+                dialogo = New F_G_Gare_Class_New("New Individual Classification")
+                dialogo.Show()
+                dialogo.TextBox1.Text = "Ladies"
+                dialogo.Button2.PerformClick()
+                Assert.Equal("", appo)
+            End Sub)
     End Sub
 
     ''' <summary>
@@ -352,45 +287,45 @@ Public Class SetupRegistrationTests
     ''' </summary>
     <Fact>
     Public Sub Shooter_registered_with_fee_and_category_is_saved()
-        Preparo()
-        Dim gara As Integer = NuovaGara("ISCRIZIONI", 0, 50)
-        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'JUN', 'Junior')")
-        Dim form As New F_G_Tiratori_Fitasc()
-        Using RispondoSi()
-            form.Show()
-            Application.DoEvents()
-            Iscrivo(form, "ROSSI", "Mario", "JUN", "40")
-            form.Close()
-        End Using
-        Dim tiratore As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_tiratori WHERE gara=" & gara)
-        Assert.Equal(1, tiratore.Rows.Count)
-        Assert.Equal("ROSSI, Mario", tiratore.Rows(0)("nome"))
-        Assert.Equal(1, CInt(tiratore.Rows(0)("pettorale")))
-        Assert.Equal(40.0, Val(tiratore.Rows(0)("pagato_iscriz")))
-        Assert.Equal("JUN", tiratore.Rows(0)("cat"))
-        Assert.Equal(1, Conta("SELECT * FROM tab_tiratori_db WHERE nome='ROSSI, Mario' AND tessera='ROS1'"))
+        ConProgramma(
+            Sub()
+            Dim gara As Integer = NuovaGara("ISCRIZIONI", 0, 50)
+            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'JUN', 'Junior')")
+            Dim form As New F_G_Tiratori_Fitasc()
+                form.Show()
+                Application.DoEvents()
+                Iscrivo(form, "ROSSI", "Mario", "JUN", "40")
+                form.Close()
+            Dim tiratore As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_tiratori WHERE gara=" & gara)
+            Assert.Equal(1, tiratore.Rows.Count)
+            Assert.Equal("ROSSI, Mario", tiratore.Rows(0)("nome"))
+            Assert.Equal(1, CInt(tiratore.Rows(0)("pettorale")))
+            Assert.Equal(40.0, Val(tiratore.Rows(0)("pagato_iscriz")))
+            Assert.Equal("JUN", tiratore.Rows(0)("cat"))
+            Assert.Equal(1, Conta("SELECT * FROM tab_tiratori_db WHERE nome='ROSSI, Mario' AND tessera='ROS1'"))
+            End Sub)
     End Sub
 
     ''' <summary>Job 15, rolling competitions: each new entry takes the next station of the open squad.</summary>
     <Fact>
     Public Sub Rolling_entries_fill_the_open_squad_station_by_station()
-        Preparo()
-        Dim gara As Integer = NuovaGara("SCORRERE", 2, 50)
-        vg_posizioni_scorrere = "1;1;4;1;3;5;1;3;5;6;1;2;3;4;5;1;2;3;4;5;6"
-        Dim form As New F_G_Tiratori_Fitasc()
-        Using RispondoSi()
-            form.Show()
-            Application.DoEvents()
-            Iscrivo(form, "BIANCHI", "Luca", "", "")
-            Iscrivo(form, "VERDI", "Anna", "", "")
-            form.Close()
-        End Using
-        Dim squadra As DataTable = U_OpenDB.GetTable("SELECT pettorale, squadra, pedana FROM tab_squadre WHERE gara=" & gara & " AND serie='1' ORDER BY pettorale")
-        Assert.Equal(2, squadra.Rows.Count)
-        Assert.Equal(1, CInt(squadra.Rows(0)("squadra")))
-        Assert.Equal(1, CInt(squadra.Rows(1)("squadra")))
-        Assert.Equal(1, CInt(squadra.Rows(0)("pedana")))
-        Assert.Equal(4, CInt(squadra.Rows(1)("pedana")))
+        ConProgramma(
+            Sub()
+            Dim gara As Integer = NuovaGara("SCORRERE", 2, 50)
+            vg_posizioni_scorrere = "1;1;4;1;3;5;1;3;5;6;1;2;3;4;5;1;2;3;4;5;6"
+            Dim form As New F_G_Tiratori_Fitasc()
+                form.Show()
+                Application.DoEvents()
+                Iscrivo(form, "BIANCHI", "Luca", "", "")
+                Iscrivo(form, "VERDI", "Anna", "", "")
+                form.Close()
+            Dim squadra As DataTable = U_OpenDB.GetTable("SELECT pettorale, squadra, pedana FROM tab_squadre WHERE gara=" & gara & " AND serie='1' ORDER BY pettorale")
+            Assert.Equal(2, squadra.Rows.Count)
+            Assert.Equal(1, CInt(squadra.Rows(0)("squadra")))
+            Assert.Equal(1, CInt(squadra.Rows(1)("squadra")))
+            Assert.Equal(1, CInt(squadra.Rows(0)("pedana")))
+            Assert.Equal(4, CInt(squadra.Rows(1)("pedana")))
+            End Sub)
     End Sub
 
     ''' <summary>
@@ -399,51 +334,49 @@ Public Class SetupRegistrationTests
     ''' </summary>
     <Fact>
     Public Sub Squads_drawn_then_shooting_order_built_then_the_day_sent_to_the_fields()
-        Preparo()
-        Dim gara As Integer = NuovaGara("GIORNATA", 0, 50)
-        Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'VET', 'Veteran')")
-        Dim iscrizioni As New F_G_Tiratori_Fitasc()
-        Using RispondoSi()
-            iscrizioni.Show()
-            Application.DoEvents()
-            For Each cognome As String In {"ALFA", "BETA", "GAMMA", "DELTA", "EPSILON", "ZETA", "ETA", "TETA"}
-                Iscrivo(iscrizioni, cognome, "Test", "VET", "")
-            Next
-            iscrizioni.Close()
-
-            Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
-            squadre.Show()
-            Application.DoEvents()
-            Chiamo(squadre, "Button2_Click", squadre.Button2, EventArgs.Empty)
-            squadre.Close()
-            Assert.Equal(8, Conta("SELECT DISTINCT pettorale FROM tab_squadre WHERE gara=" & gara & " AND serie='1'"))
-            Assert.Equal(8, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='2'"))
-
-            Dim odt As F_G_ODT_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_ODT_Fitasc
-            odt.Show()
-            Application.DoEvents()
-            odt.C_Mask2.MaskedTextBox1.Text = "9"
-            odt.C_Mask3.MaskedTextBox1.Text = "0"
-            odt.C_Mask4.MaskedTextBox1.Text = "20"
-            Chiamo(odt, "Button1_Click", odt.Button1, EventArgs.Empty)
-            odt.Close()
-        End Using
-
-        Dim n_squadre As Integer = Conta("SELECT DISTINCT squadra FROM tab_squadre WHERE gara=" & gara)
-        Dim ordine As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_odt WHERE gara=" & gara & " AND giorno=1 ORDER BY time")
-        Assert.Equal(n_squadre * 2, ordine.Rows.Count)
-        Assert.Equal(9 * 3600, CInt(ordine.Rows(0)("time")))
-        Dim squadra1 As DataRow() = ordine.Select("squadra=1", "serie")
-        Assert.NotEqual(squadra1(0)("campo"), squadra1(1)("campo"))
-
-        Using RispondoSi()
-            Dim giorno As F_G_ProgramDate = Multi_Pull.My.MyProject.Forms.F_G_ProgramDate
-            giorno.Show()
-            flag_barra_estrai = 1
-            U_OpenDB.estrai_tutto()
-            giorno.Close()
-        End Using
-        Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
+        ConProgramma(
+            Sub()
+            Dim gara As Integer = NuovaGara("GIORNATA", 0, 50)
+            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'VET', 'Veteran')")
+            Dim iscrizioni As New F_G_Tiratori_Fitasc()
+                iscrizioni.Show()
+                Application.DoEvents()
+                For Each cognome As String In {"ALFA", "BETA", "GAMMA", "DELTA", "EPSILON", "ZETA", "ETA", "TETA"}
+                    Iscrivo(iscrizioni, cognome, "Test", "VET", "")
+                Next
+                iscrizioni.Close()
+    
+                Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
+                squadre.Show()
+                Application.DoEvents()
+                Chiamo(squadre, "Button2_Click", squadre.Button2, EventArgs.Empty)
+                squadre.Close()
+                Assert.Equal(8, Conta("SELECT DISTINCT pettorale FROM tab_squadre WHERE gara=" & gara & " AND serie='1'"))
+                Assert.Equal(8, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='2'"))
+    
+                Dim odt As F_G_ODT_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_ODT_Fitasc
+                odt.Show()
+                Application.DoEvents()
+                odt.C_Mask2.MaskedTextBox1.Text = "9"
+                odt.C_Mask3.MaskedTextBox1.Text = "0"
+                odt.C_Mask4.MaskedTextBox1.Text = "20"
+                Chiamo(odt, "Button1_Click", odt.Button1, EventArgs.Empty)
+                odt.Close()
+    
+            Dim n_squadre As Integer = Conta("SELECT DISTINCT squadra FROM tab_squadre WHERE gara=" & gara)
+            Dim ordine As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_odt WHERE gara=" & gara & " AND giorno=1 ORDER BY time")
+            Assert.Equal(n_squadre * 2, ordine.Rows.Count)
+            Assert.Equal(9 * 3600, CInt(ordine.Rows(0)("time")))
+            Dim squadra1 As DataRow() = ordine.Select("squadra=1", "serie")
+            Assert.NotEqual(squadra1(0)("campo"), squadra1(1)("campo"))
+    
+                Dim giorno As F_G_ProgramDate = Multi_Pull.My.MyProject.Forms.F_G_ProgramDate
+                giorno.Show()
+                flag_barra_estrai = 1
+                U_OpenDB.estrai_tutto()
+                giorno.Close()
+            Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
+            End Sub)
     End Sub
 
 End Class
