@@ -242,7 +242,7 @@ Public Class F_G_Gare_Sponsors
         ' Remembers the folder of the chosen file for the next dialog, e.g. "C:\Logos\a.png" gives
         ' "C:\Logos". FileOk only fires when a file is confirmed, so cancelling leaves both this
         ' and the slot unchanged.
-        last_directory = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\"))
+        last_directory = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
         Select Case indice
             Case 1

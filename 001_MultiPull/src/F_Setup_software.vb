@@ -401,7 +401,7 @@ Public Class F_Setup_software
 
     Private Sub OpenFileDialog1_FileOk(sender As Object, e As CancelEventArgs) Handles OpenFileDialog1.FileOk
         ' Keeps the folder for the next dialog, e.g. "C:\Logos\club.png" gives "C:\Logos".
-        last_directory = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\"))
+        last_directory = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
         Select Case indice
             Case 0

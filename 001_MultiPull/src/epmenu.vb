@@ -852,7 +852,8 @@ Public Class epmenu
 
     ''' <summary>
     ''' A message whose first byte is ACK (06) sets flag_scambio_concentratore to 1, NAK (15) to 2;
-    ''' a result frame (11) is stored and counts as an answer too.
+    ''' a result frame (11) goes to the transmitter screen waiting for it, or else is stored and
+    ''' counts as an answer too.
     ''' </summary>
     Private Sub USB_timer_Tick(sender As Object, e As EventArgs) Handles USB_timer.Tick
         Do While RxConcentratoreQueue.Count > 0

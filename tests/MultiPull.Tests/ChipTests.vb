@@ -1,7 +1,5 @@
 Imports System.Data
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
@@ -57,14 +55,6 @@ Public Class ChipTests
             If CInt(DirectCast(griglia.Rows(i).DataBoundItem, DataRowView)("codice")) = codice Then Return i
         Next
         Return -1
-    End Function
-
-    Private Shared Function PortaLibera() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim porta As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return porta
     End Function
 
     ' Job 35: with the proxy in server mode, Chip_Setup starts ProxyServer, which passes what a

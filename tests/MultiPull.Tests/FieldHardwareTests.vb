@@ -189,13 +189,9 @@ Public Class FieldHardwareTests
     ''' </summary>
     <Fact>
     Public Sub Sius_client_is_greeted_and_gets_a_series_result()
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), "mp_sius_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(cartella)
+        Dim cartella As String = NuovaCartella("mp_sius_")
         Dim ip As IPAddress = Dns.GetHostEntry(Dns.GetHostName()).AddressList.First(Function(a) a.AddressFamily = AddressFamily.InterNetwork)
-        Dim sonda As New TcpListener(IPAddress.Loopback, 0)
-        sonda.Start()
-        Dim porta As Integer = CType(sonda.LocalEndpoint, IPEndPoint).Port
-        sonda.Stop()
+        Dim porta As Integer = PortaLibera()
         AvvioCampi(Sub(principale, dispositivo)
                          Esegui("UPDATE tab_cfg SET sius_connect=@p0, sius_ip=@p1, sius_port=@p2 WHERE riga_buona=@p3", 1, " IP: " & ip.ToString(), porta, 1)
                      End Sub, cartella)

@@ -1,6 +1,4 @@
 Imports System.Data
-Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Multi_Pull
 Imports Multi_Pull.Module1
@@ -90,9 +88,9 @@ Public Class SetupRegistrationTests
     Public Sub Competition_created_on_screen_is_copied_with_its_days()
         ConProgramma(
             Sub()
-            Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
-            Dim form As New F_G_Gare_Fitasc()
-            Dim nuova As Integer
+                Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
+                Dim form As New F_G_Gare_Fitasc()
+                Dim nuova As Integer
                 form.Show()
                 Application.DoEvents()
                 Chiamo(form, "nuova_gara")
@@ -101,7 +99,7 @@ Public Class SetupRegistrationTests
                 nuova = vg_gara_sel
                 Assert.NotEqual(originale, nuova)
                 Assert.Equal(1, Conta("SELECT * FROM tab_gare WHERE ID=" & nuova & " AND desgara='COPIA " & originale & "'"))
-    
+
                 Scelgo = Sub(dialogo)
                              Dim elenco As DataGridView = CType(dialogo.Controls.Find("DataGridView1", True)(0), DataGridView)
                              For Each r As DataGridViewRow In elenco.Rows
@@ -112,8 +110,8 @@ Public Class SetupRegistrationTests
                 Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
                 Scelgo = Nothing
                 form.Close()
-            Assert.Equal(50, CInt(U_OpenDB.GetTable("SELECT n_piatt_serie FROM tab_gare WHERE ID=" & nuova).Rows(0)(0)))
-            Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
+                Assert.Equal(50, CInt(U_OpenDB.GetTable("SELECT n_piatt_serie FROM tab_gare WHERE ID=" & nuova).Rows(0)(0)))
+                Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
             End Sub)
     End Sub
 
@@ -122,9 +120,9 @@ Public Class SetupRegistrationTests
     Public Sub Range_scheme_saved_for_a_range_is_read_back()
         ConProgramma(
             Sub()
-            NuovaGara("SCHEMI", 0, 50)
-            appo_num = 2
-            Dim form As F_G_Gare_Ranges_Schemi = Multi_Pull.My.MyProject.Forms.F_G_Gare_Ranges_Schemi
+                NuovaGara("SCHEMI", 0, 50)
+                appo_num = 2
+                Dim form As F_G_Gare_Ranges_Schemi = Multi_Pull.My.MyProject.Forms.F_G_Gare_Ranges_Schemi
                 form.Show()
                 Application.DoEvents()
                 Chiamo(form, "nuovo_schema")
@@ -133,10 +131,10 @@ Public Class SetupRegistrationTests
                 form.C_Schema1_1.numero_lancio = 3
                 form.aggiorno_tutti_i_controlli_in_base_alle_proprieta()
                 Chiamo(form, "Button3_Click", form.Button3, EventArgs.Empty)
-            Assert.Equal("PROVA", appo)
-            Dim campo2 As DataTable = U_OpenDB.GetTable("SELECT tab_schemi_compak.* FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo2=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel)
-            Assert.Equal("B", campo2.Rows(0)("piattello1").ToString())
-            Assert.Equal(3, CInt(campo2.Rows(0)("tipo_lancio1")))
+                Assert.Equal("PROVA", appo)
+                Dim campo2 As DataTable = U_OpenDB.GetTable("SELECT tab_schemi_compak.* FROM tab_schemi_compak INNER JOIN tab_gare_schemi ON tab_gare_schemi.campo2=tab_schemi_compak.codice WHERE tab_gare_schemi.gara=" & vg_gara_sel)
+                Assert.Equal("B", campo2.Rows(0)("piattello1").ToString())
+                Assert.Equal(3, CInt(campo2.Rows(0)("tipo_lancio1")))
             End Sub)
     End Sub
 
@@ -204,13 +202,13 @@ Public Class SetupRegistrationTests
     Public Sub Sponsors_set_on_screen_are_saved_with_the_competition()
         ConProgramma(
             Sub()
-            Dim gara As Integer = NuovaGara("SPONSOR", 0, 50)
-            Dim sponsor As New F_G_Gare_Sponsors()
+                Dim gara As Integer = NuovaGara("SPONSOR", 0, 50)
+                Dim sponsor As New F_G_Gare_Sponsors()
                 sponsor.Show()
                 Application.DoEvents()
                 sponsor.TextBox5.Text = "Miscellaneus/sponsor1.png"
                 sponsor.Close()
-            Assert.Equal("Miscellaneus/sponsor1.png", U_OpenDB.GetTable("SELECT sponsor1 FROM tab_gare WHERE ID=" & gara).Rows(0)(0))
+                Assert.Equal("Miscellaneus/sponsor1.png", U_OpenDB.GetTable("SELECT sponsor1 FROM tab_gare WHERE ID=" & gara).Rows(0)(0))
             End Sub)
     End Sub
 
@@ -219,8 +217,9 @@ Public Class SetupRegistrationTests
     Public Sub Evaluation_needs_shooters_then_shows_its_report()
         ConProgramma(
             Sub()
-            NuovaGara("VALUTAZIONE", 0, 50)
-            Dim valutazione As New F_G_Gare_Evaluation_Fitasc("1", "25", "50")
+                NuovaGara("VALUTAZIONE", 0, 50)
+                Risposta = Function(dialogo) Si(dialogo) OrElse TypeOf dialogo Is ReportViewer_eva
+                Dim valutazione As New F_G_Gare_Evaluation_Fitasc("1", "25", "50")
                 valutazione.Show()
                 Application.DoEvents()
                 Assert.Equal("3", valutazione.Label5.Text)
@@ -230,7 +229,7 @@ Public Class SetupRegistrationTests
                 valutazione.C_Mask7.MaskedTextBox1.Text = "60"
                 valutazione.Button1.PerformClick()
                 valutazione.Close()
-            Assert.Equal("ReportViewer_eva", Risposte.Last())
+                Assert.Equal("ReportViewer_eva", Risposte.Last())
             End Sub)
     End Sub
 
@@ -289,20 +288,20 @@ Public Class SetupRegistrationTests
     Public Sub Shooter_registered_with_fee_and_category_is_saved()
         ConProgramma(
             Sub()
-            Dim gara As Integer = NuovaGara("ISCRIZIONI", 0, 50)
-            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'JUN', 'Junior')")
-            Dim form As New F_G_Tiratori_Fitasc()
+                Dim gara As Integer = NuovaGara("ISCRIZIONI", 0, 50)
+                Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'JUN', 'Junior')")
+                Dim form As New F_G_Tiratori_Fitasc()
                 form.Show()
                 Application.DoEvents()
                 Iscrivo(form, "ROSSI", "Mario", "JUN", "40")
                 form.Close()
-            Dim tiratore As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_tiratori WHERE gara=" & gara)
-            Assert.Equal(1, tiratore.Rows.Count)
-            Assert.Equal("ROSSI, Mario", tiratore.Rows(0)("nome"))
-            Assert.Equal(1, CInt(tiratore.Rows(0)("pettorale")))
-            Assert.Equal(40.0, Val(tiratore.Rows(0)("pagato_iscriz")))
-            Assert.Equal("JUN", tiratore.Rows(0)("cat"))
-            Assert.Equal(1, Conta("SELECT * FROM tab_tiratori_db WHERE nome='ROSSI, Mario' AND tessera='ROS1'"))
+                Dim tiratore As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_tiratori WHERE gara=" & gara)
+                Assert.Equal(1, tiratore.Rows.Count)
+                Assert.Equal("ROSSI, Mario", tiratore.Rows(0)("nome"))
+                Assert.Equal(1, CInt(tiratore.Rows(0)("pettorale")))
+                Assert.Equal(40.0, Val(tiratore.Rows(0)("pagato_iscriz")))
+                Assert.Equal("JUN", tiratore.Rows(0)("cat"))
+                Assert.Equal(1, Conta("SELECT * FROM tab_tiratori_db WHERE nome='ROSSI, Mario' AND tessera='ROS1'"))
             End Sub)
     End Sub
 
@@ -311,20 +310,20 @@ Public Class SetupRegistrationTests
     Public Sub Rolling_entries_fill_the_open_squad_station_by_station()
         ConProgramma(
             Sub()
-            Dim gara As Integer = NuovaGara("SCORRERE", 2, 50)
-            vg_posizioni_scorrere = "1;1;4;1;3;5;1;3;5;6;1;2;3;4;5;1;2;3;4;5;6"
-            Dim form As New F_G_Tiratori_Fitasc()
+                Dim gara As Integer = NuovaGara("SCORRERE", 2, 50)
+                vg_posizioni_scorrere = "1;1;4;1;3;5;1;3;5;6;1;2;3;4;5;1;2;3;4;5;6"
+                Dim form As New F_G_Tiratori_Fitasc()
                 form.Show()
                 Application.DoEvents()
                 Iscrivo(form, "BIANCHI", "Luca", "", "")
                 Iscrivo(form, "VERDI", "Anna", "", "")
                 form.Close()
-            Dim squadra As DataTable = U_OpenDB.GetTable("SELECT pettorale, squadra, pedana FROM tab_squadre WHERE gara=" & gara & " AND serie='1' ORDER BY pettorale")
-            Assert.Equal(2, squadra.Rows.Count)
-            Assert.Equal(1, CInt(squadra.Rows(0)("squadra")))
-            Assert.Equal(1, CInt(squadra.Rows(1)("squadra")))
-            Assert.Equal(1, CInt(squadra.Rows(0)("pedana")))
-            Assert.Equal(4, CInt(squadra.Rows(1)("pedana")))
+                Dim squadra As DataTable = U_OpenDB.GetTable("SELECT pettorale, squadra, pedana FROM tab_squadre WHERE gara=" & gara & " AND serie='1' ORDER BY pettorale")
+                Assert.Equal(2, squadra.Rows.Count)
+                Assert.Equal(1, CInt(squadra.Rows(0)("squadra")))
+                Assert.Equal(1, CInt(squadra.Rows(1)("squadra")))
+                Assert.Equal(1, CInt(squadra.Rows(0)("pedana")))
+                Assert.Equal(4, CInt(squadra.Rows(1)("pedana")))
             End Sub)
     End Sub
 
@@ -336,16 +335,16 @@ Public Class SetupRegistrationTests
     Public Sub Squads_drawn_then_shooting_order_built_then_the_day_sent_to_the_fields()
         ConProgramma(
             Sub()
-            Dim gara As Integer = NuovaGara("GIORNATA", 0, 50)
-            Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'VET', 'Veteran')")
-            Dim iscrizioni As New F_G_Tiratori_Fitasc()
+                Dim gara As Integer = NuovaGara("GIORNATA", 0, 50)
+                Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'VET', 'Veteran')")
+                Dim iscrizioni As New F_G_Tiratori_Fitasc()
                 iscrizioni.Show()
                 Application.DoEvents()
                 For Each cognome As String In {"ALFA", "BETA", "GAMMA", "DELTA", "EPSILON", "ZETA", "ETA", "TETA"}
                     Iscrivo(iscrizioni, cognome, "Test", "VET", "")
                 Next
                 iscrizioni.Close()
-    
+
                 Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
                 squadre.Show()
                 Application.DoEvents()
@@ -353,7 +352,7 @@ Public Class SetupRegistrationTests
                 squadre.Close()
                 Assert.Equal(8, Conta("SELECT DISTINCT pettorale FROM tab_squadre WHERE gara=" & gara & " AND serie='1'"))
                 Assert.Equal(8, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='2'"))
-    
+
                 Dim odt As F_G_ODT_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_ODT_Fitasc
                 odt.Show()
                 Application.DoEvents()
@@ -362,20 +361,20 @@ Public Class SetupRegistrationTests
                 odt.C_Mask4.MaskedTextBox1.Text = "20"
                 Chiamo(odt, "Button1_Click", odt.Button1, EventArgs.Empty)
                 odt.Close()
-    
-            Dim n_squadre As Integer = Conta("SELECT DISTINCT squadra FROM tab_squadre WHERE gara=" & gara)
-            Dim ordine As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_odt WHERE gara=" & gara & " AND giorno=1 ORDER BY time")
-            Assert.Equal(n_squadre * 2, ordine.Rows.Count)
-            Assert.Equal(9 * 3600, CInt(ordine.Rows(0)("time")))
-            Dim squadra1 As DataRow() = ordine.Select("squadra=1", "serie")
-            Assert.NotEqual(squadra1(0)("campo"), squadra1(1)("campo"))
-    
+
+                Dim n_squadre As Integer = Conta("SELECT DISTINCT squadra FROM tab_squadre WHERE gara=" & gara)
+                Dim ordine As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_odt WHERE gara=" & gara & " AND giorno=1 ORDER BY time")
+                Assert.Equal(n_squadre * 2, ordine.Rows.Count)
+                Assert.Equal(9 * 3600, CInt(ordine.Rows(0)("time")))
+                Dim squadra1 As DataRow() = ordine.Select("squadra=1", "serie")
+                Assert.NotEqual(squadra1(0)("campo"), squadra1(1)("campo"))
+
                 Dim giorno As F_G_ProgramDate = Multi_Pull.My.MyProject.Forms.F_G_ProgramDate
                 giorno.Show()
                 flag_barra_estrai = 1
                 U_OpenDB.estrai_tutto()
                 giorno.Close()
-            Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
+                Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
             End Sub)
     End Sub
 
