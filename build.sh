@@ -6,7 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build MultiPull.sln -nologo -v q
 if [ "${1:-}" = "test" ]; then
-  test=(dotnet test MultiPull.sln --no-build -nologo --blame-hang-timeout 10m --blame-hang-dump-type none)
+  test=(dotnet test MultiPull.sln --no-build -nologo -m:1 --blame-hang-timeout 10m --blame-hang-dump-type none)
   if [ -z "${DISPLAY:-}" ]; then
     xvfb-run -a -s "-screen 0 1280x1024x24" "${test[@]}"
   else
