@@ -9,15 +9,20 @@ Public Class U_MsgBox_ok
         Me.Text = titolo
         Label1.Text = messaggio
         Label2.Text = nota
+        Me.ClientSize = dimensione(grandezza)
+    End Sub
+
+    ''' <summary>The window size for grandezza: 1 small, 2 medium, anything else large.</summary>
+    Friend Shared Function dimensione(ByVal grandezza As Integer) As Size
         Select Case grandezza
             Case 1
-                Me.ClientSize = New Size(400, 170)
+                Return New Size(400, 170)
             Case 2
-                Me.ClientSize = New Size(500, 220)
+                Return New Size(500, 220)
             Case Else
-                Me.ClientSize = New Size(600, 280)
+                Return New Size(600, 280)
         End Select
-    End Sub
+    End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Close()

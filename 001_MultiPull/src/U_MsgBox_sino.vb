@@ -12,14 +12,7 @@ Public Class U_MsgBox_sino
         Label2.Text = nota
         Button1.Text = testo_si
         Button2.Text = testo_no
-        Select Case grandezza
-            Case 1
-                Me.ClientSize = New Size(400, 170)
-            Case 2
-                Me.ClientSize = New Size(500, 220)
-            Case Else
-                Me.ClientSize = New Size(600, 280)
-        End Select
+        Me.ClientSize = U_MsgBox_ok.dimensione(grandezza)
     End Sub
 
     Private Sub U_MsgBox_sino_Load(sender As Object, e As EventArgs) Handles MyBase.Load
