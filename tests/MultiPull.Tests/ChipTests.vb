@@ -186,7 +186,8 @@ Public Class ChipTests
                 Finally
                     EseguiChip("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p0 WHERE cod_disc=1", "0,00")
                 End Try
-                Dim pacchetto As Byte() = dispositivo.Ricevuti.FirstOrDefault(Function(b) b(0) = 30)
+                Attendi(Function() Ricevuto(dispositivo, Function(b) b(0) = 30) IsNot Nothing)
+                Dim pacchetto As Byte() = Ricevuto(dispositivo, Function(b) b(0) = 30)
                 Assert.NotNull(pacchetto)
                 Assert.Equal(New Byte() {30, 0, 1, 2, 0, &H12, &H34, 0, 0, &H50}, pacchetto.Take(10).ToArray())
                 Assert.Equal(&HFF, CInt(pacchetto(34)))

@@ -158,7 +158,7 @@ Public Class FieldHardwareTests
                          Controllo(Of CheckBox)(f, "CheckBox1").Checked = True
                          Controllo(Of Button)(f, "Button1").PerformClick()
 
-                         Assert.Contains(dispositivo.Ricevuti, Function(frame) frame.Take(5).SequenceEqual(New Byte() {&H11, 1, 1, &H28, 4}))
+                         Assert.True(Attendi(Function() Ricevuto(dispositivo, Function(frame) frame.Take(5).SequenceEqual(New Byte() {&H11, 1, 1, &H28, 4})) IsNot Nothing))
                          f.Close()
                      End Sub)
     End Sub
