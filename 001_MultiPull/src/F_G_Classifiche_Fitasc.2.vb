@@ -270,6 +270,7 @@ Partial Public Class F_G_Classifiche_Fitasc
 
         dt_classifica = GestioneClassifiche.estrai_classifica(vg_code_class_estratta, vg_gara_sel, serie_finale, cat, vg_nome_class_estratta)
         Call serv_sparo_dt_classifica_su_DGV1(vg_code_class_estratta, dt_classifica)
+        If vg_live_on_off > 0 Then epmenu.live_classifica(dt_classifica, vg_code_class_estratta, vg_nome_class_estratta)
 
         Me.Cursor = Cursors.Arrow
 

@@ -64,6 +64,7 @@ Partial Class epmenu
         Me.AperturaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParataFinaleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConcentratoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DCRisultatiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DCSquadreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -109,7 +110,7 @@ Partial Class epmenu
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.GareToolStripMenuItem, Me.IscrizioniToolStripMenuItem, Me.FormazioneSquadreToolStripMenuItem, Me.OrdineTiroToolStripMenuItem, Me.GiornoGaraToolStripMenuItem, Me.RisultatiToolStripMenuItem, Me.ClassificheToolStripMenuItem, Me.StampeToolStripMenuItem, Me.ParataToolStripMenuItem, Me.EmailToolStripMenuItem, Me.ConcentratoreToolStripMenuItem, Me.MonitorsToolStripMenuItem, Me.ChipToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.GareToolStripMenuItem, Me.IscrizioniToolStripMenuItem, Me.FormazioneSquadreToolStripMenuItem, Me.OrdineTiroToolStripMenuItem, Me.GiornoGaraToolStripMenuItem, Me.RisultatiToolStripMenuItem, Me.ClassificheToolStripMenuItem, Me.StampeToolStripMenuItem, Me.ParataToolStripMenuItem, Me.EmailToolStripMenuItem, Me.LiveToolStripMenuItem, Me.ConcentratoreToolStripMenuItem, Me.MonitorsToolStripMenuItem, Me.ChipToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1200, 24)
@@ -316,6 +317,10 @@ Partial Class epmenu
         'EmailToolStripMenuItem
         '
         Me.EmailToolStripMenuItem.Name = "EmailToolStripMenuItem"
+        '
+        'LiveToolStripMenuItem
+        '
+        Me.LiveToolStripMenuItem.Name = "LiveToolStripMenuItem"
         '
         'ConcentratoreToolStripMenuItem
         '
@@ -603,6 +608,7 @@ Partial Class epmenu
     Friend WithEvents AperturaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParataFinaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EmailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConcentratoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DCRisultatiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DCSquadreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

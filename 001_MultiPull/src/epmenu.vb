@@ -268,6 +268,7 @@ Public Class epmenu
         AperturaToolStripMenuItem.Text = stringhe.epmenu_Apertura
         ParataFinaleToolStripMenuItem.Text = stringhe.epmenu_ParataFinale
         EmailToolStripMenuItem.Text = stringhe.epmenu_email
+        LiveToolStripMenuItem.Text = "Live"
         ConcentratoreToolStripMenuItem.Text = stringhe.epmenu_Concentratore
         DCRisultatiToolStripMenuItem.Text = stringhe.Generic_Risultati
         DCSquadreToolStripMenuItem.Text = stringhe.epmenu_AggiornaSquadre
@@ -525,6 +526,10 @@ Public Class epmenu
     Private Sub EmailToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmailToolStripMenuItem.Click
         Dim f As New F_G_Email()
         f.ShowDialog()
+    End Sub
+
+    Private Sub LiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LiveToolStripMenuItem.Click
+        If vg_live_on_off > 0 Then live_off() Else live_on()
     End Sub
 
     Private Sub DCRisultatiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DCRisultatiToolStripMenuItem.Click
@@ -907,6 +912,66 @@ Public Class epmenu
 
     Public Sub live_nomi_tutti()
         invio_live("UPSERT", leggo("SELECT * FROM tab_ep_nomi WHERE gara > @p0", 0))
+    End Sub
+
+    ''' <summary>
+    ''' Live on: resumes the session kept in tab_cfg.csid (LiveON), or opens one (Initialize) when
+    ''' there is none and stores its id as csid; then sends every squad of the day.
+    ''' </summary>
+    Public Sub live_on()
+        Try
+            Dim sessioni As New SelviRa.LiveSessions()
+            sessioni.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = "UPSERT"}
+            Dim richiesta As New SelviRa.LiveInitializiedRequest With {.HelloString = vg_club_name}
+            Dim risposta As SelviRa.LiveInitializedResponse = If(vg_sessione = "", sessioni.Initialize(richiesta), sessioni.LiveON(richiesta))
+            If risposta.error_code <> "0" Then
+                Setlog("Live: " & risposta.error_desc)
+                Exit Sub
+            End If
+            vg_sessione = risposta.client_session_id
+            ConfigHelper.aggiorna_tab_cfg(ConfigHelper.HT_cfg_live())
+            vg_live_on_off = 1
+            LiveToolStripMenuItem.Checked = True
+            live_nomi_tutti()
+        Catch ex As Exception
+            SetText("Live: " & ex.Message)
+            Setlog("Live: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Live off: nothing more is sent, and the service is told the session ends (LiveOFF).
+    ''' </summary>
+    Public Sub live_off()
+        vg_live_on_off = 0
+        LiveToolStripMenuItem.Checked = False
+        Try
+            Dim sessioni As New SelviRa.LiveSessions()
+            sessioni.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = "UPSERT"}
+            sessioni.LiveOFF(New SelviRa.LiveInitializiedRequest With {.HelloString = vg_club_name})
+        Catch ex As Exception
+            SetText("Live: " & ex.Message)
+            Setlog("Live: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends a ranking just computed (dt, as the rankings screen extracted it) to the live service
+    ''' when the rankings screen flags it "Web" (tab_web), as toWebModel builds it.
+    ''' </summary>
+    Public Sub live_classifica(ByVal dt As DataTable, ByVal cod_class As Integer, ByVal nome_class As String)
+        Dim conf As header_classifica_conf = GestioneClassifiche.getClassificheConfGaraContextList(False).FirstOrDefault(Function(c) c.Cod_class = cod_class And c.Gruppo = nome_class)
+        Dim num_class As Integer = GestioneClassifiche.scelgo_numero_class(cod_class, dt, vg_gara_sel)
+        If conf Is Nothing OrElse conf.Web <> "V" OrElse num_class = 0 Then Exit Sub
+        Try
+            Dim servizio As New SelviRa.LiveRanking()
+            servizio.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = "UPSERT"}
+            servizio.setUpGenericRanking(RankingModelConverter.toWebModel(RankingModelFactory.generateModel(nome_class, dt, num_class), vg_gara_sel, conf.Tipo_classifica,
+                                                                          CStr(vg_n_piatt_ind), GestioneClassifiche.controlloClassificheNomiCampiIntestazione(vg_gara_sel)))
+        Catch ex As Exception
+            SetText("Live: " & ex.Message)
+            Setlog("Live: " & ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
