@@ -90,9 +90,19 @@ Public Class Chip_Compak
 
         'inizializzo
         'il primo lo leggo dal database
-        Dim dt As DataTable = GetTable("SELECT * FROM tab_schemi_compak WHERE codice=" & 1)
+        carico_schema(1)
 
-        ' If no row exists for scheme 1, or its rounds were never laid out here (a scheme loaded
+    End Sub
+
+    ''' <summary>
+    ''' Shows the scheme of that code on the grid: scheme 1 at the start, the one chosen in
+    ''' SportingSelect afterwards.
+    ''' </summary>
+    Friend Sub carico_schema(ByVal codice As Integer)
+
+        Dim dt As DataTable = GetTable("SELECT * FROM tab_schemi_compak WHERE codice=" & codice)
+
+        ' If no row exists for the scheme, or its rounds were never laid out here (a scheme loaded
         ' from Compak.csv has no n_giri), the else branch shows an empty grid with 4 rounds instead
         ' of failing.
         If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0).Item("n_giri")) Then

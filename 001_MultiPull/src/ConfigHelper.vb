@@ -1620,7 +1620,7 @@ Module ConfigHelper
         Dim params As New U_OpenDB.parametri_operate_db
         params.query_operate = "" + _
                                 "INSERT INTO tab_cfg (porta, porta2, baud, lingua, gestigare, " + _
-                                "campo1, campo2, campo3, campo4, campo5, campo6, campo7, campo8, club_code, club_name, club_address, club_logo, riga_buona, " + _
+                                "campo1, campo2, campo3, campo4, campo5, campo6, campo7, campo8, campo9, campo10, campo11, campo12, club_code, club_name, club_address, club_logo, riga_buona, " + _
                                 "batteria_corrente1, batteria_corrente2, batteria_corrente3, " + _
                                 "batteria_corrente4, batteria_corrente5, batteria_corrente6, batteria_corrente7, " + _
                                 "batteria_corrente8, batteria_corrente9, batteria_corrente10, batteria_corrente11, batteria_corrente12,dir_ep0001, config_campi, " + _
@@ -1635,14 +1635,18 @@ Module ConfigHelper
                                        9600.ToString + ", " + _
                                        2.ToString + ", " + _
                                        0.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
-                                       1000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
+                                       1000000000.ToString + ", " + _
                                        "'PG01', " + _
                                        "'Multi-Pull', " + _
                                        "'Via Esempio, 1 - Esempio', " + _

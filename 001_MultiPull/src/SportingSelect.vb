@@ -2,9 +2,12 @@
 ''' Picks one of the saved target schemes: the Compak schemes of tab_schemi_compak when appo_num is
 ''' 1 on opening (Chip_Compak), the Sporting schemes of tab_schemi_sporting otherwise. The chosen
 ''' code comes back in appo_num and its description in appo; appo_num is 0 and appo "" when
-''' nothing is chosen.
+''' nothing is chosen. A Compak scheme chosen is loaded into the open Chip_Compak, which reads
+''' nothing back.
 ''' </summary>
 Public Class SportingSelect
+
+    Private _compak As Boolean
 
     Private Sub SportingSelect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.cerchi_new
@@ -12,7 +15,8 @@ Public Class SportingSelect
         Button2.Text = Resources.Master.Resources.stringhe.Generic_Esci
 
         Dim tabella As String = "tab_schemi_sporting"
-        If appo_num = 1 Then tabella = "tab_schemi_compak"
+        _compak = (appo_num = 1)
+        If _compak Then tabella = "tab_schemi_compak"
         appo_num = 0
         appo = ""
 
@@ -25,6 +29,10 @@ Public Class SportingSelect
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         appo_num = CInt(DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value)
         appo = DataGridView1.Item(1, DataGridView1.CurrentRow.Index).Value.ToString
+        If _compak Then
+            Chip_Compak.NumericUpDown1.Value = appo_num
+            Chip_Compak.carico_schema(appo_num)
+        End If
         Me.Close()
     End Sub
 

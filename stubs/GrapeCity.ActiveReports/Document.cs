@@ -120,13 +120,21 @@ namespace GrapeCity.ActiveReports.Document.Section
     {
         readonly List<Page> list = new List<Page>();
 
+        /// <summary>Raised when a page is added or the pages cleared (a viewer lists them again).</summary>
+        internal event Action Changed;
+
         /// <summary>Appends a page (also one taken from another report's document).</summary>
         public void Add(Page page)
         {
             list.Add(page);
+            if (Changed != null) Changed();
         }
 
-        public void Clear() { list.Clear(); }
+        public void Clear()
+        {
+            list.Clear();
+            if (Changed != null) Changed();
+        }
         public int Count { get { return list.Count; } }
         public Page this[int index] { get { return list[index]; } }
 

@@ -1,6 +1,8 @@
 // Stand-in for GrapeCity ActiveReports' Windows Forms viewer, which no registry serves. It draws no
-// pages: it lists the shown document's pages and the texts printed on them. Only the members the
-// project calls.
+// pages: it lists the shown document's pages and the texts printed on them, as they are once the
+// work that made them ends (a document is often shown before its report runs). Only the members
+// the project calls.
+using System;
 using System.Windows.Forms;
 using GrapeCity.ActiveReports.Document;
 
@@ -10,6 +12,7 @@ namespace GrapeCity.ActiveReports.Viewer.Win
     {
         readonly ListBox list = new ListBox { Dock = DockStyle.Fill, IntegralHeight = false };
         SectionDocument document;
+        bool listed = true;
 
         public Viewer()
         {
@@ -27,13 +30,35 @@ namespace GrapeCity.ActiveReports.Viewer.Win
             get { return document; }
             set
             {
+                if (document != null) document.Pages.Changed -= PagesChanged;
                 document = value;
-                list.BeginUpdate();
-                list.Items.Clear();
-                if (document != null)
-                    foreach (var line in document.TextLines()) list.Items.Add(line);
-                list.EndUpdate();
+                if (document != null) document.Pages.Changed += PagesChanged;
+                PagesChanged();
             }
+        }
+
+        /// <summary>The pages changed: they are listed again when the window next takes its messages.</summary>
+        void PagesChanged()
+        {
+            if (!listed) return;
+            listed = false;
+            if (IsHandleCreated) BeginInvoke((Action)ListPages);
+        }
+
+        protected override void OnHandleCreated(EventArgs e)
+        {
+            base.OnHandleCreated(e);
+            if (!listed) ListPages();
+        }
+
+        void ListPages()
+        {
+            listed = true;
+            list.BeginUpdate();
+            list.Items.Clear();
+            if (document != null)
+                foreach (var line in document.TextLines()) list.Items.Add(line);
+            list.EndUpdate();
         }
 
         public void LoadDocument(SectionDocument doc) { Document = doc; }
