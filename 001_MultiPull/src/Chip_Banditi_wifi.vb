@@ -353,7 +353,8 @@ Public Class Chip_Banditi_wifi
 
                         RMCmesh.sendMesh(invio)
 
-                        ' Waits up to 30 x 100 ms = 3 s for appo_num to become positive. Setting
+                        ' Waits up to 30 x 100 ms = 3 s for the field's ACK (flag 1, cleared above
+                        ' before the frame went out; a NAK leaves it at 2). Setting
                         ' contaspedi to 1000 ends the loop and marks success. The time shown is
                         ' ticks/10, so 12 ticks shows "1.2 sec.".
                         Dim contaspedi As Integer = 0
@@ -362,7 +363,7 @@ Public Class Chip_Banditi_wifi
                             Application.DoEvents()
                             contaspedi = contaspedi + 1
 
-                            If appo_num > 0 Then
+                            If flag_scambio_concentratore = 1 Then
                                 Label4.Visible = True
                                 Label4.Text = "BLACK LIST OK - no. " & i + 1 & " - " & contaspedi / 10 & " sec."
                                 contaspedi = 1000

@@ -327,15 +327,16 @@ Public Class Chip_Prices_wifi
 
                     End If
 
-                    ' Waits up to 30 steps of 100 ms, about 3 seconds, for appo_num to turn
-                    ' positive. Application.DoEvents keeps the form responsive meanwhile.
+                    ' Waits up to 30 steps of 100 ms, about 3 seconds, for the field's ACK (flag
+                    ' 1, cleared above before the packet went out; a NAK leaves it at 2).
+                    ' Application.DoEvents keeps the form responsive meanwhile.
                     Dim k As Integer = 0
                     While k < 30
                         Threading.Thread.Sleep(100)
                         Application.DoEvents()
 
                         k += 1
-                        If appo_num > 0 Then
+                        If flag_scambio_concentratore = 1 Then
                             Label4.Visible = True
                             ' k counts tenths of a second, so k = 12 shows "1.2 sec."
                             Label4.Text = "PRICE LIST TRANSMISSION OK - " & (k / 10) & " sec."

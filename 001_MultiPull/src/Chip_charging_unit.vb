@@ -103,6 +103,11 @@ Public Class Chip_charging_unit
 
     End Sub
 
+    ' The receiver is one for the whole run: a closed screen's handler would stay on it and fail first.
+    Private Sub Chip_charging_unit_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        RemoveHandler MultiCastReceiver.MultiCastAliveReceive, AddressOf OnMultiCastAliveReceive
+    End Sub
+
     Private Sub readConfig()
         Dim tb As DataTable
         Dim query As String

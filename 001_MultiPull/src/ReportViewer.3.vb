@@ -145,7 +145,8 @@ Partial Public Class ReportViewer
 
     ''' <summary>
     ''' Chip-card movements the caller extracted, with its period (from, to) and totals: card balance,
-    ''' cash, report kind, bonus, last setup and balance read.
+    ''' cash, report kind, bonus, last setup and balance read; the prize, deposit and "without the
+    ''' spend" totals are summed from the movements.
     ''' </summary>
     Private Sub stampa_report_chip()
         Dim rpt As New Reports_Chip
@@ -160,7 +161,11 @@ Partial Public Class ReportViewer
             {"Label16", _stringa_aggiuntiva5},
             {"Label17", ""},
             {"Label21", _stringa_aggiuntiva6},
-            {"Label22", _stringa_aggiuntiva7}}
+            {"Label22", _stringa_aggiuntiva7},
+            {"Label24", totale_chip("premio", False)},
+            {"Label26", totale_chip("cauzione", False)},
+            {"Label15", totale_chip("importo", True)},
+            {"Label27", totale_chip("importo_cassa", True)}}
         For Each s As SectionReportModel.Section In rpt.Sections
             For Each k As String In testi.Keys
                 If s.Controls(k) IsNot Nothing Then CType(s.Controls(k), SectionReportModel.Label).Text = testi(k)
@@ -168,6 +173,21 @@ Partial Public Class ReportViewer
         Next
         mostra(rpt, _dt_aggiuntiva)
     End Sub
+
+    ''' <summary>
+    ''' Sum of an amount column ("12,50") of the statement's movements, those spent on a field
+    ''' (codice_operazione 2) left out when senza_speso; 0 where the statement has no such column.
+    ''' </summary>
+    Private Function totale_chip(ByVal colonna As String, ByVal senza_speso As Boolean) As String
+        Dim totale As Double = 0
+        If _dt_aggiuntiva IsNot Nothing AndAlso _dt_aggiuntiva.Columns.Contains(colonna) Then
+            For Each r As DataRow In _dt_aggiuntiva.Rows
+                If senza_speso AndAlso _dt_aggiuntiva.Columns.Contains("codice_operazione") AndAlso r("codice_operazione").ToString = "2" Then Continue For
+                totale += CsvUtil.conv_stringa_double(r(colonna).ToString)
+            Next
+        End If
+        Return CsvUtil.conv_double_stringa_2dec(totale)
+    End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         SaveFileDialog1.Title = "Save as ..."

@@ -617,6 +617,12 @@ Public Class epmenu
     Private Sub ChipCauzioneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChipCauzioneToolStripMenuItem.Click
         Dim f As New Chip_cauzione()
         f.ShowDialog()
+        ' The deposit typed comes back in appo and is kept as Chip_Setup keeps its deposit box.
+        If appo <> "" Then vg_chip_cauzione = appo
+        Using cmd As New MySql.Data.MySqlClient.MySqlCommand("UPDATE chip_tab_setup SET cauzione=@p0", MySQL_conn_chipdb)
+            cmd.Parameters.AddWithValue("@p0", vg_chip_cauzione)
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
 #End Region

@@ -183,6 +183,7 @@ Public Class ChipTests
                     Application.DoEvents()
                     Controllo(Of ComboBox)(f, "ComboBox3").SelectedIndex = 2
                     Controllo(Of Button)(f, "Button3").PerformClick()
+                    Assert.StartsWith("PRICE LIST TRANSMISSION OK", Controllo(Of Label)(f, "Label4").Text)
                 Finally
                     EseguiChip("UPDATE chip_tab_prezzi SET punti1=@p0, punti2=@p0 WHERE cod_disc=1", "0,00")
                 End Try
@@ -287,6 +288,120 @@ Public Class ChipTests
                     Multi_Pull.proxy.MulticastReceiver.Instance.Stop()
                     f.Close()
                 End Try
+            End Sub)
+    End Sub
+
+    ' Issue 14: each code of the black list sent to field 1 as command 33 is confirmed by the
+    ' field's acknowledgement.
+    <Fact>
+    Public Sub Black_list_sent_to_a_field_is_confirmed()
+        AvvioCampi(
+            Sub(principale, dispositivo)
+                EseguiChip("DELETE FROM chip_tab_banditi WHERE codice >= 990000")
+                EseguiChip("INSERT INTO chip_tab_banditi (codice, cognome, nome, tipologia) VALUES (@p0, @p1, @p2, @p3)", 990014, "PROVACHIP", "Nero", "Tipo 1")
+                M.appo_num = 0
+                M.vg_n_campi = 0
+                M.vg_campo1 = "000000000200"
+                M.vg_campo2 = "000000000000"
+                Dim f As New Multi_Pull.Chip_Banditi_wifi()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of Button)(f, "Button3").PerformClick()
+                    Assert.StartsWith("BLACK LIST OK", Controllo(Of Label)(f, "Label4").Text)
+                Finally
+                    EseguiChip("DELETE FROM chip_tab_banditi WHERE codice >= 990000")
+                    f.Close()
+                End Try
+                Assert.Contains(dispositivo.Ricevuti, Function(b) b.Take(8).SequenceEqual(New Byte() {33, 0, 1, 9, 9, 0, 0, 1}))
+            End Sub)
+    End Sub
+
+    ' Issue 14: the screen closed and opened again (a new form each time) lists the live units again.
+    <Fact>
+    Public Sub Charging_unit_screen_opened_again_lists_the_units()
+        ConProgramma(
+            Sub()
+                Multi_Pull.ConfigHelper.aggiorna_tab_cfg(
+                    New Hashtable From {{"chip_mc_group", "230.0.0.14"}, {"chip_mc_port", 4414}, {"chip_mc_enabled", 1}})
+                Multi_Pull.proxy.MulticastReceiver.Instance.Start()
+                Dim prima As New Multi_Pull.Chip_charging_unit()
+                prima.Show()
+                Application.DoEvents()
+                prima.Close()
+                Assert.True(prima.IsDisposed)
+                Dim f As New Multi_Pull.Chip_charging_unit()
+                Try
+                    f.Show()
+                    Dim unita_attive As DataGridView = Controllo(Of DataGridView)(f, "DataGridView2")
+                    Using unita As New ChargingUnit.Unit("AG5W-14", "u14", "230.0.0.14", 4414)
+                        Assert.True(Attendi(Function() unita_attive.Rows.Count > 0, Sub() unita.SendAlive(1)))
+                    End Using
+                Finally
+                    Multi_Pull.proxy.MulticastReceiver.Instance.Stop()
+                    f.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    ' Issue 14: the deposit typed in Chip Card -> Deposit becomes the chip deposit.
+    <Fact>
+    Public Sub Deposit_is_stored_as_the_chip_deposit()
+        ConProgramma(
+            Sub()
+                Dim prima As Object = LeggiChip("SELECT cauzione FROM chip_tab_setup").Rows(0)(0)
+                Risposta = Function(dialogo)
+                               If Not TypeOf dialogo Is Multi_Pull.Chip_cauzione Then Return False
+                               Controllo(Of Control)(dialogo, "MaskedTextBox1").Text = "15,50"
+                               Return True
+                           End Function
+                Try
+                    Multi_Pull.My.MyProject.Forms.epmenu.ChipCauzioneToolStripMenuItem.PerformClick()
+                    Assert.Equal("15,50", M.vg_chip_cauzione)
+                    Assert.Equal("15,50", LeggiChip("SELECT cauzione FROM chip_tab_setup").Rows(0)(0))
+                Finally
+                    EseguiChip("UPDATE chip_tab_setup SET cauzione=@p0", prima)
+                End Try
+            End Sub)
+    End Sub
+
+    ' Issue 14: the customer statement print totals the prizes, the deposit, and the amount and
+    ' cash of the movements but the spends.
+    <Fact>
+    Public Sub Statement_print_totals_prizes_deposit_and_charges()
+        ConProgramma(
+            Sub()
+                EseguiChip("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990014, "PROVACHIP", "Lia", "Tipo 1")
+                Dim movimento As String = "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, premio, cauzione, codice_operazione, disciplina) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, 1)"
+                EseguiChip(movimento, 990014, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "50,00", "50,00", "50,00", "5,00", "10,00", 1)
+                EseguiChip(movimento, 990014, New DateTime(2024, 3, 2, 9, 0, 0), "AG5W-1", "40,00", "-10,00", "", "", "", 2)
+                Dim testo As String() = Nothing
+                Risposta = Function(dialogo)
+                               If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
+                               Dim stampa As String = Path.GetTempFileName()
+                               Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
+                               export.Export(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document, stampa)
+                               testo = File.ReadAllLines(stampa)
+                               Return True
+                           End Function
+                Dim f As New Multi_Pull.Chip_Reports()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = New DateTime(2024, 3, 1, 12, 0, 0)
+                    Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
+                    Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                    DoppioClic(clienti, RigaDiCodice(clienti, 990014))
+                    f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
+                Finally
+                    f.Close()
+                End Try
+                Dim cauzione As Integer = Array.IndexOf(testo, "Cauzione")
+                Assert.Equal("10,00", testo(cauzione + 1))
+                Dim senza_speso As Integer = Array.IndexOf(testo, "Totale senza lo speso")
+                Assert.Equal({"50,00", "50,00"}, testo.Skip(senza_speso + 1).Take(2).ToArray())
+                Assert.Contains("5,00", testo.Skip(Array.IndexOf(testo, "Totale")))
+                Assert.DoesNotContain(testo, Function(t) t.EndsWith(",99"))
             End Sub)
     End Sub
 
