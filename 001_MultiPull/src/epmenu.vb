@@ -25,6 +25,10 @@ Public Class epmenu
 #Region "Avvio"
 
     Private Sub epmenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Amounts are written and read in the Italian format ("12,50", CsvUtil) on every thread,
+        ' whatever the machine's regional format; the interface language follows vg_lingua.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("it-IT")
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
         Me.Icon = My.Resources.cerchi_new
         Splash.Show()
         Splash.ShowBar("Data Base")

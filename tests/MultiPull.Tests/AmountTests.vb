@@ -1,0 +1,102 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports Xunit
+Imports MultiPull.Tests.ProgramHost
+Imports M = Multi_Pull.Module1
+
+''' <summary>
+''' Issue 12: amounts keep their value from the screen where they are typed or stored to the
+''' printed report, whatever the machine's regional format (the tests run under the C locale).
+''' </summary>
+Public Class AmountTests
+
+    ''' <summary>The report shown by a report window, as its Export (.pdf) writes it.</summary>
+    Private Shared Function TestoDelReport(finestra As Multi_Pull.ReportViewer) As String
+        Dim file_report As String = Path.Combine(Path.GetTempPath(), "mp_report_" & Guid.NewGuid().ToString("N") & ".pdf")
+        Try
+            finestra.SaveFileDialog1.FileName = file_report
+            Chiamo(finestra, "SaveFileDialog1_FileOk", finestra.SaveFileDialog1, New CancelEventArgs())
+            Return File.ReadAllText(file_report)
+        Finally
+            File.Delete(file_report)
+        End Try
+    End Function
+
+    ' The entry receipt of a shooter who paid a fee of 40: gross 40,00, withholding 8,00, net 32,00.
+    <Fact>
+    Public Sub Entry_receipt_shows_the_fee_paid()
+        Avvio(
+            Sub(principale)
+                SetupRegistrationTests.NuovaGara("RICEVUTA", 0, 50)
+                Dim form As New Multi_Pull.F_G_Tiratori_Fitasc()
+                form.Show()
+                Application.DoEvents()
+                Chiamo(form, "pulisci_nuova_iscrizione")
+                form.TextBox1.Text = "ROSSI"
+                form.TextBox2.Text = "Mario"
+                form.TextBox4.Text = "ROS1"
+                form.C_Mask1.MaskedTextBox1.Text = "40"
+                Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
+                DoppioClic(form.DataGridView1, 0)
+                Dim ricevuta As String = Nothing
+                Risposta = Function(f)
+                               If TypeOf f IsNot Multi_Pull.ReportViewer Then Return False
+                               ricevuta = TestoDelReport(DirectCast(f, Multi_Pull.ReportViewer))
+                               Return True
+                           End Function
+                form.Button9.PerformClick()
+                form.Close()
+                Assert.NotNull(ricevuta)
+                Dim righe As String() = ricevuta.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
+                Assert.Contains("40,00", righe)
+                Assert.Contains("8,00", righe)
+                Assert.Contains("32,00", righe)
+            End Sub)
+    End Sub
+
+    ' A spend of 12,50 at a unit prints as -12,50 on the cash report by device of its day.
+    <Fact>
+    Public Sub Chip_cash_report_by_device_shows_the_spend()
+        Avvio(
+            Sub(principale)
+                Assert.Equal(1, M.chip_DB_ok)
+                Dim giorno As New DateTime(2021, 2, 12, 10, 0, 0)
+                Using cmd As New MySqlCommand("DELETE FROM chip_tab_report WHERE codice=990012; " &
+                                              "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (990012, @p0, 'AG5W-12', '7,50', '-12,50', '-12,50', 2, 1)", M.MySQL_conn_chipdb)
+                    cmd.Parameters.AddWithValue("@p0", giorno)
+                    cmd.ExecuteNonQuery()
+                End Using
+                Dim rapporto As String = Nothing
+                Risposta = Function(f)
+                               If TypeOf f Is Multi_Pull.Chip_da_a Then
+                                   Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = giorno
+                                   Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = giorno
+                                   Controllo(Of Button)(f, "Button1").PerformClick()
+                                   Return True
+                               End If
+                               If TypeOf f IsNot Multi_Pull.ReportViewer Then Return False
+                               rapporto = TestoDelReport(DirectCast(f, Multi_Pull.ReportViewer))
+                               Return True
+                           End Function
+                Dim report As New Multi_Pull.Chip_Reports()
+                Try
+                    report.Show()
+                    Application.DoEvents()
+                    report.RapportoDelGiornoToolStripMenuItem.PerformClick()
+                Finally
+                    report.Close()
+                    Using cmd As New MySqlCommand("DELETE FROM chip_tab_report WHERE codice=990012", M.MySQL_conn_chipdb)
+                        cmd.ExecuteNonQuery()
+                    End Using
+                End Try
+                Assert.NotNull(rapporto)
+                Dim righe As String() = rapporto.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
+                Assert.Contains("AG5W-12", righe)
+                Assert.Contains("-12,50", righe)
+                Assert.DoesNotContain("-125,00", righe)
+            End Sub)
+    End Sub
+
+End Class
