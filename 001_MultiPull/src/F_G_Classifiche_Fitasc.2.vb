@@ -136,6 +136,7 @@ Partial Public Class F_G_Classifiche_Fitasc
         dim Wd_col as String = "35;100;45;43;57;0"
         dim vis as Integer = 1
         
+        DataGridView2.Columns.Clear()
         U_UtilitaGrid.crea_colonne(DataGridView2 , nCel , Nome_col , Hd_col , Wd_col , vis )
 
         DataGridView2.Columns(5).Visible = False

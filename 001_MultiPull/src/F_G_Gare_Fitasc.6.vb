@@ -34,6 +34,9 @@ Partial Public Class F_G_Gare_Fitasc
 
         ' The race settings are saved before the day rows are rewritten.
         ConfigHelper.salvo_gara(ConfigHelper.HT_salva_gara())
+        Dim PARAMETRI As New parametri_operate_db
+        PARAMETRI.query_operate = "UPDATE tab_gare SET bib_start = " & bib_start & " WHERE ID =" & vg_gara_sel
+        operate_db_multi(PARAMETRI)
 
 
         Dim flag_serie_g_diversi As Integer = 0

@@ -133,16 +133,11 @@ goportabene:
                         Me.Cursor = Cursors.WaitCursor
 
                         ' The full competition is saved before the configuration table and the day
-                        ' setting are updated. bib_start is written last as its own update on the
-                        ' same competition ID.
+                        ' setting are updated.
                         salvo_gara_completa()
 
                         ConfigHelper.aggiorna_tab_cfg(ConfigHelper.HT_cfg_gara())
                         ConfigHelper.setto_giorno()
-
-                        Dim PARAMETRI As New parametri_operate_db
-                        PARAMETRI.query_operate = "UPDATE tab_gare SET bib_start = " & bib_start & " WHERE ID =" & vg_gara_sel
-                        operate_db_multi(PARAMETRI)
 
                         GoTo fine
                     End If

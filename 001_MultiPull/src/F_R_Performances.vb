@@ -344,7 +344,7 @@ Public Class F_R_Performances
                 ' Each reading is a 4-character slice (t = 1, 5, 9, …), and the slice is converted
                 ' implicitly to Double. A slice that is not numeric throws, so rt11 must hold
                 ' numbers in every slot it covers.
-                For t = 1 To 96 Step 4
+                For t = 1 To 97 Step 4
 
                     val1 = Mid(rt11, t, 4)
                     Chart1.Series("Reaction Time 1").Points.AddXY(num, val1)
@@ -360,7 +360,7 @@ Public Class F_R_Performances
 
                 Dim num1 As Integer = 1
                 Dim val2 As Double
-                For t = 1 To 96 Step 4
+                For t = 1 To 97 Step 4
 
                     val2 = Mid(rt21, t, 4)
                     Chart1.Series("Reaction Time 2").Points.AddXY(num1, val2)

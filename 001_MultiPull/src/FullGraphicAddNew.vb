@@ -3,8 +3,8 @@ Imports Resources.Master.Resources
 ''' <summary>
 ''' Adds a full-graphic scoreboard unit. On the way in appo_num is 1 for a unit on the USB mesh,
 ''' whose address is its mesh id (0-255), and 0 for a unit on the network, whose address is its IP.
-''' On the way out appo, appo1 and appo2 hold the address, the unit's name and its storyboard's
-''' name, or are empty when the dialog is left without confirming.
+''' On confirming, appo, appo1 and appo2 hold the address, the unit's name and its storyboard's
+''' name and the dialog answers OK; left without confirming, they keep the current unit.
 ''' </summary>
 Public Class FullGraphicAddNew
 
@@ -16,9 +16,6 @@ Public Class FullGraphicAddNew
         Label3.Text = stringhe.tab_FG11 & ":"
         Button1.Text = stringhe.Generic_Conferma
         Button2.Text = stringhe.Generic_Esci
-        appo = ""
-        appo1 = ""
-        appo2 = ""
     End Sub
 
     ''' <summary>
@@ -35,7 +32,7 @@ Public Class FullGraphicAddNew
         appo = valori(0)
         appo1 = valori(1)
         appo2 = valori(2)
-        Me.Close()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

@@ -103,7 +103,7 @@ Partial Public Class FullGraphicScoreboard
         If RadioButton2.Checked Then
             appo_num = 1
         End If
-        FullGraphicAddNew.ShowDialog()
+        If FullGraphicAddNew.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' A unit is added only when all three values are non-empty after the dialog closes.
         ' Selecting it raises SelectedIndexChanged, which saves it as the current unit.

@@ -1,0 +1,121 @@
+Imports System.Windows.Forms
+Imports Xunit
+Imports MultiPull.Tests.ProgramHost
+Imports M = Multi_Pull.Module1
+
+''' <summary>
+''' Issue 15 (slips seen to give wrong results on good input) and issue 16 item 2 (a cancelled new
+''' scoreboard unit), each through the screen a user works in.
+''' </summary>
+Public Class SlipTests
+
+    ''' <summary>15.2: the chart of a series shows all 25 reaction times, the 25th shot's too.</summary>
+    <Fact>
+    Public Sub Performances_chart_shows_the_25th_reaction_time()
+        Avvio(Sub(principale)
+                  Dim gara As Integer = ProgramHost.Gara("Prova", M.nome_disciplina(3), 25, 1)
+                  Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", gara)
+                  Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, '1', 1, 1, 1, '', 'ITA', '', 0, 9999)", gara)
+                  Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, '1', 32400, 1800)", gara)
+                  Multi_Pull.ConfigHelper.setto_giorno()
+                  Dim rt As String = String.Concat(Enumerable.Repeat("0.41", 24)) & "0.99" & String.Concat(Enumerable.Repeat("0.00", 25))
+                  Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, 1, "1", New String("1"c, 25) & New String("2"c, 25), CStr(M.macchine_vuota), CStr(M.delay_vuota), rt, rt, 82, 0, 0, "normale", 0, 1, "", 9999)
+
+                  Dim f As New Multi_Pull.F_R_Performances()
+                  f.Show()
+                  Application.DoEvents()
+                  DoppioClic(Controllo(Of DataGridView)(f, "DataGridView1"), 0)
+                  Dim grafico As Object = Controllo(Of Control)(f, "Chart1")
+                  Dim punti As Object = grafico.Series("Reaction Time 1").Points
+                  Assert.Equal(25, CInt(punti.Count))
+                  Assert.Equal(0.99, CDbl(punti(24).YValues(0)))
+                  f.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>15.3: a range entered twice and a gap in the ranges each get their own message.</summary>
+    <Fact>
+    Public Sub Ranges_duplicate_and_gap_show_their_own_messages()
+        Avvio(Sub(principale)
+                  Gara("Prova", M.nome_disciplina(0), 25, 1)
+                  Dim messaggi As New List(Of String)
+                  Risposta = Function(dialogo)
+                                 messaggi.Add(Testo(dialogo))
+                                 Return True
+                             End Function
+                  Dim f As Multi_Pull.F_G_Gare_ranges = Multi_Pull.My.MyProject.Forms.F_G_Gare_ranges
+                  f.Show()
+                  Application.DoEvents()
+                  Dim campo = Function(n As Integer) Controllo(Of Control)(f, "C_Schema25" & n).Controls.Find("TextBox1", True)(0)
+                  For n As Integer = 1 To 12
+                      campo(n).Text = ""
+                  Next
+                  campo(1).Text = "1"
+                  campo(2).Text = "1"
+                  Evento(campo(2), "OnLeave", EventArgs.Empty)
+                  campo(3).Text = "2"
+                  Evento(campo(3), "OnLeave", EventArgs.Empty)
+                  Assert.Equal({"Range already selected.", "Select at least one range."}, messaggi.ToArray())
+                  f.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>15.4: the bib numbering chosen is kept when "New Competition" follows it.</summary>
+    <Fact>
+    Public Sub Bib_numbering_is_saved_before_a_new_competition()
+        Avvio(Sub(principale)
+                  Dim gara As Integer = SetupRegistrationTests.NuovaGara("BIB", 0, 25)
+                  Dim f As New Multi_Pull.F_G_Gare_Fitasc()
+                  f.Show()
+                  Application.DoEvents()
+                  f.Da100ToolStripMenuItem.PerformClick()
+                  f.Button2.PerformClick()
+                  f.Close()
+                  Assert.Equal(100, CInt(Leggi("SELECT bib_start FROM tab_gare WHERE ID=@p0", gara).Rows(0)("bib_start")))
+              End Sub)
+    End Sub
+
+    ''' <summary>15.5: setting a ranking's web flag leaves the rankings list with its six columns.</summary>
+    <Fact>
+    Public Sub Rankings_list_keeps_its_columns_after_a_web_flag()
+        Avvio(Sub(principale)
+                  Gara("Prova", M.nome_disciplina(0), 25, 1)
+                  Dim f As Multi_Pull.F_G_Classifiche_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_Classifiche_Fitasc
+                  f.Show()
+                  Application.DoEvents()
+                  Dim elenco As DataGridView = Controllo(Of DataGridView)(f, "DataGridView2")
+                  DoppioClic(elenco, 0)
+                  Dim web As CheckBox = Controllo(Of CheckBox)(f, "CheckBox2")
+                  web.Checked = Not web.Checked
+                  Assert.Equal(6, elenco.Columns.Count)
+                  f.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>16.2: a new unit cancelled leaves the current unit, under which the slides are saved.</summary>
+    <Fact>
+    Public Sub Cancelled_new_unit_keeps_the_current_scoreboard_unit()
+        Avvio(Sub(principale)
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'time', 0, 10, 1, 'Time', 0, 0)")
+                  ' The unit is the current one, as the settings name it after it was last chosen.
+                  M.vg_FGS_IP = "127.0.0.1" : M.vg_FGS_nome = "Tab1" : M.vg_FGS_story = "Serata"
+                  Dim f As New Multi_Pull.FullGraphicScoreboard()
+                  f.Show()
+                  Application.DoEvents()
+                  Risposta = Function(dialogo)
+                                 If Not TypeOf dialogo Is Multi_Pull.FullGraphicAddNew Then Return False
+                                 Controllo(Of Button)(dialogo, "Button2").PerformClick()
+                                 Return True
+                             End Function
+                  Controllo(Of Button)(f, "Button1").PerformClick()
+                  Dim durata As Control = Controllo(Of Control)(f, "MaskedTextBox1")
+                  durata.Text = "20"
+                  Evento(durata, "OnLeave", EventArgs.Empty)
+                  Dim righe As DataTable = Leggi("SELECT IP, nome_tab, nome_story, durata FROM tab_FGS1")
+                  Assert.Equal(1, righe.Rows.Count)
+                  Assert.Equal({"127.0.0.1", "Tab1", "Serata", "20"}, righe.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+                  f.Close()
+              End Sub)
+    End Sub
+
+End Class
