@@ -188,6 +188,8 @@ Module CsvUtil
     ''' </summary>
     Public Function aggiusta_euro(ByVal valore As String)
         If valore = "" Then valore = 0
+        ' An amount typed with a point and no comma ("12.5") takes the point as its decimal separator.
+        If Not valore.Contains(",") Then valore = valore.Replace(".", ",")
         Dim cult As CultureInfo = New CultureInfo("it-IT")
         Dim valore_double As Decimal = Convert.ToDecimal(valore, cult)
         ' Formatting with n2 and parsing the result back rounds the value to two decimals.

@@ -180,6 +180,9 @@ Partial Public Class ReportViewer
     ''' </summary>
     Private Function totale_chip(ByVal colonna As String, ByVal senza_speso As Boolean) As String
         Dim totale As Double = 0
+        ' Only a customer's statement ("totali_si") holds movements alone; the other reports add
+        ' separator and total rows, and leave these totals blank.
+        If _stringa_aggiuntiva4 <> "totali_si" Then Return ""
         If _dt_aggiuntiva IsNot Nothing AndAlso _dt_aggiuntiva.Columns.Contains(colonna) Then
             For Each r As DataRow In _dt_aggiuntiva.Rows
                 If senza_speso AndAlso _dt_aggiuntiva.Columns.Contains("codice_operazione") AndAlso r("codice_operazione").ToString = "2" Then Continue For

@@ -345,7 +345,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Issue 14: the deposit typed in Chip Card -> Deposit becomes the chip deposit.
+    ' Issue 14: the deposit typed in Chip Card -> Deposit ("15.5", a point for its decimals) becomes the chip deposit.
     <Fact>
     Public Sub Deposit_is_stored_as_the_chip_deposit()
         ConProgramma(
@@ -353,7 +353,8 @@ Public Class ChipTests
                 Dim prima As Object = LeggiChip("SELECT cauzione FROM chip_tab_setup").Rows(0)(0)
                 Risposta = Function(dialogo)
                                If Not TypeOf dialogo Is Multi_Pull.Chip_cauzione Then Return False
-                               Controllo(Of Control)(dialogo, "MaskedTextBox1").Text = "15,50"
+                               Controllo(Of Control)(dialogo, "MaskedTextBox1").Text = "15.5"
+                               Evento(Controllo(Of Control)(dialogo, "MaskedTextBox1"), "OnLeave", EventArgs.Empty)
                                Return True
                            End Function
                 Try
