@@ -31,5 +31,22 @@ Partial Public Class GestioneClassifiche
                 cmd.ExecuteNonQuery()
             End Using
         Next
+        ' The ranking's group joins the award order of the final parade (tab_parata) once, after the
+        ' groups already in it.
+        Dim parata As New DataTable
+        Using cmd As New SqlCeCommand("SELECT cod_gruppo, ordine FROM tab_parata WHERE gara=@gara", connessione_db)
+            cmd.Parameters.AddWithValue("@gara", gara)
+            parata.Load(cmd.ExecuteReader())
+        End Using
+        If dt.Rows.Count > 0 AndAlso parata.Select("cod_gruppo=" & codice).Length = 0 Then
+            Dim ultimo As Object = parata.Compute("MAX(ordine)", "")
+            Using cmd As New SqlCeCommand("INSERT INTO tab_parata (gara, gruppo, cod_gruppo, ordine) VALUES (@gara, @gruppo, @codice, @ordine)", connessione_db)
+                cmd.Parameters.AddWithValue("@gara", gara)
+                cmd.Parameters.AddWithValue("@gruppo", dt.Rows(0)("gruppo"))
+                cmd.Parameters.AddWithValue("@codice", codice)
+                cmd.Parameters.AddWithValue("@ordine", If(IsDBNull(ultimo), 0, CInt(ultimo)) + 1)
+                cmd.ExecuteNonQuery()
+            End Using
+        End If
     End Sub
 End Class

@@ -124,6 +124,9 @@ Partial Public Class epmenu
         Next
         Dim rpt As New StatisticaPiattelli
         testo_label(rpt, "Label3", Resources.Master.Resources.stringhe.epmenu_StatisticaPiattelli)
+        testo_label(rpt, "Label5", Resources.Master.Resources.stringhe.Generic_Campo & " / " & Resources.Master.Resources.stringhe.Generic_Categoria)
+        testo_label(rpt, "Label6", "%")
+        testo_label(rpt, "Label7", vg_n_piatt_ind & "/" & vg_n_piatt_ind)
         Return esegui(rpt, campi)
     End Function
 
@@ -133,7 +136,8 @@ Partial Public Class epmenu
 
     ''' <summary>
     ''' Economic summary: entries and fees paid per fee type (attributo), with the fees due from the
-    ''' competition's price list (vg_eco_iscrizione), collected and still to collect.
+    ''' competition's price list (vg_eco_iscrizione), collected and still to collect; the teams that paid,
+    ''' the prizes of the competition's rankings and the balance (collected less prizes).
     ''' </summary>
     Public Shared Function report_resoconto_economico() As SectionReport
         Dim prezzi As DataTable = tabella("SELECT * FROM tab_gare_iscrizioni WHERE cod_iscriz=@p0", vg_eco_iscrizione)
@@ -174,6 +178,14 @@ Partial Public Class epmenu
         testo_label(rpt, "Label10", Resources.Master.Resources.stringhe.chip_differenza & ": " & String.Format("{0:n2}", previsto - incassato))
         testo_label(rpt, "Label11", vg_valuta)
         testo_label(rpt, "Label12", "")
+        Dim team_paganti As Integer = tabella("SELECT pagato_iscrizione FROM tab_iscriz_team WHERE gara=@p0", vg_gara_sel).Rows.Cast(Of DataRow).Count(Function(t) Val(t("pagato_iscrizione").ToString) > 0)
+        Dim premi As Double = 0
+        For Each p As DataRow In tabella("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel).Rows
+            premi += Val(p("premio").ToString)
+        Next
+        testo_label(rpt, "Label17", Resources.Master.Resources.stringhe.F_G_Tiratori_load23 & " (" & Resources.Master.Resources.stringhe.F_G_Tiratori_load12 & "): " & team_paganti)
+        testo_label(rpt, "Label18", Resources.Master.Resources.stringhe.F_G_Gare_Class_load1 & ": " & String.Format("{0:n2}", premi))
+        testo_label(rpt, "Label20", Resources.Master.Resources.stringhe.chip_pareggio & ": " & String.Format("{0:n2}", incassato - premi))
         Return esegui(rpt, righe)
     End Function
 

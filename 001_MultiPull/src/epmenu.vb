@@ -304,7 +304,7 @@ Public Class epmenu
 
     ''' <summary>
     ''' Shows the field panels for vg_n_campi and lists, per shown field, the scoreboard (digit 1 of
-    ''' vg_campoN) and the transmitter (digit 10) that the system settings give it.
+    ''' vg_campoN) and the transmitter (digit 10) that the system settings give it, and its score sheets.
     ''' </summary>
     Private Sub imposto_campi()
         Dim maschere() As C_Maschera_Campo = {C_Maschera_Campo1, C_Maschera_Campo2, C_Maschera_Campo3, C_Maschera_Campo4, C_Maschera_Campo5, C_Maschera_Campo6,
@@ -315,7 +315,9 @@ Public Class epmenu
 
         TabelloniToolStripMenuItem.DropDownItems.Clear()
         TrasmettitoriToolStripMenuItem.DropDownItems.Clear()
+        StatiniToolStripMenuItem.DropDownItems.Clear()
         For n As Integer = 1 To campi_visibili()
+            StatiniToolStripMenuItem.DropDownItems.Add(New ToolStripMenuItem(stringhe.Generic_Campo & " " & n, Nothing, AddressOf apro_statini) With {.Tag = n})
             Dim codice As String = codice_campo(n)
             Dim tabellone As String = ""
             Select Case Mid(codice, 1, 1)
@@ -409,10 +411,17 @@ Public Class epmenu
 
     ''' <summary>
     ''' aggiorno_risultato of the single-shooter and performance screens: a "for_ris_squad" message
-    ''' updates that row of the squad result screen when it is open.
+    ''' updates the single-shooter screen's strip when that screen sends it, and that row of the
+    ''' squad result screen when it is open.
     ''' </summary>
     Private Sub ricevo_risultato(sender As Object, e As AggiornaRisultatiEvArgs)
         Dim parti() As String = Split(e.messaggio, ";")
+        If parti(0) = "for_ris_squad" AndAlso parti.Length >= 7 AndAlso TypeOf sender Is F_G_Risultati_Singolo_Fitasc Then
+            With CType(sender, F_G_Risultati_Singolo_Fitasc).C_Targets251
+                .riga = CInt(parti(1)) : .n_piattelli = CInt(parti(5)) : .tipo_disciplina = CInt(parti(4))
+                .stringa_piattelli = parti(2) : .stringa_macchine = parti(3)
+            End With
+        End If
         Dim risultati As F_G_Risultati_Fitasc = Application.OpenForms.OfType(Of F_G_Risultati_Fitasc)().FirstOrDefault()
         If parti(0) = "for_ris_squad" AndAlso parti.Length >= 7 AndAlso risultati IsNot Nothing Then
             risultati.aggiorno_risultati(CInt(parti(1)), CInt(parti(5)), CInt(parti(4)), parti(2), parti(3), parti(6))
@@ -480,6 +489,8 @@ Public Class epmenu
 
     Private Sub RisultatiSingoloToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RisultatiSingoloToolStripMenuItem.Click
         AddHandler F_G_Risultati_Singolo_Fitasc.aggiorno_risultato, AddressOf ricevo_risultato
+        ' C_Target1 saves this screen's shooter while the flag is 1.
+        flag_aggiorna_risultati_squadra_singolo = 1
         F_G_Risultati_Singolo_Fitasc.ShowDialog()
     End Sub
 
@@ -505,10 +516,21 @@ Public Class epmenu
     ''' <summary>
     ''' Every print-centre item carries in its Tag the report name ReportViewer_sep lays out.
     ''' </summary>
-    Private Sub Stampa_Click(sender As Object, e As EventArgs) Handles DorsaliToolStripMenuItem.Click, TavoliToolStripMenuItem.Click, MenuCampiToolStripMenuItem.Click, StatiniToolStripMenuItem.Click,
+    Private Sub Stampa_Click(sender As Object, e As EventArgs) Handles DorsaliToolStripMenuItem.Click, TavoliToolStripMenuItem.Click, MenuCampiToolStripMenuItem.Click,
         DiplomaGiudiceToolStripMenuItem.Click, DiplomaTiratoreToolStripMenuItem.Click, DiplomaSponsorToolStripMenuItem.Click, StatinoBiancoToolStripMenuItem.Click, StatinoMedalsToolStripMenuItem.Click,
         OrariToolStripMenuItem.Click, RiassuntoCampiToolStripMenuItem.Click, ReportNazioniToolStripMenuItem.Click, ReportPresidenteToolStripMenuItem.Click, ReportJuryToolStripMenuItem.Click
         Dim f As New ReportViewer_sep(CStr(CType(sender, ToolStripMenuItem).Tag), 0, "")
+        f.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Score sheets of the item's field (its Tag), of the qualification series ("qua") or of the
+    ''' finals, as the user answers.
+    ''' </summary>
+    Private Sub apro_statini(sender As Object, e As EventArgs)
+        Dim fase As New U_MsgBox_sino(stringhe.epmenu_msgrichiesta, 1, stringhe.Generic_Statini & " - " & CType(sender, ToolStripMenuItem).Text, "", stringhe.Generic_Qualifica, stringhe.Generic_Finale)
+        fase.ShowDialog()
+        Dim f As New ReportViewer_sep("Statini", CType(sender, ToolStripMenuItem).Tag, If(appo_num = 0, "qua", ""))
         f.ShowDialog()
     End Sub
 

@@ -112,6 +112,9 @@ namespace GrapeCity.ActiveReports
                 var pageFooter = r.Sections.OfType<PageFooter>().FirstOrDefault();
                 footerHeight = pageFooter != null && pageFooter.Visible ? pageFooter.Height : 0;
 
+                // The first record is read before the first page opens, so the headers' bound controls show it.
+                var first = records?.FirstOrDefault();
+                if (first != null) foreach (var col in first.Names) r.Fields[col].Value = first.Get(col);
                 if (!sub) StartPage(true);
                 else foreach (var s in r.Sections.OfType<ReportHeader>()) Print(s);
                 foreach (var s in r.Sections.OfType<GroupHeader>()) Print(s);
@@ -187,6 +190,9 @@ namespace GrapeCity.ActiveReports
             {
                 pageBand |= section is PageHeader || section is PageFooter;
                 if (stopped || (sub && pageBand)) return;
+                // After a break, the next record's page (and its header) opens before its detail is formatted.
+                if (!sub && breakPending && section is Detail) NewPage();
+                if (stopped) return;
                 Bind(section);
                 section.RaiseFormat(r);
                 if (!section.Visible) return;

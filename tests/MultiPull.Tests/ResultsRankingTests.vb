@@ -13,7 +13,7 @@ Imports M = Multi_Pull.Module1
 Public Class ResultsRankingTests
 
     ''' <summary>The texts of a run report, as the viewer's export writes them.</summary>
-    Private Shared Function Testi(documento As GrapeCity.ActiveReports.Document.SectionDocument) As String
+    Friend Shared Function Testi(documento As GrapeCity.ActiveReports.Document.SectionDocument) As String
         Dim file As String = Path.Combine(Path.GetTempPath(), "mp_rpt_" & Guid.NewGuid().ToString("N") & ".pdf")
         Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
         export.Export(documento, file)
@@ -25,7 +25,7 @@ Public Class ResultsRankingTests
     ''' 25): ROSSI (bib 1, ITA), BIANCHI (bib 2, FRA) and VERDI (bib 3, ITA) in squad 1 on field 1,
     ''' selected as the day's competition.
     ''' </summary>
-    Private Shared Sub ConGara(prova As Action(Of Integer))
+    Friend Shared Sub ConGara(prova As Action(Of Integer))
         Avvio(Sub(principale)
                   Dim gara As Integer = ProgramHost.Gara("Coppa Prova", M.nome_disciplina(3), 50, 2)
                   Dim tiratori = {({"ROSSI MARIO", "ITA"}), ({"BIANCHI LUCA", "FRA"}), ({"VERDI ANNA", "ITA"})}
@@ -45,14 +45,14 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>A series of a shooter saved as the program saves it (the squad result screen's writer).</summary>
-    Private Shared Sub Serie(gara As Integer, pettorale As Integer, serie As String, colpiti As Integer)
+    Friend Shared Sub Serie(gara As Integer, pettorale As Integer, serie As String, colpiti As Integer)
         Dim piattelli As String = New String("1"c, colpiti) & New String("0"c, 25 - colpiti) & New String("2"c, 25)
         Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, pettorale, serie, piattelli, CStr(M.macchine_vuota), CStr(M.delay_vuota),
                                                                                  CStr(M.rt_vuota), CStr(M.rt_vuota), 82, 0, 0, "normale", 0, 1, "", 9999)
     End Sub
 
     ''' <summary>The open ranking (code 0) of the competition up to serie_finale (1000 = all series).</summary>
-    Private Shared Function Classifica(gara As Integer, serie_finale As Integer) As DataTable
+    Friend Shared Function Classifica(gara As Integer, serie_finale As Integer) As DataTable
         Return Multi_Pull.GestioneClassifiche.estrai_classifica(0, gara, serie_finale, "", "Open")
     End Function
 
@@ -107,7 +107,7 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>The three shooters' series 1 and 2: ROSSI 20+25, BIANCHI 24+24, VERDI 25+19.</summary>
-    Private Shared Sub Risultati(gara As Integer)
+    Friend Shared Sub Risultati(gara As Integer)
         Serie(gara, 1, "1", 20) : Serie(gara, 1, "2", 25)
         Serie(gara, 2, "1", 24) : Serie(gara, 2, "2", 24)
         Serie(gara, 3, "1", 25) : Serie(gara, 3, "2", 19)

@@ -1,0 +1,119 @@
+Imports System.Data
+Imports System.Windows.Forms
+Imports Xunit
+Imports MultiPull.Tests.ProgramHost
+Imports MultiPull.Tests.ResultsRankingTests
+
+''' <summary>
+''' Issue 13, items 1, 2, 3 and 5: the single-shooter results, the score sheets of the print menu, the
+''' labels of the menu reports and the final parade, from the main window on the competition of
+''' ResultsRankingTests (ROSSI ITA, BIANCHI FRA, VERDI ITA in squad 1 on field 1).
+''' </summary>
+Public Class ResultsPrintParadeTests
+
+    Private Shared ReadOnly Property Principale As Multi_Pull.epmenu
+        Get
+            Return Multi_Pull.My.MyProject.Forms.epmenu
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Item 1: Results → Shooter opens on bib 1, series 1 (20 hits, target 3 hit); a click on target
+    ''' 3 makes it a miss: the strip gets the new targets, the total shows 19 and tab_risultati keeps it.
+    ''' </summary>
+    <Fact>
+    Public Sub Single_shooter_target_click_updates_the_total_and_the_saved_series()
+        ConGara(Sub(gara)
+                    Serie(gara, 1, "1", 20)
+                    Dim totale As String = Nothing, striscia As String = Nothing
+                    Risposta = Function(f)
+                                   If TypeOf f IsNot Multi_Pull.F_G_Risultati_Singolo_Fitasc Then Return False
+                                   Evento(Controllo(Of Control)(Controllo(Of Control)(f, "C_Target13"), "PictureBox1"), "OnClick", EventArgs.Empty)
+                                   totale = Controllo(Of Control)(Controllo(Of Control)(f, "C_Mask3"), "MaskedTextBox1").Text
+                                   striscia = Controllo(Of Multi_Pull.C_Targets25)(f, "C_Targets251").stringa_piattelli
+                                   Return True
+                               End Function
+                    Principale.RisultatiSingoloToolStripMenuItem.PerformClick()
+                    Assert.Equal("19", totale)
+                    Assert.StartsWith("110" & New String("1"c, 17) & "00000", striscia)
+                    Assert.Equal("19", Leggi("SELECT totale FROM tab_risultati WHERE gara=@p0 AND pettorale=1 AND serie='1'", gara).Rows(0)("totale").ToString)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Item 2: Prints → score sheets → field 1, qualification, on the competition's day: the sheets
+    ''' name the shooters of the field's squads.
+    ''' </summary>
+    <Fact>
+    Public Sub Score_sheets_of_a_field_print_the_names_of_its_squads()
+        ConGara(Sub(gara)
+                    Esegui("UPDATE tab_squadre SET tipo_finale=0, sottosquadra=0, sottopedana=0 WHERE gara=@p0", gara)
+                    Dim testo As String = Nothing
+                    ' The day dialog opens inside the viewer's answer, where the watch does not tick: its
+                    ' first day (the competition's) is confirmed as it is shown.
+                    Dim giorno As Form = Multi_Pull.My.MyProject.Forms.F_G_DataStatini
+                    Dim confermo As EventHandler = Sub(d, e) Controllo(Of Button)(giorno, "Button1").PerformClick()
+                    AddHandler giorno.Shown, confermo
+                    Risposta = Function(f)
+                                   If Si(f) Then Return True
+                                   If TypeOf f IsNot Multi_Pull.ReportViewer_sep Then Return False
+                                   Controllo(Of Button)(f, "Button3").PerformClick()
+                                   testo = Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(f, "Viewer1").Document)
+                                   Return True
+                               End Function
+                    Principale.StatiniToolStripMenuItem.DropDownItems(0).PerformClick()
+                    RemoveHandler giorno.Shown, confermo
+                    Assert.Equal({"U_MsgBox_sino", "ReportViewer_sep"}, Risposte)
+                    Assert.Contains("ROSSI MARIO", testo)
+                    Assert.Contains("BIANCHI LUCA", testo)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Item 3: the economic summary shows the teams that paid, the prizes of the rankings and the
+    ''' balance; the target statistics head their columns; no label prints its design name.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu_reports_fill_their_labels()
+        ConGara(Sub(gara)
+                    Esegui("INSERT INTO tab_iscriz_team (gara, team, cat, pagato_iscrizione) VALUES (@p0, 'ITALIA', 'SEN', '90')", gara)
+                    Esegui("INSERT INTO tab_gare_classifica (gara, cod_class, it) VALUES (@p0, 0, 0)", gara)
+                    Esegui("INSERT INTO tab_gare_classifiche_premi (cod_class, posizione, premio) VALUES (0, 1, '100')")
+                    Esegui("INSERT INTO tab_gare_classifiche_premi (cod_class, posizione, premio) VALUES (0, 2, '40')")
+                    Dim economico As String = Testi(Multi_Pull.epmenu.report_resoconto_economico().Document)
+                    Assert.Contains("(Entry fee paid): 1", economico)
+                    Assert.Contains("Total competition prizes: " & String.Format("{0:n2}", 140), economico)
+                    Assert.Contains("Balance: " & String.Format("{0:n2}", 10), economico)
+                    Dim statistica As String = Testi(Multi_Pull.epmenu.report_statistica_piattelli().Document)
+                    Assert.Contains("25/25", statistica)
+                    Assert.DoesNotContain("Label", economico & statistica)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Item 5: two rankings approved (open: BIANCHI FRA; nation ITA: ROSSI ITA), the first one twice:
+    ''' the final parade lists both winners' nations, the last approved first.
+    ''' </summary>
+    <Fact>
+    Public Sub Final_parade_lists_the_winners_of_the_approved_rankings()
+        ConGara(Sub(gara)
+                    Esegui("UPDATE tab_gare SET tipo_vis=3 WHERE ID=@p0", gara)
+                    Esegui("UPDATE tab_tiratori SET clu='', yer='', sp1='', sp2='', sp3='' WHERE gara=@p0", gara)
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    Esegui("INSERT INTO tab_gare_classifiche_tipo (cod_class, gruppo, tipo_criterio, cod_criterio, n_tiratori, min, max, tipo_team, cb, finale, serie, and_or) VALUES (1, 'Italia', 'NOC', 'ITA', 1, 0, 0, 0, 1, 0, '1000', 1)")
+                    Risultati(gara)
+                    Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Classifica(gara, 1000), gara, 0)
+                    Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Multi_Pull.GestioneClassifiche.estrai_classifica(1, gara, 1000, "", "Italia"), gara, 1)
+                    Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Classifica(gara, 1000), gara, 0)
+                    Dim nazioni As String() = Nothing
+                    Risposta = Function(f)
+                                   If TypeOf f IsNot Multi_Pull.F_G_Parata Then Return False
+                                   nazioni = DirectCast(Controllo(Of DataGridView)(f, "DataGridView1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("naz").ToString).ToArray()
+                                   Return True
+                               End Function
+                    Principale.ParataFinaleToolStripMenuItem.PerformClick()
+                    Assert.Equal({"ITA", "FRA"}, nazioni)
+                End Sub)
+    End Sub
+
+End Class
