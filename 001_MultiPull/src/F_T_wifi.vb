@@ -739,8 +739,8 @@ Public Class F_T_wifi
         ProgressBar1.Step = 1
         ProgressBar1.Visible = True
 
-        ' This waits up to 30 ticks of 100 ms, about 3 seconds. appo_num was cleared before
-        ' sending, so any positive value counts as the reply. t jumps to 1000 to end the loop and
+        ' This waits up to 30 ticks of 100 ms, about 3 seconds, for the field's ACK (flag 1,
+        ' cleared by invia_tmc before the frame goes out). t jumps to 1000 to end the loop and
         ' mark success, and t/10 shows the seconds, so 7 ticks give 0.7.
         Dim t As Integer = 0
         While t < 30
@@ -749,7 +749,7 @@ Public Class F_T_wifi
             t = t + 1
             ProgressBar1.PerformStep()
 
-            If appo_num > 0 Then
+            If flag_scambio_concentratore = 1 Then
                 Label5.Visible = True
                 Label5.Text = "WiFi-OK " & t / 10 & " sec."
                 t = 1000
@@ -843,7 +843,7 @@ Public Class F_T_wifi
             t = t + 1
             ProgressBar1.PerformStep()
 
-            If appo_num > 0 Then
+            If flag_scambio_concentratore = 1 Then
                 Label5.Visible = True
                 Label5.Text = "WiFi-OK " & t / 10 & " sec."
                 t = 1000
@@ -923,6 +923,7 @@ Public Class F_T_wifi
                     epmenu.Setlog(Resources.Master.Resources.stringhe.Com_noresponse & " STX")
 
                 Case 1         'ricevuta la conferma che il tmc è libero e lo posso settare come sincrono
+                    flag_scambio_concentratore = 0
                     RMCmesh.sendMesh(Cmd)
                 Case Else   'scarto risposta
                     epmenu.SetText(Resources.Master.Resources.stringhe.Com_errore & " WIFI")  'sblocco form principale
@@ -982,7 +983,7 @@ Public Class F_T_wifi
             appo_seco = appo_seco + 1
             ProgressBar1.PerformStep()
 
-            If appo_num > 0 Then
+            If flag_scambio_concentratore = 1 Then
                 Label5.Visible = True
                 Label5.Text = "WiFi-OK " & appo_seco / 10 & " sec."
                 appo_seco = 1000
@@ -1050,7 +1051,7 @@ Public Class F_T_wifi
             t = t + 1
             ProgressBar1.PerformStep()
 
-            If appo_num > 0 Then
+            If flag_scambio_concentratore = 1 Then
                 Label5.Visible = True
                 Label5.Text = "WiFi-OK " & t / 10 & " sec."
                 t = 1000

@@ -714,7 +714,7 @@ Public Class F_T_wifi_AG2W
                     Application.DoEvents()
                     contatore_secondi = contatore_secondi + 1
                     ProgressBar1.PerformStep()
-                    If appo_num > 0 Then
+                    If flag_scambio_concentratore = 1 Then
                         Label5.Visible = True
                         If _wifi_si_no = 0 Then
                             Label5.Text = "MSG-OK " & contatore_secondi / 10 & " sec."
@@ -766,8 +766,7 @@ Public Class F_T_wifi_AG2W
         abi_disabilito_tutto(0)
 
         Label5.Visible = False
-        ' appo_num signals the reply and is also read after the confirmation dialog in
-        ' Button1_Click_1. Zeroing it before sending stops an old value from passing as an answer.
+        ' appo_num is also read after the confirmation dialog in Button1_Click_1.
         appo_num = 0
         appo_num1 = 0
         If _indice_aggiuntivo_campo = 0 Then
@@ -807,7 +806,7 @@ Public Class F_T_wifi_AG2W
                     Application.DoEvents()
                     contatore_secondi = contatore_secondi + 1
                     ProgressBar1.PerformStep()
-                    If appo_num > 0 Then
+                    If flag_scambio_concentratore = 1 Then
                         Label5.Visible = True
                         If _wifi_si_no = 0 Then
                             Label5.Text = "MSG-OK " & contatore_secondi / 10 & " sec."
@@ -879,8 +878,8 @@ Public Class F_T_wifi_AG2W
 
     ''' <summary>
     ''' Sends only over the mesh (vg_config_campi = 11): first a single byte 2, then the frame
-    ''' itself if the answer flag comes back as 1. For any other configuration nothing is sent, and
-    ''' the caller's wait runs out unless appo_num is set elsewhere.
+    ''' itself if the answer flag comes back as 1, cleared again so that the caller waits for the
+    ''' frame's own ACK. For any other configuration nothing is sent, and the caller's wait runs out.
     ''' </summary>
     Private Sub invia_tmc(ByVal cmd() As Byte)
 
@@ -903,7 +902,7 @@ Public Class F_T_wifi_AG2W
 
                 Case 99 : epmenu.SetText(stringhe.Com_noresponse & " STX") : epmenu.Setlog(stringhe.Com_noresponse & " STX")
 
-                Case 1 : RMCmesh.sendMesh(cmd)
+                Case 1 : flag_scambio_concentratore = 0 : RMCmesh.sendMesh(cmd)
 
                 Case Else : epmenu.SetText(stringhe.Com_errore & " WIFI") : epmenu.Setlog(stringhe.Com_errore & " WIFI")
 
@@ -957,7 +956,7 @@ Public Class F_T_wifi_AG2W
                     Application.DoEvents()
                     contatore_secondi = contatore_secondi + 1
                     ProgressBar1.PerformStep()
-                    If appo_num > 0 Then
+                    If flag_scambio_concentratore = 1 Then
                         Label5.Visible = True
                         If _wifi_si_no = 0 Then
                             Label5.Text = "MSG-OK " & contatore_secondi / 10 & " sec."
@@ -1027,7 +1026,7 @@ Public Class F_T_wifi_AG2W
                     Application.DoEvents()
                     contatore_secondi = contatore_secondi + 1
                     ProgressBar1.PerformStep()
-                    If appo_num > 0 Then
+                    If flag_scambio_concentratore = 1 Then
                         Label5.Visible = True
                         If _wifi_si_no = 0 Then
                             Label5.Text = "MSG-OK " & contatore_secondi / 10 & " sec."
@@ -1207,7 +1206,7 @@ Public Class F_T_wifi_AG2W
                     Application.DoEvents()
                     contatore_secondi = contatore_secondi + 1
                     ProgressBar1.PerformStep()
-                    If appo_num > 0 Then
+                    If flag_scambio_concentratore = 1 Then
                         Label5.Visible = True
                         Label5.Text = "CONFIG-OK " & contatore_secondi / 10 & " sec."
                         contatore_secondi = 1000

@@ -144,9 +144,9 @@ Partial Public Class ReportViewer
     End Sub
 
     ''' <summary>
-    ''' Chip-card movements the caller extracted, with its period (from, to) and totals: card balance,
-    ''' cash, report kind, bonus, last setup and balance read; the prize, deposit and "without the
-    ''' spend" totals are summed from the movements.
+    ''' Chip-card movements the caller extracted, with its period (from, to) and totals: card balance
+    ''' (Saldo), cash (Pagato), report kind, bonus, last setup and balance read (credito); the amount,
+    ''' prize, deposit and "without the spend" totals are summed from the movements.
     ''' </summary>
     Private Sub stampa_report_chip()
         Dim rpt As New Reports_Chip
@@ -156,11 +156,11 @@ Partial Public Class ReportViewer
             {"Label18", _stringa_aggiuntiva},
             {"Label19", _stringa_aggiuntiva1},
             {"Label20", _stringa_aggiuntiva4},
-            {"Label11", _stringa_aggiuntiva2},
+            {"Label11", totale_chip("importo", False)},
             {"Label12", _stringa_aggiuntiva3},
-            {"Label16", _stringa_aggiuntiva5},
-            {"Label17", ""},
-            {"Label21", _stringa_aggiuntiva6},
+            {"Label16", _stringa_aggiuntiva2},
+            {"Label17", _stringa_aggiuntiva5},
+            {"Label21", "credito " & IIf(IsDate(_stringa_aggiuntiva6) AndAlso CDate(_stringa_aggiuntiva6) > Date.MinValue, _stringa_aggiuntiva6, "")},
             {"Label22", _stringa_aggiuntiva7},
             {"Label24", totale_chip("premio", False)},
             {"Label26", totale_chip("cauzione", False)},
@@ -171,16 +171,23 @@ Partial Public Class ReportViewer
                 If s.Controls(k) IsNot Nothing Then CType(s.Controls(k), SectionReportModel.Label).Text = testi(k)
             Next
         Next
+        ' Movements and the balances list have no name: the card's code stands under Nominativo.
+        For Each c As SectionReportModel.TextBox In rpt.Sections("Detail1").Controls
+            If c.DataField = "nominativo" AndAlso Not _dt_aggiuntiva.Columns.Contains(c.DataField) Then c.DataField = "codice"
+            If Not _dt_aggiuntiva.Columns.Contains(c.DataField) Then c.Text = ""
+        Next
         mostra(rpt, _dt_aggiuntiva)
     End Sub
 
     ''' <summary>
     ''' Sum of an amount column ("12,50") of the statement's movements, those spent on a field
     ''' (codice_operazione 2) left out when senza_speso; 0 where the statement has no such column.
+    ''' Blank for the device and discipline reports (no codice), whose rows carry their own totals.
     ''' </summary>
     Private Function totale_chip(ByVal colonna As String, ByVal senza_speso As Boolean) As String
+        If Not _dt_aggiuntiva.Columns.Contains("codice") Then Return ""
         Dim totale As Double = 0
-        If _dt_aggiuntiva IsNot Nothing AndAlso _dt_aggiuntiva.Columns.Contains(colonna) Then
+        If _dt_aggiuntiva.Columns.Contains(colonna) Then
             For Each r As DataRow In _dt_aggiuntiva.Rows
                 If senza_speso AndAlso _dt_aggiuntiva.Columns.Contains("codice_operazione") AndAlso r("codice_operazione").ToString = "2" Then Continue For
                 totale += CsvUtil.conv_stringa_double(r(colonna).ToString)

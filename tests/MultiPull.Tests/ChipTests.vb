@@ -406,4 +406,46 @@ Public Class ChipTests
             End Sub)
     End Sub
 
+    ' Issue 14: the statement's totals stand under their captions (Importo, Pagato, Bonus, Premio,
+    ' Saldo), the credit read at the last setup on the "credito" line, the card's code under Nominativo.
+    <Fact>
+    Public Sub Statement_print_puts_each_total_under_its_caption()
+        ConProgramma(
+            Sub()
+                EseguiChip("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990015, "PROVACHIP", "Ada", "Tipo 1")
+                EseguiChip("INSERT INTO chip_tab_report (codice, data, device, saldo, balance_chip, codice_operazione) VALUES (@p0, @p1, 'MP01', '20,00', '20,00', 0)", 990015, New DateTime(2024, 2, 28, 8, 0, 0))
+                Dim movimento As String = "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, bonus, codice_operazione, disciplina) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, 1)"
+                EseguiChip(movimento, 990015, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "75,00", "50,00", "50,00", "5,00", 1)
+                EseguiChip(movimento, 990015, New DateTime(2024, 3, 2, 9, 0, 0), "AG5W-1", "65,00", "-10,00", "", "", 2)
+                Dim testo As String() = Nothing
+                Risposta = Function(dialogo)
+                               If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
+                               Dim stampa As String = Path.GetTempFileName()
+                               Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
+                               export.Export(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document, stampa)
+                               testo = File.ReadAllLines(stampa)
+                               Return True
+                           End Function
+                Dim f As New Multi_Pull.Chip_Reports()
+                Try
+                    f.Show()
+                    Application.DoEvents()
+                    Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = New DateTime(2024, 3, 1, 12, 0, 0)
+                    Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
+                    Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                    DoppioClic(clienti, RigaDiCodice(clienti, 990015))
+                    f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
+                Finally
+                    f.Close()
+                End Try
+                Dim totale As Integer = Array.IndexOf(testo, "Totale")
+                Assert.Equal({"40,00", "50,00", "5,00", "0,00", "65,00"}, testo.Skip(totale + 1).Take(5).ToArray())
+                Dim credito As Integer = Array.FindIndex(testo, Function(t) t.StartsWith("credito"))
+                Assert.Contains("2024", testo(credito))
+                Assert.Equal("20,00", testo(credito + 1))
+                Assert.Equal(2, testo.Count(Function(t) t = "990015"))
+                Assert.DoesNotContain("txtnome", testo)
+            End Sub)
+    End Sub
+
 End Class

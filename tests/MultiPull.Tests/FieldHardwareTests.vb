@@ -241,4 +241,23 @@ Public Class FieldHardwareTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Issue 14: the transmitter screens (EP096TM-C and AG2W) on the mesh show OK once the field
+    ''' acknowledges the clock they set.
+    ''' </summary>
+    <Fact>
+    Public Sub Transmitter_clock_set_is_confirmed_by_the_field()
+        AvvioCampi(Sub(principale, dispositivo)
+                         M.vg_config_campi = 11
+                         For Each f As Form In {New Multi_Pull.F_T_wifi(3, 1), New Multi_Pull.F_T_wifi_AG2W(3, 1)}
+                             f.Show()
+                             Application.DoEvents()
+                             Controllo(Of Button)(f, "Button2").PerformClick()
+                             Assert.StartsWith("WiFi-OK", Controllo(Of Label)(f, "Label5").Text)
+                             f.Close()
+                         Next
+                         Assert.Equal(2, dispositivo.Ricevuti.Where(Function(frame) frame(0) = &H13).Count())
+                     End Sub)
+    End Sub
+
 End Class
