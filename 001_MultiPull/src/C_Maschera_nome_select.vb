@@ -129,7 +129,7 @@ Public Class C_Maschera_nome_select
         ' with vg_flag_vis. Columns are read by creation index, so user column reordering doesn't
         ' change which value lands in which field.
         appo = bib & ";" & nome & ";" & nazname & ";" & 0
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
     Private Sub C_Maschera_nome_select_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Me.Dispose()

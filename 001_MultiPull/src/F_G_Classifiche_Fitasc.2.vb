@@ -79,7 +79,7 @@ Partial Public Class F_G_Classifiche_Fitasc
             ComboBox1.SelectedIndex = 0
             Dim ar As New U_MsgBox_ok(stringhe.epmenu_msgattenzione, 3, stringhe.F_G_Class_msg1, "")
             ar.ShowDialog()
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
         dt_classifica.Clear()
@@ -239,7 +239,7 @@ Partial Public Class F_G_Classifiche_Fitasc
             ' was.
             If check_risult_gara_creata = 0 Then
                 MsgBox(stringhe.F_G_Class_msg2, MsgBoxStyle.Information, "Multi-Pull")
-                Me.Dispose()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 Exit Sub
             End If
 

@@ -74,7 +74,7 @@ Public Class F_G_Email
             ComboBox1.SelectedIndex = 0
             Dim NewMsgbox = New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msgattenzione, 3, Resources.Master.Resources.stringhe.F_G_Class_msg1, "")
             NewMsgbox.ShowDialog()
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
         carico_iscritti()
         TextBox3.Text = ""

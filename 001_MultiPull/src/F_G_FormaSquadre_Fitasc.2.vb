@@ -108,7 +108,7 @@ Partial Public Class F_G_FormaSquadre_Fitasc
             ComboBox1.SelectedIndex = 0
             Dim msgbox_ok As New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msgattenzione, 3, Resources.Master.Resources.stringhe.F_G_Class_msg1, "")
             msgbox_ok.ShowDialog()
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
         ' This must run before the discipline check below. It reloads compatta_fitasc from

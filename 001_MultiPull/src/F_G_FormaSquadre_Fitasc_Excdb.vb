@@ -120,6 +120,6 @@ Public Class F_G_FormaSquadre_Fitasc_Excdb
         End If
 
         ' The results go back only through nome_db, tessera_db and appo_num2.
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

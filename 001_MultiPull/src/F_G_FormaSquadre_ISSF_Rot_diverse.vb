@@ -105,9 +105,9 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
             Dim msg_fin As New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msginformazione, 3, Resources.Master.Resources.stringhe.Generic_Squadreincomplete, "")
             msg_fin.ShowDialog()
 
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             ' dt_squadre_fatte is Nothing exactly when the competition has no teams. This Exit Sub
-            ' is what keeps scrivo_serie from reading it after the window has been disposed.
+            ' is what keeps scrivo_serie from reading it once the window has been told to close.
             If dt_squadre_fatte Is Nothing Then Exit Sub
         End If
 

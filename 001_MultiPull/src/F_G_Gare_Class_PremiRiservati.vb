@@ -754,7 +754,7 @@ Public Class F_G_Gare_Class_PremiRiservati
             f1.ShowDialog()
         End If
         'fine calcolo
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

@@ -233,7 +233,7 @@ fine:
 
             Case Else
 
-                Me.Dispose()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Close))
 
         End Select
 

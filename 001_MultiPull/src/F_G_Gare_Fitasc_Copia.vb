@@ -172,7 +172,7 @@ Public Class F_G_Gare_Fitasc_Copia
         ' In either mode this stores the value from column 0 of the current row in vg_copia_gara
         ' before closing.
         vg_copia_gara = DataGridView1(0, DataGridView1.CurrentRow.Index).Value
-        Me.Close()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     Private Sub F_G_Gare_Fitasc_Copia_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -39,12 +39,12 @@ Public Class F_G_ODT_Fitasc_Manuale_time
             If Len(TextBox1.Text) = 1 Then TextBox1.Text = "0" + TextBox1.Text
             If Len(TextBox2.Text) = 1 Then TextBox2.Text = "0" + TextBox2.Text
             appo = TextBox1.Text + ":" + TextBox2.Text
-            Me.Dispose()
+            Me.Close()
         Else
             ' Val reads only the leading number, so "12abc" gives "12" and non-numeric text gives
             ' "0".
             appo = CStr(Val(TextBox1.Text))
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

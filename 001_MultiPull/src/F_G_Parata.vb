@@ -98,7 +98,7 @@ Public Class F_G_Parata
             frm_msg.ShowDialog()
             'Imposto lo Zero Timer per Forzare il Log-Out
             epmenu.Timer1.Enabled = True
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
         End If
 
@@ -233,7 +233,7 @@ Public Class F_G_Parata
                 If dt_nazioni.Rows.Count = 0 Then
                     Dim frm_msg As New U_MsgBox_ok(stringhe.epmenu_msgattenzione, 3, stringhe.F_G_parata_msg6, "")
                     frm_msg.ShowDialog()
-                    Me.Dispose()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 End If
 
                 ' Player controls stay disabled until a nation with an anthem is double-clicked or
@@ -356,7 +356,7 @@ Public Class F_G_Parata
                 If dt_N.Rows.Count = 0 Then
                     Dim frm_msg As New U_MsgBox_ok(stringhe.epmenu_msgattenzione, 3, stringhe.F_G_parata_msg5, "")
                     frm_msg.ShowDialog()
-                    Me.Dispose()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 End If
 
                 SetButtons(False)

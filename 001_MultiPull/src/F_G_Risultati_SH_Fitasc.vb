@@ -118,7 +118,7 @@ Public Class F_G_Risultati_SH_Fitasc
             Dim msg_ok As New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msgattenzione, 3, Resources.Master.Resources.stringhe.F_G_Class_msg1, "")
             msg_ok.ShowDialog()
             epmenu.Timer1.Enabled = True
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
         '---------------------------------------------------------------

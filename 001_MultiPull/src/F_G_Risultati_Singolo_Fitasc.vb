@@ -123,7 +123,7 @@ Public Class F_G_Risultati_Singolo_Fitasc
             Dim msg_1 As New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msgattenzione, 3, Resources.Master.Resources.stringhe.F_G_Class_msg1, "")
             msg_1.ShowDialog()
             epmenu.Timer1.Enabled = True
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
         ricerca_squadra_serie()

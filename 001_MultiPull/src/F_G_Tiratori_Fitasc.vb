@@ -248,9 +248,9 @@ Partial Public Class F_G_Tiratori_Fitasc
                                           , 3 _
                                           , Resources.Master.Resources.stringhe.F_G_Class_msg1 _
                                           , "")
-            ' The message box is modal, so Dispose runs only after the user closes it.
+            ' The message box is modal, so the form closes only after the user closes it.
             openfrm.ShowDialog()
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
 

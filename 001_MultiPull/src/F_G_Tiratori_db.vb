@@ -127,7 +127,7 @@ Public Class F_G_Tiratori_db
             End If
         End If
 
-        MyBase.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     Private Sub DataGridView1_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyUp

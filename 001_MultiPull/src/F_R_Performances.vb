@@ -97,7 +97,7 @@ Public Class F_R_Performances
             Dim h As U_MsgBox_ok = New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msgattenzione, 3, Resources.Master.Resources.stringhe.F_G_Class_msg1, "")
             h.ShowDialog()
 
-            Me.Dispose()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
     End Sub
     Private Sub aggiorno_form_con_gara_sel()

@@ -47,7 +47,7 @@ Public Class F_T_MonPC_Select
         appo_num = appoggio
 
 
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
 
     End Sub
 

@@ -54,7 +54,7 @@ Public Class ReportSelect_gara
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Column 0 holds the ID. Closing without a double-click leaves appo_num unchanged.
         appo_num = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     Private Sub ReportSelect_gara_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -24,7 +24,7 @@ Public Class U_Tipo_Lancio
     Private Sub ComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
         appo_num1 = Me.ComboBox1.SelectedIndex()
 
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
 End Class

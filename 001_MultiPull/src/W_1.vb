@@ -133,7 +133,7 @@ Public Class W_1
                             eco_salvo_nuovo_listino_su_tab()
                         End If
                         ' With an empty entry price nothing is saved, but the wizard still closes.
-                        MyBase.Dispose()
+                        MyBase.Close()
                     Case Is = 5
                         ' Step 5. RadioButton4, not RadioButton3, is the combined
                         ' category/qualification option, because eco_selezione_tipologia leaves
@@ -194,7 +194,7 @@ Public Class W_1
                         ' After the last criterion the whole list is saved and the wizard closes.
                         If indice_tipo >= stringa_wizard(3) Then
                             eco_salvo_nuovo_listino_su_tab()
-                            MyBase.Dispose()
+                            MyBase.Close()
                             Exit Sub
                         End If
                         eco_prezzo_tipologia()
@@ -215,7 +215,7 @@ Public Class W_1
                             ' The chosen code goes into vg_eco_iscrizione, the same global a newly
                             ' saved list sets.
                             vg_eco_iscrizione = dt_listini_esistenti.Rows(indice_tipo).Item("cod_iscriz")
-                            MyBase.Dispose()
+                            MyBase.Close()
                         End If
                 End Select
         End Select
@@ -262,7 +262,7 @@ Public Class W_1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' No step in this form has the value 9999, so the wizard ends without saving.
         flag_wizard = 9999
-        MyBase.Dispose()
+        MyBase.Close()
     End Sub
 
     ''' <summary>
