@@ -154,7 +154,7 @@ Public Class F_DC_Squadre
 
         ' In automatic mode this button only closes the dialog and sends nothing.
         If CheckBox1.Checked Then
-            Dispose()
+            Close()
             Exit Sub
         End If
 

@@ -104,7 +104,7 @@ Public Class F_G_FormaSquadre_Fitasc_Exc
         ' appo_num becomes 1 only when both names are filled; otherwise it keeps whatever value it
         ' had.
         If TextBox1.Text <> "" And TextBox2.Text <> "" Then appo_num = 1
-        Dispose()
+        Close()
 
     End Sub
 
