@@ -170,12 +170,12 @@ Public Class FieldHardwareTests
             AvvioCampi(Sub(principale, dispositivo)
                              Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9)",
                                     "127.0.0.1", "Tab1", "Serata", "time", 0, 10, 1, "Time", 0, 0)
-                             ' The unit is the current one, as the settings name it after it was last chosen.
-                             M.vg_FGS_IP = "127.0.0.1" : M.vg_FGS_nome = "Tab1" : M.vg_FGS_story = "Serata"
                              Dim f As New Multi_Pull.FullGraphicScoreboard()
                              f.Show()
                              Dim invio As Button = Controllo(Of Button)(f, "Button4")
-                             Assert.True(Attendi(Function() invio.Enabled))
+                             ' A unit the program already knew from before this monitor listened is connected by hand (Connect).
+                             Dim connetti As Button = Controllo(Of Button)(f, "Button13")
+                             Assert.True(Attendi(Function() invio.Enabled, Sub() If connetti.Enabled Then connetti.PerformClick()))
                              invio.PerformClick()
 
                              Assert.True(Attendi(Function() monitor.Storyboard.ContainsKey("Serata")))
