@@ -179,10 +179,7 @@ Partial Public Class epmenu
         testo_label(rpt, "Label11", vg_valuta)
         testo_label(rpt, "Label12", "")
         Dim team_paganti As Integer = tabella("SELECT pagato_iscrizione FROM tab_iscriz_team WHERE gara=@p0", vg_gara_sel).Rows.Cast(Of DataRow).Count(Function(t) Val(t("pagato_iscrizione").ToString) > 0)
-        Dim premi As Double = 0
-        For Each p As DataRow In tabella("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel).Rows
-            premi += Val(p("premio").ToString)
-        Next
+        Dim premi As Double = tabella("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel).Rows.Cast(Of DataRow).Sum(Function(p) Val(p("premio").ToString))
         testo_label(rpt, "Label17", Resources.Master.Resources.stringhe.F_G_Tiratori_load23 & " (" & Resources.Master.Resources.stringhe.F_G_Tiratori_load12 & "): " & team_paganti)
         testo_label(rpt, "Label18", Resources.Master.Resources.stringhe.F_G_Gare_Class_load1 & ": " & String.Format("{0:n2}", premi))
         testo_label(rpt, "Label20", Resources.Master.Resources.stringhe.chip_pareggio & ": " & String.Format("{0:n2}", incassato - premi))

@@ -421,14 +421,15 @@ Public Class epmenu
     ''' </summary>
     Private Sub ricevo_risultato(sender As Object, e As AggiornaRisultatiEvArgs)
         Dim parti() As String = Split(e.messaggio, ";")
-        If parti(0) = "for_ris_squad" AndAlso parti.Length >= 7 AndAlso TypeOf sender Is F_G_Risultati_Singolo_Fitasc Then
+        If parti(0) <> "for_ris_squad" OrElse parti.Length < 7 Then Exit Sub
+        If TypeOf sender Is F_G_Risultati_Singolo_Fitasc Then
             With CType(sender, F_G_Risultati_Singolo_Fitasc).C_Targets251
                 .riga = CInt(parti(1)) : .n_piattelli = CInt(parti(5)) : .tipo_disciplina = CInt(parti(4))
                 .stringa_piattelli = parti(2) : .stringa_macchine = parti(3)
             End With
         End If
         Dim risultati As F_G_Risultati_Fitasc = Application.OpenForms.OfType(Of F_G_Risultati_Fitasc)().FirstOrDefault()
-        If parti(0) = "for_ris_squad" AndAlso parti.Length >= 7 AndAlso risultati IsNot Nothing Then
+        If risultati IsNot Nothing Then
             risultati.aggiorno_risultati(CInt(parti(1)), CInt(parti(5)), CInt(parti(4)), parti(2), parti(3), parti(6))
         End If
     End Sub
@@ -953,7 +954,7 @@ Public Class epmenu
     Public Sub live_on()
         Try
             Dim sessioni As New SelviRa.LiveSessions()
-            sessioni.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = "UPSERT"}
+            sessioni.CommonHeaderValue = intestazione_live("UPSERT")
             Dim richiesta As New SelviRa.LiveInitializiedRequest With {.HelloString = vg_club_name}
             Dim risposta As SelviRa.LiveInitializedResponse = If(vg_sessione = "", sessioni.Initialize(richiesta), sessioni.LiveON(richiesta))
             If risposta.error_code <> "0" Then
@@ -966,8 +967,7 @@ Public Class epmenu
             LiveToolStripMenuItem.Checked = True
             live_nomi_tutti()
         Catch ex As Exception
-            SetText("Live: " & ex.Message)
-            Setlog("Live: " & ex.Message)
+            errore_live(ex)
         End Try
     End Sub
 
@@ -979,11 +979,10 @@ Public Class epmenu
         LiveToolStripMenuItem.Checked = False
         Try
             Dim sessioni As New SelviRa.LiveSessions()
-            sessioni.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = "UPSERT"}
+            sessioni.CommonHeaderValue = intestazione_live("UPSERT")
             sessioni.LiveOFF(New SelviRa.LiveInitializiedRequest With {.HelloString = vg_club_name})
         Catch ex As Exception
-            SetText("Live: " & ex.Message)
-            Setlog("Live: " & ex.Message)
+            errore_live(ex)
         End Try
     End Sub
 
@@ -997,13 +996,23 @@ Public Class epmenu
         If conf Is Nothing OrElse conf.Web <> "V" OrElse num_class = 0 Then Exit Sub
         Try
             Dim servizio As New SelviRa.LiveRanking()
-            servizio.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = "UPSERT"}
+            servizio.CommonHeaderValue = intestazione_live("UPSERT")
             servizio.setUpGenericRanking(RankingModelConverter.toWebModel(RankingModelFactory.generateModel(nome_class, dt, num_class), vg_gara_sel, conf.Tipo_classifica,
                                                                           CStr(vg_n_piatt_ind), GestioneClassifiche.controlloClassificheNomiCampiIntestazione(vg_gara_sel)))
         Catch ex As Exception
-            SetText("Live: " & ex.Message)
-            Setlog("Live: " & ex.Message)
+            errore_live(ex)
         End Try
+    End Sub
+
+    ''' <summary>The header of every live request: the session, the key and the action.</summary>
+    Private Shared Function intestazione_live(ByVal azione As String) As SelviRa.CommonHeader
+        Return New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = azione}
+    End Function
+
+    ''' <summary>A live request that failed is shown on the status line and logged.</summary>
+    Private Sub errore_live(ByVal ex As Exception)
+        SetText("Live: " & ex.Message)
+        Setlog("Live: " & ex.Message)
     End Sub
 
     ''' <summary>
@@ -1024,11 +1033,10 @@ Public Class epmenu
         Next
         Try
             Dim servizio As New SelviRa.LiveMatchs()
-            servizio.CommonHeaderValue = New SelviRa.CommonHeader With {.csid = vg_sessione, .sk = vg_key, .action = azione}
+            servizio.CommonHeaderValue = intestazione_live(azione)
             servizio.setupEpNomi(richieste.ToArray())
         Catch ex As Exception
-            SetText("Live: " & ex.Message)
-            Setlog("Live: " & ex.Message)
+            errore_live(ex)
         End Try
     End Sub
 
