@@ -50,6 +50,32 @@ Public Class ChipTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The statement of the customer with that card code for 1 to 5 March 2024, printed from Chip Card
+    ''' -> Reports, as the lines its export writes.
+    ''' </summary>
+    Private Shared Function EstrattoStampato(codice As Integer) As String()
+        Dim testo As String() = Nothing
+        Risposta = Function(dialogo)
+                       If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
+                       testo = ResultsRankingTests.Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                       Return True
+                   End Function
+        Dim f As New Multi_Pull.Chip_Reports()
+        Try
+            f.Show()
+            Application.DoEvents()
+            Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = New DateTime(2024, 3, 1, 12, 0, 0)
+            Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
+            Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+            DoppioClic(clienti, RigaDiCodice(clienti, codice))
+            f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
+        Finally
+            f.Close()
+        End Try
+        Return testo
+    End Function
+
     Private Shared Function RigaDiCodice(griglia As DataGridView, codice As Integer) As Integer
         For i As Integer = 0 To griglia.Rows.Count - 1
             If CInt(DirectCast(griglia.Rows(i).DataBoundItem, DataRowView)("codice")) = codice Then Return i
@@ -377,27 +403,7 @@ Public Class ChipTests
                 Dim movimento As String = "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, premio, cauzione, codice_operazione, disciplina) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, 1)"
                 EseguiChip(movimento, 990014, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "50,00", "50,00", "50,00", "5,00", "10,00", 1)
                 EseguiChip(movimento, 990014, New DateTime(2024, 3, 2, 9, 0, 0), "AG5W-1", "40,00", "-10,00", "", "", "", 2)
-                Dim testo As String() = Nothing
-                Risposta = Function(dialogo)
-                               If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
-                               Dim stampa As String = Path.GetTempFileName()
-                               Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
-                               export.Export(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document, stampa)
-                               testo = File.ReadAllLines(stampa)
-                               Return True
-                           End Function
-                Dim f As New Multi_Pull.Chip_Reports()
-                Try
-                    f.Show()
-                    Application.DoEvents()
-                    Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = New DateTime(2024, 3, 1, 12, 0, 0)
-                    Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
-                    Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
-                    DoppioClic(clienti, RigaDiCodice(clienti, 990014))
-                    f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
-                Finally
-                    f.Close()
-                End Try
+                Dim testo As String() = EstrattoStampato(990014)
                 Dim cauzione As Integer = Array.IndexOf(testo, "Cauzione")
                 Assert.Equal("10,00", testo(cauzione + 1))
                 Dim senza_speso As Integer = Array.IndexOf(testo, "Totale senza lo speso")
@@ -418,27 +424,7 @@ Public Class ChipTests
                 Dim movimento As String = "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, bonus, codice_operazione, disciplina) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, 1)"
                 EseguiChip(movimento, 990015, New DateTime(2024, 3, 1, 8, 0, 0), "MP01", "75,00", "50,00", "50,00", "5,00", 1)
                 EseguiChip(movimento, 990015, New DateTime(2024, 3, 2, 9, 0, 0), "AG5W-1", "65,00", "-10,00", "", "", 2)
-                Dim testo As String() = Nothing
-                Risposta = Function(dialogo)
-                               If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
-                               Dim stampa As String = Path.GetTempFileName()
-                               Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
-                               export.Export(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document, stampa)
-                               testo = File.ReadAllLines(stampa)
-                               Return True
-                           End Function
-                Dim f As New Multi_Pull.Chip_Reports()
-                Try
-                    f.Show()
-                    Application.DoEvents()
-                    Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = New DateTime(2024, 3, 1, 12, 0, 0)
-                    Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
-                    Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
-                    DoppioClic(clienti, RigaDiCodice(clienti, 990015))
-                    f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
-                Finally
-                    f.Close()
-                End Try
+                Dim testo As String() = EstrattoStampato(990015)
                 Dim totale As Integer = Array.IndexOf(testo, "Totale")
                 Assert.Equal({"40,00", "50,00", "5,00", "0,00", "65,00"}, testo.Skip(totale + 1).Take(5).ToArray())
                 Dim credito As Integer = Array.FindIndex(testo, Function(t) t.StartsWith("credito"))
