@@ -123,6 +123,8 @@ namespace Parts.Tests
                 Assert.Equal(37u, command.code);
                 Assert.Equal("Story", RemoteMessageContentType.deserializedGenObject(command.content));
                 Assert.Equal(RemoteMonitorStatus.ONLINE, rmc.getMonitorStatus("127.0.0.1"));
+                // The monitor's screen size reaches the console on its own receiving thread.
+                for (int i = 0; i < 50 && rmc.getMonitorResolution("127.0.0.1").Width == 0; i++) Thread.Sleep(100);
                 Assert.Equal(1024, rmc.getMonitorResolution("127.0.0.1").Width);
 
                 rmc.disconnectMonitor("127.0.0.1");
