@@ -1,7 +1,4 @@
-Imports System.ComponentModel
-Imports System.IO
 Imports System.Windows.Forms
-Imports MySql.Data.MySqlClient
 Imports Xunit
 Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
@@ -11,18 +8,6 @@ Imports M = Multi_Pull.Module1
 ''' printed report, whatever the machine's regional format (the tests run under the C locale).
 ''' </summary>
 Public Class AmountTests
-
-    ''' <summary>The report shown by a report window, as its Export (.pdf) writes it.</summary>
-    Private Shared Function TestoDelReport(finestra As Multi_Pull.ReportViewer) As String
-        Dim file_report As String = Path.Combine(Path.GetTempPath(), "mp_report_" & Guid.NewGuid().ToString("N") & ".pdf")
-        Try
-            finestra.SaveFileDialog1.FileName = file_report
-            Chiamo(finestra, "SaveFileDialog1_FileOk", finestra.SaveFileDialog1, New CancelEventArgs())
-            Return File.ReadAllText(file_report)
-        Finally
-            File.Delete(file_report)
-        End Try
-    End Function
 
     ' The entry receipt of a shooter who paid a fee of 40: gross 40,00, withholding 8,00, net 32,00.
     <Fact>
@@ -43,7 +28,7 @@ Public Class AmountTests
                 Dim ricevuta As String = Nothing
                 Risposta = Function(f)
                                If TypeOf f IsNot Multi_Pull.ReportViewer Then Return False
-                               ricevuta = TestoDelReport(DirectCast(f, Multi_Pull.ReportViewer))
+                               ricevuta = ResultsRankingTests.Testi(DirectCast(f, Multi_Pull.ReportViewer).Viewer1.Document)
                                Return True
                            End Function
                 form.Button9.PerformClick()
@@ -63,11 +48,8 @@ Public Class AmountTests
             Sub(principale)
                 Assert.Equal(1, M.chip_DB_ok)
                 Dim giorno As New DateTime(2021, 2, 12, 10, 0, 0)
-                Using cmd As New MySqlCommand("DELETE FROM chip_tab_report WHERE codice=990012; " &
-                                              "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (990012, @p0, 'AG5W-12', '7,50', '-12,50', '-12,50', 2, 1)", M.MySQL_conn_chipdb)
-                    cmd.Parameters.AddWithValue("@p0", giorno)
-                    cmd.ExecuteNonQuery()
-                End Using
+                ChipTests.EseguiChip("DELETE FROM chip_tab_report WHERE codice=990012; " &
+                                     "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (990012, @p0, 'AG5W-12', '7,50', '-12,50', '-12,50', 2, 1)", giorno)
                 Dim rapporto As String = Nothing
                 Risposta = Function(f)
                                If TypeOf f Is Multi_Pull.Chip_da_a Then
@@ -77,7 +59,7 @@ Public Class AmountTests
                                    Return True
                                End If
                                If TypeOf f IsNot Multi_Pull.ReportViewer Then Return False
-                               rapporto = TestoDelReport(DirectCast(f, Multi_Pull.ReportViewer))
+                               rapporto = ResultsRankingTests.Testi(DirectCast(f, Multi_Pull.ReportViewer).Viewer1.Document)
                                Return True
                            End Function
                 Dim report As New Multi_Pull.Chip_Reports()
@@ -87,9 +69,7 @@ Public Class AmountTests
                     report.RapportoDelGiornoToolStripMenuItem.PerformClick()
                 Finally
                     report.Close()
-                    Using cmd As New MySqlCommand("DELETE FROM chip_tab_report WHERE codice=990012", M.MySQL_conn_chipdb)
-                        cmd.ExecuteNonQuery()
-                    End Using
+                    ChipTests.EseguiChip("DELETE FROM chip_tab_report WHERE codice=990012")
                 End Try
                 Assert.NotNull(rapporto)
                 Dim righe As String() = rapporto.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)

@@ -22,7 +22,7 @@ Public Class ChipTests
         Return cmd
     End Function
 
-    Private Shared Sub EseguiChip(sql As String, ParamArray valori() As Object)
+    Friend Shared Sub EseguiChip(sql As String, ParamArray valori() As Object)
         Using cmd = Comando(sql, valori)
             cmd.ExecuteNonQuery()
         End Using
