@@ -145,7 +145,7 @@ Partial Public Class ReportViewer
 
     ''' <summary>
     ''' Chip-card movements the caller extracted, with its period (from, to) and totals: card balance
-    ''' (Saldo), cash (Pagato), report kind, bonus, last setup and balance read (credito); the amount,
+    ''' (Saldo), cash (Pagato), bonus, last setup and balance read (credito); the amount,
     ''' prize, deposit and "without the spend" totals are summed from the movements.
     ''' </summary>
     Private Sub stampa_report_chip()
@@ -155,7 +155,7 @@ Partial Public Class ReportViewer
             {"Label3", titolo},
             {"Label18", _stringa_aggiuntiva},
             {"Label19", _stringa_aggiuntiva1},
-            {"Label20", _stringa_aggiuntiva4},
+            {"Label20", ""},
             {"Label11", totale_chip("importo", False)},
             {"Label12", _stringa_aggiuntiva3},
             {"Label16", _stringa_aggiuntiva2},

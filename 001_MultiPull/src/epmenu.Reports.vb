@@ -135,9 +135,11 @@ Partial Public Class epmenu
     End Sub
 
     ''' <summary>
-    ''' Economic summary: entries and fees paid per fee type (attributo), with the fees due from the
-    ''' competition's price list (vg_eco_iscrizione), collected and still to collect; the teams that paid,
-    ''' the prizes of the competition's rankings and the balance (collected less prizes).
+    ''' Economic summary: entries and entry fees paid per fee type (attributo); the fees due from the
+    ''' competition's price list (vg_eco_iscrizione: entry, field service, finals) and their total,
+    ''' collected (entry and field service paid) and still to collect; the teams that paid; the prizes
+    ''' of the rankings plus the re-entries paid (the gross prize, as on the prize receipt) and the
+    ''' balance (collected less prizes). A box with nothing to sum (no price list, no prizes) is blank.
     ''' </summary>
     Public Shared Function report_resoconto_economico() As SectionReport
         Dim prezzi As DataTable = tabella("SELECT * FROM tab_gare_iscrizioni WHERE cod_iscriz=@p0", vg_eco_iscrizione)
@@ -146,11 +148,11 @@ Partial Public Class epmenu
         righe.Columns.Add("numero", GetType(Integer))
         righe.Columns.Add("importo")
         Dim pagato_tipo As New Dictionary(Of String, Double)
-        Dim previsto, incassato As Double
+        Dim iscrizioni, servizio, finali, incassato, reintegri As Double
         Dim tiratori() As DataRow = ds_tiratori.Select("gara=" & vg_gara_sel, "attributo")
         For Each t As DataRow In tiratori
             Dim attributo As String = t("attributo").ToString
-            Dim pagato As Double = Val(t("pagato_iscriz").ToString)
+            Dim pagato As Double = CsvUtil.conv_stringa_double(t("pagato_iscriz").ToString)
             If Not pagato_tipo.ContainsKey(attributo) Then
                 pagato_tipo(attributo) = 0
                 righe.Rows.Add(attributo, 0, "")
@@ -158,31 +160,53 @@ Partial Public Class epmenu
             Dim r As DataRow = righe.Select("attributo='" & Replace(attributo, "'", "''") & "'")(0)
             r("numero") += 1
             pagato_tipo(attributo) += pagato
-            incassato += pagato
+            incassato += pagato + CsvUtil.conv_stringa_double(t("pagato_serviziocampo").ToString)
+            reintegri += CsvUtil.conv_stringa_double(t("pagato_reintegro").ToString)
             For Each p As DataRow In prezzi.Select("attributo='" & Replace(attributo, "'", "''") & "'")
-                previsto += Val(p("iscrizione").ToString)
+                iscrizioni += CsvUtil.conv_stringa_double(p("iscrizione").ToString)
+                servizio += CsvUtil.conv_stringa_double(p("serviziocampo").ToString)
+                finali += CsvUtil.conv_stringa_double(p("finali").ToString)
                 Exit For
             Next
         Next
         For Each r As DataRow In righe.Rows
             r("importo") = String.Format("{0:n2}", pagato_tipo(r("attributo").ToString))
         Next
+        Dim team_paganti As Integer = tabella("SELECT pagato_iscrizione FROM tab_iscriz_team WHERE gara=@p0", vg_gara_sel).Rows.Cast(Of DataRow).Count(Function(t) Val(t("pagato_iscrizione").ToString) > 0)
+        Dim premi_classifiche As DataTable = tabella("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel)
+        Dim premi As Double = premi_classifiche.Rows.Cast(Of DataRow).Sum(Function(p) Val(p("premio").ToString))
+        Dim previsto As Double = iscrizioni + servizio + finali
+        Dim listino As Boolean = prezzi.Rows.Count > 0
+        Dim cifra = Function(valore As Double, c As Boolean) IIf(c, String.Format("{0:n2}", valore), "")
         Dim rpt As New ResocontoEconomico
         testo_label(rpt, "Label3", Resources.Master.Resources.stringhe.epmenu_ResocontoGara)
         testo_label(rpt, "Label5", Resources.Master.Resources.stringhe.Generic_Tipologia)
         testo_label(rpt, "Label6", Resources.Master.Resources.stringhe.Generic_Numero)
         testo_label(rpt, "Label7", Resources.Master.Resources.stringhe.Generic_Importo & " " & vg_valuta)
         testo_label(rpt, "Label4", Resources.Master.Resources.stringhe.Generic_Tiratoriiscritti & ": " & tiratori.Length)
-        testo_label(rpt, "Label8", Resources.Master.Resources.stringhe.Generic_Importo & ": " & String.Format("{0:n2}", previsto))
-        testo_label(rpt, "Label9", Resources.Master.Resources.stringhe.chip_incasso & ": " & String.Format("{0:n2}", incassato))
-        testo_label(rpt, "Label10", Resources.Master.Resources.stringhe.chip_differenza & ": " & String.Format("{0:n2}", previsto - incassato))
+        testo_label(rpt, "Label8", Resources.Master.Resources.stringhe.Generic_Importo)
+        testo_label(rpt, "Label25", cifra(previsto, listino))
+        testo_label(rpt, "Label34", Resources.Master.Resources.stringhe.Generic_Iscrizione)
+        testo_label(rpt, "Label12", cifra(iscrizioni, listino))
+        testo_label(rpt, "Label36", Resources.Master.Resources.stringhe.Generic_ServCampo)
+        testo_label(rpt, "Label23", cifra(servizio, listino))
+        testo_label(rpt, "Label37", Resources.Master.Resources.stringhe.Generic_Finale)
+        testo_label(rpt, "Label24", cifra(finali, listino))
+        testo_label(rpt, "Label9", Resources.Master.Resources.stringhe.chip_incasso)
+        testo_label(rpt, "Label13", cifra(incassato, True))
+        testo_label(rpt, "Label10", Resources.Master.Resources.stringhe.chip_differenza)
+        testo_label(rpt, "Label14", cifra(previsto - incassato, listino))
         testo_label(rpt, "Label11", vg_valuta)
-        testo_label(rpt, "Label12", "")
-        Dim team_paganti As Integer = tabella("SELECT pagato_iscrizione FROM tab_iscriz_team WHERE gara=@p0", vg_gara_sel).Rows.Cast(Of DataRow).Count(Function(t) Val(t("pagato_iscrizione").ToString) > 0)
-        Dim premi As Double = tabella("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel).Rows.Cast(Of DataRow).Sum(Function(p) Val(p("premio").ToString))
-        testo_label(rpt, "Label17", Resources.Master.Resources.stringhe.F_G_Tiratori_load23 & " (" & Resources.Master.Resources.stringhe.F_G_Tiratori_load12 & "): " & team_paganti)
-        testo_label(rpt, "Label18", Resources.Master.Resources.stringhe.F_G_Gare_Class_load1 & ": " & String.Format("{0:n2}", premi))
-        testo_label(rpt, "Label20", Resources.Master.Resources.stringhe.chip_pareggio & ": " & String.Format("{0:n2}", incassato - premi))
+        testo_label(rpt, "Label17", Resources.Master.Resources.stringhe.F_G_Tiratori_load23 & " (" & Resources.Master.Resources.stringhe.F_G_Tiratori_load12 & ")")
+        testo_label(rpt, "Label16", team_paganti)
+        testo_label(rpt, "Label18", Resources.Master.Resources.stringhe.F_G_Gare_Class_load1)
+        testo_label(rpt, "Label32", cifra(premi + reintegri, True))
+        testo_label(rpt, "Label26", Resources.Master.Resources.stringhe.Generic_Premi)
+        testo_label(rpt, "Label30", cifra(premi, premi_classifiche.Rows.Count > 0))
+        testo_label(rpt, "Label27", Resources.Master.Resources.stringhe.Generic_Reintegro)
+        testo_label(rpt, "Label19", cifra(reintegri, reintegri <> 0))
+        testo_label(rpt, "Label20", Resources.Master.Resources.stringhe.chip_pareggio)
+        testo_label(rpt, "Label21", cifra(incassato - premi - reintegri, True))
         Return esegui(rpt, righe)
     End Function
 

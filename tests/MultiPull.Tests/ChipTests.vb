@@ -414,7 +414,8 @@ Public Class ChipTests
     End Sub
 
     ' Issue 14: the statement's totals stand under their captions (Importo, Pagato, Bonus, Premio,
-    ' Saldo), the credit read at the last setup on the "credito" line, the card's code under Nominativo.
+    ' Saldo), the credit read at the last setup on the "credito" line, the card's code under Nominativo;
+    ' issue 19: the report kind the screen passes is not printed.
     <Fact>
     Public Sub Statement_print_puts_each_total_under_its_caption()
         ConProgramma(
@@ -432,6 +433,7 @@ Public Class ChipTests
                 Assert.Equal("20,00", testo(credito + 1))
                 Assert.Equal(2, testo.Count(Function(t) t = "990015"))
                 Assert.DoesNotContain("txtnome", testo)
+                Assert.DoesNotContain("totali_si", testo)
             End Sub)
     End Sub
 

@@ -3,6 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 Imports MultiPull.Tests.ProgramHost
 Imports MultiPull.Tests.ResultsRankingTests
+Imports M = Multi_Pull.Module1
 
 ''' <summary>
 ''' Issue 13, items 1, 2, 3 and 5: the single-shooter results, the score sheets of the print menu, the
@@ -70,8 +71,10 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
-    ''' Item 3: the economic summary shows the teams that paid, the prizes of the rankings and the
-    ''' balance; the target statistics head their columns; no label prints its design name.
+    ''' Item 3 and issue 19: the economic summary puts each figure beside its caption (teams that
+    ''' paid; fees due from the price list: entry, field service, finals; collected, to collect;
+    ''' prizes of the rankings and re-entries; balance) and prints no design text; the target
+    ''' statistics head their columns.
     ''' </summary>
     <Fact>
     Public Sub Menu_reports_fill_their_labels()
@@ -80,13 +83,24 @@ Public Class ResultsPrintParadeTests
                     Esegui("INSERT INTO tab_gare_classifica (gara, cod_class, it) VALUES (@p0, 0, 0)", gara)
                     Esegui("INSERT INTO tab_gare_classifiche_premi (cod_class, posizione, premio) VALUES (0, 1, '100')")
                     Esegui("INSERT INTO tab_gare_classifiche_premi (cod_class, posizione, premio) VALUES (0, 2, '40')")
-                    Dim economico As String = Testi(Multi_Pull.epmenu.report_resoconto_economico().Document)
-                    Assert.Contains("(Entry fee paid): 1", economico)
-                    Assert.Contains("Total competition prizes: " & String.Format("{0:n2}", 140), economico)
-                    Assert.Contains("Balance: " & String.Format("{0:n2}", 10), economico)
+                    Dim economico As String() = Testi(Multi_Pull.epmenu.report_resoconto_economico().Document).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                    Dim cifra = Function(didascalia As String) economico(Array.IndexOf(economico, didascalia) + 1)
+                    Assert.Equal("1", cifra("Teams (Entry fee paid)"))
+                    ' No price list and no re-entry: their boxes print nothing, the next caption follows.
+                    Assert.Equal("Entry", cifra("Amount"))
+                    Assert.Equal(String.Format("{0:n2}", 140), cifra("Total competition prizes"))
+                    Assert.Equal("Balance", cifra("Reinstatement"))
+                    Assert.Equal(String.Format("{0:n2}", 10), cifra("Balance"))
+                    Esegui("INSERT INTO tab_gare_iscrizioni (cod_iscriz, attributo, iscrizione, serviziocampo, finali) VALUES (@p0, 'Entry', '60,00', '5,50', '2')", M.vg_eco_iscrizione)
+                    Esegui("UPDATE tab_tiratori SET pagato_serviziocampo='5,50', pagato_reintegro='10' WHERE gara=@p0 AND pettorale=1", gara)
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    economico = Testi(Multi_Pull.epmenu.report_resoconto_economico().Document).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                    Assert.Equal({"202,50", "180,00", "16,50", "6,00", "155,50", "47,00", "150,00", "140,00", "10,00", "5,50"},
+                                 {"Amount", "Entry", "Range service", "Final", "Total collected", "Difference", "Total competition prizes", "Prizes", "Reinstatement", "Balance"}.Select(cifra).ToArray())
                     Dim statistica As String = Testi(Multi_Pull.epmenu.report_statistica_piattelli().Document)
                     Assert.Contains("25/25", statistica)
-                    Assert.DoesNotContain("Label", economico & statistica)
+                    Assert.DoesNotContain(economico, Function(t) t Like "*Label*" OrElse t Like "lab##" OrElse t Like "10.0##" OrElse t Like "*.##")
+                    Assert.DoesNotContain("Label", statistica)
                 End Sub)
     End Sub
 
