@@ -25,19 +25,18 @@ Public Class AmountTests
                 form.C_Mask1.MaskedTextBox1.Text = "40"
                 Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
                 DoppioClic(form.DataGridView1, 0)
-                Dim ricevuta As String = Nothing
+                Dim ricevuta As String() = Nothing
                 Risposta = Function(f)
                                If TypeOf f IsNot Multi_Pull.ReportViewer Then Return False
-                               ricevuta = ResultsRankingTests.Testi(DirectCast(f, Multi_Pull.ReportViewer).Viewer1.Document)
+                               ricevuta = ResultsRankingTests.Righe(DirectCast(f, Multi_Pull.ReportViewer).Viewer1.Document)
                                Return True
                            End Function
                 form.Button9.PerformClick()
                 form.Close()
                 Assert.NotNull(ricevuta)
-                Dim righe As String() = ricevuta.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
-                Assert.Contains("40,00", righe)
-                Assert.Contains("8,00", righe)
-                Assert.Contains("32,00", righe)
+                Assert.Contains("40,00", ricevuta)
+                Assert.Contains("8,00", ricevuta)
+                Assert.Contains("32,00", ricevuta)
             End Sub)
     End Sub
 
@@ -50,7 +49,7 @@ Public Class AmountTests
                 Dim giorno As New DateTime(2021, 2, 12, 10, 0, 0)
                 ChipTests.EseguiChip("DELETE FROM chip_tab_report WHERE codice=990012; " &
                                      "INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (990012, @p0, 'AG5W-12', '7,50', '-12,50', '-12,50', 2, 1)", giorno)
-                Dim rapporto As String = Nothing
+                Dim rapporto As String() = Nothing
                 Risposta = Function(f)
                                If TypeOf f Is Multi_Pull.Chip_da_a Then
                                    Controllo(Of DateTimePicker)(f, "DateTimePicker1").Value = giorno
@@ -59,7 +58,7 @@ Public Class AmountTests
                                    Return True
                                End If
                                If TypeOf f IsNot Multi_Pull.ReportViewer Then Return False
-                               rapporto = ResultsRankingTests.Testi(DirectCast(f, Multi_Pull.ReportViewer).Viewer1.Document)
+                               rapporto = ResultsRankingTests.Righe(DirectCast(f, Multi_Pull.ReportViewer).Viewer1.Document)
                                Return True
                            End Function
                 Dim report As New Multi_Pull.Chip_Reports()
@@ -72,10 +71,9 @@ Public Class AmountTests
                     ChipTests.EseguiChip("DELETE FROM chip_tab_report WHERE codice=990012")
                 End Try
                 Assert.NotNull(rapporto)
-                Dim righe As String() = rapporto.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
-                Assert.Contains("AG5W-12", righe)
-                Assert.Contains("-12,50", righe)
-                Assert.DoesNotContain("-125,00", righe)
+                Assert.Contains("AG5W-12", rapporto)
+                Assert.Contains("-12,50", rapporto)
+                Assert.DoesNotContain("-125,00", rapporto)
             End Sub)
     End Sub
 

@@ -58,7 +58,7 @@ Public Class ChipTests
         Dim testo As String() = Nothing
         Risposta = Function(dialogo)
                        If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
-                       testo = ResultsRankingTests.Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                       testo = ResultsRankingTests.Righe(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(dialogo, "Viewer1").Document)
                        Return True
                    End Function
         Dim f As New Multi_Pull.Chip_Reports()

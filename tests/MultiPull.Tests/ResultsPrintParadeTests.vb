@@ -83,7 +83,7 @@ Public Class ResultsPrintParadeTests
                     Esegui("INSERT INTO tab_gare_classifica (gara, cod_class, it) VALUES (@p0, 0, 0)", gara)
                     Esegui("INSERT INTO tab_gare_classifiche_premi (cod_class, posizione, premio) VALUES (0, 1, '100')")
                     Esegui("INSERT INTO tab_gare_classifiche_premi (cod_class, posizione, premio) VALUES (0, 2, '40')")
-                    Dim economico As String() = Testi(Multi_Pull.epmenu.report_resoconto_economico().Document).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                    Dim economico As String() = Righe(Multi_Pull.epmenu.report_resoconto_economico().Document)
                     Dim cifra = Function(didascalia As String) economico(Array.IndexOf(economico, didascalia) + 1)
                     Assert.Equal("1", cifra("Teams (Entry fee paid)"))
                     ' No price list and no re-entry: their boxes print nothing, the next caption follows.
@@ -94,7 +94,7 @@ Public Class ResultsPrintParadeTests
                     Esegui("INSERT INTO tab_gare_iscrizioni (cod_iscriz, attributo, iscrizione, serviziocampo, finali) VALUES (@p0, 'Entry', '60,00', '5,50', '2')", M.vg_eco_iscrizione)
                     Esegui("UPDATE tab_tiratori SET pagato_serviziocampo='5,50', pagato_reintegro='10' WHERE gara=@p0 AND pettorale=1", gara)
                     Multi_Pull.ConfigHelper.setto_giorno()
-                    economico = Testi(Multi_Pull.epmenu.report_resoconto_economico().Document).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                    economico = Righe(Multi_Pull.epmenu.report_resoconto_economico().Document)
                     Assert.Equal({"202,50", "180,00", "16,50", "6,00", "155,50", "47,00", "150,00", "140,00", "10,00", "5,50"},
                                  {"Amount", "Entry", "Range service", "Final", "Total collected", "Difference", "Total competition prizes", "Prizes", "Reinstatement", "Balance"}.Select(cifra).ToArray())
                     Dim statistica As String = Testi(Multi_Pull.epmenu.report_statistica_piattelli().Document)

@@ -20,6 +20,11 @@ Public Class ResultsRankingTests
         Return System.IO.File.ReadAllText(file)
     End Function
 
+    ''' <summary>The lines of a report document's text (Testi), one per printed text.</summary>
+    Friend Shared Function Righe(documento As GrapeCity.ActiveReports.Document.SectionDocument) As String()
+        Return Testi(documento).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
     ''' <summary>
     ''' The program started on a fresh database with competition "Coppa Prova" (trap, two series of
     ''' 25): ROSSI (bib 1, ITA), BIANCHI (bib 2, FRA) and VERDI (bib 3, ITA) in squad 1 on field 1,
