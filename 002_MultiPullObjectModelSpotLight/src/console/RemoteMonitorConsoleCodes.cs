@@ -31,6 +31,40 @@ namespace MultiPullObjectModelSpotLight.console
         public const int WINNERS_LIST = 14;
         public const int SHOOTHERS_FINAL = 15;
 
+        private sealed class RemoteTypeBinder : System.Runtime.Serialization.SerializationBinder
+        {
+            private static readonly Type[] AllowedGenerics = new Type[]
+            {
+                typeof(List<>), typeof(Dictionary<,>), typeof(KeyValuePair<,>), typeof(Nullable<>),
+                EqualityComparer<string>.Default.GetType().GetGenericTypeDefinition(),
+                EqualityComparer<object>.Default.GetType().GetGenericTypeDefinition()
+            };
+
+            public override Type BindToType(string assemblyName, string typeName)
+            {
+                Type t = Type.GetType(typeName + ", " + assemblyName, false);
+                if (t == null || !IsAllowed(t))
+                    throw new System.Runtime.Serialization.SerializationException("Tipo non consentito: " + typeName);
+                return t;
+            }
+
+            private static bool IsAllowed(Type t)
+            {
+                if (t.IsArray) return IsAllowed(t.GetElementType());
+                if (t.IsGenericType && !t.IsGenericTypeDefinition)
+                {
+                    if (!IsAllowed(t.GetGenericTypeDefinition())) return false;
+                    foreach (Type a in t.GetGenericArguments())
+                        if (!IsAllowed(a)) return false;
+                    return true;
+                }
+                if (t.Assembly == typeof(MultiPullObjectModelSpotLight.model.RemoteMessage).Assembly || t.Assembly == typeof(MultiPullMessage.model.Message).Assembly) return true;
+                return t.IsPrimitive || t.IsEnum || t == typeof(string) || t == typeof(decimal) || t == typeof(DateTime)
+                    || t == typeof(DateTimeOffset) || t == typeof(TimeSpan) || t == typeof(Guid) || Array.IndexOf(AllowedGenerics, t) >= 0
+                    || t == typeof(System.Drawing.Rectangle) || t == typeof(System.Drawing.Bitmap);
+            }
+        }
+
         public static byte[] serializedMsg(MultiPullObjectModelSpotLight.model.RemoteMessage rm)
         {
             System.Runtime.Serialization.Formatters.Binary.BinaryFormatter formatter = new System.Runtime.Serialization.Formatters.Binary.BinaryFormatter();
@@ -62,6 +96,7 @@ namespace MultiPullObjectModelSpotLight.console
             memStream.Write(bytes, 0, bytes.Length);
             memStream.Seek(0, System.IO.SeekOrigin.Begin);
 
+            formatter.Binder = new RemoteTypeBinder();
             var MSG =  formatter.Deserialize(memStream);
 
             return MSG;
@@ -73,6 +108,7 @@ namespace MultiPullObjectModelSpotLight.console
             memStream.Write(bytes, 0, bytes.Length);
             memStream.Seek(0, System.IO.SeekOrigin.Begin);
 
+            formatter.Binder = new RemoteTypeBinder();
             MultiPullObjectModelSpotLight.model.RemoteMessage MSG = (MultiPullObjectModelSpotLight.model.RemoteMessage)formatter.Deserialize(memStream);
             
             return MSG;
