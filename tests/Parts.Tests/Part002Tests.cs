@@ -156,6 +156,18 @@ namespace Parts.Tests
                 adapter.Send(0xAC);
                 for (int i = 0; i < 50 && mesh.getSendMsgQueueWaitersSB() > 0; i++) Thread.Sleep(100);
                 Assert.Equal(0, mesh.getSendMsgQueueWaitersSB());
+
+                // The queue reset while a packet waits for its ack: the ack still arrives, and the
+                // adapter goes on sending.
+                Assert.Equal(0, mesh.addRemoteMonitor("13", "Board"));
+                Assert.Equal(new byte[] { 0x02 }, Next(adapter.Written));
+                adapter.Send(0x06, 0x04);
+                Next(adapter.Written);
+                mesh.resetSendMsgQueueSB();
+                adapter.Send(0xAC);
+                Thread.Sleep(1000);
+                Assert.Equal(0, mesh.addRemoteMonitor("14", "Board"));
+                Assert.Equal(new byte[] { 0x02 }, Next(adapter.Written));
             }
             finally
             {

@@ -827,7 +827,7 @@ namespace MultiPullObjectModelSpotLight.console
                     {
                         byte[] sMonitorMsg = (byte[])TxMeshQueue.Dequeue();
 
-                        if (sMonitorMsg.Length == 2 && sMonitorMsg == HAHDSHAKE_READ_BYTES)
+                        if (sMonitorMsg.Length == 2 && sMonitorMsg.SequenceEqual(HAHDSHAKE_READ_BYTES))
                         {
                             // BLOCKED stops slideboard traffic until readMesh sees 06 04 come
                             // back.
@@ -929,7 +929,10 @@ namespace MultiPullObjectModelSpotLight.console
                             resetHandShake = false;
                             // Only an OK ack removes the packet from the slideboard queue. KO
                             // leaves it there to be sent again.
-                            TxMeshQueueSB.Dequeue();
+                            if (TxMeshQueueSB.Count > 0)
+                            {
+                                TxMeshQueueSB.Dequeue();
+                            }
 
                             remainBuffer = InputBuffer.Skip(1).Take((int)BytesReturned).ToArray();
                             if (remainBuffer.Length > 0)
