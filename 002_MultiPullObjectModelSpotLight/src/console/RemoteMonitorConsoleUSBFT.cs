@@ -498,7 +498,7 @@ namespace MultiPullObjectModelSpotLight.console
             try
             {
                 // Clearing this queue while a handshake is under way leaves the phase as it is. An
-                // ack then dequeues from an empty queue, which throws.
+                // ack then finds the queue empty and dequeues nothing.
                 TxMeshQueueSB.Clear();
             }
             catch (Exception ex)
@@ -896,7 +896,7 @@ namespace MultiPullObjectModelSpotLight.console
 
                         // When this holds, the phase becomes BLOCKED. That stops all SB traffic
                         // until the read side sees 0x06 0x04 and returns the phase to NONE.
-                        if (dataInQueue.Length == 2 && dataInQueue == HAHDSHAKE_READ_BYTES)
+                        if (dataInQueue.Length == 2 && dataInQueue.SequenceEqual(HAHDSHAKE_READ_BYTES))
                         {
                             // non fare handshake 
                             waitForMeshHandShake = MESH_HANDASHAKE_PHASE_BLOCKED;
@@ -1011,7 +1011,8 @@ namespace MultiPullObjectModelSpotLight.console
                                     // This is the only place an SB packet leaves its queue, so
                                     // each packet costs one full handshake: 0x02 out, 0x06 0x04
                                     // back, packet out, ack back.
-                                    TxMeshQueueSB.Dequeue();
+                                    if (TxMeshQueueSB.Count > 0)
+                                        TxMeshQueueSB.Dequeue();
                                     // Any bytes after the ack in the same read belong to an
                                     // incoming message and are passed on. For example, 0xAC
                                     // followed by 10 bytes forwards those 10 bytes.
