@@ -29,9 +29,14 @@ namespace MultiPullObjectModelSpotLight.helpers
 
                 res = (HttpWebResponse)req.GetResponse();
 
-                // The stream is closed in finally right after the Bitmap is built from it.
+                // The response stream is copied into memory before the Bitmap is built, so it can be closed in finally.
                 if ((sr = res.GetResponseStream()) != null)
-                    bmp = new Bitmap(sr);
+                {
+                    MemoryStream ms = new MemoryStream();
+                    sr.CopyTo(ms);
+                    ms.Position = 0;
+                    bmp = new Bitmap(ms);
+                }
 
             }
             catch { }
@@ -79,7 +84,7 @@ namespace MultiPullObjectModelSpotLight.helpers
             }
 
             graphic.Clear(Color.White); // white padding
-            graphic.DrawImage(image, posX, posY,canvasWidth,canvasHeight);
+            graphic.DrawImage(image, 0, 0, canvasWidth, canvasHeight);
 
             // The encoder is picked by its position in the installed encoder list, not by format.
             ImageCodecInfo[] info = ImageCodecInfo.GetImageEncoders();
@@ -128,7 +133,7 @@ namespace MultiPullObjectModelSpotLight.helpers
             }
 
             graphic.Clear(Color.White); // white padding
-            graphic.DrawImage(image, posX, posY,canvasWidth,canvasHeight);
+            graphic.DrawImage(image, 0, 0, canvasWidth, canvasHeight);
 
             ImageCodecInfo[] info = ImageCodecInfo.GetImageEncoders();
             EncoderParameters encoderParameters = new EncoderParameters(1);
