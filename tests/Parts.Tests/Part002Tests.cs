@@ -81,6 +81,8 @@ namespace Parts.Tests
             MessageGatheringItem item = StoryBoardManager.getMessageGatheringItemBeforeReplace(sb, sameGroup, "class_1", true);
             Assert.Equal(1, item.indexMessageToReplace);
             Assert.Null(StoryBoardManager.getMessageGatheringItemBeforeReplace(sb, otherGroup, "class_1", true));
+            var noRows = new RemoteMessage { code = 16, contentType = 7, content = RemoteMessageContentType.serializedGenObject(new List<Ranking>()) };
+            Assert.Null(StoryBoardManager.getMessageGatheringItemBeforeReplace(sb, noRows, "class_1", true));
 
             // The storyboard goes to the monitor as one BinaryFormatter object (FullGraphicScoreboard).
             var copy = (StoryBoard)RemoteMessageContentType.deserializedGenObject(RemoteMessageContentType.serializedGenObject(sb));

@@ -88,7 +88,7 @@ namespace MultiPullObjectModelSpotLight.helpers
                         List<Ranking> lo = (List<Ranking>)RemoteMessageContentType.deserializedGenObject(rm.content);
                         var firstRanking = lo.Select(a => new { gruppo = a.gruppo, codice_gruppo = a.cod_gruppo }).Distinct().FirstOrDefault();
 
-                        if ((firstRankingNew.gruppo == firstRanking.gruppo) && (firstRankingNew.codice_gruppo == firstRanking.codice_gruppo))
+                        if ((firstRankingNew != null) && (firstRanking != null) && (firstRankingNew.gruppo == firstRanking.gruppo) && (firstRankingNew.codice_gruppo == firstRanking.codice_gruppo))
                         {
                             item = new MessageGatheringItem() { nameOfGathering = mg.name, indexMessageToReplace = nexIndex, rmessageToReplace = rmNew };
                             break;
@@ -208,7 +208,7 @@ namespace MultiPullObjectModelSpotLight.helpers
         }
 
         /// <summary>
-        /// Here the index is not range-checked, unlike the gathering overload.
+        /// Here the index is range-checked, as in the gathering overload.
         /// </summary>
         public static MessageGatheringItem getMessageGatheringItemBeforeReplace(StoryBoard sb, RemoteMessage rmNew, string mgName, int index)
         {
@@ -217,6 +217,8 @@ namespace MultiPullObjectModelSpotLight.helpers
 
             MessageGathering mgSearch = sb.rgathering.FirstOrDefault(t => t.name.ToUpper() == mgName.ToUpper());
             if (mgSearch == null) return null;
+
+            if ((mgSearch.rmessage == null) || (mgSearch.rmessage.Count() - 1 < index)) return null;
 
             if (mgSearch.rmessage.ElementAt(index).code != rmNew.code) return null;
 
