@@ -178,7 +178,9 @@ namespace MultiPullMessage
                                 var msgToKeep = msgFilter.AsEnumerable().Select(fields => new { name = fields.name, count = fields.fields.Where(b => b.isIdentity == true).Count() }).OrderByDescending(x => x.count).FirstOrDefault();
                                 if (msgToKeep == null)
                                 {
-                                    break;
+                                    recievedData.Dequeue();
+                                    log.Error("Trovato Byte 0 con identità non corrispondente - eliminato dalla coda");
+                                    continue;
                                 }
                                 int length = msgFilter.Where(m => m.name == msgToKeep.name).First().fields.Select(t => t.length).Sum();
                                 if (recievedData.Count >= length)
@@ -362,9 +364,8 @@ namespace MultiPullMessage
             log.Debug("Check 6 controllo che le sequenze delle id entity partano tutte da position 0");
             returnMsg.AppendLine("Check 6 controllo che le sequenze delle id entity partano tutte da position 0");
 
-            // Min throws on a message with no identity fields, so this check can raise an
-            // exception for messages that Check 8 reports.
-            foreach (Message m in  DB.Where(d => d.fields.Where(t => t.isIdentity).Min(m => m.position) > 0))
+            // Messages with no identity fields are skipped here; Check 8 reports them.
+            foreach (Message m in  DB.Where(d => d.fields.Any(t => t.isIdentity) && d.fields.Where(t => t.isIdentity).Min(m => m.position) > 0))
             {
                 log.Debug("Check 6 non superato per  messaggio " + m.name);
                 returnMsg.AppendLine("Check 6 non superato per  messaggio " + m.name);

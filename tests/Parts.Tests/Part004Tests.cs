@@ -50,8 +50,8 @@ namespace Parts.Tests
             var mf = new MessageFactory(4, -1);
             byte[] results = ResultsFrame(1213, "03", "07", 0x4E);
 
-            // junk, an ACK, then the first half of a type 3 results frame
-            List<Message> first = mf.analyze_buffer(new byte[] { 0xFF, 0x00, 0xAC }.Concat(new byte[] { 0x06, 0x04 }).Concat(results.Take(600)).ToArray());
+            // junk (0x06 0x99 starts an ACK and ends none), an ACK, then the first half of a type 3 results frame
+            List<Message> first = mf.analyze_buffer(new byte[] { 0xFF, 0x00, 0xAC, 0x06, 0x99 }.Concat(new byte[] { 0x06, 0x04 }).Concat(results.Take(600)).ToArray());
             Assert.Equal(new[] { "ACK" }, first.Select(m => m.name));
 
             List<Message> second = mf.analyze_buffer(results.Skip(600).Concat(new byte[] { 0x15, 0x04 }).ToArray());
