@@ -87,7 +87,7 @@ namespace Hik.Communication.Scs.Communication
                     int length = (header[0] << 24) | (header[1] << 16) | (header[2] << 8) | header[3];
                     var body = new byte[length];
                     if (!ReadExactly(body)) break;
-                    var message = (IScsMessage)new BinaryFormatter().Deserialize(new MemoryStream(body));
+                    var message = (IScsMessage)new BinaryFormatter { Binder = new MessageTypeBinder() }.Deserialize(new MemoryStream(body));
                     var handler = MessageReceived;
                     if (handler != null) handler(this, new MessageEventArgs(message));
                 }
@@ -96,6 +96,18 @@ namespace Hik.Communication.Scs.Communication
             {
             }
             Disconnect();
+        }
+
+        /// <summary>Lets a received frame build only the message classes of this library.</summary>
+        private sealed class MessageTypeBinder : System.Runtime.Serialization.SerializationBinder
+        {
+            public override Type BindToType(string assemblyName, string typeName)
+            {
+                Type t = Type.GetType(typeName + ", " + assemblyName, false);
+                if (t == null || t.Assembly != typeof(ScsMessage).Assembly)
+                    throw new System.Runtime.Serialization.SerializationException("Type not allowed: " + typeName);
+                return t;
+            }
         }
 
         private bool ReadExactly(byte[] buffer)
