@@ -4,7 +4,7 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Issue 12: amounts keep their value from the screen where they are typed or stored to the
+''' Amounts keep their value from the screen where they are typed or stored to the
 ''' printed report, whatever the machine's regional format (the tests run under the C locale).
 ''' </summary>
 Public Class AmountTests

@@ -8,7 +8,7 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Jobs 35 to 40, the chip-card system: each screen as the Chip menu opens it, after the program's
+''' Each screen as the Chip menu opens it, after the program's
 ''' start, on the MariaDB database db_chip at 127.0.0.1 (scripts/start-mariadb.sh). Test rows use
 ''' codes from 990000 and the surname PROVACHIP.
 ''' </summary>
@@ -83,7 +83,7 @@ Public Class ChipTests
         Return -1
     End Function
 
-    ' Job 35: with the proxy in server mode, Chip_Setup starts ProxyServer, which passes what a
+    ' With the proxy in server mode, Chip_Setup starts ProxyServer, which passes what a
     ' charging unit multicasts on to a ProxyClient on another PC.
     <Fact>
     Public Sub Setup_in_server_mode_passes_a_units_message_to_the_proxy_client()
@@ -120,7 +120,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Job 36: a customer saved with the first customer type, found by surname, deleted behind the
+    ' A customer saved with the first customer type, found by surname, deleted behind the
     ' delete password.
     <Fact>
     Public Sub Register_adds_finds_and_deletes_a_customer()
@@ -168,7 +168,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Job 37: a customer double-clicked in the register and then in the black list moves there.
+    ' A customer double-clicked in the register and then in the black list moves there.
     <Fact>
     Public Sub Black_list_takes_a_customer_from_the_register()
         ConProgramma(
@@ -192,7 +192,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Job 38: the price list of a discipline goes to field 1 through the USB mesh, after the
+    ' The price list of a discipline goes to field 1 through the USB mesh, after the
     ' concentrator answered the start byte, as command 30 with the prices in packed decimal cents.
     <Fact>
     Public Sub Price_list_is_packed_for_a_field()
@@ -221,7 +221,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Job 39: a customer's statement holds the movements of both end days of the period and none
+    ' A customer's statement holds the movements of both end days of the period and none
     ' after it.
     <Fact>
     Public Sub Statement_lists_the_movements_of_a_date_range()
@@ -250,7 +250,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Job 39: a unit's report file on a USB stick is imported once: its charge is booked and the
+    ' A unit's report file on a USB stick is imported once: its charge is booked and the
     ' unknown card gets a customer; importing it again is refused as a duplicate.
     <Fact>
     Public Sub Usb_report_file_is_imported_once()
@@ -290,7 +290,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Job 40: once the receiver is enabled and saved, a charging unit's alive message lists it.
+    ' Once the receiver is enabled and saved, a charging unit's alive message lists it.
     <Fact>
     Public Sub Charging_unit_alive_message_lists_the_unit()
         ConProgramma(
@@ -318,7 +318,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Issue 14: each code of the black list sent to field 1 as command 33 is confirmed by the
+    ' Each code of the black list sent to field 1 as command 33 is confirmed by the
     ' field's acknowledgement.
     <Fact>
     Public Sub Black_list_sent_to_a_field_is_confirmed()
@@ -344,7 +344,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Issue 14: the screen closed and opened again (a new form each time) lists the live units again.
+    ' The screen closed and opened again (a new form each time) lists the live units again.
     <Fact>
     Public Sub Charging_unit_screen_opened_again_lists_the_units()
         ConProgramma(
@@ -371,7 +371,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Issue 14: the deposit typed in Chip Card -> Deposit ("15.5", a point for its decimals) becomes the chip deposit.
+    ' The deposit typed in Chip Card -> Deposit ("15.5", a point for its decimals) becomes the chip deposit.
     <Fact>
     Public Sub Deposit_is_stored_as_the_chip_deposit()
         ConProgramma(
@@ -393,7 +393,7 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Issue 14: the customer statement print totals the prizes, the deposit, and the amount and
+    ' The customer statement print totals the prizes, the deposit, and the amount and
     ' cash of the movements but the spends.
     <Fact>
     Public Sub Statement_print_totals_prizes_deposit_and_charges()
@@ -413,9 +413,9 @@ Public Class ChipTests
             End Sub)
     End Sub
 
-    ' Issue 14: the statement's totals stand under their captions (Importo, Pagato, Bonus, Premio,
+    ' The statement's totals stand under their captions (Importo, Pagato, Bonus, Premio,
     ' Saldo), the credit read at the last setup on the "credito" line, the card's code under Nominativo;
-    ' issue 19: the report kind the screen passes is not printed.
+    ' The report kind the screen passes is not printed.
     <Fact>
     Public Sub Statement_print_puts_each_total_under_its_caption()
         ConProgramma(

@@ -9,7 +9,7 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Jobs 28 to 34: ceremony, e-mail, data concentrator, field displays, full-graphic scoreboards, SIUS
+''' Ceremony, e-mail, data concentrator, field displays, full-graphic scoreboards, SIUS
 ''' and live results, each on the program started on a fresh local database and against its
 ''' stand-in: the field devices (stubs/FieldDevice) behind the USB mesh adapter stand-in, the display
 ''' PCs (stubs/RemoteMonitor) on 127.0.0.1:2345, the live gateway (stubs/LiveGateway) on
@@ -33,7 +33,7 @@ Public Class FieldHardwareTests
         Return testo.ToString()
     End Function
 
-    ''' <summary>Job 28: the anthem of a nation of the competition plays through the audio player.</summary>
+    ''' <summary>The anthem of a nation of the competition plays through the audio player.</summary>
     <Fact>
     Public Sub Ceremony_plays_the_anthem_of_the_nation_picked()
         AvvioCampi(Sub(principale, dispositivo)
@@ -72,7 +72,7 @@ Public Class FieldHardwareTests
     End Sub
 
     ''' <summary>
-    ''' Job 29: the mail goes to the notification service under the licence key; with no key
+    ''' The mail goes to the notification service under the licence key; with no key
     ''' installed (the licence stand-in has none) the service refuses it.
     ''' </summary>
     <Fact>
@@ -103,7 +103,7 @@ Public Class FieldHardwareTests
         End Using
     End Sub
 
-    ''' <summary>Job 30: a squad sent to its range reaches the concentrator and is marked as sent.</summary>
+    ''' <summary>A squad sent to its range reaches the concentrator and is marked as sent.</summary>
     <Fact>
     Public Sub Squad_sent_to_the_concentrator_is_acknowledged_and_marked_sent()
         AvvioCampi(Sub(principale, dispositivo)
@@ -123,7 +123,7 @@ Public Class FieldHardwareTests
     End Sub
 
     ''' <summary>
-    ''' Job 30: the results of a squad on range 11 are asked for (range and relay as two digits each)
+    ''' The results of a squad on range 11 are asked for (range and relay as two digits each)
     ''' and stored, one tab_ep_risultati row a stand.
     ''' </summary>
     <Fact>
@@ -146,7 +146,7 @@ Public Class FieldHardwareTests
                      End Sub)
     End Sub
 
-    ''' <summary>Job 31: the PC monitor of range 11 is switched to match view with its frame.</summary>
+    ''' <summary>The PC monitor of range 11 is switched to match view with its frame.</summary>
     <Fact>
     Public Sub Monitor_display_mode_frame_is_built_for_its_range()
         AvvioCampi(Sub(principale, dispositivo)
@@ -163,7 +163,7 @@ Public Class FieldHardwareTests
                      End Sub)
     End Sub
 
-    ''' <summary>Job 32: a unit's storyboard is sent to its full-graphic scoreboard.</summary>
+    ''' <summary>A unit's storyboard is sent to its full-graphic scoreboard.</summary>
     <Fact>
     Public Sub Storyboard_is_sent_to_the_scoreboard()
         Using monitor As New RemoteMonitor.Monitor(IPAddress.Loopback, 2345)
@@ -186,7 +186,7 @@ Public Class FieldHardwareTests
     End Sub
 
     ''' <summary>
-    ''' Job 33: with SIUS on in the settings, the program listens at the address they name, greets the
+    ''' With SIUS on in the settings, the program listens at the address they name, greets the
     ''' SIUS client and sends it a shooter's series result.
     ''' </summary>
     <Fact>
@@ -223,7 +223,7 @@ Public Class FieldHardwareTests
     End Sub
 
     ''' <summary>
-    ''' Job 34: with live results on, renaming a shooter posts the squads where the bib shoots to the
+    ''' With live results on, renaming a shooter posts the squads where the bib shoots to the
     ''' live service.
     ''' </summary>
     <Fact>
@@ -244,7 +244,7 @@ Public Class FieldHardwareTests
     End Sub
 
     ''' <summary>
-    ''' Issue 14: the transmitter screens (EP096TM-C and AG2W) on the mesh show OK once the field
+    ''' The transmitter screens (EP096TM-C and AG2W) on the mesh show OK once the field
     ''' acknowledges the clock they set.
     ''' </summary>
     <Fact>

@@ -6,7 +6,7 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Live results on the web (issue 16, item 1): the main window's Live item against the live gateway
+''' Live results on the web: the main window's Live item against the live gateway
 ''' stand-in (stubs/LiveGateway) on 127.0.0.1:8731.
 ''' </summary>
 Public Class LiveTests

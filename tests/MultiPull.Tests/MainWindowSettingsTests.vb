@@ -6,12 +6,12 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Jobs 2 to 7: the field panels of the main window, the database reset, the software, system and
+''' The field panels of the main window, the database reset, the software, system and
 ''' ranking-monitor settings and the licence key, each reached as the main window reaches it.
 ''' </summary>
 Public Class MainWindowSettingsTests
 
-    ''' <summary>Job 2: a field panel steps forward to the next squad on its field and back.</summary>
+    ''' <summary>A field panel steps forward to the next squad on its field and back.</summary>
     <Fact>
     Public Sub Field_panel_steps_to_the_next_squad_and_back()
         Avvio(Sub(principale)
@@ -34,7 +34,7 @@ Public Class MainWindowSettingsTests
               End Sub)
     End Sub
 
-    ''' <summary>Job 3: the full reset, once confirmed, empties the competitions and restores the default settings.</summary>
+    ''' <summary>The full reset, once confirmed, empties the competitions and restores the default settings.</summary>
     <Fact>
     Public Sub Full_reset_confirmed_empties_the_data_and_restores_default_settings()
         Avvio(Sub(principale)
@@ -60,7 +60,7 @@ Public Class MainWindowSettingsTests
               End Sub)
     End Sub
 
-    ''' <summary>Job 4: the club name and currency changed on the software settings are saved when it closes.</summary>
+    ''' <summary>The club name and currency changed on the software settings are saved when it closes.</summary>
     <Fact>
     Public Sub Software_settings_save_club_name_and_currency_on_closing()
         Avvio(Sub(principale)
@@ -82,7 +82,7 @@ Public Class MainWindowSettingsTests
               End Sub)
     End Sub
 
-    ''' <summary>Job 5: a field name and a scoreboard address set on the system settings are saved and the hub is configured.</summary>
+    ''' <summary>A field name and a scoreboard address set on the system settings are saved and the hub is configured.</summary>
     <Fact>
     Public Sub System_settings_save_field_name_and_configure_the_hub()
         AvvioCampi(Sub(principale, dispositivo)
@@ -106,7 +106,7 @@ Public Class MainWindowSettingsTests
                    End Sub)
     End Sub
 
-    ''' <summary>Job 6: the ranking monitor's scroll, pauses and font are sent to it as JSON.</summary>
+    ''' <summary>The ranking monitor's scroll, pauses and font are sent to it as JSON.</summary>
     <Fact>
     Public Sub Monitor_settings_are_sent_as_json_to_the_monitor()
         Using monitor As New RemoteMonitor.Monitor(IPAddress.Loopback, 2345)
@@ -135,7 +135,7 @@ Public Class MainWindowSettingsTests
         End Using
     End Sub
 
-    ''' <summary>Job 7: a licence key entered is refused and the dialog does not report success.</summary>
+    ''' <summary>A licence key entered is refused and the dialog does not report success.</summary>
     <Fact>
     Public Sub Licence_key_entered_is_refused()
         Avvio(Sub(principale)

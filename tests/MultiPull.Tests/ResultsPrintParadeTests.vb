@@ -6,7 +6,7 @@ Imports MultiPull.Tests.ResultsRankingTests
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Issue 13, items 1, 2, 3 and 5: the single-shooter results, the score sheets of the print menu, the
+''' The single-shooter results, the score sheets of the print menu, the
 ''' labels of the menu reports and the final parade, from the main window on the competition of
 ''' ResultsRankingTests (ROSSI ITA, BIANCHI FRA, VERDI ITA in squad 1 on field 1).
 ''' </summary>
@@ -19,7 +19,7 @@ Public Class ResultsPrintParadeTests
     End Property
 
     ''' <summary>
-    ''' Item 1: Results → Shooter opens on bib 1, series 1 (20 hits, target 3 hit); a click on target
+    ''' Results → Shooter opens on bib 1, series 1 (20 hits, target 3 hit); a click on target
     ''' 3 makes it a miss: the strip gets the new targets, the total shows 19 and tab_risultati keeps it.
     ''' </summary>
     <Fact>
@@ -42,7 +42,7 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
-    ''' Item 2: Prints → score sheets → field 1, qualification, on the competition's day: the sheets
+    ''' Prints → score sheets → field 1, qualification, on the competition's day: the sheets
     ''' name the shooters of the field's squads.
     ''' </summary>
     <Fact>
@@ -71,7 +71,7 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
-    ''' Item 3 and issue 19: the economic summary puts each figure beside its caption (teams that
+    ''' The economic summary puts each figure beside its caption (teams that
     ''' paid; fees due from the price list: entry, field service, finals; collected, to collect;
     ''' prizes of the rankings and re-entries; balance) and prints no design text; the target
     ''' statistics head their columns.
@@ -105,7 +105,7 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
-    ''' Item 5: two rankings approved (open: BIANCHI FRA; nation ITA: ROSSI ITA), the first one twice:
+    ''' Two rankings approved (open: BIANCHI FRA; nation ITA: ROSSI ITA), the first one twice:
     ''' the final parade lists both winners' nations, the last approved first.
     ''' </summary>
     <Fact>

@@ -6,7 +6,7 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Jobs 21 to 27: results, rankings, the report viewers and the menu reports, after the program's
+''' Results, rankings, the report viewers and the menu reports, after the program's
 ''' start on a fresh local database holding one competition (three shooters in squad 1, series 1 and
 ''' 2 on field 1).
 ''' </summary>
@@ -62,7 +62,7 @@ Public Class ResultsRankingTests
     End Function
 
     ''' <summary>
-    ''' Job 21: a squad's results typed on the squad result screen (series hits of stand 1) are saved
+    ''' A squad's results typed on the squad result screen (series hits of stand 1) are saved
     ''' for that shooter and series, and show again when the squad is read back. The screen's squad
     ''' search is called as its Load calls it.
     ''' </summary>
@@ -94,7 +94,7 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>
-    ''' Job 22: the open ranking puts the best total first; up to series 1 only, the order follows the
+    ''' The open ranking puts the best total first; up to series 1 only, the order follows the
     ''' first series.
     ''' </summary>
     <Fact>
@@ -119,7 +119,7 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>
-    ''' Job 23: a best-of ranking over an approved ranking (rule 0: sum of totals) ranks the shooters
+    ''' A best-of ranking over an approved ranking (rule 0: sum of totals) ranks the shooters
     ''' by their totals.
     ''' </summary>
     <Fact>
@@ -139,7 +139,7 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
-    ''' <summary>Job 24: a shooter's performance of a series is the targets saved for it, on its field.</summary>
+    ''' <summary>A shooter's performance of a series is the targets saved for it, on its field.</summary>
     <Fact>
     Public Sub Performance_of_a_series_reads_the_saved_targets()
         ConGara(Sub(gara)
@@ -153,7 +153,7 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
-    ''' <summary>Job 25: the print centre's entry list (one group) lists the competition's shooters.</summary>
+    ''' <summary>The print centre's entry list (one group) lists the competition's shooters.</summary>
     <Fact>
     Public Sub Print_centre_entry_list_lists_the_shooters()
         ConGara(Sub(gara)
@@ -171,7 +171,7 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>
-    ''' Job 26: the report viewer runs a ranking through its layout and exports it by the file name
+    ''' The report viewer runs a ranking through its layout and exports it by the file name
     ''' typed: names in ranking order with their totals.
     ''' </summary>
     <Fact>
@@ -194,7 +194,7 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>
-    ''' Job 27: the target statistics of the main menu put each counted series on its field: field 1,
+    ''' The target statistics of the main menu put each counted series on its field: field 1,
     ''' category SEN, 137 targets of 150 in 6 series.
     ''' </summary>
     <Fact>

@@ -6,7 +6,7 @@ Imports Xunit
 Imports MultiPull.Tests.ProgramHost
 
 ''' <summary>
-''' Jobs 8 to 20: competition set-up, registration, squads, the shooting order and the day, each
+''' Competition set-up, registration, squads, the shooting order and the day, each
 ''' through the screens' own code on the SQLite database. Confirmation dialogs are answered with
 ''' their first button, as a user who agrees would.
 ''' </summary>
@@ -83,7 +83,7 @@ Public Class SetupRegistrationTests
 
 #End Region
 
-    ''' <summary>Job 8: a competition created on the competition screen is copied into a new one.</summary>
+    ''' <summary>A competition created on the competition screen is copied into a new one.</summary>
     <Fact>
     Public Sub Competition_created_on_screen_is_copied_with_its_days()
         ConProgramma(
@@ -115,7 +115,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 9: a Compak scheme edited for range 2 is saved, given to the range and read back.</summary>
+    ''' <summary>A Compak scheme edited for range 2 is saved, given to the range and read back.</summary>
     <Fact>
     Public Sub Range_scheme_saved_for_a_range_is_read_back()
         ConProgramma(
@@ -138,7 +138,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 10: a single-price fee list made with the wizard is saved and becomes the competition's.</summary>
+    ''' <summary>A single-price fee list made with the wizard is saved and becomes the competition's.</summary>
     <Fact>
     Public Sub Fee_list_made_with_the_wizard_is_saved_for_the_competition()
         ConProgramma(
@@ -176,7 +176,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 11: a category typed in the criteria list is stored with its description.</summary>
+    ''' <summary>A category typed in the criteria list is stored with its description.</summary>
     <Fact>
     Public Sub Category_typed_in_the_criteria_list_is_stored()
         ConProgramma(
@@ -197,7 +197,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 12: the sponsors set on the sponsor screen are saved with the competition.</summary>
+    ''' <summary>The sponsors set on the sponsor screen are saved with the competition.</summary>
     <Fact>
     Public Sub Sponsors_set_on_screen_are_saved_with_the_competition()
         ConProgramma(
@@ -212,7 +212,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 14: the evaluation asks for the shooters first, then shows the evaluation report.</summary>
+    ''' <summary>The evaluation asks for the shooters first, then shows the evaluation report.</summary>
     <Fact>
     Public Sub Evaluation_needs_shooters_then_shows_its_report()
         ConProgramma(
@@ -233,7 +233,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 17: a team's fee is recorded for a category in an international competition.</summary>
+    ''' <summary>A team's fee is recorded for a category in an international competition.</summary>
     <Fact>
     Public Sub Team_fee_is_recorded_for_a_category()
         ConProgramma(
@@ -262,7 +262,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 13: the class name typed in the new-class dialog comes back in appo, Cancel empties it.</summary>
+    ''' <summary>The class name typed in the new-class dialog comes back in appo, Cancel empties it.</summary>
     <Fact>
     Public Sub New_class_dialog_answers_the_typed_name_or_nothing()
         ConProgramma(
@@ -281,7 +281,7 @@ Public Class SetupRegistrationTests
     End Sub
 
     ''' <summary>
-    ''' Jobs 15 and 16: a shooter registered with a category and a paid fee is saved in the
+    ''' A shooter registered with a category and a paid fee is saved in the
     ''' competition and in the shooter archive.
     ''' </summary>
     <Fact>
@@ -305,7 +305,7 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
-    ''' <summary>Job 15, rolling competitions: each new entry takes the next station of the open squad.</summary>
+    ''' <summary>In rolling competitions, each new entry takes the next station of the open squad.</summary>
     <Fact>
     Public Sub Rolling_entries_fill_the_open_squad_station_by_station()
         ConProgramma(
@@ -328,7 +328,7 @@ Public Class SetupRegistrationTests
     End Sub
 
     ''' <summary>
-    ''' Jobs 18 to 20: squads drawn for the registered shooters, the shooting order built for the
+    ''' Squads drawn for the registered shooters, the shooting order built for the
     ''' day, and the day's squads sent to the field panels (tab_ep_nomi).
     ''' </summary>
     <Fact>

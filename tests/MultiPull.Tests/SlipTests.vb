@@ -4,12 +4,12 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Issue 15 (slips seen to give wrong results on good input) and issue 16 item 2 (a cancelled new
-''' scoreboard unit), each through the screen a user works in.
+''' Slips seen to give wrong results on good input, and a cancelled new scoreboard unit, each
+''' through the screen a user works in.
 ''' </summary>
 Public Class SlipTests
 
-    ''' <summary>15.2: the chart of a series shows all 25 reaction times, the 25th shot's too.</summary>
+    ''' <summary>The chart of a series shows all 25 reaction times, the 25th shot's too.</summary>
     <Fact>
     Public Sub Performances_chart_shows_the_25th_reaction_time()
         Avvio(Sub(principale)
@@ -33,7 +33,7 @@ Public Class SlipTests
               End Sub)
     End Sub
 
-    ''' <summary>15.3: a range entered twice and a gap in the ranges each get their own message.</summary>
+    ''' <summary>A range entered twice and a gap in the ranges each get their own message.</summary>
     <Fact>
     Public Sub Ranges_duplicate_and_gap_show_their_own_messages()
         Avvio(Sub(principale)
@@ -60,7 +60,7 @@ Public Class SlipTests
               End Sub)
     End Sub
 
-    ''' <summary>15.4: the bib numbering chosen is kept when "New Competition" follows it.</summary>
+    ''' <summary>The bib numbering chosen is kept when "New Competition" follows it.</summary>
     <Fact>
     Public Sub Bib_numbering_is_saved_before_a_new_competition()
         Avvio(Sub(principale)
@@ -75,7 +75,7 @@ Public Class SlipTests
               End Sub)
     End Sub
 
-    ''' <summary>15.5: setting a ranking's web flag leaves the rankings list with its six columns.</summary>
+    ''' <summary>Setting a ranking's web flag leaves the rankings list with its six columns.</summary>
     <Fact>
     Public Sub Rankings_list_keeps_its_columns_after_a_web_flag()
         Avvio(Sub(principale)
@@ -92,7 +92,7 @@ Public Class SlipTests
               End Sub)
     End Sub
 
-    ''' <summary>16.2: a new unit cancelled leaves the current unit, under which the slides are saved.</summary>
+    ''' <summary>A new unit cancelled leaves the current unit, under which the slides are saved.</summary>
     <Fact>
     Public Sub Cancelled_new_unit_keeps_the_current_scoreboard_unit()
         Avvio(Sub(principale)

@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' Job 1, the start: the main window, opened on a folder with no database, makes the database from
+''' The main window, opened on a folder with no database, makes the database from
 ''' the shipped schema, writes the default settings row of tab_cfg and lays out the field panels the
 ''' settings ask for (n_campi 3 = six fields).
 ''' </summary>

@@ -4,12 +4,12 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Issue 13, items 4, 6 and 7: a report shown before it runs, a field's radio link chosen on a fresh
+''' A report shown before it runs, a field's radio link chosen on a fresh
 ''' database, and a Compak scheme chosen for the designer.
 ''' </summary>
 Public Class ViewerSettingsCompakTests
 
-    ''' <summary>Item 4: the duration evaluation binds its viewer before Run; the viewer lists the pages Run made.</summary>
+    ''' <summary>The duration evaluation binds its viewer before Run; the viewer lists the pages Run made.</summary>
     <Fact>
     Public Sub Evaluation_viewer_lists_the_pages_its_report_made()
         Avvio(Sub(principale)
@@ -31,7 +31,7 @@ Public Class ViewerSettingsCompakTests
               End Sub)
     End Sub
 
-    ''' <summary>Item 6: on a fresh database, field 1's radio link "EP096TM-C - Normal" is chosen and saved.</summary>
+    ''' <summary>On a fresh database, field 1's radio link "EP096TM-C - Normal" is chosen and saved.</summary>
     <Fact>
     Public Sub Field_radio_link_is_chosen_and_saved_on_a_fresh_database()
         AvvioCampi(Sub(principale, dispositivo)
@@ -47,7 +47,7 @@ Public Class ViewerSettingsCompakTests
                    End Sub)
     End Sub
 
-    ''' <summary>Item 7: scheme 7 chosen in the scheme dialog shows its targets in the Compak designer.</summary>
+    ''' <summary>Scheme 7 chosen in the scheme dialog shows its targets in the Compak designer.</summary>
     <Fact>
     Public Sub Compak_scheme_chosen_shows_its_targets_in_the_designer()
         Avvio(Sub(principale)
