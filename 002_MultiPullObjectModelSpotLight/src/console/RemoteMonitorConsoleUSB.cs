@@ -176,24 +176,24 @@ namespace MultiPullObjectModelSpotLight.console
             {
                 if (_remoteMonitors.Where(t => t.ipaddress.Equals(ipaddress)).Count() > 0)
                 {
-                    return 1;
+                    return RemoteMonitorConsoleCodes.ADDMONITOR_DUPLICATE;
                 }
 
                 MultiPullObjectModelSpotLight.model.RemoteMonitorUSB rt = new MultiPullObjectModelSpotLight.model.RemoteMonitorUSB(ipaddress, nome_monitor);
                 rt.Connect();
-                if (rt.status == 0)
+                if (rt.status == RemoteMonitorStatus.CONNECT)
                 {
                     sendUSB(rt.StandBy(), ipaddress);                       //invio messaggio di connessione al monitor
                 }
                 _remoteMonitors.Add(rt);
-                return 0;
+                return RemoteMonitorConsoleCodes.ADDMONITOR_OK;
             }
             catch (Exception ex)
             {
                 // Errors are shown in a message box, so this must be called on a thread that can
                 // show UI.
                 MessageBox.Show(ex.ToString());
-                return 3;
+                return RemoteMonitorConsoleCodes.ADDMONITOR_ERROR;
             }
 
 
@@ -215,7 +215,7 @@ namespace MultiPullObjectModelSpotLight.console
 
             if (rt == null)
             {
-                return 5;
+                return RemoteMonitorStatus.DISCONNECT;
             }
             else
             {
@@ -235,7 +235,7 @@ namespace MultiPullObjectModelSpotLight.console
             if (rt == null) return;
 
             // Disconnect is skipped for monitors already at status 5.
-            if (rt.status != 5)
+            if (rt.status != RemoteMonitorStatus.DISCONNECT)
             {
                 rt.Disconnect();
             }
@@ -264,7 +264,7 @@ namespace MultiPullObjectModelSpotLight.console
 
             // Reconnect applies only to monitors at status 5, and it is always followed by a
             // standby message.
-            if (rt.status == 5)
+            if (rt.status == RemoteMonitorStatus.DISCONNECT)
             {
                 rt.Connect();
                 sendUSB(rt.StandBy(), monitor_ip);
@@ -291,7 +291,7 @@ namespace MultiPullObjectModelSpotLight.console
             MultiPullObjectModelSpotLight.model.RemoteMonitorUSB rt = _remoteMonitors.FirstOrDefault(t => t.ipaddress == monitor_ip);
             if (rt == null) return;
 
-            if (rt.status != 5)
+            if (rt.status != RemoteMonitorStatus.DISCONNECT)
             {
                 sendUSB(rt.StandBy(), monitor_ip);
             }
@@ -318,7 +318,7 @@ namespace MultiPullObjectModelSpotLight.console
             MultiPullObjectModelSpotLight.model.RemoteMonitorUSB rt = _remoteMonitors.FirstOrDefault(t => t.ipaddress == monitor_ip);
             if (rt == null) return;
 
-            if (rt.status != 5)
+            if (rt.status != RemoteMonitorStatus.DISCONNECT)
             {
                 rt.Disconnect();
             }
@@ -349,7 +349,7 @@ namespace MultiPullObjectModelSpotLight.console
 
             // Presentations go only to monitors with status 3 or 4 (LIVE or DISPLYSTANDBY). Others
             // are silently skipped.
-            if (rt.status == 3 || rt.status == 4)
+            if (rt.status == RemoteMonitorStatus.STANDBY || rt.status == RemoteMonitorStatus.ONLINE)
             {
                 sendUSB(rt.Online(presentation), monitor_ip);
             }
@@ -377,7 +377,7 @@ namespace MultiPullObjectModelSpotLight.console
             if (rt == null) return;
 
 
-            if (rt.status == 3 || rt.status == 4)
+            if (rt.status == RemoteMonitorStatus.STANDBY || rt.status == RemoteMonitorStatus.ONLINE)
             {
                 sendUSB(rt.Online(shooters), monitor_ip);
             }
@@ -405,7 +405,7 @@ namespace MultiPullObjectModelSpotLight.console
             MultiPullObjectModelSpotLight.model.RemoteMonitorUSB rt = _remoteMonitors.FirstOrDefault(t => t.ipaddress == monitor_ip);
             if (rt == null) return;
 
-            if (rt.status == 3 || rt.status == 4)
+            if (rt.status == RemoteMonitorStatus.STANDBY || rt.status == RemoteMonitorStatus.ONLINE)
             {
                 sendUSB(rt.Online(), monitor_ip);
             }
@@ -435,7 +435,7 @@ namespace MultiPullObjectModelSpotLight.console
 
             // The command is queued for sending first and then recorded on the monitor, only for
             // status 3 or 4.
-            if (rt.status == 3 || rt.status == 4)
+            if (rt.status == RemoteMonitorStatus.STANDBY || rt.status == RemoteMonitorStatus.ONLINE)
             {
                 sendUSB(command, monitor_ip);
                 rt.sendCommand(command);

@@ -253,7 +253,7 @@ namespace MultiPullObjectModelSpotLight.console
                 // Return codes: 0 means added, 1 means the address is already registered, 3 means
                 // an exception occurred. A duplicate leaves the existing entry untouched.
                 if (_remoteMonitors.Where(t => t.ipaddress.Equals(ipaddress)).Count() > 0)
-                    return 1; //monitor già aggiunto
+                    return RemoteMonitorConsoleCodes.ADDMONITOR_DUPLICATE; //monitor già aggiunto
 
                 var rm = new RemoteMonitorUSB(ipaddress, nome_monitor);
                 rm.Connect();
@@ -264,12 +264,12 @@ namespace MultiPullObjectModelSpotLight.console
 
                 _remoteMonitors.Add(rm);
 
-                return 0;
+                return RemoteMonitorConsoleCodes.ADDMONITOR_OK;
             }
             catch (Exception ee)
             {
                 MessageBox.Show(ee.ToString());
-                return 3; //address is not valid..
+                return RemoteMonitorConsoleCodes.ADDMONITOR_ERROR; //address is not valid..
             }
         }
 

@@ -65,19 +65,19 @@ namespace MultiPullObjectModelSpotLight.helpers
             {
                 // Names are space-padded to 20 bytes, filling bytes 8 to 27. A name longer than 32
                 // characters would not fit in the 40-byte array, and CopyTo would throw.
-                case 19: //gathering
+                case EXEC_MESSAGE_GATHERING: //gathering
                     string gatheringName = (string)RemoteMessageContentType.deserializedGenObject(rm.content);
                     gatheringName = gatheringName.PadRight(20, ' ');
                     Encoding.ASCII.GetBytes(gatheringName).CopyTo(SRM, SRM_PATTERN_WRITE.Length);
                     break;
-                case 37: //storyboard
+                case EXEC_STORYBOARD: //storyboard
                     string storyboardName = (string)RemoteMessageContentType.deserializedGenObject(rm.content);
                     storyboardName = storyboardName.PadRight(20, ' ');
                     Encoding.ASCII.GetBytes(storyboardName).CopyTo(SRM, SRM_PATTERN_WRITE.Length);
                     break;
                 // An unknown layout name leaves the payload all zeros. The one-character
                 // dictionary value is written at byte 8, for example "RANKING" becomes byte 0x33.
-                case 10: //layout
+                case SETUP_LAYOUT: //layout
                     string layoutName = (string)RemoteMessageContentType.deserializedGenObject(rm.content);
                     string layoutnumber = null;
                     if (LAYOUT_DICTONARY.ContainsKey(layoutName.ToUpper()))
@@ -105,17 +105,17 @@ namespace MultiPullObjectModelSpotLight.helpers
 
             switch (rm.code)
             {
-                case 19: //gathering
+                case EXEC_MESSAGE_GATHERING: //gathering
                     // Trim removes the padding spaces added on write, so a 20-byte "Final
                     // " reads back as "Final".
                     string gathering = Encoding.ASCII.GetString(SRM, SRM_PATTERN_READ.Length, 20).Trim();
                     rm.content = RemoteMessageContentType.serializedGenObject(gathering);
                     break;
-                case 37: //storyboard
+                case EXEC_STORYBOARD: //storyboard
                     string storyboard = Encoding.ASCII.GetString(SRM, SRM_PATTERN_READ.Length, 20).Trim();
                     rm.content = RemoteMessageContentType.serializedGenObject(storyboard);
                     break;
-                case 10: //layout
+                case SETUP_LAYOUT: //layout
                     // Only one byte is read, which works because every layout value in the
                     // dictionary is a single digit.
                     string layoutNumber = Encoding.ASCII.GetString(SRM, SRM_PATTERN_READ.Length, 1).Trim();

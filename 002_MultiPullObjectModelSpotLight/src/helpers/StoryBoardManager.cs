@@ -82,7 +82,7 @@ namespace MultiPullObjectModelSpotLight.helpers
                 int nexIndex = 0;
                 foreach (RemoteMessage rm in mg.rmessage)
                 {
-                    if ((rm.code == 16) && (rm.contentType == rmNew.contentType))
+                    if ((rm.code == RemoteMonitorCommand.SEND_RANKING) && (rm.contentType == rmNew.contentType))
                     {
                         //lavoro sui contenuti
                         List<Ranking> lo = (List<Ranking>)RemoteMessageContentType.deserializedGenObject(rm.content);
