@@ -246,7 +246,7 @@ namespace MultiPullMessage
                          * int 0 = identity.posizione
                          * byte 1 = identity.valore
                          */
-                    var identityFields = db.fields.Where(m => m.isIdentity == true).Select(m => new { pos = (int)m.position, val = (byte)m.value }).OrderBy(o => o.pos).ToArray();
+                    var identityFields = db.fields.Where(m => m.isIdentity == true).Select(m => new { pos = m.position, val = m.value }).OrderBy(o => o.pos).ToArray();
 
                     int maxIdentyPosition = db.fields.Where(p => p.isIdentity == true).Max(m => m.position);
 

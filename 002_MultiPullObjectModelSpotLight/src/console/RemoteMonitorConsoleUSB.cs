@@ -581,7 +581,7 @@ namespace MultiPullObjectModelSpotLight.console
                 //SERIALIZZAZIONE DEL PACCHETTO
                 byte[] Payload = RemoteMessageContentType.serializedMsg(rm);          //SERIALIZZAZIONE DEL MESSAGGIO
                 //read packet length
-                short SipSize = (short)Math.Ceiling((decimal)((decimal)Payload.Length / (decimal)OffsetMessage));  //NUMERO DI PACCHETTI DA INVIARE
+                short SipSize = (short)Math.Ceiling((decimal)Payload.Length / (decimal)OffsetMessage);  //NUMERO DI PACCHETTI DA INVIARE
                 byte[] _rmpacketlen = BitConverter.GetBytes(SipSize);                                              //NUMERO DI PACCHETTI DA INVIARE
 
 
@@ -934,7 +934,7 @@ namespace MultiPullObjectModelSpotLight.console
                                 TxMeshQueueSB.Dequeue();
                             }
 
-                            remainBuffer = InputBuffer.Skip(1).Take((int)BytesReturned).ToArray();
+                            remainBuffer = InputBuffer.Skip(1).Take(BytesReturned).ToArray();
                             if (remainBuffer.Length > 0)
                             {
                                 log.Debug("inviato buffer residuo  : " + dumpHeader(InputBuffer));
@@ -947,7 +947,7 @@ namespace MultiPullObjectModelSpotLight.console
                             log.Debug("ricevuto ack KO per MESH  : " + InputBuffer[0].ToString());
                             waitForMeshHandShake = MESH_HANDASHAKE_PHASE_NONE;
                             resetHandShake = false;
-                            remainBuffer = InputBuffer.Skip(1).Take((int)BytesReturned).ToArray();
+                            remainBuffer = InputBuffer.Skip(1).Take(BytesReturned).ToArray();
                             if (remainBuffer.Length > 0)
                             {
                                 log.Debug("inviato buffer residuo  : " + dumpHeader(remainBuffer));
@@ -968,7 +968,7 @@ namespace MultiPullObjectModelSpotLight.console
                     log.Debug("ricevuto handshake OK per MESH  : " + InputBuffer.ToString());
                     waitForMeshHandShake = MESH_HANDASHAKE_PHASE_CD_READY;
                     resetHandShake = false;
-                    remainBuffer = InputBuffer.Skip(2).Take((int)BytesReturned).ToArray();
+                    remainBuffer = InputBuffer.Skip(2).Take(BytesReturned).ToArray();
                     if (remainBuffer.Length > 0)
                     {
                         log.Debug("inviato buffer residuo  : " + dumpHeader(InputBuffer));
