@@ -594,8 +594,7 @@ namespace MultiPullMessage
 			}
 			// Builds a new array of prefix, value and the bytes after it; msg.content itself is
 			// not modified, so the caller must store the result.
-			Byte[] returnValue = msg.content.Take(calcolaOffsetIdentityField(msg, Fields[0].position)).Concat(value).Concat(msg.content.Skip(calcolaOffsetIdentityField(msg, Fields[0].position) + value.Length).Take(msg.fields.Sum(t => t.length) - (calcolaOffsetIdentityField(msg, Fields[0].position) + value.Length)).ToArray()).ToArray();
-            return returnValue;
+			return msg.content.Take(calcolaOffsetIdentityField(msg, Fields[0].position)).Concat(value).Concat(msg.content.Skip(calcolaOffsetIdentityField(msg, Fields[0].position) + value.Length).Take(msg.fields.Sum(t => t.length) - (calcolaOffsetIdentityField(msg, Fields[0].position) + value.Length)).ToArray()).ToArray();
         }
 
         public static string getFieldValueAsHexString(Message msg, string fieldName)

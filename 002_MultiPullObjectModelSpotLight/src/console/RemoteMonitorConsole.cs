@@ -36,8 +36,7 @@ namespace MultiPullObjectModelSpotLight.console
                     return RemoteMonitorConsoleCodes.ADDMONITOR_DUPLICATE;
                 }
 
-                var tmpRemoteMonitor = new RemoteMonitor(ipaddress, nome_monitor);
-                this._remoteMonitors.Add(tmpRemoteMonitor);
+                this._remoteMonitors.Add(new RemoteMonitor(ipaddress, nome_monitor));
                 return RemoteMonitorConsoleCodes.ADDMONITOR_OK;
             }
             catch (Exception ex)

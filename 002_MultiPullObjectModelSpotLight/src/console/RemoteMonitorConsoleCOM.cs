@@ -524,9 +524,8 @@ namespace MultiPullObjectModelSpotLight.console
             // The result is the content before the field's offset, then the new value, then the
             // rest of the content up to the total length of all fields. msg.content itself is not
             // modified; the caller must use the returned array.
-            byte[] retVal = (((from f in msg.content select f).Take(calcolaOffsetIdentityField(msg, field[0].position)).Concat(fieldValToAdd)
+            return (((from f in msg.content select f).Take(calcolaOffsetIdentityField(msg, field[0].position)).Concat(fieldValToAdd)
                 .Concat(((from f in msg.content select f).Skip(calcolaOffsetIdentityField(msg, field[0].position) + fieldValToAdd.Length).Take(((from f in msg.fields select f).Sum(t => t.length) - (calcolaOffsetIdentityField(msg, field[0].position) + fieldValToAdd.Length))).ToArray())).ToArray()));
-            return retVal;
         }
 
         static public string getFieldValueAsHexString(Message msg, string fieldName)

@@ -43,7 +43,6 @@ namespace MultiPullObjectModelSpotLight.helpers
         /// </summary>
         public static MessageGatheringItem getMessageGatheringItemBeforeReplace(MessageGathering mg, RemoteMessage rmNew, int index)
         {
-            MessageGatheringItem item = null;
             if ( (mg==null) || (rmNew==null) || (index<0)) return null;
 
             if (mg.rmessage == null) return null;
@@ -55,8 +54,7 @@ namespace MultiPullObjectModelSpotLight.helpers
 
             if (mg.rmessage.ElementAt(index).contentType != rmNew.contentType) return null;
 
-            item = new MessageGatheringItem() { nameOfGathering = mg.name, indexMessageToReplace = index, rmessageToReplace = rmNew };
-            return item;
+            return new MessageGatheringItem() { nameOfGathering = mg.name, indexMessageToReplace = index, rmessageToReplace = rmNew };
 
         }
 
@@ -212,7 +210,6 @@ namespace MultiPullObjectModelSpotLight.helpers
         /// </summary>
         public static MessageGatheringItem getMessageGatheringItemBeforeReplace(StoryBoard sb, RemoteMessage rmNew, string mgName, int index)
         {
-            MessageGatheringItem item = null;
             if ((sb == null) || (sb.rgathering == null) || (sb.rgathering.Count == 0) || (rmNew == null) || (index < 0)) return null;
 
             MessageGathering mgSearch = sb.rgathering.FirstOrDefault(t => t.name.ToUpper() == mgName.ToUpper());
@@ -224,8 +221,7 @@ namespace MultiPullObjectModelSpotLight.helpers
 
             if (mgSearch.rmessage.ElementAt(index).contentType != rmNew.contentType) return null;
 
-            item = new MessageGatheringItem() { nameOfGathering = mgSearch.name, indexMessageToReplace = index, rmessageToReplace = rmNew };
-            return item;
+            return new MessageGatheringItem() { nameOfGathering = mgSearch.name, indexMessageToReplace = index, rmessageToReplace = rmNew };
         }
 
         public static MessageGatheringItem getMessageGatheringItemBeforeReplace(StoryBoard sb, RemoteMessage rmNew, string mgName, bool usedForRanking = false)

@@ -36,13 +36,11 @@ namespace MultiPullMessage.db {
             if( message_class == -1) {
                 // A message is kept if actor_dest appears anywhere in its destination list;
                 // duplicates in that list still yield the message once.
-                List<Message> then = archive.Where(t => t.destination.Where(f => f == actor_dest).Count() > 0).ToList();
-                return then.AsReadOnly();
+                return archive.Where(t => t.destination.Where(f => f == actor_dest).Count() > 0).ToList().AsReadOnly();
             }
 
             List<Message> now = archive.Where(t => t.mclass == message_class).ToList();
-            List<Message> then__ = now.Where(t => t.destination.Where(f => f == actor_dest).Count() > 0).ToList();
-            return then__.AsReadOnly();
+            return now.Where(t => t.destination.Where(f => f == actor_dest).Count() > 0).ToList().AsReadOnly();
         }
 
         public Dictionary<int, string> getActors()
