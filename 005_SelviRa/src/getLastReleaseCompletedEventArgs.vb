@@ -1,5 +1,5 @@
 ''' <summary>
-''' Completion arguments for getLastRelease (its handler is declared in Reference.4.vb), built like
+''' Completion arguments for getLastRelease (its handler is declared in Reference.CompletedEventHandlers.vb), built like
 ''' the others. No operation of these clients returns them, so the type of the result is not known
 ''' and Result hands slot 0 on as it is.
 ''' </summary>
