@@ -22,7 +22,7 @@ Namespace zipper
             ' truncated data.
             s.Close()
 
-            Dim compressedData As Byte() = CType(ms.ToArray, Byte())
+            Dim compressedData As Byte() = ms.ToArray
 
             ' Base64 keeps the binary output safe to send as text.
             Return Convert.ToBase64String(compressedData, 0, compressedData.Length)
