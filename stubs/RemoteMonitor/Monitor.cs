@@ -127,17 +127,17 @@ namespace RemoteMonitor
                     case RemoteMonitorStatus.RESET:
                         Stato = rm.code;
                         break;
-                    case 18:
+                    case RemoteMonitorCommand.SEND_STORYBOARD:
                         var sb = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.deserializedGenObject(rm.content) as StoryBoard;
                         if (sb != null) Storyboard[sb.name ?? ""] = sb;
                         break;
-                    case 19:
-                    case 37:
+                    case RemoteMonitorCommand.EXEC_MESSAGE_GATHERING:
+                    case RemoteMonitorCommand.EXEC_STORYBOARD:
                         InOnda = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.deserializedGenObject(rm.content) as string ?? "";
                         break;
                 }
             }
-            Scrivi("command " + rm.code + " (content type " + rm.contentType + ")" + (rm.code == 18 ? ": storyboard " + string.Join(", ", Storyboard.Keys) : "") + (rm.code == 19 || rm.code == 37 ? ": " + InOnda : ""));
+            Scrivi("command " + rm.code + " (content type " + rm.contentType + ")" + (rm.code == RemoteMonitorCommand.SEND_STORYBOARD ? ": storyboard " + string.Join(", ", Storyboard.Keys) : "") + (rm.code == RemoteMonitorCommand.EXEC_MESSAGE_GATHERING || rm.code == RemoteMonitorCommand.EXEC_STORYBOARD ? ": " + InOnda : ""));
         }
 
         private byte[] Json(string json)
