@@ -89,7 +89,7 @@ Partial Public Class FullGraphicScoreboard
         ' Int32, so it compares and sorts as a number.
         aggiorno_maschera(vg_FGS_IP, vg_FGS_nome, vg_FGS_story)
 
-        setPulsanti(5)
+        setPulsanti(MultiPullObjectModelSpotLight.console.RemoteMonitorStatus.DISCONNECT)
 
         ' The transmitter check starts only after the unit list and image table are ready.
         Timer1.Enabled = True '----- avvio il controllo dei trasmettitori

@@ -9,8 +9,8 @@ Partial Public Class FullGraphicScoreboard
         ' Label4 with code 19. Both use content type 4.
         If ComboBox2.SelectedIndex = 0 Then
             Dim remote_message_send_command = New MultiPullObjectModelSpotLight.model.RemoteMessage
-            remote_message_send_command.code = 37
-            remote_message_send_command.contentType = 4
+            remote_message_send_command.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.EXEC_STORYBOARD
+            remote_message_send_command.contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT
             remote_message_send_command.content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(appo2)
 
             Dim command As MultiPullObjectModelSpotLight.model.RemoteMessage
@@ -26,8 +26,8 @@ Partial Public Class FullGraphicScoreboard
             End If
         Else
             Dim remote_message_send_command = New MultiPullObjectModelSpotLight.model.RemoteMessage
-            remote_message_send_command.code = 19
-            remote_message_send_command.contentType = 4
+            remote_message_send_command.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.EXEC_MESSAGE_GATHERING
+            remote_message_send_command.contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT
             remote_message_send_command.content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(Label4.Text)
 
             Dim command As MultiPullObjectModelSpotLight.model.RemoteMessage
@@ -151,7 +151,7 @@ Partial Public Class FullGraphicScoreboard
         ' Only 0 counts as connected. Any other value disables every command and leaves only
         ' Button13 usable.
         Select Case statusMontor
-            Case 0   '0 è connesso
+            Case MultiPullObjectModelSpotLight.console.RemoteMonitorStatus.CONNECT   '0 è connesso
                 Button13.Enabled = False
                 Button4.Enabled = True
                 Button11.Enabled = True
@@ -179,14 +179,14 @@ Partial Public Class FullGraphicScoreboard
         If RadioButton1.Checked Then
             Dim statoSwitch = GestioneFgs.getRMC.getMonitorConnectionStatus(appo)
             Select Case statoSwitch
-                Case 0
+                Case MultiPullObjectModelSpotLight.console.RemoteMonitorStatus.CONNECT
                     StatusMonitorLabel.Text = Global.Resources.Master.Resources.stringhe.F_Setup_load27
                     StatusMonitorLabel.ForeColor = System.Drawing.Color.Green
-                    setPulsanti(0)
+                    setPulsanti(MultiPullObjectModelSpotLight.console.RemoteMonitorStatus.CONNECT)
                 Case Else
                     StatusMonitorLabel.Text = Global.Resources.Master.Resources.stringhe.Disconnect_monitor
                     StatusMonitorLabel.ForeColor = System.Drawing.Color.Red
-                    setPulsanti(5)
+                    setPulsanti(MultiPullObjectModelSpotLight.console.RemoteMonitorStatus.DISCONNECT)
             End Select
         Else
             CodaPacchettiLabel.Text = Global.Resources.Master.Resources.stringhe.mesh_coda_pacchetti + ": " + CStr(RMCmesh.getSendMsgQueueWaitersSB())

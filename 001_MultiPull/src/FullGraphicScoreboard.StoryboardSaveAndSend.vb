@@ -79,8 +79,8 @@ Partial Public Class FullGraphicScoreboard
                 Dim App As StoryBoard = GestioneFgs.GenerateSimpleStoryboard(tabella, appo2)
                 Dim rmLock As RemoteMessage
                 rmLock = New RemoteMessage With {
-                        .code = 18UI,
-                        .contentType = 9,
+                        .code = RemoteMonitorCommand.SEND_STORYBOARD,
+                        .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.STORYBOARD,
                         .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(App)
                         }
                 If tipo_collegamento = 0 Then
@@ -147,7 +147,7 @@ Partial Public Class FullGraphicScoreboard
         Me.Cursor = Cursors.WaitCursor
         Dim rmLock As RemoteMessage
         rmLock = New RemoteMessage With {
-                        .code = 6UI,
+                        .code = RemoteMonitorStatus.RESET,
                         .contentType = 0,
                         .content = Nothing
                         }

@@ -211,7 +211,7 @@ Public Class FullGraphicScoreboardManual
         Try
             Dim rm As New MultiPullObjectModelSpotLight.model.RemoteMessage
             With rm
-                .code = 40
+                .code = console.RemoteMonitorCommand.SEND_HEAD_STRING_FINAL
                 .contentType = model.RemoteMessageContentType.String_Object
                 .content = console.RemoteMessageContentType.serializedGenObject(Me.TextBox1.Text)
             End With
@@ -356,7 +356,7 @@ Public Class FullGraphicScoreboardManual
 
             Dim rm As New MultiPullObjectModelSpotLight.model.RemoteMessage
             With rm
-                .code = 35
+                .code = console.RemoteMonitorCommand.SEND_WORKOUT
                 .contentType = model.RemoteMessageContentType.Workout_Rows
                 .content = console.RemoteMessageContentType.serializedGenObject(workoutRows)
             End With
@@ -557,7 +557,7 @@ Public Class FullGraphicScoreboardManual
             End If
             Dim rm As New MultiPullObjectModelSpotLight.model.RemoteMessage
             With rm
-                .code = 41
+                .code = console.RemoteMonitorCommand.SWITCH_WORKOUT_LAYOUT
                 .contentType = model.RemoteMessageContentType.String_Object
                 .content = console.RemoteMessageContentType.serializedGenObject(ris_switch_final)
             End With
@@ -588,7 +588,7 @@ Public Class FullGraphicScoreboardManual
             ' Only 0 counts as connected.
             Dim status_return As UInteger = GestioneFgs.getRMC.getMonitorConnectionStatus(appo)
             Select Case status_return
-                Case 0
+                Case console.RemoteMonitorStatus.CONNECT
                     Me.StatusMonitorLabel.Text = Resources.Master.Resources.stringhe.F_Setup_load27
                     Me.StatusMonitorLabel.ForeColor = Color.Green
                     ' The send group is re-enabled only once a squad is loaded, which is when

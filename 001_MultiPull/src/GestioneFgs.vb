@@ -937,14 +937,14 @@ Public Class GestioneFgs
                         ' has to equal that 1-based index for the replacement to land, e.g. the
                         ' third row of t must have posizione 3.
                         message = MultiPullObjectModelSpotLight.helpers.StoryBoardManager.getMessageGatheringItemBeforeReplace(storyBoard_fin,
-                            New RemoteMessage() With {.code = 17,
-                                                      .contentType = 8,
+                            New RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_FINAL,
+                                                      .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.FINAL_LIST,
                                                       .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(coll_final_FGS)},
                             Mid(t.Rows(c)("nome_story"), 1, 15) & "_" & t.Rows(c)("posizione"), False)
 
                         ' The storyboard message is wrapped again as code 20 before sending.
-                        Dim rmessage_fin As New MultiPullObjectModelSpotLight.model.RemoteMessage With {.code = 20,
-                            .contentType = 10,
+                        Dim rmessage_fin As New MultiPullObjectModelSpotLight.model.RemoteMessage With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.REPLACE_ELEMENT_MESSAGE_GATHERING,
+                            .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.MESSAGE_GATHERING_ITEM,
                             .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(message)
                         }
 
@@ -1002,7 +1002,7 @@ Public Class GestioneFgs
 
                     Case "class"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Ranking")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Ranking")})
 
                         Dim cat As String
                         If IsDBNull(dt.Rows(i)("info4")) Then
@@ -1016,18 +1016,18 @@ Public Class GestioneFgs
                         ' means no category.
                         model = estraggo_class_FGS(CInt(dt.Rows(i)("gara")), CInt(dt.Rows(i)("info1")), dt.Rows(i)("nome_image"), cat)
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 23, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("8")})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 24, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("4")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_RANKING_INITIAL_TIMER, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("8")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_RANKING_FINAL_TIMER, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("4")})
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 16, .contentType = 7, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_RANKING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.RANKING_LIST, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
 
                         ' Funzioni doc
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 22, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_LAYOUT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
 
 
                     Case "classgg"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Ranking")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Ranking")})
 
                         Dim model As List(Of Ranking)
                         ' For this type, nome_image is the competition description and info4 the
@@ -1035,61 +1035,61 @@ Public Class GestioneFgs
                         model = estraggo_classgg_FGS(dt.Rows(i)("nome_image"), dt.Rows(i)("info4"))
 
                         'handletypeclassifica
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 23, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("8")})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 24, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("4")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_RANKING_INITIAL_TIMER, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("8")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_RANKING_FINAL_TIMER, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("4")})
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 16, .contentType = 7, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_RANKING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.RANKING_LIST, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
 
 
                         ' Funzioni doc
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 22, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_LAYOUT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
 
 
                     Case "odt"
                         ' handleovertime
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("odt")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("odt")})
 
                         Dim model As List(Of Odt)
                         model = estraggo_odt_FGS(CInt(dt.Rows(i)("gara")), CInt(dt.Rows(i)("info1")))
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 26, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("2")})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 27, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("3")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_ODT_INITIAL_TIMER, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("2")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_ODT_FINAL_TIMER, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("3")})
 
 
                         ' codice messaggio, Array Odt, Content Type OdtModel
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 28, .contentType = 11, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_ODT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.ODT_LIST, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
 
                         ' Funzioni doc
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 22, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_LAYOUT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
 
                     Case "time"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Time")})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 29, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(vg_desgara)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Time")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_TIME_MATCHTITLE, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(vg_desgara)})
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
                     Case "images"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Banner")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Banner")})
                         ' info3 is the path of the image file, which is loaded and serialized into
                         ' the message.
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 15, .contentType = 1, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(Drawing.Image.FromFile(dt.Rows(i)("info3")))})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.BANNER_SEND_IMAGE, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.JPG_SNAPSHOT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(Drawing.Image.FromFile(dt.Rows(i)("info3")))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
 
                     Case "final"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Final")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Final")})
 
 
                         Dim model As List(Of FinalModel)
                         model = estrai_finale_FGS(CInt(dt.Rows(i)("info1")), CInt(dt.Rows(i)("info3")), 0)
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 17, .contentType = 8, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_FINAL, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.FINAL_LIST, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
                     Case "entry"
 
@@ -1099,7 +1099,7 @@ Public Class GestioneFgs
                         rw = ds_tiratori.Select("gara=" & dt.Rows(i)("gara") & " AND pettorale=" & dt.Rows(i)("info1"))
                         If rw.Length > 0 Then
 
-                            sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("ShootherInfo_new")})
+                            sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("ShootherInfo_new")})
 
                             Dim t As DataTable
                             t = U_OpenDB.GetTable("SELECT * FROM tab_gare WHERE ID=" & dt.Rows(i)("gara"))
@@ -1162,15 +1162,15 @@ Public Class GestioneFgs
 
                                 Else
 
-                                    sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 12, .contentType = 6, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
+                                    sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SHOOTHER_SEND_LIST, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.SHOOTHER_LIST, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
 
 
                                     ' Disabilito blink
-                                    sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 25, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("2")})
+                                    sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 25, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("2")})
 
                                     ' Funzioni doc
 
-                                    sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 22, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
+                                    sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_LAYOUT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
 
                                 End If
 
@@ -1181,34 +1181,34 @@ Public Class GestioneFgs
 
                     Case "video"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Video")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Video")})
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 31, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 31, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
                         ' This message carries no content, only its code.
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 32, .contentType = 15, .content = Nothing})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_LAYOUT_DUMMY, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.NOTHING, .content = Nothing})
 
 
                         ' The video file named in info3 is read whole and sent as raw bytes, while
                         ' the other payloads are serialized.
                         Dim vb As Byte() = System.IO.File.ReadAllBytes(dt.Rows(i)("info3"))
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 30, .contentType = 12, .content = vb})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_VIDEO, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.VIDEO_FILE, .content = vb})
 
                         ' Funzioni doc
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 22, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_LAYOUT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
 
                     Case "results"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Workout")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Workout")})
 
                         ' Card Schermo tiro
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
 
                     Case "winners"
 
                         ' carico premiazioni
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Winner")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Winner")})
 
 
                         Dim cat As String
@@ -1222,17 +1222,17 @@ Public Class GestioneFgs
                         model = estrai_vincitori(CInt(dt.Rows(i)("gara")), CInt(dt.Rows(i)("info1")), dt.Rows(i)("nome_image"), cat)
 
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 36, .contentType = 14, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_WINNERS, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.WINNERS_LIST, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model)})
 
                         ' The duration is fixed at "5" here rather than read from durata.
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("5")})
 
                     Case "bandiere"
 
                         ' carico bandiere
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Banner")})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 15, .contentType = 1, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(Drawing.Image.FromFile(dt.Rows(i)("info3")))})
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Banner")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.BANNER_SEND_IMAGE, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.JPG_SNAPSHOT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(Drawing.Image.FromFile(dt.Rows(i)("info3")))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
                     Case "ShootersF"
 
@@ -1244,7 +1244,7 @@ Public Class GestioneFgs
 
                         If listatiro.Length > 0 Then
 
-                            sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("ShoothersFinal")})
+                            sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("ShoothersFinal")})
 
                             ' carico classifica finalisti
 
@@ -1663,11 +1663,11 @@ Public Class GestioneFgs
                                 End If
 
 
-                                sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 39, .contentType = 15, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model_messaggio)})
+                                sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_SHOOTHERS_FINAL, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.SHOOTHERS_FINAL, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(model_messaggio)})
 
                                 ' Funzioni doc
 
-                                sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                                sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
                             End If
 
@@ -1676,12 +1676,12 @@ Public Class GestioneFgs
 
                     Case "names"
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 10, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Final")})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Final")})
                         Dim balla As WorkoutRows
                         balla = estrai_nomi_FGS(1, 1, 0)
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 35, .contentType = 13, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(balla)})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_WORKOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.WORKOUT_NOMI, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(balla)})
 
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = 21, .contentType = 4, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
                 End Select
 
