@@ -15,7 +15,7 @@ Public Class C_Target1
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Dim ctrl As Control
-        ctrl = CType(Me.Parent, Control)
+        ctrl = Me.Parent
         ' The first block only edits the shared result string, and the second block shows and
         ' saves it. Any other discipline type changes nothing, but the save below still runs with
         ' the unchanged string.

@@ -92,7 +92,7 @@ Partial Public Class F_G_Classifiche_Fitasc
                         ' pettorale_appoggio2 is the one who ends up on the second.
                         pettorale_appoggio1 = CInt(riga_stato_atleta(0).Item("pettorale"))
                         For q = 0 To riga_stato_atleta.Length - 1
-                            riga_stato_atleta(q).Item("pedana") = CInt(valore_pedana_da_spostare)
+                            riga_stato_atleta(q).Item("pedana") = valore_pedana_da_spostare
                             ds_squadre.AcceptChanges()
                         Next
                     End If
@@ -105,7 +105,7 @@ Partial Public Class F_G_Classifiche_Fitasc
                     If riga_stato_atleta.Length > 0 Then
                         pettorale_appoggio1 = CInt(riga_stato_atleta(0).Item("pettorale"))
                         For q = 0 To riga_stato_atleta.Length - 1
-                            riga_stato_atleta(q).Item("pedana") = CInt(valore_pedana_da_spostare)
+                            riga_stato_atleta(q).Item("pedana") = valore_pedana_da_spostare
                             ds_squadre.AcceptChanges()
                         Next
                     End If
@@ -157,7 +157,7 @@ Partial Public Class F_G_Classifiche_Fitasc
 
                     For i = 0 To ds_tiratori.Rows.Count - 1
                         If ds_tiratori.Rows(i).Item("pettorale") = pettorale_appoggio2 And ds_tiratori.Rows(i).Item("gara") = vg_gara_sel Then
-                            ds_tiratori.Rows(i).Item("bib_finale") = CInt(valore_pedana_da_muovere)
+                            ds_tiratori.Rows(i).Item("bib_finale") = valore_pedana_da_muovere
                             ds_tiratori.AcceptChanges()
                             Exit For
                         End If

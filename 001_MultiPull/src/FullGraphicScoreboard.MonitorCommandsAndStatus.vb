@@ -13,16 +13,12 @@ Partial Public Class FullGraphicScoreboard
             remote_message_send_command.contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT
             remote_message_send_command.content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(appo2)
 
-            Dim command As MultiPullObjectModelSpotLight.model.RemoteMessage
-            command = remote_message_send_command
-
-
             ' tipo_collegamento 0 goes through GestioneFgs.getRMC, 1 through RMCmesh. Every
             ' command on this screen makes the same choice.
             If tipo_collegamento = 0 Then
-                GestioneFgs.getRMC.sendCommandMonitor(appo, command)
+                GestioneFgs.getRMC.sendCommandMonitor(appo, remote_message_send_command)
             Else
-                RMCmesh.sendCommandMonitor(appo, command)
+                RMCmesh.sendCommandMonitor(appo, remote_message_send_command)
             End If
         Else
             Dim remote_message_send_command = New MultiPullObjectModelSpotLight.model.RemoteMessage
@@ -30,13 +26,10 @@ Partial Public Class FullGraphicScoreboard
             remote_message_send_command.contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT
             remote_message_send_command.content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(Label4.Text)
 
-            Dim command As MultiPullObjectModelSpotLight.model.RemoteMessage
-            command = remote_message_send_command
-
             If tipo_collegamento = 0 Then
-                GestioneFgs.getRMC.sendCommandMonitor(appo, command)
+                GestioneFgs.getRMC.sendCommandMonitor(appo, remote_message_send_command)
             Else
-                RMCmesh.sendCommandMonitor(appo, command)
+                RMCmesh.sendCommandMonitor(appo, remote_message_send_command)
             End If
         End If
 

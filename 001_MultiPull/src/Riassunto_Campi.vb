@@ -93,7 +93,7 @@ Public Class Riassunto_Campi
                 SponsorUnico.Image = New Bitmap(rptImageFileNameS1)
                 ' Stretch replaces the designer's Zoom, so the banner fills the whole 4.626 ×
                 ' 0.512 in box without keeping its proportions.
-                SponsorUnico.SizeMode = CType(GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch, GrapeCity.ActiveReports.SectionReportModel.SizeModes)
+                SponsorUnico.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
             Else
                 SponsorUnico.Visible = False
             End If

@@ -63,7 +63,7 @@ Partial Public Class TimeTableSingle_Sporting_1giorni
         End If
         Dim risint As String = scelta_intestazione_stampa()
 
-        intest.Text = CStr(risint)
+        intest.Text = risint
 
         'Loghi sociali----------------------------------------------------------------------------
         Dim logofed As New SectionReportModel.Picture
