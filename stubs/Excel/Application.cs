@@ -2,7 +2,7 @@
 // what the project calls late-bound. Mono's VB runtime makes it for CreateObject("Excel.Application")
 // from the ProgId below (it looks in the program's folder). It keeps the values the code puts in the
 // cells and SaveAs writes them to the file as text, one line a row, cells separated by tabs. Its
-// namespace is the one GestioneClassifiche.5.vb imports as the alias Excel.
+// namespace is the one GestioneClassifiche.RankingCopyToDataSet.vb imports as the alias Excel.
 using System;
 using System.Collections.Generic;
 using System.IO;
