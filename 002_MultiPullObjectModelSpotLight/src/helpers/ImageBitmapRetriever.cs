@@ -58,30 +58,12 @@ namespace MultiPullObjectModelSpotLight.helpers
 
             int canvasWidth = size.Width;
             int canvasHeight = size.Height;
-            int originalWidth = image.Size.Width;
-            int originalHeight = image.Size.Height;
             Image thumbnail = new Bitmap(canvasWidth, canvasHeight);
             Graphics graphic = Graphics.FromImage(thumbnail);
             graphic.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic;
             graphic.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality;
             graphic.PixelOffsetMode = System.Drawing.Drawing2D.PixelOffsetMode.HighQuality;
             graphic.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighQuality;
-            double xRatio = (double)canvasWidth / originalWidth;
-            double yRatio = (double)canvasHeight / originalHeight;
-            double ratio = xRatio < yRatio ? xRatio : yRatio;
-            int newHeight = Convert.ToInt32(originalHeight * ratio);
-            int newWidth = Convert.ToInt32(originalWidth * ratio);
-            // For example, a 200x100 image on a 100x100 canvas gives ratio 0.5, so posX = 0 and
-            // posY = (100 - 50) / 2 = 25.
-            int posX = Convert.ToInt32((canvasWidth - (image.Width * ratio)) / 2);
-            int posY = Convert.ToInt32((canvasHeight - (image.Height * ratio)) / 2);
-
-            //if we are going to center the image
-            if(!centerImage)
-            {
-                posX = 0;
-                posY = 0;
-            }
 
             graphic.Clear(Color.White); // white padding
             graphic.DrawImage(image, 0, 0, canvasWidth, canvasHeight);
@@ -109,28 +91,12 @@ namespace MultiPullObjectModelSpotLight.helpers
             int canvasWidth = canvas.Size.Width;
             int canvasHeight = canvas.Size.Height;
 
-            int originalWidth = image.Size.Width;
-            int originalHeight = image.Size.Height;
             Image thumbnail = new Bitmap(canvasWidth, canvasHeight);
             Graphics graphic = Graphics.FromImage(thumbnail);
             graphic.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic;
             graphic.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality;
             graphic.PixelOffsetMode = System.Drawing.Drawing2D.PixelOffsetMode.HighQuality;
             graphic.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighQuality;
-            double xRatio = (double)canvasWidth / originalWidth;
-            double yRatio = (double)canvasHeight / originalHeight;
-            double ratio = xRatio < yRatio ? xRatio : yRatio;
-            int newHeight = Convert.ToInt32(originalHeight * ratio);
-            int newWidth = Convert.ToInt32(originalWidth * ratio);
-            int posX = Convert.ToInt32((canvasWidth - (image.Width * ratio)) / 2);
-            int posY = Convert.ToInt32((canvasHeight - (image.Height * ratio)) / 2);
-
-            //if we are going to center the image
-            if (!centerImage)
-            {
-                posX = 0;
-                posY = 0;
-            }
 
             graphic.Clear(Color.White); // white padding
             graphic.DrawImage(image, 0, 0, canvasWidth, canvasHeight);
