@@ -347,7 +347,7 @@ namespace MultiPullObjectModelSpotLight.console
             if (rt == null) return;
 
 
-            // Presentations go only to monitors with status 3 or 4 (LIVE or DISPLYSTANDBY). Others
+            // Presentations go only to monitors in STANDBY or ONLINE (status 3 or 4). Others
             // are silently skipped.
             if (rt.status == RemoteMonitorStatus.STANDBY || rt.status == RemoteMonitorStatus.ONLINE)
             {
