@@ -379,7 +379,7 @@ Public Class F_Setup_system
                 ComboBox4.Items.Add(String.Format(" IP: {0}", ipaddresses(appo).ToString))
             End If
         Next
-        ComboBox4.SelectedIndex = 0
+        If ComboBox4.Items.Count > 0 Then ComboBox4.SelectedIndex = 0
 
     End Sub
 
@@ -1421,7 +1421,7 @@ Public Class F_Setup_system
 
         Label17.Enabled = False
         Label18.Enabled = False
-        C_Mask1.MaskedTextBox1.Enabled = False
+        C_Mask1.Enabled = False
         Label11.Enabled = False
 
         ComboBox4.Enabled = False
