@@ -155,11 +155,13 @@ Public Class C_Combo_Setup_Tab
                 Me.RadioButton2.Visible = False
             Case 5
                 Mid(TabCorrente, 1, 1) = 8
+                Mid(TabCorrente, 2, 1) = 0
                 Me.RadioButton1.Visible = False
                 Me.RadioButton2.Visible = False
 
             Case 6
                 Mid(TabCorrente, 1, 1) = 8
+                Mid(TabCorrente, 2, 1) = 1
                 Me.RadioButton1.Visible = False
                 Me.RadioButton2.Visible = False
 
