@@ -153,7 +153,7 @@ Partial Public Class C_Maschera_Campo
             Label163.Text = dt_estrai_nomi.Rows(0).Item("desgara")
             Dim dt_ora_reale As DataTable = GetTable("SELECT * FROM tab_orari WHERE campo=" & Label158.Text & " and batteria = " & Label159.Text)
             If dt_ora_reale.Rows.Count > 0 Then
-                If dt_ora_reale.Rows(0).Item("ora_reale") <> "" Then
+                If Not IsDBNull(dt_ora_reale.Rows(0).Item("ora_reale")) AndAlso dt_ora_reale.Rows(0).Item("ora_reale") <> "" Then
                     ' Label3 is placed 6 pixels right of the event label, on the same row.
                     Label3.Location = New Point(Label163.Size.Width + 6, 4)
                     If Not IsDBNull(dt_ora_reale.Rows(0).Item("differenza")) Then
@@ -450,12 +450,12 @@ Partial Public Class C_Maschera_Campo
                 ' For series F1 to F4, S3 and S4 the stored qualification totals are added to the
                 ' counted hits. For example, 20 hits plus qua1 = 118 gives 138.
                 If dt_estrai_nomi.Rows(0).Item("serie") = "F1" Or dt_estrai_nomi.Rows(0).Item("serie") = "F2" Or dt_estrai_nomi.Rows(0).Item("serie") = "F3" Or dt_estrai_nomi.Rows(0).Item("serie") = "F4" Or dt_estrai_nomi.Rows(0).Item("serie") = "S3" Or dt_estrai_nomi.Rows(0).Item("serie") = "S4" Then
-                    tot_qual1 = tot_qual1 + dt_estrai_nomi.Rows(0).Item("qua1")
-                    tot_qual2 = tot_qual2 + dt_estrai_nomi.Rows(0).Item("qua2")
-                    tot_qual3 = tot_qual3 + dt_estrai_nomi.Rows(0).Item("qua3")
-                    tot_qual4 = tot_qual4 + dt_estrai_nomi.Rows(0).Item("qua4")
-                    tot_qual5 = tot_qual5 + dt_estrai_nomi.Rows(0).Item("qua5")
-                    tot_qual6 = tot_qual6 + dt_estrai_nomi.Rows(0).Item("qua6")
+                    tot_qual1 = tot_qual1 + If(IsDBNull(dt_estrai_nomi.Rows(0).Item("qua1")), 0, dt_estrai_nomi.Rows(0).Item("qua1"))
+                    tot_qual2 = tot_qual2 + If(IsDBNull(dt_estrai_nomi.Rows(0).Item("qua2")), 0, dt_estrai_nomi.Rows(0).Item("qua2"))
+                    tot_qual3 = tot_qual3 + If(IsDBNull(dt_estrai_nomi.Rows(0).Item("qua3")), 0, dt_estrai_nomi.Rows(0).Item("qua3"))
+                    tot_qual4 = tot_qual4 + If(IsDBNull(dt_estrai_nomi.Rows(0).Item("qua4")), 0, dt_estrai_nomi.Rows(0).Item("qua4"))
+                    tot_qual5 = tot_qual5 + If(IsDBNull(dt_estrai_nomi.Rows(0).Item("qua5")), 0, dt_estrai_nomi.Rows(0).Item("qua5"))
+                    tot_qual6 = tot_qual6 + If(IsDBNull(dt_estrai_nomi.Rows(0).Item("qua6")), 0, dt_estrai_nomi.Rows(0).Item("qua6"))
                 End If
             End If
 
