@@ -221,7 +221,7 @@ Partial Public Class C_Maschera_Campo
                             Select Case dt_ep_risultati_succ.Rows(i).Item("posizione")
                                 Case 1
                                     If dt_ep_nomi_corr.Rows.Count > 0 Then
-                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale1") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria")
+                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale1") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria") & " AND posizione=" & 1
                                         U_OpenDB.operate_db_multi(parametri_op)
 
                                         If vg_gestigare = 0 Then
@@ -246,7 +246,7 @@ Partial Public Class C_Maschera_Campo
 
                                 Case 2
                                     If dt_ep_nomi_corr.Rows.Count > 0 Then
-                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale2") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria")
+                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale2") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria") & " AND posizione=" & 2
                                         U_OpenDB.operate_db_multi(parametri_op)
 
                                         If vg_gestigare = 0 Then
@@ -260,7 +260,7 @@ Partial Public Class C_Maschera_Campo
 
                                 Case 3
                                     If dt_ep_nomi_corr.Rows.Count > 0 Then
-                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale3") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria")
+                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale3") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria") & " AND posizione=" & 3
                                         U_OpenDB.operate_db_multi(parametri_op)
 
                                         If vg_gestigare = 0 Then
@@ -276,7 +276,7 @@ Partial Public Class C_Maschera_Campo
 
                                 Case 4
                                     If dt_ep_nomi_corr.Rows.Count > 0 Then
-                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale4") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria")
+                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale4") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria") & " AND posizione=" & 4
                                         U_OpenDB.operate_db_multi(parametri_op)
 
                                         If vg_gestigare = 0 Then
@@ -290,7 +290,7 @@ Partial Public Class C_Maschera_Campo
 
                                 Case 5
                                     If dt_ep_nomi_corr.Rows.Count > 0 Then
-                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale5") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria")
+                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale5") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria") & " AND posizione=" & 5
                                         U_OpenDB.operate_db_multi(parametri_op)
 
                                         If vg_gestigare = 0 Then
@@ -304,7 +304,7 @@ Partial Public Class C_Maschera_Campo
 
                                 Case 6
                                     If dt_ep_nomi_corr.Rows.Count > 0 Then
-                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale6") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria")
+                                        parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale6") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati_succ.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati_succ.Rows(i).Item("batteria") & " AND posizione=" & 6
                                         U_OpenDB.operate_db_multi(parametri_op)
 
                                         If vg_gestigare = 0 Then
@@ -476,7 +476,7 @@ Partial Public Class C_Maschera_Campo
                             If dt_ep_nomi_corr.Rows.Count > 0 Then
 
                                 If vg_gestigare = 0 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale1") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale1") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 1
                                     U_OpenDB.operate_db_multi(parametri_op)
                                     Dim dt_e1 As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_ep_risultati WHERE n_campo=" & Label158.Text & " AND batteria = " & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 1)
                                     If dt_e1.Rows.Count > 0 Then
@@ -487,7 +487,7 @@ Partial Public Class C_Maschera_Campo
                                 ' With vg_gestigare at 2, the shooter comes from the bib columns
                                 ' instead, and no result is registered.
                                 If vg_gestigare = 2 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib1") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib1") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 1
                                     U_OpenDB.operate_db_multi(parametri_op)
                                 End If
                             End If
@@ -496,7 +496,7 @@ Partial Public Class C_Maschera_Campo
                         Case 2
                             If dt_ep_nomi_corr.Rows.Count > 0 Then
                                 If vg_gestigare = 0 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale2") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale2") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 2
                                     U_OpenDB.operate_db_multi(parametri_op)
                                     Dim dt_e2 As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_ep_risultati WHERE n_campo=" & Label158.Text & " AND batteria = " & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 2)
                                     If dt_e2.Rows.Count > 0 Then
@@ -505,7 +505,7 @@ Partial Public Class C_Maschera_Campo
 
                                 End If
                                 If vg_gestigare = 2 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib2") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib2") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 2
                                     U_OpenDB.operate_db_multi(parametri_op)
                                 End If
                             End If
@@ -513,7 +513,7 @@ Partial Public Class C_Maschera_Campo
                         Case 3
                             If dt_ep_nomi_corr.Rows.Count > 0 Then
                                 If vg_gestigare = 0 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale3") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale3") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 3
                                     U_OpenDB.operate_db_multi(parametri_op)
                                     Dim dt_e3 As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_ep_risultati WHERE n_campo=" & Label158.Text & " AND batteria = " & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 3)
                                     If dt_e3.Rows.Count > 0 Then
@@ -522,7 +522,7 @@ Partial Public Class C_Maschera_Campo
 
                                 End If
                                 If vg_gestigare = 2 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib3") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib3") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 3
                                     U_OpenDB.operate_db_multi(parametri_op)
                                 End If
                             End If
@@ -530,7 +530,7 @@ Partial Public Class C_Maschera_Campo
                         Case 4
                             If dt_ep_nomi_corr.Rows.Count > 0 Then
                                 If vg_gestigare = 0 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale4") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale4") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 4
                                     U_OpenDB.operate_db_multi(parametri_op)
                                     Dim dt_e4 As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_ep_risultati WHERE n_campo=" & Label158.Text & " AND batteria = " & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 4)
                                     If dt_e4.Rows.Count > 0 Then
@@ -539,7 +539,7 @@ Partial Public Class C_Maschera_Campo
 
                                 End If
                                 If vg_gestigare = 2 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib4") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib4") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 4
                                     U_OpenDB.operate_db_multi(parametri_op)
                                 End If
                             End If
@@ -547,7 +547,7 @@ Partial Public Class C_Maschera_Campo
                         Case 5
                             If dt_ep_nomi_corr.Rows.Count > 0 Then
                                 If vg_gestigare = 0 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale5") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale5") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 5
                                     U_OpenDB.operate_db_multi(parametri_op)
                                     Dim dt_e5 As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_ep_risultati WHERE n_campo=" & Label158.Text & " AND batteria = " & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 5)
                                     If dt_e5.Rows.Count > 0 Then
@@ -556,7 +556,7 @@ Partial Public Class C_Maschera_Campo
 
                                 End If
                                 If vg_gestigare = 2 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib5") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib5") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 5
                                     U_OpenDB.operate_db_multi(parametri_op)
                                 End If
                             End If
@@ -564,7 +564,7 @@ Partial Public Class C_Maschera_Campo
                         Case 6
                             If dt_ep_nomi_corr.Rows.Count > 0 Then
                                 If vg_gestigare = 0 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale6") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("pettorale6") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 6
                                     U_OpenDB.operate_db_multi(parametri_op)
                                     Dim dt_e6 As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_ep_risultati WHERE n_campo=" & Label158.Text & " AND batteria = " & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 6)
                                     If dt_e6.Rows.Count > 0 Then
@@ -573,7 +573,7 @@ Partial Public Class C_Maschera_Campo
 
                                 End If
                                 If vg_gestigare = 2 Then
-                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib6") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria")
+                                    parametri_op.query_operate = "UPDATE tab_ep_risultati SET pettorale = " & dt_ep_nomi_corr.Rows(0).Item("bib6") & ", flag=" & 1 & " WHERE n_campo=" & dt_ep_risultati.Rows(i).Item("n_campo") & " AND batteria=" & dt_ep_risultati.Rows(i).Item("batteria") & " AND posizione=" & 6
                                     U_OpenDB.operate_db_multi(parametri_op)
                                 End If
                             End If
