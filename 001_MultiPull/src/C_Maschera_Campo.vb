@@ -56,6 +56,7 @@ Partial Public Class C_Maschera_Campo
     Friend WithEvents ProgressBar1 As ProgressBar
     Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
     Friend WithEvents Label3 As Label
+    Private immagini_campo As ImageList
 
     ''' <summary>
     ''' Al caricamnto del  campo setta dei DEFAULT
@@ -108,11 +109,20 @@ Partial Public Class C_Maschera_Campo
         Label3.Text = ""
 
         Dim images As New ImageList()
+        Dim vecchie As ImageList = immagini_campo
+        immagini_campo = images
         ' Both icons are read from the application folder, and FromFile throws if either file is
         ' missing.
-        images.Images.Add(Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "delete.ico")))
-        images.Images.Add(Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "check.ico")))
+        Using img As Drawing.Image = Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "delete.ico"))
+            images.Images.Add(New Drawing.Bitmap(img))
+        End Using
+        Using img As Drawing.Image = Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "check.ico"))
+            images.Images.Add(New Drawing.Bitmap(img))
+        End Using
         Label171.ImageList = images
+        If vecchie IsNot Nothing Then
+            vecchie.Dispose()
+        End If
         ' Index 0 is the first image added, delete.ico, which is shown until something selects
         ' check.ico.
         Label171.ImageIndex = 0
