@@ -92,7 +92,7 @@ Public Class C_Maschera_nome_select
                                     newRow("nome") = tab_gara_partecipanti.Rows(i).Item("nome" & colonna)
                                     newRow("bib") = tab_gara_partecipanti.Rows(i).Item("bib" & colonna)
                                     ' Nation is cut to its first 7 characters.
-                                    newRow("naz") = Mid(tab_gara_partecipanti.Rows(i).Item("naz" & colonna), 1, 7)
+                                    newRow("naz") = Mid(tab_gara_partecipanti.Rows(i).Item("naz" & colonna).ToString, 1, 7)
                                     newRow("pettorale") = tab_gara_partecipanti.Rows(i).Item("pettorale" & colonna)
                                     dt_iscritti.Rows.Add(newRow)
                                     dt_iscritti.AcceptChanges()
