@@ -1201,7 +1201,7 @@ Public Class C_Maschera_nomi
         C_Maschera_nome_select.ShowDialog()
         Dim scomposto() As String = appo.Split(";")
 
-        If scomposto.Length >= 3 Then
+        If scomposto.Length >= 4 Then
             Select Case pedana
                 Case 1
                     MaskedTextBox1.Text = scomposto(0)
