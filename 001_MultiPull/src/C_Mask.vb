@@ -18,8 +18,8 @@ Public Class C_Mask
                 ' found, x stays 0 and nothing is padded.
                 For n As Integer = 1 To MaskedTextBox1.TextLength
                     If Mid(MaskedTextBox1.Text, n, 1) = "," Or Mid(MaskedTextBox1.Text, n, 1) = "." Then
-                        If n < _ncifre_int Then
-                            x = _cifre_fisse - n
+                        If n <= _ncifre_int Then
+                            x = _ncifre_int - (n - 1)
                         End If
                         Exit For
                     End If
@@ -211,14 +211,14 @@ Public Class C_Mask
                 If MaskedTextBox1.Text = "" Then
                     MaskedTextBox1.Text = 0
                 End If
-                If MaskedTextBox1.Text <> valore_ingresso Then
+                If MaskedTextBox1.Text <> valore_ingresso And Not (valore_ingresso = "" And MaskedTextBox1.Text = "0") Then
                     F_G_Risultati_Singolo_Fitasc.disabilito_risultati()
                 End If
             Case (333)
                 If MaskedTextBox1.Text = "" Then
                     MaskedTextBox1.Text = 0
                 End If
-                If MaskedTextBox1.Text <> valore_ingresso Then
+                If MaskedTextBox1.Text <> valore_ingresso And Not (valore_ingresso = "" And MaskedTextBox1.Text = "0") Then
                     F_G_Risultati_SH_Fitasc.disabilito_risultati(1)
                 End If
             Case 34
@@ -501,10 +501,10 @@ Public Class C_Mask
                         End If
                     End If
                     If virg = 1 Then
-                        ' Here the decimals are counted as TextLength - ncifre_int. Example:
-                        ' ncifre_int = 3, ncifre_dec = 2 and "123.45" give 3 > 2, so the key is
-                        ' refused.
-                        If (MaskedTextBox1.TextLength - _ncifre_int) > _ncifre_dec Then
+                        ' x is the position of the point, so TextLength - x is the number of
+                        ' decimals typed. Example: ncifre_dec = 2 and "1.45" give 4 - 2 = 2, so
+                        ' the key is refused.
+                        If (MaskedTextBox1.TextLength - x) >= _ncifre_dec Then
                             e.KeyChar = ChrW(Keys.Cancel)
                         End If
                     End If
