@@ -417,14 +417,14 @@ Public Class C_Schema25
             F_G_Gare_Ranges_Schemi_trap.ShowDialog()
             Dim tb_schemi_gara As DataTable = GetTable("SELECT * FROM tab_gare_schemi WHERE gara=" & vg_gara_sel & " ORDER BY giorno")
 
-            If tb_schemi_gara.Rows.Count > 0 Then
+            If tb_schemi_gara.Rows.Count > 0 AndAlso appo_num > 0 Then
                 For i As Integer = 0 To tb_schemi_gara.Rows.Count - 1
                     If i = 0 Then
                         ' The column uses the numeric field number, even when the box shows a
-                        ' letter.
-                        Label1.Text = tb_schemi_gara.Rows(i).Item("campo" & appo_num)
+                        ' letter. A day with no scheme for the field shows as empty.
+                        Label1.Text = tb_schemi_gara.Rows(i).Item("campo" & appo_num).ToString
                     Else
-                        Label1.Text = Label1.Text & "/" & tb_schemi_gara.Rows(i).Item("campo" & appo_num)
+                        Label1.Text = Label1.Text & "/" & tb_schemi_gara.Rows(i).Item("campo" & appo_num).ToString
                     End If
                 Next
             End If
