@@ -320,10 +320,13 @@ Public Class C_Targets25_FGS
 
     ''' <summary>
     ''' This runs when focus leaves the qualification box and recomputes the total with the new
-    ''' score.
+    ''' score. A cleared box is set back to 0, which the other totals read.
     ''' </summary>
     Private Sub Qualifica_MouseLeave(sender As Object, e As EventArgs) Handles Qualifica.Leave
-        Me.Totale.Text = CalcolaParziale() + CDbl(Me.Qualifica.Text)
+        Dim valoreQualifica As Double
+        Double.TryParse(Me.Qualifica.Text, valoreQualifica)
+        Me.Qualifica.Text = valoreQualifica
+        Me.Totale.Text = CalcolaParziale() + valoreQualifica
     End Sub
     Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
 
