@@ -17,6 +17,11 @@ Public Class Chip_Banditi
     Dim valore_qua_da_spostare As String
     Dim valore_tipologia_da_spostare As String
 
+    ''' <summary>
+    ''' Archive grid index of the picked row, used to reset its colour.
+    ''' </summary>
+    Dim riga_da_spostare As Integer
+
     Private Sub Chip_Banditi_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Me.Text = "Black List"
@@ -113,6 +118,7 @@ Public Class Chip_Banditi
                     valore_cognome_da_spostare = DataGridView1.Item(1, DataGridView1.CurrentRow.Index).Value.ToString
                     valore_nome_da_spostare = DataGridView1.Item(2, DataGridView1.CurrentRow.Index).Value.ToString
                     valore_tipologia_da_spostare = DataGridView1.Item(3, DataGridView1.CurrentRow.Index).Value.ToString
+                    riga_da_spostare = DataGridView1.CurrentRow.Index
 
                     Dim mio_oggetto_riga_selezionata As New riga_selezionata
 
@@ -236,8 +242,8 @@ salta:
 
     End Sub
     ''' <summary>
-    ''' Resets the colour of the archive grid's current row. It reads CurrentRow.Index, so that grid
-    ''' must have a current row.
+    ''' Resets the colour of the picked archive row while a move is pending. Otherwise it resets the
+    ''' archive grid's current row, so that grid must have a current row.
     ''' </summary>
     Private Sub elimina_evidenza()
 
@@ -245,7 +251,11 @@ salta:
 
         mio_oggetto_riga_selezionata.colore = "normale"
         mio_oggetto_riga_selezionata.n_colonne = 3
-        mio_oggetto_riga_selezionata.n_riga = DataGridView1.CurrentRow.Index
+        If flag_griglia_di_partenza = 1 Then
+            mio_oggetto_riga_selezionata.n_riga = riga_da_spostare
+        Else
+            mio_oggetto_riga_selezionata.n_riga = DataGridView1.CurrentRow.Index
+        End If
 
         U_UtilitaGrid.colore_su_riga(DataGridView1, mio_oggetto_riga_selezionata, 0)
 
