@@ -242,6 +242,7 @@ Public Class Chip_Prices_wifi
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Label4.Text = ""
+        If ComboBox2.SelectedIndex < 0 Then Exit Sub
         ' Sending only happens for these two configuration values. For any other value the button
         ' does nothing.
         If vg_config_campi = 1 Or vg_config_campi = 11 Then
@@ -386,7 +387,7 @@ Public Class Chip_Prices_wifi
         Dim appo_prezzo As Double = conv_stringa_double(prezzo)
         ' Scaling to cents lets each digit of the integer text become one nibble. The widest case
         ' holds six digits, so 9999.99 is the largest price that fits.
-        appo_prezzo = appo_prezzo * 100
+        appo_prezzo = Math.Round(appo_prezzo * 100)
 
         ' Each range left-pads the digit string with zeros to six digits. Example: 567 cents gives
         ' byte_1 = 5 and byte_0 = &H67.
