@@ -577,6 +577,7 @@ Public Class Chip_Reports
             saldo_chip = ""
             saldo_bonus = ""
             saldo_premi = ""
+            saldo_cassa = ""
 
             For num_car As Integer = 0 To dt_iscritti.Rows.Count - 1
                 ' Reset for each member; assigning 0 to these String variables stores "0".
