@@ -363,7 +363,9 @@ Public Class Chip_Setup
     End Sub
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
-        If ComboBox2.SelectedItem.ToString = "PORT CLOSED" Then
+        If ComboBox2.SelectedItem Is Nothing Then
+            ' Nothing picked since the list was refreshed: the current port number is kept.
+        ElseIf ComboBox2.SelectedItem.ToString = "PORT CLOSED" Then
             vg_chip_n_porta = 0
         Else
             ' The number is read from the fourth character on. "COM7" (four characters) gives 7;
@@ -450,6 +452,9 @@ Public Class Chip_Setup
     Private Sub DataGridView1_DoubleClick(sender As System.Object, e As System.EventArgs) Handles DataGridView1.DoubleClick
         ' Column 0 holds the category code and column 1 its name. The code is kept for
         ' Button6_Click, and the name is shown as a reference and loaded for editing.
+        If DataGridView1.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         valore_codtip_da_rinominare = DataGridView1(0, DataGridView1.CurrentRow.Index).Value.ToString
         Label5.Text = DataGridView1(1, DataGridView1.CurrentRow.Index).Value.ToString
         TextBox5.Text = DataGridView1(1, DataGridView1.CurrentRow.Index).Value.ToString
