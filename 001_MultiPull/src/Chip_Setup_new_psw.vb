@@ -59,6 +59,7 @@ Public Class Chip_Setup_new_psw
                     End If
                 End If
 
+                If t.Rows.Count = 0 Then update_delete_insert_db_chip("INSERT INTO chip_tab_setup () VALUES ()")
                 update_delete_insert_db_chip("UPDATE chip_tab_setup SET numero_chip=" & new_psw)
 
                 cancella_psw()
@@ -66,6 +67,11 @@ Public Class Chip_Setup_new_psw
                 Label5.ForeColor = Color.Blue
 
             Case "Delete_Password"
+                If new_psw = "" OrElse Mid(new_psw, 1, 1) = 0 Then
+                    MsgBox("Wrong Value for New Password")
+                    cancella_psw()
+                    Exit Sub
+                End If
                 Dim t As DataTable = apri_tab_chip("SELECT * FROM chip_tab_setup")
                 If t.Rows.Count > 0 Then
                     Dim valore As String = IIf(IsDBNull(t.Rows(0).Item("del_chip")), "", t.Rows(0).Item("del_chip"))
@@ -76,6 +82,7 @@ Public Class Chip_Setup_new_psw
                         Exit Sub
                     End If
                 End If
+                If t.Rows.Count = 0 Then update_delete_insert_db_chip("INSERT INTO chip_tab_setup () VALUES ()")
                 update_delete_insert_db_chip("UPDATE chip_tab_setup SET del_chip=" & new_psw)
                 cancella_psw()
                 Label5.Text = Resources.Master.Resources.stringhe.chip_del_nuova_ok
