@@ -329,6 +329,7 @@ Public Class Chip_UsbReport
                 Dim Icod_op As String = ""
                 Dim Idisciplina As Integer = 1    'rng discipline
                 Dim IreadOnly As Integer = 0      'tag modificable
+                err_all1 = False
 
 
                 Try
