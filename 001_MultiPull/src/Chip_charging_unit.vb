@@ -171,6 +171,8 @@ Public Class Chip_charging_unit
             MultiCastReceiver.Start()
         Catch ex As Exception
             log.Error("Errori durante l'aggiornamento del configurazione", ex)
+            Label5.Text = "Error"
+            messageTickCount = 0
         End Try
     End Sub
 
