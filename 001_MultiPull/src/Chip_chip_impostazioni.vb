@@ -64,6 +64,7 @@ Public Class Chip_chip_impostazioni
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         appo = TextBox1.Text
+        If apri_tab_chip("SELECT * FROM chip_tab_setup").Rows.Count = 0 Then update_delete_insert_db_chip("INSERT INTO chip_tab_setup () VALUES ()")
         ' No WHERE clause, so every row of chip_tab_setup is updated, while the load reads only
         ' the first.
         update_delete_insert_db_chip("UPDATE chip_tab_setup SET conversione='" & MySqlHelper.EscapeString(appo) & "'")
