@@ -19,7 +19,7 @@ Module CsvUtil
             If System.IO.File.Exists(csvFilePath) = False Then
                 Throw New FileNotFoundException()
             End If
-            Dim reader As StreamReader = New StreamReader(csvFilePath, Encoding.GetEncoding("iso-8859-1"))
+            Using reader As StreamReader = New StreamReader(csvFilePath, Encoding.GetEncoding("iso-8859-1"))
             Dim line = reader.ReadLine()
             Dim headers() = line.Split(";")
 
@@ -44,6 +44,7 @@ Module CsvUtil
 
             reader.Close()
             reader.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -71,7 +72,7 @@ Module CsvUtil
             Dim form As New U_MsgBox_sino(messaggioh, l_prensel, markusubgod, markusubtri, preselez1, preselez2)
 
             form.ShowDialog()
-            Dim reader As StreamReader = New StreamReader(csvFilePath, Encoding.GetEncoding("iso-8859-1"))
+            Using reader As StreamReader = New StreamReader(csvFilePath, Encoding.GetEncoding("iso-8859-1"))
             ' An appo_num of 0 selects the semicolon. Any other value selects the comma.
             If appo_num = 0 Then
 
@@ -120,6 +121,7 @@ Module CsvUtil
                 reader.Close()
                 reader.Dispose()
             End If
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
