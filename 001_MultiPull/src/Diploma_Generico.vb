@@ -7,6 +7,10 @@ Public Class Diploma_Generico
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            If Me.Watermark IsNot Nothing Then Me.Watermark.Dispose()
+            For Each pic As GrapeCity.ActiveReports.SectionReportModel.Picture In New GrapeCity.ActiveReports.SectionReportModel.Picture() {Picture8, Picture15, Picture14, Picture2, Picture3, Picture4, Picture5, Picture6, Picture7, Picture9, Picture10, Picture11, Picture12, SponsorUnico}
+                If pic IsNot Nothing AndAlso pic.Image IsNot Nothing Then pic.Image.Dispose()
+            Next
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -691,7 +695,7 @@ Public Class Diploma_Generico
         firmaD = DirectCast(Me.Sections("Detail1").Controls("Picture14"), GrapeCity.ActiveReports.SectionReportModel.Picture)
         Dim firmaDiploma As String = IO.Path.Combine(New String() {AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/" + "signature-durantel.png"})
         If IO.File.Exists(firmaDiploma) Then
-            firmaD.Visible = True
+            firmaD.Visible = Label10.Visible
             firmaD.Image = New System.Drawing.Bitmap(firmaDiploma)
         Else
             firmaD.Visible = False
