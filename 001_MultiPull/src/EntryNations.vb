@@ -203,12 +203,14 @@ Public Class EntryNations
             txtnome1.Visible = True
             ' 0 is a plain entrant row.
             txtnome1.ForeColor = System.Drawing.Color.Black
+            ' The same control serves every row, so the indent set by a "2" row must be reset here.
+            txtnome1.Location = New System.Drawing.PointF(0.64F, txtnome1.Location.Y)
         End If
         If txtformat1.Text = "2" Then
             TextBox1.Visible = False
             txtnome1.Visible = True
             ' Moves the name to 1 inch from the left, past its 0.64 inch column start, to indent
-            ' it. The other branches do not set Location.
+            ' it. The "0" branch moves it back to 0.64 inch.
             txtnome1.Location = New System.Drawing.Point(1, 0)
             txtnome1.ForeColor = System.Drawing.Color.Blue
 
