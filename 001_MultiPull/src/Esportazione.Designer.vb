@@ -146,7 +146,7 @@ Partial Public Class Esportazione
         Me.Label4.Left = 3.690945!
         Me.Label4.Name = "Label4"
         Me.Label4.Style = ""
-        Me.Label4.Text = "S1"
+        Me.Label4.Text = "S2"
         Me.Label4.Top = 0.0!
         Me.Label4.Width = 0.2165354!
         '
@@ -157,7 +157,7 @@ Partial Public Class Esportazione
         Me.Label5.Left = 3.887795!
         Me.Label5.Name = "Label5"
         Me.Label5.Style = ""
-        Me.Label5.Text = "S1"
+        Me.Label5.Text = "S3"
         Me.Label5.Top = 0.0!
         Me.Label5.Width = 0.2165354!
         '
@@ -168,7 +168,7 @@ Partial Public Class Esportazione
         Me.Label6.Left = 4.084646!
         Me.Label6.Name = "Label6"
         Me.Label6.Style = ""
-        Me.Label6.Text = "S1"
+        Me.Label6.Text = "S4"
         Me.Label6.Top = 0.0!
         Me.Label6.Width = 0.2165354!
         '
@@ -179,7 +179,7 @@ Partial Public Class Esportazione
         Me.Label7.Left = 4.281497!
         Me.Label7.Name = "Label7"
         Me.Label7.Style = ""
-        Me.Label7.Text = "S1"
+        Me.Label7.Text = "S5"
         Me.Label7.Top = 0.0!
         Me.Label7.Width = 0.2165354!
         '
@@ -190,7 +190,7 @@ Partial Public Class Esportazione
         Me.Label8.Left = 4.478347!
         Me.Label8.Name = "Label8"
         Me.Label8.Style = ""
-        Me.Label8.Text = "S1"
+        Me.Label8.Text = "S6"
         Me.Label8.Top = 0.0!
         Me.Label8.Width = 0.2165354!
         '
@@ -201,7 +201,7 @@ Partial Public Class Esportazione
         Me.Label9.Left = 4.675197!
         Me.Label9.Name = "Label9"
         Me.Label9.Style = ""
-        Me.Label9.Text = "S1"
+        Me.Label9.Text = "S7"
         Me.Label9.Top = 0.0!
         Me.Label9.Width = 0.2165354!
         '
@@ -212,7 +212,7 @@ Partial Public Class Esportazione
         Me.Label10.Left = 4.872047!
         Me.Label10.Name = "Label10"
         Me.Label10.Style = ""
-        Me.Label10.Text = "S1"
+        Me.Label10.Text = "S8"
         Me.Label10.Top = 0.0!
         Me.Label10.Width = 0.2165354!
         '
