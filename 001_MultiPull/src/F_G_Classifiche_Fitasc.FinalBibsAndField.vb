@@ -64,10 +64,10 @@ Partial Public Class F_G_Classifiche_Fitasc
             For i As Integer = 0 To dt_date.Rows.Count - 1
 
                 ' Qualification squads only: the RT, SH and F series are left out. The field
-                ' number goes in unquoted, so C_Mask1 must hold a number.
+                ' number goes in unquoted, read from C_Mask1 as a number (0 when it holds none).
                 Dim rows() As DataRow = ds_odt.Select("gara=" & dt_date.Rows(i)("gara") & " AND " &
                                                       "giorno=" & dt_date.Rows(i)("giorno") & " AND " &
-                                                      "campo=" & C_Mask1.MaskedTextBox1.Text & " AND " &
+                                                      "campo=" & CInt(Val(C_Mask1.MaskedTextBox1.Text)) & " AND " &
                                                       "serie <>'RT' AND " &
                                                       "serie <>'SH' AND " &
                                                       "serie <>'FA' AND " &
