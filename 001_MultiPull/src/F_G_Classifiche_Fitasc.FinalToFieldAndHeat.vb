@@ -178,11 +178,18 @@ Partial Public Class F_G_Classifiche_Fitasc
                         End Select
 
 
-                    ' Exit Sub here returns after the heat row is already saved and before the
-                    ' cursor is reset at the end.
+                    ' Any other discipline places its medal matches with vg_n_piatt_ind.
                     Case Else
-                        Exit Sub
 
+                        Select Case serie_finale
+
+                            Case "MB"
+                                estrai_solo_una_squadra(numero_finale_in_vista, 12, vg_n_piatt_ind)
+                                squadra_estratta = True
+                            Case "MG"
+                                estrai_solo_una_squadra(numero_finale_in_vista, 13, vg_n_piatt_ind)
+                                squadra_estratta = True
+                        End Select
 
                 End Select
 
@@ -267,10 +274,9 @@ Partial Public Class F_G_Classifiche_Fitasc
                             End Select
 
 
-                        ' Exit Sub here returns after the heat row is already saved and before the
-                        ' cursor is reset at the end.
+                        ' Any other discipline places the finalists with vg_n_piatt_ind.
                         Case Else
-                            Exit Sub
+                            estrai_solo_una_squadra(numero_finale_in_vista, 1, vg_n_piatt_ind)
 
                     End Select
 
@@ -398,7 +404,7 @@ Partial Public Class F_G_Classifiche_Fitasc
 
         End If
 
-        ' This is reached on every path except the two Exit Sub branches.
+        ' This is reached on every path once the heat row is saved.
         Me.Cursor = Cursors.Arrow
 
     End Sub
