@@ -131,7 +131,7 @@ Public Class F_G_Classifiche_Fitasc_SH
             For i1 As Integer = 0 To right_ser.Length - 1
                 For i2 As Integer = 0 To right_ser.Length - 1
                     If right_ser(i2).Item("squadra") = i_chia Then
-                        i_chia = 1
+                        i_chia = i_chia + 1
                         Exit For
                     End If
                 Next
