@@ -50,18 +50,15 @@ Partial Public Class F_G_FormaSquadre_Fitasc
         ' A non-zero federal bib on the shooter overrides the calculated one. A null or 0 bib_fed
         ' counts as none.
         If row.Length > 0 Then
-            If Not IsDBNull(row(0)("bib_fed")) Then
-                If row(0)("bib_fed") <> 0 Then
-                    bib_calcolato = CInt(row(0)("bib_fed"))
-                End If
-            End If
-        Else
+            If Not IsDBNull(row(0)("bib_fed")) AndAlso row(0)("bib_fed") <> 0 Then
+                bib_calcolato = CInt(row(0)("bib_fed"))
+            Else
             'Cerca il bib maggiore e lo incrementa di 1
             'se coincide con il bibcalcolato
             Dim row_t() As DataRow
             Dim sorted As DataView
             Dim sortedTable As DataTable
-            row_t = ds_tiratori.Select("gara=" & vg_gara_sel)
+            row_t = ds_tiratori.Select("gara=" & vg_gara_sel & " AND pettorale<>" & pettorale_1)
             If row_t.Length > 0 Then
                 Dim rowCopiedTable As DataTable = row_t.CopyToDataTable()
                 sorted = rowCopiedTable.DefaultView
@@ -81,6 +78,7 @@ Partial Public Class F_G_FormaSquadre_Fitasc
                 End If
             End If
 
+            End If
         End If
 
         row1 = ds_tiratori.Select("gara=" & vg_gara_sel & " AND pettorale=" & pettorale_1)
