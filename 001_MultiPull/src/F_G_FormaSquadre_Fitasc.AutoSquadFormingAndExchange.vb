@@ -792,6 +792,8 @@ analisi_stringa_bis:
 
                                             End If
 
+                                        Else
+                                            Exit Do
                                         End If
                                     Loop
                                 End If
@@ -1033,7 +1035,7 @@ sq_succ2:
                                 n_concorrenti_x_naz = n_concorrenti_x_naz + dtv_to_array1.Rows(ct_ris).Item("totale")
                             Next
                             For i = 0 To dtv_to_array1.Rows.Count - 1
-                                n_concorrenti = Int(dtv_to_array1.Rows(i).Item("totale")) / tot_squadre
+                                n_concorrenti = Int(dtv_to_array1.Rows(i).Item("totale") / tot_squadre)
                                 Dim tirat_row_numb As DataRow()
                                 Select Case vg_flag_vis
                                     Case 0, 2, 10, 12
@@ -1182,7 +1184,7 @@ sq_succ5:
                             Dim pedana_master As Integer = dt_squadre_ord.Rows(0).Item("pedana")
                             Dim sottosquadra_master As Integer = dt_squadre_ord.Rows(0).Item("sottosquadra") + 1
                             Dim posto_master As Integer = 1
-                            While pedana_master <> vg_tir_squadra_2013_mattino
+                            While pedana_master < vg_tir_squadra_2013_mattino
                                 pedana_master = pedana_master + 1
                                 insert_squadra(vg_gara_sel, 1, squadra_master, pedana_master, 0, "", "", "", 0, sottosquadra_master, posto_master, 0, 0, "", "", 9999, 0, "")
                                 posto_master = posto_master + 1
