@@ -286,7 +286,7 @@ Partial Public Class F_G_FormaSquadre_Fitasc
                 ' When the target row has no bib, valore_bib_di_arrivo keeps whatever it held
                 ' before.
                 If DataGridView11.Item(0, DataGridView11.CurrentRow.Index).Value <> "" Then
-                    valore_bib_di_arrivo = DataGridView11.Item(0, DataGridView11.CurrentRow.Index).Value + bib_start
+                    valore_bib_di_arrivo = CInt(DataGridView11.Item(0, DataGridView11.CurrentRow.Index).Value)
                 End If
                 ' Destination code matches the grid: 1 for DataGridView11, 2 for DataGridView12, 3
                 ' for DataGridView13.
