@@ -62,16 +62,16 @@ Partial Public Class F_G_FormaSquadre_Fitasc
             Dim myrows_serie() As DataRow = ds_squadre.Select("gara=" & vg_gara_sel & " AND squadra =" & CStr(squadra_1) & " AND pedana=" & CStr(pedana_1))
             If myrows_serie.Length > 0 Then
                 Dim cmd_1 As New parametri_operate_db
-                cmd_1.query_operate = "UPDATE tab_squadre SET pettorale = " & pettorale_1 & ", naz='" & Replace(myrows_serie(0)("naz").ToString(), "'", "''") & "', criterio='" &
-                    Replace(myrows_serie(0)("criterio").ToString(), "'", "''") & "', team='" & Replace(myrows_serie(0)("team").ToString(), "'", "''") & "' WHERE gara =" &
+                cmd_1.query_operate = "UPDATE tab_squadre SET pettorale = " & pettorale_1 & ", naz='" & Replace(naz_1, "'", "''") & "', criterio='" &
+                    Replace(criterio_1, "'", "''") & "', team='" & Replace(team_1, "'", "''") & "' WHERE gara =" &
                     vg_gara_sel & " And squadra =" & squadra_1 & " And pedana=" & pedana_1
                 operate_db_multi(cmd_1)
                 Dim myrows_serie1() As DataRow = ds_squadre.Select("gara=" & vg_gara_sel & " And squadra =" & CStr(squadra_1) & " And pedana=" & CStr(pedana_1))
                 If myrows_serie1.Length > 0 Then
                     myrows_serie1(0)("pettorale") = pettorale_1
-                    myrows_serie1(0)("criterio") = myrows_serie(0)("criterio")
-                    myrows_serie1(0)("naz") = myrows_serie(0)("naz")
-                    myrows_serie1(0)("team") = myrows_serie(0)("team")
+                    myrows_serie1(0)("criterio") = criterio_1
+                    myrows_serie1(0)("naz") = naz_1
+                    myrows_serie1(0)("team") = team_1
                     ' The database row was already updated, so the local row is marked unchanged
                     ' to match it.
                     ds_squadre.AcceptChanges()
