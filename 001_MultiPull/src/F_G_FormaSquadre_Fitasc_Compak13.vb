@@ -64,16 +64,16 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
         giorno_lavorazione = 1
         C_Mask6.MaskedTextBox1.Text = 1
         ComboBox1.SelectedIndex = 0
-        aggiorno_tutto()
         If vg_tir_squadra_2013_mattino = 0 Then vg_tir_squadra_2013_mattino = 6
         If vg_tir_squadra_2013_pomeriggio = 0 Then vg_tir_squadra_2013_pomeriggio = 6
+        aggiorno_tutto()
         C_Mask2.MaskedTextBox1.Text = vg_tir_squadra_2013_mattino
 
         ' Only when vg_tipo_gara is 1 are the afternoon count and cut editable. Otherwise both are
         ' forced to 0 and disabled.
         If vg_tipo_gara = 1 Then
             C_Mask4.MaskedTextBox1.Text = vg_tir_squadra_2013_pomeriggio
-            C_Mask5.MaskedTextBox1.Text = 1
+            If C_Mask5.MaskedTextBox1.Text = "" Then C_Mask5.MaskedTextBox1.Text = 1
         Else
             C_Mask4.MaskedTextBox1.Text = 0
             C_Mask4.MaskedTextBox1.Enabled = False
@@ -147,7 +147,7 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
         If dt_giorni.Rows.Count > 0 Then
             Dim n_serie As Integer = 0
             For i = 0 To dt_giorni.Rows.Count - 1
-                n_serie += dt_giorni.Rows(i).Item("serie")
+                If Not IsDBNull(dt_giorni.Rows(i).Item("serie")) Then n_serie += dt_giorni.Rows(i).Item("serie")
             Next
             Label5.Text = n_serie
             If Not n_serie = numero_di_serie Then
@@ -175,7 +175,7 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
         ' count is not saved either.
         If C_Mask6.MaskedTextBox1.Text <> "" And C_Mask5.MaskedTextBox1.Text <> "" Then
             Dim risultato As New Multi_Pull.U_OpenDB.parametri_operate_db
-            risultato.query_operate = "UPDATE tab_gare_giorni SET serie = " & C_Mask1.MaskedTextBox1.Text & ", rot1=" & C_Mask6.MaskedTextBox1.Text & ", rot2=" & C_Mask5.MaskedTextBox1.Text & " WHERE gara =" & vg_gara_sel & " AND giorno= " & giorno_lavorazione
+            risultato.query_operate = "UPDATE tab_gare_giorni SET serie = " & Val(C_Mask1.MaskedTextBox1.Text) & ", rot1=" & C_Mask6.MaskedTextBox1.Text & ", rot2=" & C_Mask5.MaskedTextBox1.Text & " WHERE gara =" & vg_gara_sel & " AND giorno= " & giorno_lavorazione
             Multi_Pull.U_OpenDB.operate_db_multi(risultato)
         End If
     End Sub
