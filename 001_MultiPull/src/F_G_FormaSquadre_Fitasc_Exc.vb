@@ -127,6 +127,7 @@ Public Class F_G_FormaSquadre_Fitasc_Exc
     End Sub
 
     Private Sub F_G_FormaSquadre_Fitasc_Exc_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         Dispose()
     End Sub
 End Class
