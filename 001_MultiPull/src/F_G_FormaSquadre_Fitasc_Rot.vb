@@ -181,11 +181,11 @@ Public Class F_G_FormaSquadre_Fitasc_Rot
             For i = 0 To TableGDG.Rows.Count - 1
                 ' Example: days holding 2 and 1 give 3; against an expected 4 this shows the red
                 ' "!".
-                tot_serie += TableGDG.Rows(i)("serie")
+                If Not IsDBNull(TableGDG.Rows(i)("serie")) Then tot_serie += TableGDG.Rows(i)("serie")
             Next
             Label5.Text = tot_serie
             If tot_serie <> numero_di_serie Then
-                Label14.Visible = True
+                Label14.Visible = Not CheckBox8.Checked
                 Label5.ForeColor = Color.Red
             End If
         End If
@@ -206,7 +206,7 @@ Public Class F_G_FormaSquadre_Fitasc_Rot
 
     Sub salvo_serie()
         Dim parametri_db As New parametri_operate_db
-        parametri_db.query_operate = "UPDATE tab_gare_giorni SET serie = " & C_Mask1.MaskedTextBox1.Text & " WHERE gara =" & vg_gara_sel & " AND giorno= " & giorno_lavorazione
+        parametri_db.query_operate = "UPDATE tab_gare_giorni SET serie = " & Val(C_Mask1.MaskedTextBox1.Text) & " WHERE gara =" & vg_gara_sel & " AND giorno= " & giorno_lavorazione
         operate_db_multi(parametri_db)
         ' Re-sums all days so the total reflects the count just written.
         controllo_serie()
