@@ -100,7 +100,7 @@ Public Class F_G_FormaSquadre_Gruppi
             For i = 0 To dt_appoggio.Rows.Count - 1
                 ' Only the first match is used if tab_gare_criteri holds the same code twice for
                 ' one type.
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("cat") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("cat").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_1.NewRow
@@ -126,7 +126,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'QUA' must match the QUA= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'QUA'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("qua") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("qua").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_2.NewRow
@@ -149,7 +149,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'NOC' must match the NOC= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'NOC'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("naz") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("naz").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_3.NewRow
@@ -172,7 +172,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'SP1' must match the SP1= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'SP1'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("sp1") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("sp1").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_4.NewRow
@@ -194,7 +194,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'SP2' must match the SP2= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'SP2'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("sp2") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("sp2").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_5.NewRow
@@ -216,7 +216,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'SP3' must match the SP3= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'SP3'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("sp3") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("sp3").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_6.NewRow
@@ -238,7 +238,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'CLU' must match the CLU= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'CLU'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("clu") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("clu").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_7.NewRow
@@ -260,7 +260,7 @@ Public Class F_G_FormaSquadre_Gruppi
             ' 'YER' must match the YER= key written in FormClosing.
             dt_criteri = GetTable("SELECT criterio, descrizione, n FROM tab_gare_criteri WHERE tipo_criterio= 'YER'")
             For i = 0 To dt_appoggio.Rows.Count - 1
-                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("yer") & "'")
+                Dim dr() As DataRow = dt_criteri.Select("criterio='" & dt_appoggio.Rows(i)("yer").ToString().Replace("'", "''") & "'")
                 If dr.Length > 0 Then
                     Dim nuova_riga As DataRow
                     nuova_riga = dt_criterio_8.NewRow
