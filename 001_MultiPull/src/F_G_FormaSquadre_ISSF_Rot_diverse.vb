@@ -154,6 +154,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                     ' saved as.
                     C_Mask1.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask1.MaskedTextBox1.Text = 0
             End If
             ' The warning is recalculated from the database, so it reflects saved values, not what
             ' is typed in the box.
@@ -178,6 +180,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask2.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask2.MaskedTextBox1.Text = 0
             End If
             controllo_serie(2)
         Else
@@ -200,6 +204,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask3.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask3.MaskedTextBox1.Text = 0
             End If
             controllo_serie(3)
         Else
@@ -222,6 +228,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask4.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask4.MaskedTextBox1.Text = 0
             End If
             controllo_serie(4)
         Else
@@ -244,6 +252,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask5.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask5.MaskedTextBox1.Text = 0
             End If
             controllo_serie(5)
         Else
@@ -266,6 +276,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask6.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask6.MaskedTextBox1.Text = 0
             End If
             controllo_serie(6)
         Else
@@ -288,6 +300,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask7.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask7.MaskedTextBox1.Text = 0
             End If
             controllo_serie(7)
         Else
@@ -310,6 +324,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask8.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask8.MaskedTextBox1.Text = 0
             End If
             controllo_serie(8)
         Else
@@ -332,6 +348,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask9.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask9.MaskedTextBox1.Text = 0
             End If
             controllo_serie(9)
         Else
@@ -354,6 +372,8 @@ Public Class F_G_FormaSquadre_ISSF_Rot_diverse
                 Else
                     C_Mask10.MaskedTextBox1.Text = 0
                 End If
+            Else
+                C_Mask10.MaskedTextBox1.Text = 0
             End If
             controllo_serie(10)
         Else
