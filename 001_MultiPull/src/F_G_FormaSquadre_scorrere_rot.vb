@@ -44,7 +44,7 @@ Public Class F_G_FormaSquadre_scorrere_rot
     ''' </summary>
     Dim numero_rotazioni_esistenti As Integer
     ''' <summary>
-    ''' This starts at 1 to match the pattern shown at the end of Load.
+    ''' This starts at 1, and Load moves it to the squad's own pattern when that squad has saved rows.
     ''' </summary>
     Dim n_rotaz_corrente As Integer = 1
 
@@ -441,6 +441,7 @@ Public Class F_G_FormaSquadre_scorrere_rot
                             Next
                             If coincide Then
                                 status = 0
+                                If sortDT2.Rows.Item(j).Item("squadra") = _indice_aggiuntivo Then n_rotaz_corrente = n_rot
                                 ' This Exit For leaves the pattern loop on the first full match,
                                 ' so a squad that repeats a known pattern adds nothing.
                                 Exit For
@@ -449,6 +450,7 @@ Public Class F_G_FormaSquadre_scorrere_rot
 
                         If status > 0 Then
                             numero_rotazioni_esistenti += 1
+                            If sortDT2.Rows.Item(j).Item("squadra") = _indice_aggiuntivo Then n_rotaz_corrente = numero_rotazioni_esistenti
                             ' All sixteen arrays must grow together, because one index across them
                             ' is one whole pattern. The upper bound equals the pattern count, so
                             ' slot 0 stays unused. For example, the third distinct pattern makes
@@ -875,8 +877,8 @@ Public Class F_G_FormaSquadre_scorrere_rot
             numero_rotazioni_esistenti = 1
 
         End If
-        ' Pattern 1 is shown first, which matches n_rotaz_corrente's starting value.
-        aggiorno_caselle(1)
+        ' The squad's own pattern is shown first, or pattern 1 when the squad has no saved rows.
+        aggiorno_caselle(n_rotaz_corrente)
 
     End Sub
 
