@@ -475,7 +475,11 @@ Public Class F_G_Gare_Class_Ind
 
         Dim appo_valore As Double
         ' CDbl reads the text in the current culture and raises an error when it is not a number.
-        appo_valore = CDbl(TextBox1.Text)
+        Try
+            appo_valore = CDbl(TextBox1.Text)
+        Catch ex As Exception
+            Exit Sub
+        End Try
         ' Prizes are kept as formatted text, e.g. 1234.5 becomes "1.234,50" under it-IT.
         TextBox1.Text = String.Format("{0:n2}", appo_valore)
         Dim appo_nuova_riga As Integer = 1
@@ -513,7 +517,7 @@ Public Class F_G_Gare_Class_Ind
         DataGridView3.DataSource = dt_premi_classifica
         TextBox1.Text = ""
         aggiorna_premi()
-        salva_classifica()
+        If appo_num1 <> 99999 Then salva_classifica()
         aggiorna_premi_gara()
         If TextBox1.CanSelect = True Then TextBox1.Select()
     End Sub
@@ -671,8 +675,8 @@ Public Class F_G_Gare_Class_Ind
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim dt_ap As DataTable
-        dt_ap = GetTable("SELECT * FROM tab_gare_classifiche_tipo WHERE n_tiratori=" & 1)
-        ' Counts criterion rows, not classes: one class with three criteria counts three.
+        dt_ap = GetTable("SELECT DISTINCT cod_class FROM tab_gare_classifiche_tipo WHERE n_tiratori=" & 1)
+        ' Counts classes: one class with three criteria counts once.
         If dt_ap.Rows.Count >= 49 Then
             Dim frm_msg As New U_MsgBox_ok(Resources.Master.Resources.stringhe.epmenu_msginformazione, 2, Resources.Master.Resources.stringhe.operazione_non_possibile & Chr(13) & Chr(13) & Resources.Master.Resources.stringhe.max_class_per_finale, "")
             frm_msg.ShowDialog()
@@ -687,6 +691,10 @@ Public Class F_G_Gare_Class_Ind
         Label1.Text = StrConv(appo, vbProperCase)
         ' An empty appo leaves without creating a class.
         If appo = "" Then Exit Sub
+
+        If appo_num1 <> 99999 Then
+            salva_classifica()
+        End If
 
         ' Picks the lowest free code from 1 among codes below 300. With codes 0,1,2,4 the default
         ' is 5, but 3 is found free first.
@@ -721,7 +729,7 @@ Public Class F_G_Gare_Class_Ind
         TextBox1.Text = ""
         appo_num2 = 0
         aggiorna_premi()
-        salva_classifica()
+        If appo_num1 <> 99999 Then salva_classifica()
         aggiorna_premi_gara()
         If TextBox1.CanSelect = True Then TextBox1.Select()
     End Sub
