@@ -410,8 +410,15 @@ Public Class F_G_Gare_Class_Ind_Speciali
         If TextBox1.Text = "" Then
             Exit Sub
         End If
+        If appo_num1 = 0 Then
+            Exit Sub
+        End If
         Dim valore As Double
-        valore = CDbl(TextBox1.Text)
+        Try
+            valore = CDbl(TextBox1.Text)
+        Catch ex As Exception
+            Exit Sub
+        End Try
         ' The stored prize keeps this formatted text. In en-US, 1500 becomes "1,500.00", which
         ' Double.Parse later reads back in the same culture.
         TextBox1.Text = String.Format("{0:n2}", valore)
@@ -674,6 +681,9 @@ Public Class F_G_Gare_Class_Ind_Speciali
         Label1.Text = StrConv(appo, VbStrConv.ProperCase)
         If appo = "" Then
             Exit Sub
+        End If
+        If appo_num1 > 0 Then
+            salva_classifica()
         End If
         ' Numbering covers every ranking below 300 in tab_gare_classifiche_tipo, whatever
         ' n_tiratori it has.
