@@ -35,8 +35,9 @@ Public Class F_G_Gare_Class_Ind_serie
         Dim parti_risultato() As String = Split(appo1_appo1, ";")
 
         ' "1000" means no saved choice, so every series is ticked and listed from highest to
-        ' lowest. With 4 series both lists become "4;3;2;1".
-        If parti_risultato.Length = 0 Or appo1_appo1 = "1000" Then
+        ' lowest. With 4 series both lists become "4;3;2;1". An empty choice (nothing ticked)
+        ' lists them the same way with every tick cleared, "0;0;0;0".
+        If parti_risultato.Length = 0 Or appo1_appo1 = "" Or appo1_appo1 = "1000" Then
             For i As Integer = _indice_aggiuntivo_n_serie To 1 Step -1
                 serie_usate_sino &= i
                 If i > 1 Then
@@ -44,6 +45,7 @@ Public Class F_G_Gare_Class_Ind_serie
                 End If
             Next
             serie_per_label = serie_usate_sino
+            If appo1_appo1 = "" Then serie_usate_sino = System.Text.RegularExpressions.Regex.Replace(serie_per_label, "\d+", "0")
         Else
             ' A saved list names only the ticked series. With 5 series and "3;1", serie_usate_sino
             ' is padded to "3;1;0;0;0". serie_per_label gets the missing numbers appended in
@@ -127,7 +129,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox1.Visible = True
             CheckBox1.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(0)
 
-            If Not IsDBNull(parti_risultato2(0)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(0)) Then
+            If Not IsDBNull(parti_risultato2(0)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(0)) Then
                 If parti_risultato2(0) > 0 Then
                     CheckBox1.Checked = True
                     freccia_si = 1
@@ -144,7 +146,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox2.Visible = True
             CheckBox2.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(1)
 
-            If Not IsDBNull(parti_risultato2(1)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(1)) Then
+            If Not IsDBNull(parti_risultato2(1)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(1)) Then
                 If parti_risultato2(1) > 0 Then
                     CheckBox2.Checked = True
                     If freccia_si > 0 Then
@@ -164,7 +166,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox3.Visible = True
             CheckBox3.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(2)
 
-            If Not IsDBNull(parti_risultato2(2)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(2)) Then
+            If Not IsDBNull(parti_risultato2(2)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(2)) Then
                 If parti_risultato2(2) > 0 Then
                     CheckBox3.Checked = True
                     If freccia_si > 0 Then
@@ -184,7 +186,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox4.Visible = True
             CheckBox4.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(3)
 
-            If Not IsDBNull(parti_risultato2(3)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(3)) Then
+            If Not IsDBNull(parti_risultato2(3)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(3)) Then
                 If parti_risultato2(3) > 0 Then
                     CheckBox4.Checked = True
                     If freccia_si > 0 Then
@@ -204,7 +206,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox5.Visible = True
             CheckBox5.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(4)
 
-            If Not IsDBNull(parti_risultato2(4)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(4)) Then
+            If Not IsDBNull(parti_risultato2(4)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(4)) Then
                 If parti_risultato2(4) > 0 Then
                     CheckBox5.Checked = True
                     If freccia_si > 0 Then
@@ -224,7 +226,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox6.Visible = True
             CheckBox6.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(5)
 
-            If Not IsDBNull(parti_risultato2(5)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(5)) Then
+            If Not IsDBNull(parti_risultato2(5)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(5)) Then
                 If parti_risultato2(5) > 0 Then
                     CheckBox6.Checked = True
                     If freccia_si > 0 Then
@@ -244,7 +246,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox7.Visible = True
             CheckBox7.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(6)
 
-            If Not IsDBNull(parti_risultato2(6)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(6)) Then
+            If Not IsDBNull(parti_risultato2(6)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(6)) Then
                 If parti_risultato2(6) > 0 Then
                     CheckBox7.Checked = True
                     If freccia_si > 0 Then
@@ -264,7 +266,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox8.Visible = True
             CheckBox8.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(7)
 
-            If Not IsDBNull(parti_risultato2(7)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(7)) Then
+            If Not IsDBNull(parti_risultato2(7)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(7)) Then
                 If parti_risultato2(7) > 0 Then
                     CheckBox8.Checked = True
                     If freccia_si > 0 Then
@@ -284,7 +286,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox9.Visible = True
             CheckBox9.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(8)
 
-            If Not IsDBNull(parti_risultato2(8)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(8)) Then
+            If Not IsDBNull(parti_risultato2(8)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(8)) Then
                 If parti_risultato2(8) > 0 Then
                     CheckBox9.Checked = True
                     If freccia_si > 0 Then
@@ -304,7 +306,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox10.Visible = True
             CheckBox10.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(9)
 
-            If Not IsDBNull(parti_risultato2(9)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(9)) Then
+            If Not IsDBNull(parti_risultato2(9)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(9)) Then
                 If parti_risultato2(9) > 0 Then
                     CheckBox10.Checked = True
                     If freccia_si > 0 Then
@@ -324,7 +326,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox11.Visible = True
             CheckBox11.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(10)
 
-            If Not IsDBNull(parti_risultato2(10)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(10)) Then
+            If Not IsDBNull(parti_risultato2(10)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(10)) Then
                 If parti_risultato2(10) > 0 Then
                     CheckBox11.Checked = True
                     If freccia_si > 0 Then
@@ -344,7 +346,7 @@ Public Class F_G_Gare_Class_Ind_serie
             CheckBox12.Visible = True
             CheckBox12.Text = Resources.Master.Resources.stringhe.Generic_Serie & " " & parti_risultato(11)
 
-            If Not IsDBNull(parti_risultato2(11)) OrElse Not String.IsNullOrWhiteSpace(parti_risultato2(11)) Then
+            If Not IsDBNull(parti_risultato2(11)) AndAlso Not String.IsNullOrWhiteSpace(parti_risultato2(11)) Then
                 If parti_risultato2(11) > 0 Then
                     CheckBox12.Checked = True
                     If freccia_si > 0 Then
@@ -387,12 +389,13 @@ Public Class F_G_Gare_Class_Ind_serie
         aggiorno_con_2_stringhe()
     End Sub
     ''' <summary>
-    ''' Swaps entry n_button with the one above it, in serie_per_label only, while serie_usate_sino
-    ''' keeps its values in place. n_button must be at least 1, and the buttons pass 1 to 11. A
+    ''' Swaps entry n_button with the one above it, in both serie_per_label and serie_usate_sino, so
+    ''' each tick stays with its row. n_button must be at least 1, and the buttons pass 1 to 11. A
     ''' value past the end of the list changes nothing except the refresh.
     ''' </summary>
     Private Sub shifto(ByVal n_button As Integer)
         Dim parti_risultato() As String = Split(serie_per_label, ";")
+        Dim parti_risultato2() As String = Split(serie_usate_sino, ";")
 
         For y As Integer = 0 To parti_risultato.Length - 1 Step 1
             If n_button = y Then
@@ -401,6 +404,11 @@ Public Class F_G_Gare_Class_Ind_serie
 
                 parti_risultato(y) = appotrans1_a1
                 parti_risultato(y - 1) = appotrans1
+
+                Dim appotrans2 As String = parti_risultato2(y)
+                parti_risultato2(y) = parti_risultato2(y - 1)
+                parti_risultato2(y - 1) = appotrans2
+                serie_usate_sino = Join(parti_risultato2, ";")
 
                 serie_per_label = ""
                 For z As Integer = 0 To parti_risultato.Length - 1 Step 1
