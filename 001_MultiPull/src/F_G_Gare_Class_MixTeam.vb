@@ -233,7 +233,7 @@ Public Class F_G_Gare_Class_MixTeam
         ' in-memory marks are kept.
         If Me.dt_criteri_mixteam.Rows.Count = 0 Then
             Dim dt As DataTable
-            dt = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE tipo_criterio='" & tipo_cri & "'")
+            dt = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE tipo_criterio='" & Replace(tipo_cri, "'", "''") & "'")
 
             Me.dt_criteri_mixteam.Clear()
             Me.dt_criteri_mixteam.Columns.Clear()
@@ -414,6 +414,9 @@ Public Class F_G_Gare_Class_MixTeam
 
 
 
+        If tipo_cri <> appo1 Then
+            Me.dt_criteri_mixteam.Clear()
+        End If
         Me.presento_criteri(tipo_cri, 1)
 
         appo1 = tipo_cri
@@ -426,6 +429,9 @@ Public Class F_G_Gare_Class_MixTeam
         Dim i As Integer
         ' The clicked row is found by code, and its "usata" flag is flipped between 0 and 1. The
         ' grid is then redrawn with tab_settata 1, so the stored pair is not reapplied.
+        If Me.DataGridView2.CurrentRow Is Nothing OrElse Me.DataGridView2.Item(0, Me.DataGridView2.CurrentRow.Index).Value Is Nothing Then
+            Exit Sub
+        End If
         Dim app As String = Me.DataGridView2.Item(0, Me.DataGridView2.CurrentRow.Index).Value.ToString
         If Me.dt_criteri_mixteam.Rows.Count > 0 Then
             For i = 0 To Me.dt_criteri_mixteam.Rows.Count - 1
@@ -538,6 +544,8 @@ Public Class F_G_Gare_Class_MixTeam
                 appo = ""
             End If
 
+            appo_num = vg_cod_team
+            Me.dt_criteri_mixteam.Clear()
             Me.setto_nome_groupbox2()
             Me.presento_criteri(appo, 0)
             Me.TextBox1.Text = ""
