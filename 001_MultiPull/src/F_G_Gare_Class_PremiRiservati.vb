@@ -289,13 +289,13 @@ Public Class F_G_Gare_Class_PremiRiservati
     ''' group is open.
     ''' </summary>
     Private Sub DataGridView1_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
-        If appo_num1 = 0 Then
+        If appo_num1 = 0 Or e.RowIndex < 0 Then
             Exit Sub
         End If
 
         If dt_classifiche_gara.Rows.Count > 0 Then
             ' This local appo hides the shared group name inside this handler only.
-            Dim appo As Integer = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
+            Dim appo As Integer = DataGridView1.Item(0, e.RowIndex).Value
             For n As Integer = 0 To dt_classifiche_gara.Rows.Count - 1 Step 1
                 If dt_classifiche_gara.Rows(n)("cod_class") = appo Then
                     If dt_classifiche_gara.Rows(n)("sino") = "no" Then
@@ -477,11 +477,11 @@ Public Class F_G_Gare_Class_PremiRiservati
         If rs_dist.Rows.Count = 0 Then
             Exit Sub
         End If
-        ' Amounts are text, so Val gives a sortable whole number. For example, "120,50" becomes
-        ' 120.
+        ' Amounts are text in the Italian format, so they are read with conv_stringa_double and
+        ' cut to a sortable whole number. For example, "1.120,50" becomes 1120.
         rs_dist.Columns.Add("importo_num", Type.GetType("System.Int32"))
         For n As Integer = 0 To rs_dist.Rows.Count - 1 Step 1
-            rs_dist.Rows(n)("importo_num") = Val(rs_dist.Rows(n)("importo"))
+            rs_dist.Rows(n)("importo_num") = Fix(CsvUtil.conv_stringa_double(rs_dist.Rows(n)("importo")))
         Next
 
         Dim mydv As DataView = rs_dist.DefaultView
@@ -710,7 +710,7 @@ Public Class F_G_Gare_Class_PremiRiservati
                                                 campi_premio = Split(campi_tiratori(0)("premio_riservato"), ";")
 
                                                 If campi_premio.Length >= 2 Then
-                                                    If Val(campi_premio(0)) < Val(Ds_Ordinato.Rows(n)("importo")) Then
+                                                    If CsvUtil.conv_stringa_double(campi_premio(0)) < CsvUtil.conv_stringa_double(Ds_Ordinato.Rows(n)("importo")) Then
                                                         campi_tiratori(0)("premio_riservato") = Ds_Ordinato.Rows(n)("importo") & ";" & Ds_Ordinato.Rows(n)("cod_class" & f)
                                                     End If
                                                 End If
@@ -785,10 +785,10 @@ Public Class F_G_Gare_Class_PremiRiservati
 
     ''' <summary>
     ''' Empty input becomes 0 and is shown with two decimals in the current culture, for example
-    ''' "50,00" with comma decimals. Text that is not a number makes CDbl throw.
+    ''' "50,00" with comma decimals. Text that is not a number also becomes 0.
     ''' </summary>
     Private Sub TextBox1_Leave(sender As Object, e As EventArgs) Handles TextBox1.Leave
-        If TextBox1.Text = "" Then
+        If TextBox1.Text = "" Or Not IsNumeric(TextBox1.Text) Then
             TextBox1.Text = 0
         End If
         Dim number As Double = CDbl(TextBox1.Text)
