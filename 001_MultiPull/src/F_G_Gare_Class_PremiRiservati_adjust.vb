@@ -146,6 +146,17 @@ Public Class F_G_Gare_Class_PremiRiservati_adjust
 
         If tb_appo2.Rows.Count > 0 Then
 
+            Label2.Text = "---"
+            Label3.Text = "---"
+            Label4.Text = "---"
+            Label5.Text = "---"
+            Label6.Text = "---"
+            Label7.Text = "---"
+            Label8.Text = "---"
+            Label9.Text = "---"
+            Label10.Text = "---"
+            Label11.Text = "---"
+
             For indice = 1 To 10
                 If Not IsDBNull(tb_appo2.Rows(0).Item("cod_class" & CStr(indice))) Then
 
@@ -182,36 +193,56 @@ Public Class F_G_Gare_Class_PremiRiservati_adjust
             Next
 
             ' A position with no linked ranking gets its box disabled, so no prize can be typed
-            ' there.
+            ' there; the other boxes are enabled.
             If Label2.Text = "---" Then
                 Me.MaskedTextBox1.Enabled = False
+            Else
+                Me.MaskedTextBox1.Enabled = True
             End If
             If Label3.Text = "---" Then
                 Me.MaskedTextBox2.Enabled = False
+            Else
+                Me.MaskedTextBox2.Enabled = True
             End If
             If Label4.Text = "---" Then
                 Me.MaskedTextBox3.Enabled = False
+            Else
+                Me.MaskedTextBox3.Enabled = True
             End If
             If Label5.Text = "---" Then
                 Me.MaskedTextBox4.Enabled = False
+            Else
+                Me.MaskedTextBox4.Enabled = True
             End If
             If Label6.Text = "---" Then
                 Me.MaskedTextBox5.Enabled = False
+            Else
+                Me.MaskedTextBox5.Enabled = True
             End If
             If Label7.Text = "---" Then
                 Me.MaskedTextBox6.Enabled = False
+            Else
+                Me.MaskedTextBox6.Enabled = True
             End If
             If Label8.Text = "---" Then
                 Me.MaskedTextBox7.Enabled = False
+            Else
+                Me.MaskedTextBox7.Enabled = True
             End If
             If Label9.Text = "---" Then
                 Me.MaskedTextBox8.Enabled = False
+            Else
+                Me.MaskedTextBox8.Enabled = True
             End If
             If Label10.Text = "---" Then
                 Me.MaskedTextBox9.Enabled = False
+            Else
+                Me.MaskedTextBox9.Enabled = True
             End If
             If Label11.Text = "---" Then
                 Me.MaskedTextBox10.Enabled = False
+            Else
+                Me.MaskedTextBox10.Enabled = True
             End If
 
             ' Slots of the current class. For indice_class 2 these are slots 21 to 30.
@@ -225,6 +256,7 @@ Public Class F_G_Gare_Class_PremiRiservati_adjust
             MaskedTextBox8.Text = (appo_pr(indice_class * 10 + 8))
             MaskedTextBox9.Text = (appo_pr(indice_class * 10 + 9))
             MaskedTextBox10.Text = (appo_pr(indice_class * 10 + 10))
+            Label14.Text = Val(MaskedTextBox1.Text) + Val(MaskedTextBox2.Text) + Val(MaskedTextBox3.Text) + Val(MaskedTextBox4.Text) + Val(MaskedTextBox5.Text) + Val(MaskedTextBox6.Text) + Val(MaskedTextBox7.Text) + Val(MaskedTextBox8.Text) + Val(MaskedTextBox9.Text) + Val(MaskedTextBox10.Text)
 
         End If
 
