@@ -226,6 +226,9 @@ Public Class F_G_Gare_Class_Team_Intern
     ''' </summary>
     Private Sub DataGridView2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.DoubleClick
 
+        If DataGridView2.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         Dim codice As String = DataGridView2.Item(0, DataGridView2.CurrentRow.Index).Value.ToString
         TextBox2.Text = codice
         Dim testo As String = DataGridView2.Item(1, DataGridView2.CurrentRow.Index).Value.ToString
@@ -374,15 +377,22 @@ Public Class F_G_Gare_Class_Team_Intern
     ''' once, and deleting the last team removes the type itself.
     ''' </summary>
     Private Sub DataGridView2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView2.CurrentRow IsNot Nothing Then
             Dim codice As String = DataGridView2.Item(0, DataGridView2.CurrentRow.Index).Value.ToString
-            Dim row() As DataRow = dt_team.Select("cod_attributo='" & codice & "'")
+            Dim row() As DataRow = dt_team.Select("cod_attributo='" & Replace(codice, "'", "''") & "'")
             If row.Count = 1 Then
                 row(0).Delete()
                 dt_team.AcceptChanges()
             End If
             DataGridView2.DataSource = dt_team
             salva_dati()
+            If dt_team.Rows.Count = 0 Then
+                appo_num = vg_cod_team
+                For Each riga As DataRow In dt_tipi_team.Select("cod_team=" & vg_cod_team)
+                    riga.Delete()
+                Next
+                dt_tipi_team.AcceptChanges()
+            End If
             TextBox1.Text = ""
             TextBox2.Text = ""
             TextBox3.Text = ""
