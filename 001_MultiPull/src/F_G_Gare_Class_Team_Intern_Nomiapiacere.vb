@@ -78,6 +78,7 @@ Public Class F_G_Gare_Class_Team_Intern_Nomiapiacere
             ' absorbs the exception when the saved index is -1 (an empty grid) or no longer
             ' exists.
             Dim perc_vert As Integer = DataGridView2.FirstDisplayedScrollingRowIndex
+            Dim nuovo_num As Integer = vecchia_num
             If RadioButton1.Checked = True Then
                 'INIZIO VERIFICA CRITERIO
                 Dim vg_team_ins As Integer = 1
@@ -95,13 +96,22 @@ Public Class F_G_Gare_Class_Team_Intern_Nomiapiacere
                 'cancella la riga vecchia e inserisci la nuova
                 If vecchio_criterio <> "" Then
                     ' Editing is done as a delete followed by an insert. The old row is matched on
-                    ' all four fields captured at double-click, and its team number is reused.
+                    ' all four fields captured at double-click, and its team number is reused
+                    ' unless the code changes, in which case the next number for the new code is used.
                     ' Without a prior double-click the old code is empty, so the warning below is
                     ' shown and nothing is written.
                     parametri_query3.query_operate = "DELETE FROM tab_gare_criterio_speciale WHERE gara = " & vg_gara_sel & " AND criterio='" & Testo_Sql(vecchio_criterio) & "' AND descrizione='" & Testo_Sql(vecchia_descriz) & "' AND n_team=" & vecchia_num
                     operate_db_multi(parametri_query3)
 
-                    parametri_query.query_operate = "INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) values (" & vg_gara_sel & ", '" & Testo_Sql(TextBox1.Text) & "' ,'" & Testo_Sql(TextBox2.Text) & "' ," & vecchia_num & ")"
+                    If TextBox1.Text <> vecchio_criterio Then
+                        nuovo_num = 1
+                        For X As Integer = 0 To dt_nomi_team.Rows.Count - 1
+                            If dt_nomi_team.Rows(X).Item("criterio") = TextBox1.Text Then
+                                nuovo_num += 1
+                            End If
+                        Next
+                    End If
+                    parametri_query.query_operate = "INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) values (" & vg_gara_sel & ", '" & Testo_Sql(TextBox1.Text) & "' ,'" & Testo_Sql(TextBox2.Text) & "' ," & nuovo_num & ")"
                     operate_db_multi(parametri_query)
                 Else
                     MsgBox(Resources.Master.Resources.stringhe.DC_Risult_msg1, MsgBoxStyle.Information, "Multi-Pull")
@@ -144,8 +154,16 @@ Public Class F_G_Gare_Class_Team_Intern_Nomiapiacere
 
                 Next
             Else
-                ' In edit mode the row index captured at double-click is reused.
+                ' In edit mode the saved row is found again by code and team number.
                 risult.n_riga = n_riga_incriminata
+                For Each row As DataGridViewRow In DataGridView2.Rows
+                    If Not IsDBNull(row.Cells(0).Value) AndAlso Not IsDBNull(row.Cells(2).Value) Then
+                        If row.Cells(0).Value = TextBox1.Text AndAlso CInt(row.Cells(2).Value) = nuovo_num Then
+                            risult.n_riga = row.Index
+                            Exit For
+                        End If
+                    End If
+                Next
             End If
             'verde
             risult.colore = "verde"
