@@ -265,12 +265,12 @@ Public Class F_G_Gare_Class_Team_Naz
         TextBox4.Text = ""
 
         If dt_criteri_classifica.Rows.Count > 0 Then
-            TextBox2.Text = dt_criteri_classifica.Rows(0)("n_tiratori")
             If dt_criteri_classifica.Rows(0)("tipo_team") = 0 Then
                 Team_open_invisibile()
             Else
                 Team_open_visibile()
             End If
+            TextBox2.Text = dt_criteri_classifica.Rows(0)("n_tiratori")
         End If
 
         If dt_criteri_classifica.Rows.Count > 0 Then
@@ -374,15 +374,18 @@ Public Class F_G_Gare_Class_Team_Naz
         If TextBox1.Text = "" Then
             Exit Sub
         End If
-        ' The text is converted under the current culture, and non-numeric text raises an
-        ' exception here. n2 then shows two decimals, so 1234.5 becomes "1.234,50" under Italian
+        ' The text is converted under the current culture, and non-numeric text is ignored
+        ' here. n2 then shows two decimals, so 1234.5 becomes "1.234,50" under Italian
         ' settings.
-        Dim valore As Double = TextBox1.Text
+        Dim valore As Double
+        If Not Double.TryParse(TextBox1.Text, valore) Then
+            Exit Sub
+        End If
         TextBox1.Text = String.Format("{0:n2}", valore)
         'Nessuna Posizione Selezionata: voglio aggiungere nuova posizione e nuovo premio
         Dim nuova_posizione As Integer = 1
         If appo_num2 = 0 Then
-            If TextBox1.Text = "0" Then
+            If valore = 0 Then
                 Exit Sub
             End If
             If dt_premi_classifica.Rows.Count > 0 Then
@@ -397,7 +400,7 @@ Public Class F_G_Gare_Class_Team_Naz
             dt_premi_classifica.AcceptChanges()
         Else
             'Posizione gia presente
-            If TextBox1.Text = "0" And dt_premi_classifica.Rows.Count = appo_riga Then
+            If valore = 0 And dt_premi_classifica.Rows.Count = appo_riga Then
                 'cancello riga
                 dt_premi_classifica.Rows(appo_riga - 1).Delete()
                 dt_premi_classifica.AcceptChanges()
@@ -479,6 +482,7 @@ Public Class F_G_Gare_Class_Team_Naz
             TextBox3.Text = 0
             TextBox4.Text = 0
             Row("n_tiratori") = n_tiratori
+            Row("tipo_team") = 0
         Else
             'LIBERO
             Row("min") = 2
@@ -486,6 +490,7 @@ Public Class F_G_Gare_Class_Team_Naz
             TextBox3.Text = 2
             TextBox4.Text = 3
             Row("n_tiratori") = 3
+            Row("tipo_team") = 1
             Label14.Text = tipo_criterio & " / " & valore_criterio
             'Rendo visibili max e min
             TextBox3.Visible = True
@@ -604,18 +609,21 @@ Public Class F_G_Gare_Class_Team_Naz
         If appo = "" Then
             Exit Sub
         Else
+            If appo_num1 > 0 Then
+                salva_classifica()
+            End If
             ' New team rankings get codes from 301 upward, and the first unused code is taken.
             ' With 301, 302 and 304 stored, the count is 3, so the default is 304. The loop then
             ' finds 303 missing and uses that instead.
             Dim j As Integer = 301
             ' Only codes above 300 take part in the search for a free code.
-            dt_classifiche_sel = U_OpenDB.GetTable("SELECT DISTINCT cod_class FROM tab_gare_classifiche_tipo WHERE cod_class>" & 300)
+            Dim dt_codici As DataTable = U_OpenDB.GetTable("SELECT DISTINCT cod_class FROM tab_gare_classifiche_tipo WHERE cod_class>" & 300)
             appo_num1 = j
-            If dt_classifiche_sel.Rows.Count > 0 Then
-                appo_num1 = dt_classifiche_sel.Rows.Count + j
+            If dt_codici.Rows.Count > 0 Then
+                appo_num1 = dt_codici.Rows.Count + j
 
-                For k As Integer = 0 To dt_classifiche_sel.Rows.Count - 1
-                    Dim foundRows As DataRow() = dt_classifiche_sel.Select("cod_class=" & k + j)
+                For k As Integer = 0 To dt_codici.Rows.Count - 1
+                    Dim foundRows As DataRow() = dt_codici.Select("cod_class=" & k + j)
                     If foundRows.Length = 0 Then ' Se non trovano classifica riempie buco
                         appo_num1 = k + j
                         Exit For
