@@ -554,6 +554,7 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
             flag_activate = 1
             ' Selecting the clicked classification also saves the one previously open.
             seleziono_classifica()
+            dt_classifiche_sel = GetTable("SELECT cod_class FROM tab_gare_classifica WHERE gara= " & vg_gara_sel & "AND it= " & 1)
             aggiorna_premi_gara()
         End If
 
@@ -581,6 +582,9 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
 
     Private Sub TextBox1_Leave(sender As Object, e As EventArgs) Handles TextBox1.Leave
         '--------------INSERIMENTO PREMI CLASSIFICA----------------------------
+        If appo_num1 = 0 Then
+            Exit Sub
+        End If
         If IsDBNull(TextBox1.Text) Then
             Exit Sub
         ElseIf TextBox1.Text = "" Then
@@ -588,6 +592,7 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
         End If
         Dim f As Double
         '----------------------------------------------
+        If Not IsNumeric(TextBox1.Text) Then Exit Sub
         f = CDbl(TextBox1.Text)
         ' The culture-formatted text, not the number, is what gets stored as premio. That is why
         ' the totals parse it with a fallback.
@@ -973,6 +978,9 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
         ' overwritten above.
         If appo = "" Then Exit Sub
 
+        If appo_num1 > 0 Then
+            salva_classifica()
+        End If
         '-------------------------------------------------------------------------------
         'assegno valore nuova classifica però devo verificarne disponibiltà
         Dim num As Integer = 301
@@ -981,15 +989,15 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
         ' counting up from 301, and falls back to count + 301 when the range has no gaps. For
         ' example, with 301, 302 and 304 in use, the count is 3, the fallback is 304, but 303 is
         ' found missing and is used.
-        dt_classifiche_sel = GetTable("SELECT DISTINCT cod_class FROM tab_gare_classifiche_tipo WHERE cod_class>" & 300)
+        Dim dt_codici_usati As DataTable = GetTable("SELECT DISTINCT cod_class FROM tab_gare_classifiche_tipo WHERE cod_class>" & 300)
         appo_num1 = num
 
-        If dt_classifiche_sel.Rows.Count > 0 Then
+        If dt_codici_usati.Rows.Count > 0 Then
 
-            appo_num1 = dt_classifiche_sel.Rows.Count + num
+            appo_num1 = dt_codici_usati.Rows.Count + num
 
-            For k = 0 To dt_classifiche_sel.Rows.Count - 1
-                Dim filtro_premi As DataRow() = dt_classifiche_sel.Select("cod_class=" & k + num)
+            For k = 0 To dt_codici_usati.Rows.Count - 1
+                Dim filtro_premi As DataRow() = dt_codici_usati.Select("cod_class=" & k + num)
                 If filtro_premi.Length = 0 Then
                     appo_num1 = k + num
                     Exit For
@@ -1024,10 +1032,13 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
 
         If filtro_criteri.Count > 0 Then
 
-            C_Mask3.MaskedTextBox1.Visible = False
-            C_Mask4.MaskedTextBox1.Visible = False
-            Label11.Visible = False
-            Label12.Visible = False
+            C_Mask3.MaskedTextBox1.Text = Convert.ToString(filtro_criteri(0).Item("min"))
+            C_Mask4.MaskedTextBox1.Text = Convert.ToString(filtro_criteri(0).Item("max"))
+            Label14.Text = tipo_criterio & " / " & valore_criterio
+            C_Mask3.MaskedTextBox1.Visible = RadioButton2.Checked
+            C_Mask4.MaskedTextBox1.Visible = RadioButton2.Checked
+            Label11.Visible = RadioButton2.Checked
+            Label12.Visible = RadioButton2.Checked
         Else
             C_Mask3.MaskedTextBox1.Text = ""
             C_Mask4.MaskedTextBox1.Text = ""
@@ -1094,6 +1105,7 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
     Private Sub C_Mask2_Leave(sender As Object, e As EventArgs) Handles C_Mask2.Leave
         ' This takes the size as typed, without the 1-to-2 adjustment made when a criterion is
         ' added.
+        If C_Mask2.MaskedTextBox1.Text = "" Then Exit Sub
         n_tiratori = C_Mask2.MaskedTextBox1.Text
     End Sub
 
