@@ -90,8 +90,8 @@ Partial Public Class F_G_Gare_Fitasc
         indice = 0
         If vg_gara_sel > 0 Then
             If TextBox1.Text = "" Then
-                TextBox1.BackColor = Color.Yellow
                 disabilito_tutto(indice)
+                TextBox1.BackColor = Color.Yellow
                 GoTo stampa
             Else
                 ' Each passed step clears the yellow highlights, so only the current missing field
