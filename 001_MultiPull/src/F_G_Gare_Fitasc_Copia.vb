@@ -143,7 +143,7 @@ Public Class F_G_Gare_Fitasc_Copia
             ' the link is deleted.
             Dim diff As Integer = 1
 
-            If DataGridView1.CurrentCell.ColumnIndex = 5 Then
+            If e.RowIndex >= 0 AndAlso DataGridView1.CurrentCell.ColumnIndex = 5 Then
 
                 ' Each click on the tick column flips it and writes to tab_best_classifiche
                 ' immediately; closing the dialog does not undo it.
@@ -171,6 +171,7 @@ Public Class F_G_Gare_Fitasc_Copia
     Private Sub DataGridView1_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView1.DoubleClick
         ' In either mode this stores the value from column 0 of the current row in vg_copia_gara
         ' before closing.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         vg_copia_gara = DataGridView1(0, DataGridView1.CurrentRow.Index).Value
         Me.BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
