@@ -316,14 +316,15 @@ Public Class F_G_Gare_catqua
         If e.KeyCode = Keys.Delete Then
 
             ' cancella riga selezionata
-            If dt_criteri.Rows.Count = 1 Then Exit Sub
+            If dt_criteri.Rows.Count <= 1 Then Exit Sub
 
             Dim appo1 As String = DataGridView2.Item(0, DataGridView2.CurrentRow.Index).Value.ToString
-            Dim rows As DataRow() = dt_criteri.Select("criterio='" & appo1 & "'")
+            Dim rows As DataRow() = dt_criteri.Select("criterio='" & Replace(appo1, "'", "''") & "'")
 
             If rows.Count = 1 Then
                 rows(0).Delete()
                 dt_criteri.AcceptChanges()
+                riga_selezionata = 0
             End If
 
             DataGridView2.DataSource = dt_criteri
@@ -334,20 +335,22 @@ Public Class F_G_Gare_catqua
         ElseIf e.KeyCode = Keys.Up And appo_num = 1 Then
 
             If dt_criteri.Rows.Count < 2 Then Exit Sub
+            If riga_selezionata < 1 Then Exit Sub
 
             ' For list 1 this swaps priorities with the row above. For example the selected row
             ' goes from 3 to 2 and the one above goes from 2 to 3. A row already at 1 stays.
             Dim Row_Selezionata As String = DataGridView2.Item(0, riga_selezionata).Value.ToString
-            Dim rows As DataRow() = dt_criteri.Select("criterio='" & Row_Selezionata & "'")
+            Dim rows As DataRow() = dt_criteri.Select("criterio='" & Replace(Row_Selezionata, "'", "''") & "'")
 
             '*** modifica la riga selezionata
             If rows(0)("priorita") = 1 Then Exit Sub
-            rows(0)("priorita") = rows(0)("priorita") - 1
             '** diminuisce la riga precedente
             Dim Row_precedente As String = DataGridView2.Item(0, riga_selezionata - 1).Value.ToString
-            Dim rows2 As DataRow() = dt_criteri.Select("criterio='" & Row_precedente & "'")
+            Dim rows2 As DataRow() = dt_criteri.Select("criterio='" & Replace(Row_precedente, "'", "''") & "'")
 
-            rows2(0)("priorita") = rows2(0)("priorita") + 1
+            Dim prio_sel As Integer = CInt(rows(0)("priorita"))
+            rows(0)("priorita") = rows2(0)("priorita")
+            rows2(0)("priorita") = Math.Max(prio_sel, CInt(rows(0)("priorita")) + 1)
 
             dt_criteri.AcceptChanges()
             salva_dati()
