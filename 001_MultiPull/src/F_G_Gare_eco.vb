@@ -66,7 +66,8 @@ Public Class F_G_Gare_eco
         'per prima cosa aggiorno la tabella archivio listini (listini per calcolo costi tiratori per gara)
         aggiorno_DGV1_listini()
         ' vg_eco_iscrizione keeps the last scheme between openings. Zero means none is chosen, so
-        ' the first listed scheme is selected; otherwise the previous choice is found again.
+        ' the first listed scheme is selected; otherwise the previous choice is found again, or the
+        ' first listed scheme when the previous one has no rows left.
         If dt_listini.Rows.Count > 0 Then
             If vg_eco_iscrizione = 0 Then
                 vg_eco_iscrizione = dt_listini.Rows(0).Item("cod_iscriz")
@@ -76,7 +77,12 @@ Public Class F_G_Gare_eco
             Else
                 Dim riga() As DataRow
                 riga = dt_listini.Select("cod_iscriz=" & vg_eco_iscrizione)
-                appo = riga(0).Item("tipologia")
+                If riga.Length = 0 Then
+                    vg_eco_iscrizione = dt_listini.Rows(0).Item("cod_iscriz")
+                    appo = dt_listini.Rows(0).Item("tipologia")
+                Else
+                    appo = riga(0).Item("tipologia")
+                End If
             End If
         Else
             ' With no schemes, code 0 and an empty appo keep modifica_aggiungi_prezzo from saving
@@ -318,6 +324,7 @@ Public Class F_G_Gare_eco
     ''' </summary>
     Private Sub DataGridView1_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyUp
         If e.KeyCode = Keys.Delete Then
+            If DataGridView1.CurrentRow Is Nothing Then Exit Sub
             Dim id_iscrizione As String
             id_iscrizione = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
 
@@ -347,6 +354,7 @@ Public Class F_G_Gare_eco
     ''' </summary>
     Private Sub DataGridView2_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView2.KeyUp
         If e.KeyCode = Keys.Delete Then
+            If DataGridView2.CurrentRow Is Nothing Then Exit Sub
             Dim attributo As String
             attributo = DataGridView2.Item(0, DataGridView2.CurrentRow.Index).Value.ToString
 
@@ -393,8 +401,9 @@ Public Class F_G_Gare_eco
     End Sub
 
     Private Sub TextBox1_Leave(sender As Object, e As EventArgs) Handles TextBox1.Leave
-        ' A blank box becomes 0 so CDbl does not fail on an empty string.
+        ' A blank or non-numeric box becomes 0 so CDbl does not fail on it.
         If TextBox1.Text = "" Then TextBox1.Text = 0
+        If Not IsNumeric(TextBox1.Text) Then TextBox1.Text = 0
         Dim num As Double = CDbl(TextBox1.Text)
         ' n2 uses the current culture: 12 becomes "12.00" under en-US and "12,00" under it-IT, and
         ' 1234 becomes "1,234.00" under en-US. This text is what gets saved.
@@ -420,6 +429,7 @@ Public Class F_G_Gare_eco
 
     Private Sub TextBox2_Leave(sender As Object, e As EventArgs) Handles TextBox2.Leave
         If TextBox2.Text = "" Then TextBox2.Text = 0
+        If Not IsNumeric(TextBox2.Text) Then TextBox2.Text = 0
         Dim num As Double = CDbl(TextBox2.Text)
         TextBox2.Text = String.Format("{0:n2}", num)
         modifica_aggiungi_prezzo()
@@ -440,6 +450,7 @@ Public Class F_G_Gare_eco
     End Sub
     Private Sub TextBox3_Leave(sender As Object, e As EventArgs) Handles TextBox3.Leave
         If TextBox3.Text = "" Then TextBox3.Text = 0
+        If Not IsNumeric(TextBox3.Text) Then TextBox3.Text = 0
         Dim num As Double = CDbl(TextBox3.Text)
         TextBox3.Text = String.Format("{0:n2}", num)
         modifica_aggiungi_prezzo()
@@ -461,6 +472,7 @@ Public Class F_G_Gare_eco
     End Sub
     Private Sub TextBox4_Leave(sender As Object, e As EventArgs) Handles TextBox4.Leave
         If TextBox4.Text = "" Then TextBox4.Text = 0
+        If Not IsNumeric(TextBox4.Text) Then TextBox4.Text = 0
         Dim num As Double = CDbl(TextBox4.Text)
         TextBox4.Text = String.Format("{0:n2}", num)
         modifica_aggiungi_prezzo()
@@ -483,6 +495,7 @@ Public Class F_G_Gare_eco
 
     Private Sub TextBox5_Leave(sender As Object, e As EventArgs) Handles TextBox5.Leave
         If TextBox5.Text = "" Then TextBox5.Text = 0
+        If Not IsNumeric(TextBox5.Text) Then TextBox5.Text = 0
         Dim num As Double = CDbl(TextBox5.Text)
         TextBox5.Text = String.Format("{0:n2}", num)
         modifica_aggiungi_prezzo()
@@ -505,6 +518,7 @@ Public Class F_G_Gare_eco
 
     Private Sub TextBox6_Leave(sender As Object, e As EventArgs) Handles TextBox6.Leave
         If TextBox6.Text = "" Then TextBox6.Text = 0
+        If Not IsNumeric(TextBox6.Text) Then TextBox6.Text = 0
         Dim num As Double = CDbl(TextBox6.Text)
         TextBox6.Text = String.Format("{0:n2}", num)
         modifica_aggiungi_prezzo()
