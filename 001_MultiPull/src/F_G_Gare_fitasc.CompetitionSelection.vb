@@ -464,6 +464,10 @@ Partial Public Class F_G_Gare_Fitasc
             End If
         End If
 
+        If campi.StartsWith("--- - ") Then
+            campi = campi.Substring(6)
+        End If
+
         Label2.Text = campi
 
     End Sub
