@@ -45,7 +45,8 @@ Public Class F_G_ODT_Fitasc_starttime
 
         Dim vettore() As String = Split(_orario_start, ":")
 
-        ' Sixty steps of 5 minutes follow the start, so the list spans five hours. For a start of
+        ' Up to sixty steps of 5 minutes follow the start, so the list spans at most five hours and
+        ' stops before midnight. For a start of
         ' "8:30" the entries after the start run from 8:35 to 13:30.
         For i As Integer = 1 To 60
             ' Hour and minute are read again from the start on each pass. Every entry is therefore
@@ -59,6 +60,7 @@ Public Class F_G_ODT_Fitasc_starttime
                 time_minute = time_minute - 60
                 time_hour = time_hour + 1
             Loop
+            If time_hour >= 24 Then Exit For
 
             Dim time As String
             ' Minutes are zero-padded and hours are not, so an entry reads "9:05". Each entry
@@ -284,13 +286,13 @@ Public Class F_G_ODT_Fitasc_starttime
     Private Function aggiusto_orario(ora_scritta As String)
         Dim ora_esatta As String = _orario_start
         Dim vettore() As String = Split(ora_scritta, ":")
-        If vettore(0) <> "" And Val(vettore(0)) > 0 And Val(vettore(0)) < 24 Then
+        If vettore(0) <> "" And IsNumeric(Mid(vettore(0), 1, 2)) And Val(vettore(0)) > 0 And Val(vettore(0)) < 24 Then
             If vettore.Length >= 2 Then
                 Dim minuto As String = "00"
                 ' A minute part that is empty or 60 or more becomes "00", so "14:75" gives
                 ' "14:00". A single digit is kept as typed, so "9:5" stays and is later saved as
                 ' 545.
-                If vettore(1) <> "" And Val(vettore(1)) >= 0 And Val(vettore(1)) < 60 Then minuto = Mid(vettore(1), 1, 2)
+                If vettore(1) <> "" And IsNumeric(Mid(vettore(1), 1, 2)) And Val(vettore(1)) >= 0 And Val(vettore(1)) < 60 Then minuto = Mid(vettore(1), 1, 2)
                 ora_esatta = Mid(vettore(0), 1, 2) & ":" & minuto
             Else
                 ' With no colon typed, "9" becomes "9:00".
