@@ -469,9 +469,13 @@ Partial Public Class F_G_Tiratori_Fitasc
                     Else
 
                         ' On an empty field the squad takes batteria 1 at start + (serie - 1) ×
-                        ' duration, e.g. serie 3 at 9:00 with 20 min gives 34800 (9:40). This
-                        ' branch leaves riferimento_momenco_time unchanged.
+                        ' duration, e.g. serie 3 at 9:00 with 20 min gives 34800 (9:40). The same
+                        ' minimum after the previous series applies here, and the reference is set.
                         to_insert_time = ((vg_ora_inizio_h * 60 + vg_ora_inizio_m) * 60) + ((table_retrieve_odt_scorrere.Rows(i).Item("serie") - 1) * vg_durata_batteria_m * 60)
+                        If i > 0 AndAlso to_insert_time < riferimento_momenco_time + (vg_durata_batteria_m * 60) Then
+                            to_insert_time = riferimento_momenco_time + (vg_durata_batteria_m * 60)
+                        End If
+                        riferimento_momenco_time = to_insert_time
                         myParam_operate3.query_operate = "INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) values (" & gara & ", " & table_retrieve_odt_scorrere.Rows(i).Item("campo") & ", " & 1 & "," & table_retrieve_odt_scorrere.Rows(i).Item("giorno") & ", " & squadra_da_ruotare & ",'" & table_retrieve_odt_scorrere.Rows(i).Item("serie") & "'," & to_insert_time & "," & vg_durata_batteria_m * 60 & ")"
                         operate_db_multi(myParam_operate3)
 
