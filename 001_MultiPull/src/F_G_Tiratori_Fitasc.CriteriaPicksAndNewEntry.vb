@@ -310,10 +310,14 @@ Partial Public Class F_G_Tiratori_Fitasc
                 ' In this mode slot 3 is the nation, so the flag picture follows it. When
                 ' Flags/<value>.jpg is missing, blank.jpg is shown instead.
                 If vista_criteri = 0 And (vg_flag_vis = 3 Or vg_flag_vis = 13) Then
+                    Dim vecchia_immagine As Image = PictureBox1.Image
                     If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", tmp & ".jpg")) Then
                         PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", tmp & ".jpg"))
                     Else
                         PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", "blank.jpg"))
+                    End If
+                    If vecchia_immagine IsNot Nothing Then
+                        vecchia_immagine.Dispose()
                     End If
                 End If
 
@@ -458,6 +462,9 @@ Partial Public Class F_G_Tiratori_Fitasc
                 MsgBox(stringhe.F_G_Tiratori_msg1, MsgBoxStyle.Information, "Multi-Pull")
                 Exit Sub
             Else
+                If DataGridView3.CurrentRow Is Nothing Then
+                    Exit Sub
+                End If
                 tmp_team_speciale = DataGridView3.Item(0, DataGridView3.CurrentRow.Index).Value.ToString
                 label10_abbrev(tmp_team_speciale)
                 team_speciale = tmp_team_speciale
@@ -465,6 +472,9 @@ Partial Public Class F_G_Tiratori_Fitasc
 
         Else
 
+            If DataGridView3.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
             tmp_team_speciale = DataGridView3.Item(0, DataGridView3.CurrentRow.Index).Value.ToString
             label10_abbrev(tmp_team_speciale)
             team_speciale = tmp_team_speciale
@@ -670,10 +680,14 @@ Partial Public Class F_G_Tiratori_Fitasc
             End If
 
             PictureBox1.Visible = True
+            Dim vecchia_immagine As Image = PictureBox1.Image
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", vg_club_nazione & ".jpg")) Then
                 PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", vg_club_nazione & ".jpg"))
             Else
                 PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", "blank.jpg"))
+            End If
+            If vecchia_immagine IsNot Nothing Then
+                vecchia_immagine.Dispose()
             End If
 
         End If
