@@ -503,7 +503,7 @@ primo:
                                 If tab_tiratori_db_verifica.Rows(0).Item("qua") <> appo(2) Then
                                     GoTo salto_tiratori_db
                                 Else
-                                    a.query_operate = appo1
+                                    GoTo salto_tiratori_continua ' continuo normalmente
                                 End If
                             Else
                                 GoTo salto_tiratori_continua ' continuo normalmente
