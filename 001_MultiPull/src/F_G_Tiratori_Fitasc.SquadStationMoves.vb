@@ -47,12 +47,12 @@ Partial Public Class F_G_Tiratori_Fitasc
                 ' A squad of one reads the single character at position 3.
                 Case 1
                     'scambio solo un atleta
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 3, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 3, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
 
-                    ' The row is found again in ds_squadre by gara, squadra and pettorale, because
+                    ' The row is found again in ds_squadre by gara, serie, squadra and pettorale, because
                     ' the sorted copy is detached from it. Only the first match is updated.
-                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
+                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
 
                     If l_result.Length > 0 Then
                         l_result(0).Item("pedana") = Mid(vg_posizioni_scorrere, 3, 1)
@@ -91,16 +91,16 @@ Partial Public Class F_G_Tiratori_Fitasc
                     ' All station updates for the squad are written before any in-memory row is
                     ' touched. A failing statement therefore leaves ds_squadre fully unchanged for
                     ' this squad, but it can leave the database partly updated.
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 7, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 7, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 9, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 9, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
+                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
                     If l_result.Length > 0 Then
                         l_result(0).Item("pedana") = Mid(vg_posizioni_scorrere, 7, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
+                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
                     If l_result1.Length > 0 Then
                         l_result1(0).Item("pedana") = Mid(vg_posizioni_scorrere, 9, 1)
                         ds_squadre.AcceptChanges()
@@ -135,23 +135,23 @@ Partial Public Class F_G_Tiratori_Fitasc
                     End If
                 ' A squad of three reads positions 13, 15 and 17, for sorted rows 0, 1 and 2.
                 Case 3
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 13, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 13, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 15, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 15, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 17, 1) & " WHERE gara=" & dt_result_ord.Rows(2).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(2).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 17, 1) & " WHERE gara=" & dt_result_ord.Rows(2).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(2).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
+                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
                     If l_result.Length > 0 Then
                         l_result(0).Item("pedana") = Mid(vg_posizioni_scorrere, 13, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
+                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
                     If l_result1.Length > 0 Then
                         l_result1(0).Item("pedana") = Mid(vg_posizioni_scorrere, 15, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result2 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(2).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(2).Item("pettorale"))
+                    Dim l_result2 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(2).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(2).Item("pettorale"))
                     If l_result2.Length > 0 Then
                         l_result2(0).Item("pedana") = Mid(vg_posizioni_scorrere, 17, 1)
                         ds_squadre.AcceptChanges()
@@ -198,30 +198,30 @@ Partial Public Class F_G_Tiratori_Fitasc
                 ' A squad of four reads positions 21, 23, 25 and 27, for sorted rows 0 to 3.
                 Case 4
 
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 21, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 21, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 23, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 23, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 25, 1) & " WHERE gara=" & dt_result_ord.Rows(2).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(2).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 25, 1) & " WHERE gara=" & dt_result_ord.Rows(2).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(2).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 27, 1) & " WHERE gara=" & dt_result_ord.Rows(3).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(3).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 27, 1) & " WHERE gara=" & dt_result_ord.Rows(3).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(3).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
+                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
                     If l_result.Length > 0 Then
                         l_result(0).Item("pedana") = Mid(vg_posizioni_scorrere, 21, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
+                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
                     If l_result1.Length > 0 Then
                         l_result1(0).Item("pedana") = Mid(vg_posizioni_scorrere, 23, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result2 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(2).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(2).Item("pettorale"))
+                    Dim l_result2 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(2).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(2).Item("pettorale"))
                     If l_result2.Length > 0 Then
                         l_result2(0).Item("pedana") = Mid(vg_posizioni_scorrere, 25, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result3 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(3).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(3).Item("pettorale"))
+                    Dim l_result3 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(3).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(3).Item("pettorale"))
                     If l_result3.Length > 0 Then
                         l_result3(0).Item("pedana") = Mid(vg_posizioni_scorrere, 27, 1)
                         ds_squadre.AcceptChanges()
@@ -283,37 +283,37 @@ Partial Public Class F_G_Tiratori_Fitasc
                 Case 5
 
 
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 31, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 31, 1) & " WHERE gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(0).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 33, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 33, 1) & " WHERE gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(1).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 35, 1) & " WHERE gara=" & dt_result_ord.Rows(2).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(2).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 35, 1) & " WHERE gara=" & dt_result_ord.Rows(2).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(2).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 37, 1) & " WHERE gara=" & dt_result_ord.Rows(3).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(3).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 37, 1) & " WHERE gara=" & dt_result_ord.Rows(3).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(3).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 39, 1) & " WHERE gara=" & dt_result_ord.Rows(4).Item("gara") & " AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(4).Item("pettorale")
+                    param.query_operate = "UPDATE tab_squadre SET pedana=" & Mid(vg_posizioni_scorrere, 39, 1) & " WHERE gara=" & dt_result_ord.Rows(4).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra=" & C_Mask8.MaskedTextBox1.Text & " AND pettorale=" & dt_result_ord.Rows(4).Item("pettorale")
                     U_OpenDB.operate_db_multi(param)
-                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
+                    Dim l_result As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(0).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(0).Item("pettorale"))
                     If l_result.Length > 0 Then
                         l_result(0).Item("pedana") = Mid(vg_posizioni_scorrere, 31, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
+                    Dim l_result1 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(1).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(1).Item("pettorale"))
                     If l_result1.Length > 0 Then
                         l_result1(0).Item("pedana") = Mid(vg_posizioni_scorrere, 33, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result2 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(2).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(2).Item("pettorale"))
+                    Dim l_result2 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(2).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(2).Item("pettorale"))
                     If l_result2.Length > 0 Then
                         l_result2(0).Item("pedana") = Mid(vg_posizioni_scorrere, 35, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result3 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(3).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(3).Item("pettorale"))
+                    Dim l_result3 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(3).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(3).Item("pettorale"))
                     If l_result3.Length > 0 Then
                         l_result3(0).Item("pedana") = Mid(vg_posizioni_scorrere, 37, 1)
                         ds_squadre.AcceptChanges()
                     End If
-                    Dim l_result4 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(4).Item("gara") & " AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(4).Item("pettorale"))
+                    Dim l_result4 As DataRow() = ds_squadre.Select("gara=" & dt_result_ord.Rows(4).Item("gara") & " AND serie='" & serie_iniziale & "' AND squadra= " & C_Mask8.MaskedTextBox1.Text & " AND pettorale= " & dt_result_ord.Rows(4).Item("pettorale"))
                     If l_result4.Length > 0 Then
                         l_result4(0).Item("pedana") = Mid(vg_posizioni_scorrere, 39, 1)
                         ds_squadre.AcceptChanges()
