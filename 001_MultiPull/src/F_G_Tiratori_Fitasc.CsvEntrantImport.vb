@@ -111,8 +111,8 @@ Partial Public Class F_G_Tiratori_Fitasc
 
 
                         For r_d = 0 To dt_appoggio_entries.Rows.Count - 1
-                            dt_appoggio_entries.Rows(r_d).Item("squadra_numerica") = Val(dt_appoggio_entries.Rows(r_d).Item(flag_selezione_colonne(19)))
-                            dt_appoggio_entries.Rows(r_d).Item("pos_numerica") = Val(dt_appoggio_entries.Rows(r_d).Item(flag_selezione_colonne(20)))
+                            dt_appoggio_entries.Rows(r_d).Item("squadra_numerica") = Val(dt_appoggio_entries.Rows(r_d).Item(flag_selezione_colonne(19)).ToString)
+                            dt_appoggio_entries.Rows(r_d).Item("pos_numerica") = Val(dt_appoggio_entries.Rows(r_d).Item(flag_selezione_colonne(20)).ToString)
                         Next
 
                         ' The table is replaced by its sorted copy because Rows(r) ignores a
@@ -231,7 +231,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                                 End If
 
 
-                                data_nascita = Mid(dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(6)), 1, 10)
+                                data_nascita = Mid(dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(6)).ToString, 1, 10)
                                 If data_nascita = "" Then
                                     data_nascita = "---"
                                 Else
@@ -420,16 +420,16 @@ Partial Public Class F_G_Tiratori_Fitasc
                                 Dim squadra As Integer = 0
                                 Dim posizione As Integer = 0
 
-                                ' Unlike the Val at 102, this is a plain conversion of the cell
-                                ' text, so text such as "3A" throws instead of giving 3.
+                                ' Like the Val at 102, this reads the cell text with Val, so text
+                                ' such as "3A" gives 3.
                                 If Not IsDBNull(dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(19))) Then
                                     If dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(19)) <> "" Then
-                                        squadra = dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(19))
+                                        squadra = Val(dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(19)))
                                     End If
                                 End If
                                 If Not IsDBNull(dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(20))) Then
                                     If dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(20)) <> "" Then
-                                        posizione = dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(20))
+                                        posizione = Val(dt_appoggio_entries.Rows(r).Item(flag_selezione_colonne(20)))
                                     End If
                                 End If
 
@@ -539,7 +539,6 @@ Partial Public Class F_G_Tiratori_Fitasc
                             myrow.Item("email") = email
                             myrow.Item("orario") = genere
                             myrow.Item("data_nascita") = data_nascita
-                            myrow.Item("team_speciale") = ""
                             myrow.Item("n_iscrizione_fitasc") = numIscrFitasc
                             myrow.Item("n_team") = n_team
                             ds_tiratori.Rows.Add(myrow)
