@@ -88,9 +88,9 @@ Public Class F_G_Tiratori_Fitasc_Team
             dt.Columns.Add("pagato_servizio_campo")
             dt.Columns.Add("pagato_reintegro")
 
-            ' If the category has no saved payments yet, this loop is skipped and the four added
-            ' columns stay empty instead of 0.
-            If dt.Rows.Count > 0 And dt2.Rows.Count > 0 Then
+            ' If the category has no saved payments yet, every team gets 0 in the four added
+            ' columns.
+            If dt.Rows.Count > 0 Then
                 For i As Integer = 0 To dt.Rows.Count - 1
                     ' Teams are matched by their criterio code, and only the first payment row
                     ' found is used.
@@ -121,7 +121,7 @@ Public Class F_G_Tiratori_Fitasc_Team
     End Sub
 
     Private Sub DataGridView3_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView3.DoubleClick
-        If Label2.Text <> "" Then
+        If Label2.Text <> "" AndAlso DataGridView3.CurrentRow IsNot Nothing Then
             ' The team code goes into Label10, and Button1 uses it as the key to save.
             Dim iscrizione As String = DataGridView3.Item(0, DataGridView3.CurrentRow.Index).Value.ToString
             Label10.Text = iscrizione
