@@ -372,6 +372,7 @@ Public Class F_G_Tiratori_db
         End If
 
         Dim conexionOle As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & scegli_percorso & MdbFileName & ";")
+        Try
 
         Dim SqlCommand As New OleDb.OleDbCommand()
         conexionOle.Open()
@@ -383,6 +384,7 @@ Public Class F_G_Tiratori_db
         While (dr.Read())
             cont = dr("quanti")
         End While
+        dr.Close()
 
         Dim SqlCommand2 As New OleDb.OleDbCommand()
         SqlCommand2.Connection = conexionOle
@@ -542,10 +544,12 @@ Public Class F_G_Tiratori_db
 
             contatore = contatore + 1
             ProgressBar1.Value = 20 + (60 * contatore) / cont
+            Application.DoEvents()
             If flag_stop > 0 Then
                 Exit While
             End If
         End While
+        dr2.Close()
 
         Button4.Visible = False
         vg_DB_tipo = 2
@@ -553,7 +557,9 @@ Public Class F_G_Tiratori_db
         ProgressBar1.Value = 90
         carica_archivio(0)
         Label1.Text = Resources.Master.Resources.stringhe.Generic_Tiratori & ": " & dt_tiratori_db.Rows.Count
-        conexionOle.Close()
+        Finally
+            conexionOle.Close()
+        End Try
     End Sub
 
     Private Sub nuovo_fitav()
@@ -569,10 +575,13 @@ Public Class F_G_Tiratori_db
             System.Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Ssl3 Or SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
             Dim wc As New WebClient()
             wc.Encoding = Encoding.UTF8
-            val_ritorno = wc.DownloadString(New Uri("https://sif2020.fitav.it/api/anates/getExport/2024"))
+            val_ritorno = wc.DownloadString(New Uri("https://sif2020.fitav.it/api/anates/getExport/" & Date.Now.Year.ToString))
             MsgBox("Contenuto Scaricato" & vbNewLine & "Dimensione " & val_ritorno.Length.ToString & " bytes")
         Catch ex As Exception
             MsgBox("Errori durante il download del contenuto Antes " & ex.ToString)
+            Me.Cursor = Cursors.Arrow
+            ProgressBar1.Visible = False
+            Exit Sub
         End Try
         righe_antes = Split(val_ritorno, vbLf)
         If righe_antes.Length > 0 Then
@@ -739,6 +748,7 @@ Public Class F_G_Tiratori_db
 
                     contatore = contatore + 1
                     ProgressBar1.Value = 20 + (60 * contatore) / righe_antes.Length
+                    Application.DoEvents()
                     If flag_stop > 0 Then
                         Exit For
                     End If
