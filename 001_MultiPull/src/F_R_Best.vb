@@ -264,7 +264,7 @@ Public Class F_R_Best
                             ' This snapshot is read once per classification, so rows inserted
                             ' while processing the same classification are not in it.
                             Dim dat_best_1 As DataTable = U_OpenDB.GetTable("Select * FROM tab_best WHERE codice= " + valore_codice.ToString)
-                            If dat_best_1.Rows.Count > 0 Then
+                            If dat_best_1 IsNot Nothing Then
                                 Dim rif As Integer = 0
                                 For j = 0 To dat_classif.Rows.Count - 1
                                     If j = 0 Then
