@@ -27,8 +27,17 @@ Public Class F_R_Best_regole
         Me.RadioButton2.Text = Resources.Master.Resources.stringhe.best_6
         Me.RadioButton3.Text = Resources.Master.Resources.stringhe.Generic_Punti
 
+        Dim tabella_classifica As New DataTable
+        Using cmd As New SqlServerCe.SqlCeCommand("SELECT regola FROM tab_best_classifiche WHERE codice_best = @codice", connessione_db)
+            cmd.Parameters.AddWithValue("@codice", _valore_codice)
+            tabella_classifica.Load(cmd.ExecuteReader())
+        End Using
+        If tabella_classifica.Rows.Count > 0 AndAlso Not IsDBNull(tabella_classifica.Rows(0).Item("regola")) Then
+            valore_regola = CInt(tabella_classifica.Rows(0).Item("regola"))
+        End If
+
         ' Setting Checked raises CheckedChanged, which runs aggiorno_layout and sets valore_regola
-        ' again from the buttons.
+        ' again from the buttons, keeping a points table number already set.
         Select Case valore_regola
             Case 0
                 Me.RadioButton1.Checked = True
@@ -64,8 +73,8 @@ Public Class F_R_Best_regole
             valore_regola = 1
         End If
 
-        ' Choosing points always starts from table 2, whatever table was shown before.
-        If Me.RadioButton3.Checked Then
+        ' Choosing points starts from table 2 when no points table was shown before.
+        If Me.RadioButton3.Checked And valore_regola < 2 Then
             valore_regola = 2
         End If
 
@@ -95,6 +104,9 @@ Public Class F_R_Best_regole
             ' reloading.
             Me.flag_modifica = 0
             Me.TextBox1.Enabled = False
+            Me.Button8.Enabled = True
+            Me.Button16.Enabled = True
+            Me.Button1.Enabled = True
 
             Me.DataGridView1.Columns.Clear()
             Call U_UtilitaGrid.crea_colonne(Me.DataGridView1, 1, "rank;punti", Resources.Master.Resources.stringhe.Generic_Posizione & ";" & Resources.Master.Resources.stringhe.Generic_Punti, "70;80", 1)
@@ -213,7 +225,7 @@ Public Class F_R_Best_regole
         End If
     End Sub
     Private Sub TextBox1_leave(sender As Object, e As System.EventArgs) Handles TextBox1.Leave
-        If Me.flag_modifica = 1 Then
+        If Me.flag_modifica = 1 AndAlso Me.TextBox1.Text <> "" Then
             Call aggiorno_punti_e_incremento(CInt(TextBox1.Text))
             If Me.TextBox1.SelectionLength = 0 Then
                 Me.TextBox1.SelectAll()
