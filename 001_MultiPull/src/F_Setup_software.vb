@@ -56,7 +56,7 @@ Public Class F_Setup_software
         Button3.Text = Resources.Master.Resources.stringhe.Generic_Regole
         Button2.Text = "Logo Club"
         Button12.Text = "Logo Fed."
-        Button12.Text = "Logo Inter. Fed."
+        Button1.Text = "Logo Inter. Fed."
         Label6.Text = Resources.Master.Resources.stringhe.F_Setup_load45
         CheckBox1.Text = Resources.Master.Resources.stringhe.F_Setup_load47
 
@@ -634,6 +634,9 @@ Public Class F_Setup_software
         End If
 
         epmenu.Timer1.Enabled = True
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
+        If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
         ' The window is disposed after saving. A new instance reloads from the globals.
         Dispose()
 
