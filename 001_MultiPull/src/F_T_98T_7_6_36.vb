@@ -668,6 +668,9 @@ Public Class F_T_98T_7_6_36
 
                     Case 1
                         seq1 = dt2.Rows(i)("piattelli")
+                        If Not IsDBNull(dt2.Rows(i)("macchine")) Then
+                            man1 = dt2.Rows(i)("macchine")
+                        End If
                         ' The discipline code comes from position 1 whenever that row is present.
                         ' Otherwise it comes from the first later row read while codice is still
                         ' 0.
@@ -1063,8 +1066,8 @@ Public Class F_T_98T_7_6_36
                     End If
 
                 Case 2
-                    ' Fields 6 and above are grouped under the second field controller.
-                    If _indice_aggiuntivo > 5 Then
+                    ' Fields 5 and above are grouped under the second field controller.
+                    If _indice_aggiuntivo > 4 Then
                         n_campo_dc = 2
                     End If
                     num_campo_tabellone = "0" & _indice_aggiuntivo
@@ -1072,7 +1075,7 @@ Public Class F_T_98T_7_6_36
                 ' Indices 7 and above restart the board numbering from 0. For example, 8 gives
                 ' "01" and n_campo_dc = 2.
                 Case 3
-                    If _indice_aggiuntivo > 5 Then
+                    If _indice_aggiuntivo > 6 Then
                         n_campo_dc = 2
                     End If
                     If _indice_aggiuntivo < 7 Then
@@ -1298,9 +1301,9 @@ Public Class F_T_98T_7_6_36
 
                 par_scambio_conc_new.msg_da_spedire = cmL
 
-                ' This chooses the port for the opening byte. Configs 0, 1 and 11, and config 2
-                ' with _indice_aggiuntivo below 5, use port 1. Everything else uses port 2.
-                If vg_config_campi = 0 Or vg_config_campi = 1 Or vg_config_campi = 11 Or (vg_config_campi = 2 And _indice_aggiuntivo < 5) Then
+                ' This chooses the port for the opening byte. Controller 1 (n_seriale = 1) uses
+                ' port 1. Everything else uses port 2.
+                If n_seriale = 1 Then
                     par_scambio_conc_new.n_seriale_1_o_2 = 1
                 Else
                     par_scambio_conc_new.n_seriale_1_o_2 = 2
@@ -1317,9 +1320,9 @@ Public Class F_T_98T_7_6_36
 
                 If flag_scambio_concentratore = 1 Then
 
-                    ' The command port and the ACK port are chosen from the field number typed in
-                    ' C_Mask1.
-                    If vg_config_campi = 0 Or (vg_config_campi = 2 And Val(C_Mask1.MaskedTextBox1.Text) < 5) Then
+                    ' The command port and the ACK port are chosen from n_seriale, like the
+                    ' opening byte.
+                    If n_seriale = 1 Then
                         _serialportDC1.Write(cmd, 0, L_invio)
                     Else
                         _serialportDC2.Write(cmd, 0, L_invio)
@@ -1332,7 +1335,7 @@ Public Class F_T_98T_7_6_36
                     par_ACK_NACK.messaggio_positivo = "MESSAGE OK"
                     par_ACK_NACK.messaggio_negativo = "MESSAGE NO-OK"
 
-                    If vg_config_campi = 0 Or vg_config_campi = 1 Or vg_config_campi = 11 Or (vg_config_campi = 2 And Val(C_Mask1.MaskedTextBox1.Text) < 5) Then
+                    If n_seriale = 1 Then
                         par_ACK_NACK.n_seriale_1_o_2 = 1
                     Else
                         par_ACK_NACK.n_seriale_1_o_2 = 2
