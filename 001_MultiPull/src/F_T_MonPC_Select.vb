@@ -42,6 +42,7 @@ Public Class F_T_MonPC_Select
     End Sub
     Private Sub DataGridView1_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView1.DoubleClick
         Dim appoggio As Integer
+        If Me.DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Index 4 is the fifth column; a DBNull value there falls back to 1.
         appoggio = IIf(IsDBNull(Me.DataGridView1.Item(4, Me.DataGridView1.CurrentRow.Index).Value), 1, Me.DataGridView1.Item(4, Me.DataGridView1.CurrentRow.Index).Value)
         appo_num = appoggio
