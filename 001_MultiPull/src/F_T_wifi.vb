@@ -466,11 +466,13 @@ Public Class F_T_wifi
                                                     ", pettorale1=" & dt_nomi_remoto.Rows(conta_i).Item("bib1") & ", pettorale2=" & dt_nomi_remoto.Rows(conta_i).Item("bib2") & ", pettorale3=" & dt_nomi_remoto.Rows(conta_i).Item("bib3") & ", pettorale4=" & dt_nomi_remoto.Rows(conta_i).Item("bib4") & ", pettorale5=" & dt_nomi_remoto.Rows(conta_i).Item("bib5") & ", pettorale6=" & dt_nomi_remoto.Rows(conta_i).Item("bib6") &
                                                     ", giorno=" & 1 & ", desgara='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("desgara")) & "', squadra=" & batteria_wifi & ", serie='" & 1 & "', naz1='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("naz_speso1")) & "', naz2='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("naz_speso2")) & "', naz3='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("naz_speso3")) & "', naz4='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("naz_speso4")) & "', naz5='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("naz_speso5")) & "', naz6='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("naz_speso6")) & "', qua1=" & 0 & ", qua2=" & 0 & ", qua3=" & 0 & ", qua4=" & 0 & ", qua5=" & 0 & ", qua6=" & 0 &
                                                     ", gara=" & 0 & ", allegara=" & 0 & ", squadra_vera=" & batteria_wifi & ", flag=" & 1 & ", n_piattelli=" & dt_nomi_remoto.Rows(conta_i).Item("n_piattelli") & " WHERE n_campo=" & _indice_aggiuntivo_campo & " AND batteria=" & batteria_cd
-                                ' A failed names write is swallowed, and the results are still
-                                ' written below.
+                                ' A failed names write is shown to the user and ends the handler
+                                ' before any result is written.
                                 Try
                                     Call U_OpenDB.operate_db_multi(UP0)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
                             Else
                                 ' The insert stores batteria_cd as both batteria and squadra, 1
@@ -480,6 +482,8 @@ Public Class F_T_wifi
                                 Try
                                     Call U_OpenDB.operate_db_multi(insert)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
                             End If
                         End If
@@ -548,7 +552,7 @@ Public Class F_T_wifi
                                 Dim UP0 As New U_OpenDB.parametri_operate_db
                                 ' delay, rt1 and rt2 are overwritten with the empty patterns on
                                 ' every write, gara with 0 and flag with 1.
-                                UP0.query_operate = "UPDATE tab_ep_risultati Set piattelli='" & sql_testo(appo_piattelli) & "', macchine='" & sql_testo(dt_risultati_remoto.Rows(conta1).Item("macchine")) & "', pettorale=" & i_cicla & ", disciplina=" & dt_risultati_remoto.Rows(conta1).Item("disciplina") & ", desgara='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("desgara")) & "', gara=" & 0 & ", flag=" & 1 & ", delay='" & delay_vuota & "', rt1='" & rt_vuota & "', rt2='" & rt_vuota & "' WHERE n_campo=" & _indice_aggiuntivo_campo & " AND batteria=" & batteria_cd & " AND posizione =" & conta_io
+                                UP0.query_operate = "UPDATE tab_ep_risultati Set piattelli='" & sql_testo(appo_piattelli) & "', macchine='" & sql_testo(appo_macchine) & "', pettorale=" & i_cicla & ", disciplina=" & dt_risultati_remoto.Rows(conta1).Item("disciplina") & ", desgara='" & sql_testo(dt_nomi_remoto.Rows(conta_i).Item("desgara")) & "', gara=" & 0 & ", flag=" & 1 & ", delay='" & delay_vuota & "', rt1='" & rt_vuota & "', rt2='" & rt_vuota & "' WHERE n_campo=" & _indice_aggiuntivo_campo & " AND batteria=" & batteria_cd & " AND posizione =" & conta_io
                                 ' Unlike the names writes, a failure here is not caught and ends
                                 ' the handler.
                                 Call U_OpenDB.operate_db_multi(UP0)
