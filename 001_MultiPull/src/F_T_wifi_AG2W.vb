@@ -404,8 +404,9 @@ Public Class F_T_wifi_AG2W
                             C_Maschera_Campo_TMC1.aggiorna_tutto_griglia()
                             ProgressBar1.Visible = False
                             ' cont_wati_tempi counts every tick of the whole download; the failure
-                            ' text appears only once it reaches 1000 ticks (50 s).
-                            If cont_wati_tempi >= 1000 Then
+                            ' text appears once it reaches 1000 ticks (50 s), or when nothing
+                            ' arrived at all and tempo_limite is still 100.
+                            If cont_wati_tempi >= 1000 Or tempo_limite = 100 Then
                                 Label5.Text = "RESULTS-NO OK"
                             Else
                                 ' Ticks are 50 ms, so ticks / 20 gives seconds: 70 ticks shows 3.5
@@ -452,11 +453,13 @@ Public Class F_T_wifi_AG2W
                             If tmp_tab_nomi.Rows.Count > 0 Then
                                 Dim parametri_per_db_remoto_2 As New parametri_operate_db
                                 parametri_per_db_remoto_2.query_operate = "UPDATE tab_ep_nomi SET nome1='" & testo_sql(dt_nomi_remoto.Rows(r)("nome1")) & "', nome2='" & testo_sql(dt_nomi_remoto.Rows(r)("nome2")) & "', nome3='" & testo_sql(dt_nomi_remoto.Rows(r)("nome3")) & "', nome4='" & testo_sql(dt_nomi_remoto.Rows(r)("nome4")) & "', nome5='" & testo_sql(dt_nomi_remoto.Rows(r)("nome5")) & "', nome6='" & testo_sql(dt_nomi_remoto.Rows(r)("nome6")) & "', bib1=" & dt_nomi_remoto.Rows(r)("bib1") & ", bib2=" & dt_nomi_remoto.Rows(r)("bib2") & ", bib3=" & dt_nomi_remoto.Rows(r)("bib3") & ", bib4=" & dt_nomi_remoto.Rows(r)("bib4") & ", bib5=" & dt_nomi_remoto.Rows(r)("bib5") & ", bib6=" & dt_nomi_remoto.Rows(r)("bib6") & ", pettorale1=" & dt_nomi_remoto.Rows(r)("bib1") & ", pettorale2=" & dt_nomi_remoto.Rows(r)("bib2") & ", pettorale3=" & dt_nomi_remoto.Rows(r)("bib3") & ", pettorale4=" & dt_nomi_remoto.Rows(r)("bib4") & ", pettorale5=" & dt_nomi_remoto.Rows(r)("bib5") & ", pettorale6=" & dt_nomi_remoto.Rows(r)("bib6") & ", giorno=" & 1 & ", desgara='" & testo_sql(dt_nomi_remoto.Rows(r)("desgara")) & "', squadra=" & batteria_wifi & ", serie='" & 1 & "', naz1='" & testo_sql(dt_nomi_remoto.Rows(r)("naz_speso1")) & "', naz2='" & testo_sql(dt_nomi_remoto.Rows(r)("naz_speso2")) & "', naz3='" & testo_sql(dt_nomi_remoto.Rows(r)("naz_speso3")) & "', naz4='" & testo_sql(dt_nomi_remoto.Rows(r)("naz_speso4")) & "', naz5='" & testo_sql(dt_nomi_remoto.Rows(r)("naz_speso5")) & "', naz6='" & testo_sql(dt_nomi_remoto.Rows(r)("naz_speso6")) & "', qua1=" & 0 & ", qua2=" & 0 & ", qua3=" & 0 & ", qua4=" & 0 & ", qua5=" & 0 & ", qua6=" & 0 & ", gara=" & 0 & ", allegara=" & 0 & ", squadra_vera=" & batteria_wifi & ", flag=" & 1 & ", n_piattelli=" & dt_nomi_remoto.Rows(r)("n_piattelli") & " WHERE n_campo=" & _indice_aggiuntivo_campo & " AND batteria=" & batteria_cd
-                                ' A failure of this write is swallowed; the results writes below
-                                ' still run.
+                                ' A failure of this write is reported and ends the copy before the
+                                ' results writes below.
                                 Try
                                     operate_db_multi(parametri_per_db_remoto_2)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
 
 
@@ -466,6 +469,8 @@ Public Class F_T_wifi_AG2W
                                 Try
                                     operate_db_multi(parametri_per_db_remoto_2a)
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                    Exit Sub
                                 End Try
                             End If
                         End If
@@ -566,39 +571,39 @@ Public Class F_T_wifi_AG2W
                                 ' only for positions whose bib is above zero.
                                 If LicenceType >= 10 And LicenceType < 25 Then
                                     Dim appo_tab_rep_atleti_chip As DataTable = apri_tab_chip("SELECT * FROM db_chip.chip_tab_report WHERE codice_operazione=2 AND codice=" & pettorale_da_appo & " ORDER BY data desc")
+                                    Dim scrivi_in_db_chip As Integer = 0
                                     If appo_tab_rep_atleti_chip.Rows.Count > 0 Then
-                                        Dim scrivi_in_db_chip As Integer = 0
                                         For appo_uno = 0 To appo_tab_rep_atleti_chip.Rows.Count - 1
                                             Dim firstTime2 As String = "yyyy-MM-dd-HH-mm-ss"
                                             Dim firstOut2 As String = Convert.ToDateTime(appo_tab_rep_atleti_chip.Rows(appo_uno)("data")).ToString(firstTime2)
                                             Dim words1() As String
                                             words1 = Split(firstOut2, "-", -1)
                                             ' Matches a ledger entry to this squad when its
-                                            ' timestamp equals orario1 read as yyMMddHHmmss.
-                                            ' 2018-02-10 12:30:25 splits into
-                                            ' "2018","02","10","12","30","25" and matches orario1
+                                            ' timestamp equals this position's orario read as
+                                            ' yyMMddHHmmss. 2018-02-10 12:30:25 splits into
+                                            ' "2018","02","10","12","30","25" and matches orario
                                             ' "180210123025". Any match blocks the insert below,
                                             ' so running this twice does not book the same charge
                                             ' twice.
-                                            If Mid(words1(0), 3, 2) = Mid(dt_nomi_remoto.Rows(r)("orario1"), 1, 2) And words1(1) = Mid(dt_nomi_remoto.Rows(r)("orario1"), 3, 2) And words1(2) = Mid(dt_nomi_remoto.Rows(r)("orario1"), 5, 2) And words1(3) = Mid(dt_nomi_remoto.Rows(r)("orario1"), 7, 2) And words1(4) = Mid(dt_nomi_remoto.Rows(r)("orario1"), 9, 2) And words1(5) = Mid(dt_nomi_remoto.Rows(r)("orario1"), 11, 2) Then scrivi_in_db_chip = 1
+                                            If Mid(words1(0), 3, 2) = Mid(dt_nomi_remoto.Rows(r)("orario" & post), 1, 2) And words1(1) = Mid(dt_nomi_remoto.Rows(r)("orario" & post), 3, 2) And words1(2) = Mid(dt_nomi_remoto.Rows(r)("orario" & post), 5, 2) And words1(3) = Mid(dt_nomi_remoto.Rows(r)("orario" & post), 7, 2) And words1(4) = Mid(dt_nomi_remoto.Rows(r)("orario" & post), 9, 2) And words1(5) = Mid(dt_nomi_remoto.Rows(r)("orario" & post), 11, 2) Then scrivi_in_db_chip = 1
                                             If scrivi_in_db_chip = 1 Then Exit For
                                         Next
-                                        ' Reached only when the bib already has at least one
-                                        ' operation-2 row. A bib with no earlier entry gets no
-                                        ' ledger row here.
+                                    End If
+                                        ' Reached for every bib above zero; a bib with no
+                                        ' earlier operation-2 row is booked here too.
                                         If scrivi_in_db_chip = 0 Then
-                                            ' naz_speso1 must hold two parts split by "/". The
+                                            ' naz_spesoN must hold two parts split by "/". The
                                             ' first is the amount, booked negated; the second is
                                             ' the balance. "5.00/20.00" gives importo from -5 and
                                             ' saldo from 20. Without a "/", Vetto_appo(1) is out
                                             ' of range.
-                                            Dim Vetto_appo As String() = Split(dt_nomi_remoto.Rows(r)("naz_speso1"), "/")
+                                            Dim Vetto_appo As String() = Split(dt_nomi_remoto.Rows(r)("naz_speso" & post), "/")
                                             Dim importo As String = CsvUtil.conv_double_stringa_2dec(-Vetto_appo(0))
                                             Dim saldo As String = CsvUtil.conv_double_stringa_2dec(Vetto_appo(1))
-                                            ' orario1 carries a two-digit year, so "20" is
+                                            ' Each orario carries a two-digit year, so "20" is
                                             ' prefixed for str_to_date: "180210123025" becomes
                                             ' "20180210123025", read as 2018-02-10 12:30:25.
-                                            Dim data_completa As String = "20" & dt_nomi_remoto.Rows(r)("orario1")
+                                            Dim data_completa As String = "20" & dt_nomi_remoto.Rows(r)("orario" & post)
                                             ' Written with the bib as codice and codice_operazione
                                             ' 2, the same keys the lookup above filters on, so a
                                             ' later run finds this row and skips it.
@@ -623,7 +628,6 @@ Public Class F_T_wifi_AG2W
                                             " + dt_risultati_remoto.Rows(i)("disciplina").ToString + ",
                                             " & 2 & ")")
                                         End If
-                                    End If
                                 End If
                             End If
                         Next
@@ -1248,6 +1252,6 @@ Public Class F_T_wifi_AG2W
     End Sub
 
     Private Sub F_T_wifi_AG2W_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-
+        epmenu.Timer1.Enabled = True
     End Sub
 End Class
