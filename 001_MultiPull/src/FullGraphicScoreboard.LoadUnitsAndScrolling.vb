@@ -153,6 +153,8 @@ Partial Public Class FullGraphicScoreboard
                 ' Changing SelectedIndex from -1 raises SelectedIndexChanged, which loads that
                 ' unit's images and writes it to the configuration.
                 ComboBox1.SelectedIndex = 0
+                ' A three-part text was loaded there; going on would load an empty unit over it.
+                If Split(ComboBox1.Text, "-").Length = 3 Then Exit Sub
             Else
                 Dim cerca_el = IP & "-" & nome_tab & "-" & nome_story
                 ' FindStringExact returns -1 when the saved unit is not listed, which leaves
@@ -265,6 +267,7 @@ Partial Public Class FullGraphicScoreboard
             Me.Refresh()
 
             If appo_num = 1 Then GoTo fine
+            If Split(ComboBox1.Text, "-").Length <> 3 Then GoTo fine
 
             Dim parametri As U_OpenDB.parametri_operate_db = New U_OpenDB.parametri_operate_db()
             ' Doubled quotes keep names with apostrophes inside the string literals. appo, appo1
