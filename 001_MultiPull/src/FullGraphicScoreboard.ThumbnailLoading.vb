@@ -288,20 +288,26 @@ Partial Public Class FullGraphicScoreboard
         'METTE L'IMMAGINE NO IMAGE
         Select Case valore_identity
             Case 1
-                PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 2
-                PictureBox2.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 3
-                PictureBox3.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 4
-                PictureBox4.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 5
-                PictureBox5.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 6
-                PictureBox6.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 7
-                PictureBox7.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG"))
+                Call sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
         End Select
+    End Sub
+
+    Private Sub sostituisco_immagine(ByVal pb As PictureBox, ByVal nuova As Image)
+        Dim vecchia As Image = pb.Image
+        pb.Image = nuova
+        If vecchia IsNot Nothing AndAlso vecchia IsNot nuova Then vecchia.Dispose()
     End Sub
 
     ''' <summary>
@@ -357,19 +363,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_class_pict(ByVal indice As Integer, ByVal descrizione As String, ByVal durata As Integer, ByVal centralle_si_no As Integer, ByVal pos As Integer)
         Select Case indice
             Case 1
-                PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 2
-                PictureBox2.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 3
-                PictureBox3.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 4
-                PictureBox4.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 5
-                PictureBox5.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 6
-                PictureBox6.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 7
-                PictureBox7.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png"))
+                Call sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = descrizione
@@ -393,27 +399,28 @@ Partial Public Class FullGraphicScoreboard
     ''' </summary>
     Private Sub servizio_carico_image_pict(ByVal indice As Integer, ByVal directory As String, ByVal descrizione As String, ByVal durata As Integer, ByVal centralle_si_no As Integer, ByVal pos As Integer)
         ' Any load failure, such as a missing or unreadable file or an empty path, is caught. The
-        ' slot then keeps its previous picture, while the labels and saved values below are still
+        ' slot then shows the placeholder picture, while the labels and saved values below are still
         ' updated.
         Try
             Select Case indice
                 Case 1
                     ' Image.FromFile keeps the file open while the returned Image exists.
-                    PictureBox1.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(directory)))
                 Case 2
-                    PictureBox2.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(directory)))
                 Case 3
-                    PictureBox3.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(directory)))
                 Case 4
-                    PictureBox4.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(directory)))
                 Case 5
-                    PictureBox5.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(directory)))
                 Case 6
-                    PictureBox6.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(directory)))
                 Case 7
-                    PictureBox7.Image = Image.FromFile(Path.Combine(directory))
+                    Call sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(directory)))
             End Select
         Catch ex As Exception
+            Call servizio_cancello_immagine(indice)
         End Try
 
         If centralle_si_no = 1 Then
