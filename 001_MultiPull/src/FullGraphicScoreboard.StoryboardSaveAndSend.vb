@@ -1,5 +1,6 @@
 Imports System.Threading.Thread
 Imports System.IO
+Imports System.Data.SqlServerCe
 Imports MultiPullMessage
 Imports MultiPullObjectModelSpotLight.console
 Imports MultiPullObjectModelSpotLight.model
@@ -10,60 +11,77 @@ Partial Public Class FullGraphicScoreboard
     Inherits System.Windows.Forms.Form
 
     Private Sub salvo_su_tab()
-        Dim elementi_operate As New U_OpenDB.parametri_operate_db
-        Dim operate_db As New U_OpenDB.parametri_operate_db
-        operate_db.query_operate = "DELETE FROM tab_FGS1 WHERE IP='" & appo & "' AND nome_tab='" & appo1 & "' AND nome_story='" & appo2 & "'"
-        U_OpenDB.operate_db_multi(operate_db)
+        esegui_fgs("DELETE FROM tab_FGS1 WHERE IP=@p0 AND nome_tab=@p1 AND nome_story=@p2", appo, appo1, appo2)
         If dt_immagini.Rows.Count > 0 Then
             For index = 0 To dt_immagini.Rows.Count - 1
                 Select Case dt_immagini.Rows(index).Item("tipo")
                     Case Is = "images"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, durata, posizione, nome_image, info3, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'images', " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', '" & dt_immagini.Rows(index).Item("info3") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, durata, posizione, nome_image, info3, tcpusb) values (@p0, @p1, @p2, 'images', @p3, @p4, @p5, @p6, @p7)", appo, appo1, appo2, dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), Convert.ToString(dt_immagini.Rows(index).Item("info3")), tipo_collegamento)
                     Case Is = "class"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info4, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'class', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & dt_immagini.Rows(index).Item("info1") & ", '" & dt_immagini.Rows(index).Item("info4") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info4, tcpusb) values (@p0, @p1, @p2, 'class', @p3, @p4, @p5, @p6, @p7, @p8, @p9)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), dt_immagini.Rows(index).Item("info1"), Convert.ToString(dt_immagini.Rows(index).Item("info4")), tipo_collegamento)
                     Case Is = "classgg"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info4, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'classgg', " & 0 & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', '" & dt_immagini.Rows(index).Item("info4") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info4, tcpusb) values (@p0, @p1, @p2, 'classgg', 0, @p3, @p4, @p5, @p6, @p7)", appo, appo1, appo2, dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), Convert.ToString(dt_immagini.Rows(index).Item("info4")), tipo_collegamento)
                     Case Is = "entry"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info2, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'entry', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & dt_immagini.Rows(index).Item("info1") & ", " & dt_immagini.Rows(index).Item("info2") & ", " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info2, tcpusb) values (@p0, @p1, @p2, 'entry', @p3, @p4, @p5, @p6, @p7, @p8, @p9)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), dt_immagini.Rows(index).Item("info1"), dt_immagini.Rows(index).Item("info2"), tipo_collegamento)
                     Case Is = "final"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info3, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'final', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & dt_immagini.Rows(index).Item("info1") & ", '" & dt_immagini.Rows(index).Item("info3") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info3, tcpusb) values (@p0, @p1, @p2, 'final', @p3, @p4, @p5, @p6, @p7, @p8, @p9)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), dt_immagini.Rows(index).Item("info1"), Convert.ToString(dt_immagini.Rows(index).Item("info3")), tipo_collegamento)
                     Case Is = "odt"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'odt', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & dt_immagini.Rows(index).Item("info1") & ", " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, tcpusb) values (@p0, @p1, @p2, 'odt', @p3, @p4, @p5, @p6, @p7, @p8)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), dt_immagini.Rows(index).Item("info1"), tipo_collegamento)
                     Case Is = "time"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'time', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb) values (@p0, @p1, @p2, 'time', @p3, @p4, @p5, @p6, @p7)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), tipo_collegamento)
                     Case Is = "video"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, durata, posizione, nome_image, info3, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'video', " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', '" & dt_immagini.Rows(index).Item("info3") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, durata, posizione, nome_image, info3, tcpusb) values (@p0, @p1, @p2, 'video', @p3, @p4, @p5, @p6, @p7)", appo, appo1, appo2, dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), Convert.ToString(dt_immagini.Rows(index).Item("info3")), tipo_collegamento)
                     Case Is = "results"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'results', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb) values (@p0, @p1, @p2, 'results', @p3, @p4, @p5, @p6, @p7)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), tipo_collegamento)
                     Case Is = "winners"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'winners', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & dt_immagini.Rows(index).Item("info1") & ", " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, tcpusb) values (@p0, @p1, @p2, 'winners', @p3, @p4, @p5, @p6, @p7, @p8)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), dt_immagini.Rows(index).Item("info1"), tipo_collegamento)
                     Case Is = "bandiere"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, durata, posizione, nome_image, info3, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'bandiere', " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', '" & dt_immagini.Rows(index).Item("info3") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, durata, posizione, nome_image, info3, tcpusb) values (@p0, @p1, @p2, 'bandiere', @p3, @p4, @p5, @p6, @p7)", appo, appo1, appo2, dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), Convert.ToString(dt_immagini.Rows(index).Item("info3")), tipo_collegamento)
                     Case Is = "ShootersF"
-                        elementi_operate.query_operate = "INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info2, info3, tcpusb) values ('" & appo & "', '" & appo1 & "', '" & appo2 & "', 'ShootersF', " & dt_immagini.Rows(index).Item("gara") & ", " & dt_immagini.Rows(index).Item("durata") & ", " & dt_immagini.Rows(index).Item("posizione") & ", '" & dt_immagini.Rows(index).Item("nome_image") & "', " & dt_immagini.Rows(index).Item("info1") & ", " & dt_immagini.Rows(index).Item("info2") & ", '" & dt_immagini.Rows(index).Item("info3") & "', " & tipo_collegamento & ")"
-                        U_OpenDB.operate_db_multi(elementi_operate)
+                        esegui_fgs("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info2, info3, tcpusb) values (@p0, @p1, @p2, 'ShootersF', @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)", appo, appo1, appo2, dt_immagini.Rows(index).Item("gara"), dt_immagini.Rows(index).Item("durata"), dt_immagini.Rows(index).Item("posizione"), Convert.ToString(dt_immagini.Rows(index).Item("nome_image")), dt_immagini.Rows(index).Item("info1"), dt_immagini.Rows(index).Item("info2"), Convert.ToString(dt_immagini.Rows(index).Item("info3")), tipo_collegamento)
                 End Select
             Next
         End If
     End Sub
 
+    ''' <summary>
+    ''' Runs one statement on tab_FGS1 with its values bound in order as @p0, @p1, ... An error is
+    ''' logged and shown, as U_OpenDB.operate_db_multi does.
+    ''' </summary>
+    Private Sub esegui_fgs(query As String, ParamArray valori() As Object)
+        Using cmd As New SqlCeCommand(query, connessione_db)
+            For k = 0 To valori.Length - 1
+                cmd.Parameters.AddWithValue("@p" & k, valori(k))
+            Next
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                log.Error(query, ex)
+                MessageBox.Show(ex.Message)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>The stored slides of the chosen unit (appo, appo1, appo2).</summary>
+    Private Function leggo_storyboard() As DataTable
+        Dim tabella As New DataTable
+        Using cmd As New SqlCeCommand("SELECT * FROM tab_FGS1 WHERE IP=@p0 AND nome_tab=@p1 AND nome_story=@p2", connessione_db)
+            cmd.Parameters.AddWithValue("@p0", appo)
+            cmd.Parameters.AddWithValue("@p1", appo1)
+            cmd.Parameters.AddWithValue("@p2", appo2)
+            tabella.Load(cmd.ExecuteReader())
+        End Using
+        Return tabella
+    End Function
+
     Private Sub MaskedTextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTextBox1.Leave
+        Dim durata As Integer
+        If Not Integer.TryParse(MaskedTextBox1.Text, durata) Then Exit Sub
         If dt_immagini.Rows.Count > 0 Then
             For b = 0 To dt_immagini.Rows.Count - 1
                 If dt_immagini.Rows(b).Item("posizione") = image_rif Then
                     dt_immagini.Rows(b).Item("durata") = MaskedTextBox1.Text
-                    maskdurata_scorre(rif_identity_mask) = CInt(MaskedTextBox1.Text)
+                    maskdurata_scorre(rif_identity_mask) = durata
                     salvo_su_tab()
                     Exit For
                 End If
@@ -74,7 +92,7 @@ Partial Public Class FullGraphicScoreboard
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Cursor = Cursors.WaitCursor
         If appo <> "" And appo1 <> "" And appo2 <> "" Then
-            Dim tabella As System.Data.DataTable = U_OpenDB.GetTable("SELECT * FROM tab_FGS1 WHERE IP='" & appo & "' AND nome_tab='" & appo1 & "' AND nome_story='" & appo2 & "'")
+            Dim tabella As System.Data.DataTable = leggo_storyboard()
             If tabella.Rows.Count > 0 Then
                 Dim App As StoryBoard = GestioneFgs.GenerateSimpleStoryboard(tabella, appo2)
                 Dim rmLock As RemoteMessage
@@ -110,7 +128,7 @@ Partial Public Class FullGraphicScoreboard
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim tabella As System.Data.DataTable = U_OpenDB.GetTable("SELECT * FROM tab_FGS1 WHERE IP='" & appo & "' AND nome_tab='" & appo1 & "' AND nome_story='" & appo2 & "'")
+        Dim tabella As System.Data.DataTable = leggo_storyboard()
         If tabella.Rows.Count > 0 Then
             Dim saveBackupFileDialog = New SaveFileDialog() With {
                 .Filter = "MultiPullStoryBoard.dat|*.dat",
@@ -120,7 +138,7 @@ Partial Public Class FullGraphicScoreboard
             If saveBackupFileDialog.ShowDialog() = DialogResult.OK Then
                 Dim fileNamePath = saveBackupFileDialog.FileName
                 File.WriteAllBytes(fileNamePath, MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(
-                              GestioneFgs.GenerateSimpleStoryboard(tabella, appo1)))
+                              GestioneFgs.GenerateSimpleStoryboard(tabella, appo2)))
             End If
         End If
     End Sub
