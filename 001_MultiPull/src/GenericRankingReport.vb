@@ -20,6 +20,7 @@ Public Class GenericRankingReport
     ''' </summary>
     Public draft As Boolean = True
     Public PosizioneInClassificaRicalcolo As Integer = 0
+    Private ReadOnly draftFont As New System.Drawing.Font("Arial", 60)
     Public UniqueList As Boolean
 
     Public Sub New(_model As RankingModelUWP.generic.LiveRankingGenericRequest, _numero_piattelli As String, _decodeCampo As Boolean, _BlackAndWhite As Integer, _vedo_premi As Integer, Optional _UniqueList As Boolean = False)
@@ -301,7 +302,7 @@ Public Class GenericRankingReport
         If draft = True Then
             ' creiamo il font per la scritta diagonale DRAFT
             Me.CurrentPage.ForeColor = System.Drawing.Color.FromArgb(10, 197, 207, 24)
-            Me.CurrentPage.Font = New System.Drawing.Font("Arial", 60)
+            Me.CurrentPage.Font = draftFont
             ' TextAngle is given in tenths of a degree, so -450 turns the text 45 degrees.
             Me.CurrentPage.TextAngle = -450
             ' Position and box size are in inches. The box starts 2.489 in from the left and 5 in
