@@ -19,7 +19,7 @@ Public Class GenericRisultati
         Return numero_campo
     End Function
     ''' <summary>
-    ''' Letters with no case, J and K among them, give 0, as does any other text.
+    ''' Letters with no case give 0, as does any other text.
     ''' </summary>
     Public Shared Function lettera_numero(lettera_usata As String)
         Dim numero_campo As Integer
@@ -42,11 +42,11 @@ Public Class GenericRisultati
                 numero_campo = 8
             Case "I"
                 numero_campo = 9
-            Case "L"
+            Case "J"
                 numero_campo = 10
-            Case "M"
+            Case "K"
                 numero_campo = 11
-            Case "N"
+            Case "L"
                 numero_campo = 12
         End Select
         Return numero_campo
