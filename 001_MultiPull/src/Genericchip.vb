@@ -49,7 +49,7 @@ Public Class GenericChip
         Dim serverip As String = stringa_conn
         Dim userid As String = "chip_user"
         Dim passAccess As String = "YOUR_DB_PASSWORD"
-        MySQL_conn_chipdb.ConnectionString = "server=" & serverip & ";user id=" & userid & ";password=" & passAccess & ";database=db_chip;SslMode=none;AllowPublicKeyRetrieval=true"
+        MySQL_conn_chipdb.ConnectionString = "server=" & serverip & ";user id=" & userid & ";password=" & passAccess & ";database=db_chip;SslMode=Preferred;AllowPublicKeyRetrieval=true"
         If stringa_conn = "localhost" Or stringa_conn = "127.0.0.1" Then
             chip_DB_ok = 1
         Else
@@ -140,15 +140,15 @@ Public Class GenericChip
                     ' caller's value.
                     If chip_setup_si_no > 0 Then
                         uso_setup = 0
-                        ' uso_setup becomes 1 when the start year is below the setup year, or else
-                        ' the start month is below the setup month, or else the start day is at or
-                        ' below the setup day. The string parts are compared as numbers with the
-                        ' Integer parts of last_setup.
+                        ' uso_setup becomes 1 when the start year is below the setup year, or in
+                        ' the setup year the start month is below the setup month, or in the setup
+                        ' month the start day is at or below the setup day. The string parts are
+                        ' compared as numbers with the Integer parts of last_setup.
                         If da_anno < last_setup.Year Then uso_setup = 1
-                        If uso_setup = 0 Then
+                        If uso_setup = 0 And da_anno = last_setup.Year Then
                             If da_mese < last_setup.Month Then uso_setup = 1
                         End If
-                        If uso_setup = 0 Then
+                        If uso_setup = 0 And da_anno = last_setup.Year And da_mese = last_setup.Month Then
                             If da_giorno <= last_setup.Day Then uso_setup = 1
                         End If
                         ' With uso_setup = 1 the range reaches back to the last setup, so rows
@@ -517,7 +517,7 @@ Public Class GenericChip
         Dim serverip As String = stringa_conn
         Dim userid As String = "ep_user"
         Dim passAccess As String = "YOUR_DB_PASSWORD"
-        MySQL_conn_ep001db.ConnectionString = "server=" & serverip & ";user id=" & userid & ";password=" & passAccess & ";database=ep0001;SslMode=none;AllowPublicKeyRetrieval=True"
+        MySQL_conn_ep001db.ConnectionString = "server=" & serverip & ";user id=" & userid & ";password=" & passAccess & ";database=ep0001;SslMode=Preferred;AllowPublicKeyRetrieval=True"
         ep001_DB_ok = 100
         ' provo ad aprire la connessione
         Try
