@@ -10,9 +10,12 @@ Public Class Generiche_Tutte
     ''' </summary>
     Public Shared Function Immagine_Pulsante_Help(button_with As String, button_height As String)
         Dim path_immagine As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/helpicona.jpeg")
-        Dim immagine_originale As New Bitmap(Image.FromFile(path_immagine))
-        Dim immagine_ridotta As New Bitmap(CType(immagine_originale, Image), CInt(button_with), CInt(button_height))
-        Return immagine_ridotta
+        Using immagine_file As Image = Image.FromFile(path_immagine)
+            Using immagine_originale As New Bitmap(immagine_file)
+                Dim immagine_ridotta As New Bitmap(CType(immagine_originale, Image), CInt(button_with), CInt(button_height))
+                Return immagine_ridotta
+            End Using
+        End Using
     End Function
 
     ''' <summary>
