@@ -45,7 +45,7 @@ Partial Public Class GestioneClassifiche
         End If
 
         ' The swap below touches rows 0 to 5.
-        If dt_lavorazione.Rows.Count < 5 Then Exit Function
+        If dt_lavorazione.Rows.Count < 6 Then Exit Function
 
 
         ' Rows 0 and 3 head the three-row blocks at positions 1 and 4. If row 3 has the higher
@@ -63,7 +63,7 @@ Partial Public Class GestioneClassifiche
         End If
 
         ' The swap below touches rows 6 to 11.
-        If dt_lavorazione.Rows.Count < 11 Then Exit Function
+        If dt_lavorazione.Rows.Count < 12 Then Exit Function
 
         ' This is the same swap for the blocks headed by rows 6 and 9 (positions 7 and 10), which
         ' take ranks 3 and 4.
