@@ -306,7 +306,7 @@ Partial Public Class GestioneClassifiche
                   Next
                 End If
                 ' Minimum pass. In tira order, each shooter goes to the first quota row with the
-                ' same cat whose remaining min is above zero, and that min counts down.
+                ' same cat whose remaining min is above zero, and that min and max count down.
                 If tira.Rows.Count > 0 Then
                   For j = 0 To tira.Rows.Count - 1
                     For l = 0 To tipo_dett_class.Rows.Count - 1
@@ -318,6 +318,7 @@ Partial Public Class GestioneClassifiche
                           tira.Rows.Item(j)("inserisco") = 1
                           conta = conta + 1
                           min_tra_cat(l) -= 1
+                          max_tra_cat(l) -= 1
                           Exit For
                         End If
                       End If
@@ -325,15 +326,15 @@ Partial Public Class GestioneClassifiche
                   Next
                 End If
 
-                ' Maximum pass. Shooters flagged in the minimum pass are not skipped, so a shooter
-                ' who filled a minimum slot also uses a max slot of the same category.
+                ' Maximum pass. Shooters flagged in the minimum pass, who already hold a max
+                ' slot of their category, are skipped, so they are not counted twice.
                 If tira.Rows.Count > 0 Then
                   For j = 0 To tira.Rows.Count - 1
                     For l = 0 To tipo_dett_class.Rows.Count - 1
                       Dim ritorno2 As DataRow()
                       'verifica idoneità massima
                       ritorno2 = tabella_classifica_generale_filtrata_team.Select("pettorale=" & tira.Rows(j)("pettorale"))
-                      If ritorno2.Length > 0 Then
+                      If ritorno2.Length > 0 AndAlso tira.Rows.Item(j)("inserisco") = 0 Then
                         ' When this category's max is used up and a previous quota row still has
                         ' room, one slot moves from the previous row to this one, so the check
                         ' below succeeds. For example, max {2, 0} and a shooter of row 1's
