@@ -217,7 +217,8 @@ Partial Public Class GestioneClassifiche
                 For jj As Integer = 0 To 21
                     ' Fields are compared by numeric value, not as text, so "10" and "10.0" count
                     ' as equal.
-                    If Val(vt_totale_old(jj)) = Val(vt_totale_new(jj)) Then
+                    Dim sep_dec As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+                    If Val(Replace(vt_totale_old(jj), sep_dec, ".")) = Val(Replace(vt_totale_new(jj), sep_dec, ".")) Then
                     Else
                         diffe = 1
                         Exit For
