@@ -275,7 +275,7 @@ Partial Public Class GestioneClassifiche
                         dv_mg.Sort = "tot_finale DESC, shf1 DESC, nome ASC"
                         Dim dt_mg As DataTable = dv_mg.ToTable()
 
-                        If dt_mg.Rows.Count < 1 Then
+                        If dt_mg.Rows.Count < 2 Then
                         Else
                             ' 10 and 9 lead the tot_MG sort below and place these two rows first
                             ' and second. ToTable copies values, so the numbers carry into
@@ -289,7 +289,7 @@ Partial Public Class GestioneClassifiche
                         dv_joint_medals.Sort = "S1 DESC, sh1 DESC, S2 DESC, sh2 DESC, nome ASC"
                         Dim dt_joint_medals As DataTable = dv_joint_medals.ToTable()
 
-                        If dt_joint_medals.Rows.Count < 3 Then
+                        If dt_joint_medals.Rows.Count < 5 Then
                         Else
 
                             ' Row 1 is compared on its first series and row 4 on its second; the
