@@ -415,8 +415,9 @@ Partial Public Class GestioneClassifiche
     ''' </summary>
     Public Shared Function ConnectAndSendUWP(pHostName As String, rankingJason As String, Optional ByVal RequestReply As Boolean = False, Optional ByVal pPort As Integer = 2345, Optional ByVal connTimeoutMs As Integer = 2000) As String
         Dim res As String = "00"
+        Dim tcpClient As Net.Sockets.TcpClient = Nothing
         Try
-            Dim tcpClient As Net.Sockets.TcpClient = New TcpClientWithTimeout(pHostName, pPort, connTimeoutMs).Connect
+            tcpClient = New TcpClientWithTimeout(pHostName, pPort, connTimeoutMs).Connect
             Dim networkStream As Net.Sockets.NetworkStream = tcpClient.GetStream()
 
             Dim rankingByte = New [Byte](Text.Encoding.UTF8.GetBytes(rankingJason).Length - 1 + 4) {}
@@ -457,6 +458,8 @@ Partial Public Class GestioneClassifiche
         Catch ex As Exception
             log.Error(ex)
             Return "02"
+        Finally
+            If tcpClient IsNot Nothing Then tcpClient.Close()
         End Try
     End Function
 
@@ -470,8 +473,9 @@ Partial Public Class GestioneClassifiche
         Dim res As String = "00"
         rankingJason = rankingJason + endCommand
 
+        Dim tcpClient As Net.Sockets.TcpClient = Nothing
         Try
-            Dim tcpClient As Net.Sockets.TcpClient = New TcpClientWithTimeout(pHostName, pPort, connTimeoutMs).Connect
+            tcpClient = New TcpClientWithTimeout(pHostName, pPort, connTimeoutMs).Connect
             Dim networkStream As Net.Sockets.NetworkStream = tcpClient.GetStream()
 
             Dim rankingByte = New [Byte](Text.Encoding.Unicode.GetBytes(rankingJason).Length - 1) {}
@@ -507,6 +511,8 @@ Partial Public Class GestioneClassifiche
             Return "01" 'TIMEOUT EXCEPTION
         Catch ex As Exception
             Return "02"
+        Finally
+            If tcpClient IsNot Nothing Then tcpClient.Close()
         End Try
     End Function
 
