@@ -111,7 +111,9 @@ Partial Public Class GestioneClassifiche
                     Dim val_punteggio
                     For k1 = 0 To nome_campi_numerici.Length - 1
                         If Not IsDBNull(dt(k)(nome_campi_numerici(k1))) Then
-                            val_punteggio = dt(k)(nome_campi_numerici(k1))
+                            val_punteggio = Convert.ToString(dt(k)(nome_campi_numerici(k1)), System.Globalization.CultureInfo.InvariantCulture)
+                        Else
+                            val_punteggio = "NULL"
                         End If
                         If k1 = 0 Then
                             If nome_campi_numerici(k1) = "" Then
