@@ -23,9 +23,9 @@ Partial Public Class GestioneClassifiche
         ds_classifica = New DataSet_mp.tab_classificheDataTable
         ds_classifica_team = New DataSet_mp.tab_classificheDataTable
         Dim dt_gare_criterio As DataTable 'NOME TABELLA
-        ' The criterion table is read for vg_gara_sel, while the shooter, result and squad lookups
-        ' below filter on gara_sel.
-        dt_gare_criterio = GetTable("SELECT * FROM tab_gare_criterio_speciale  WHERE gara=" & vg_gara_sel)
+        ' The criterion table is read for gara_sel, like the shooter, result and squad lookups
+        ' below.
+        dt_gare_criterio = GetTable("SELECT * FROM tab_gare_criterio_speciale  WHERE gara=" & gara_sel)
         If dt_gare_criterio.Rows.Count > 0 Then
             ' Keeps only the distinct criterion values; each one is processed once.
             Dim dt_gare_criterio_if As DataTable = dt_gare_criterio.DefaultView.ToTable(True, "criterio")
@@ -115,9 +115,8 @@ Partial Public Class GestioneClassifiche
                                         rowT("serie6") = 0
                                         rowT("serie7") = 0
                                         rowT("serie8") = 0
-                                        ' The clay count comes from the global vg_n_piatt_serie,
-                                        ' not from the n_piatt_serie parameter.
-                                        rowT("n_piattelli") = vg_n_piatt_serie
+                                        ' The clay count comes from the n_piatt_serie parameter.
+                                        rowT("n_piattelli") = n_piatt_serie
                                         rowT("tot_qualifica") = 0
                                         rowT("tot_qualifica_vista") = ""
                                         rowT("tot_finale") = 0
@@ -227,7 +226,7 @@ Partial Public Class GestioneClassifiche
                                         rowTiraR("serie8") = 0
                                     End If
 
-                                    Dim tipo_disciplina_team As Integer = estrai_tipo_disciplina(vg_discipline_atene)
+                                    Dim tipo_disciplina_team As Integer = estrai_tipo_disciplina(discipline_atene)
                                     ' Series are moved between slots only for discipline types 1
                                     ' to 3. Both n_piatt_serie / n_piatt_ind and campi_usati must
                                     ' be at most 8, and a reference field must be set. The
