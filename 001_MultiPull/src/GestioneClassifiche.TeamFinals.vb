@@ -43,19 +43,19 @@ Partial Public Class GestioneClassifiche
                         Dim elenco_pettorali() As DataRow = ds_risultati.Select("gara=" & gara & " AND pettorale= " & dt_tmp(0).Item("pettorale") & " AND flag= " & 1 & "AND serie='" & "SQ" & "'")
                         If elenco_pettorali.Length > 0 Then
                             For j As Integer = 0 To elenco_pettorali.Length - 1
-                                If Not IsDBNull(elenco_pettorali(0).Item("cod_class_SQ")) Then
+                                If Not IsDBNull(elenco_pettorali(j).Item("cod_class_SQ")) Then
                                     ' cod_class_SQ is a ";" list in which each "A" moves on to the
                                     ' next shoot-off index. The index reached at the token equal
                                     ' to codice picks which "+" part of totale belongs here. For
                                     ' example, "3;A;7" with codice 7 and totale "24+2+1" gives
                                     ' index 2, so shq2 becomes 1.
-                                    Dim split_percorso() As String = Split(elenco_pettorali(0).Item("cod_class_SQ"), ";")
+                                    Dim split_percorso() As String = Split(elenco_pettorali(j).Item("cod_class_SQ"), ";")
                                     Dim punti(5) As String
                                     ' The Split result replaces the six-element array, so its
                                     ' length follows the totale string. The Length checks below
                                     ' avoid reading past the end and leave the shqN column as it
                                     ' was when that part is missing.
-                                    punti = elenco_pettorali(0).Item("totale").Split("+")
+                                    punti = elenco_pettorali(j).Item("totale").Split("+")
                                     Dim indice_valore As Integer = 1
                                     For h As Integer = 0 To split_percorso.Length - 1
                                         If split_percorso(h) = "A" Then
@@ -104,12 +104,12 @@ Partial Public Class GestioneClassifiche
                                             End If
                                         End If
                                     Next
-                                    ' Appends the shoot-off text to the displayed qualification
-                                    ' total, so "24" becomes "24+1".
-                                    dt_lavorazione.Rows(i).Item("tot_qualifica_vista") = dt_lavorazione.Rows(i).Item("tot_qualifica_vista") & dt_lavorazione.Rows(i).Item("shoot_off_qua")
-                                    dt_lavorazione.AcceptChanges()
                                 End If
                             Next
+                            ' Appends the shoot-off text of all the rows once to the displayed
+                            ' qualification total, so "24" becomes "24+1".
+                            dt_lavorazione.Rows(i).Item("tot_qualifica_vista") = dt_lavorazione.Rows(i).Item("tot_qualifica_vista") & dt_lavorazione.Rows(i).Item("shoot_off_qua")
+                            dt_lavorazione.AcceptChanges()
                         End If
                     End If
                 End If
@@ -162,6 +162,7 @@ Partial Public Class GestioneClassifiche
                 End If
                 If presenti > 0 Then
                     cont_pettorali = cont_pettorali + 1
+                    presenti = 0
                 End If
             Next
         End If
@@ -263,7 +264,7 @@ Partial Public Class GestioneClassifiche
                     If Mid(piattelli_gara(5), k, 1) = "1" Then
                         cont_b1 = cont_b1 + 1
                     End If
-                    If Mid(piattelli_gara(5), k, 1) = "1" Or Mid(piattelli_gara(4), k, 1) = "0" Then
+                    If Mid(piattelli_gara(5), k, 1) = "1" Or Mid(piattelli_gara(5), k, 1) = "0" Then
                         dati_completi = 1
                     End If
                     If Mid(piattelli_gara(5), k, 1) = "2" Then
@@ -324,10 +325,10 @@ Partial Public Class GestioneClassifiche
                         Dim elenco_pettorali() As DataRow = ds_risultati.Select("gara=" & gara & " AND pettorale= " & dt_tmp(0).Item("pettorale") & " AND flag= " & 1 & "AND serie='" & "SS" & "'")
                         If elenco_pettorali.Length > 0 Then
                             For j As Integer = 0 To elenco_pettorali.Length - 1
-                                If Not IsDBNull(elenco_pettorali(0).Item("cod_class_SS")) Then
-                                    Dim split_percorso() As String = Split(elenco_pettorali(0).Item("cod_class_SS"), ";")
+                                If Not IsDBNull(elenco_pettorali(j).Item("cod_class_SS")) Then
+                                    Dim split_percorso() As String = Split(elenco_pettorali(j).Item("cod_class_SS"), ";")
                                     Dim punti(5) As String
-                                    punti = elenco_pettorali(0).Item("totale").Split("+")
+                                    punti = elenco_pettorali(j).Item("totale").Split("+")
                                     Dim indice_valore As Integer = 1
                                     For h As Integer = 0 To split_percorso.Length - 1
                                         If split_percorso(h) = "A" Then
@@ -405,6 +406,7 @@ Partial Public Class GestioneClassifiche
                 End If
                 If presenti_oro > 0 Then
                     cont_pettorali_oro = cont_pettorali_oro + 1
+                    presenti_oro = 0
                 End If
             Next
         End If
@@ -500,7 +502,7 @@ Partial Public Class GestioneClassifiche
                     If Mid(piattelli_gara_oro(5), k, 1) = "1" Then
                         cont_b2 = cont_b2 + 1
                     End If
-                    If Mid(piattelli_gara_oro(5), k, 1) = "1" Or Mid(piattelli_gara_oro(4), k, 1) = "0" Then
+                    If Mid(piattelli_gara_oro(5), k, 1) = "1" Or Mid(piattelli_gara_oro(5), k, 1) = "0" Then
                         dati_completi_oro = 1
                     End If
                     If Mid(piattelli_gara_oro(5), k, 1) = "2" Then
@@ -553,10 +555,10 @@ Partial Public Class GestioneClassifiche
                         Dim elenco_pettorali() As DataRow = ds_risultati.Select("gara=" & gara & " AND pettorale= " & dt_tmp(0).Item("pettorale") & " AND flag= " & 1 & "AND serie='" & "SF" & "'")
                         If elenco_pettorali.Length > 0 Then
                             For j As Integer = 0 To elenco_pettorali.Length - 1
-                                If Not IsDBNull(elenco_pettorali(0).Item("cod_class_SF")) Then
-                                    Dim split_percorso() As String = Split(elenco_pettorali(0).Item("cod_class_SF"), ";")
+                                If Not IsDBNull(elenco_pettorali(j).Item("cod_class_SF")) Then
+                                    Dim split_percorso() As String = Split(elenco_pettorali(j).Item("cod_class_SF"), ";")
                                     Dim punti(5) As String
-                                    punti = elenco_pettorali(0).Item("totale").Split("+")
+                                    punti = elenco_pettorali(j).Item("totale").Split("+")
                                     Dim indice_valore As Integer = 1
                                     For h As Integer = 0 To split_percorso.Length - 1
                                         If split_percorso(h) = "A" Then
