@@ -261,13 +261,13 @@ Partial Public Class GestioneClassifiche
                         Case 5, 6, 7, 8
                             campo_serie = campo_serie - 4
                     End Select
-                ' Two fields: series 1, 3, 5 and 7 go to column 1, series 6 and 8 to column 2, and
-                ' series 2 and 4 keep their number.
+                ' Two fields: series 1, 3, 5 and 7 go to column 1, and series 2, 4, 6 and 8 to
+                ' column 2.
                 Case 3, 9
                     Select Case campo_serie
                         Case 1, 3, 5, 7
                             campo_serie = 1
-                        Case 6, 8
+                        Case 2, 4, 6, 8
                             campo_serie = 2
                     End Select
                 ' Six series on three fields: series 4 to 6 and 7 to 8 fold back onto columns 1 to
