@@ -37,6 +37,7 @@ Public Class MenuCampo
             _MenuCampoSubReport = New MenuCampoSub
             Me.MenuCampoSub.Report = _MenuCampoSubReport
         End If
+        contatore = 1
         Dim piclogo As New Picture
         piclogo = Me.Sections("ReportHeader1").Controls("Picture1")
         Dim titoloreport As New Label
@@ -417,8 +418,8 @@ Public Class MenuCampo
 
         dt_MenuCamposubreport.Rows.Add(dr_MenuCamposubreport)
         dt_MenuCamposubreport.AcceptChanges()
-        ' contatore is not reset in this class, so a second run of the same instance continues
-        ' from 6.
+        ' contatore is reset in ReportStart, so a second run of the same instance starts again
+        ' from 1.
         contatore += 1
         ' The subreport's Report is assigned in ReportStart, which runs before any band is
         ' formatted. The same table instance is assigned again for every round.
