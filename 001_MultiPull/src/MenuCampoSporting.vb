@@ -14,6 +14,9 @@ Imports System.IO
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            For Each pic In {Picture14, Picture15, Picture2, Picture3, Picture4, Picture5, Picture6, Picture7, Picture9, Picture10, Picture11, Picture12, SponsorUnico}
+                If pic IsNot Nothing AndAlso pic.Image IsNot Nothing Then pic.Image.Dispose()
+            Next
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -421,7 +424,7 @@ Imports System.IO
         If Disciplina = "" Then
             Pic14.Visible = False
         Else
-            Pic14.Image = New Bitmap(Disciplina)
+            Pic14.Image = LoadImage(Disciplina)
         End If
 
 
@@ -441,7 +444,7 @@ Imports System.IO
         ' the picture instead of failing.
         If File.Exists(logo1) Then
             PicSponsorFed.Visible = True
-            PicSponsorFed.Image = New Bitmap(logo1)
+            PicSponsorFed.Image = LoadImage(logo1)
         Else
             PicSponsorFed.Visible = False
         End If
@@ -461,7 +464,7 @@ Imports System.IO
 
         If File.Exists(logo) Then
             PictLog.Visible = True
-            PictLog.Image = New Bitmap(logo)
+            PictLog.Image = LoadImage(logo)
         Else
             PictLog.Visible = False
         End If
@@ -485,7 +488,7 @@ Imports System.IO
 
             If File.Exists(logoUnico) Then
                 SponsorUnico.Visible = True
-                SponsorUnico.Image = New Bitmap(logoUnico)
+                SponsorUnico.Image = LoadImage(logoUnico)
                 ' Stretch replaces the layout's Zoom, so the banner fills its whole 4.626 by 0.512
                 ' inch box without keeping its aspect ratio. The box spans from 1.575 to 6.201
                 ' inches, covering the slot row but stopping before Picture3 at 6.299.
@@ -506,7 +509,7 @@ Imports System.IO
             ' 1.526 and Picture5 at 2.122.
             If File.Exists(logo2) Then
                 Pic4.Visible = True
-                Pic4.Image = New Bitmap(logo2)
+                Pic4.Image = LoadImage(logo2)
             Else
                 Pic4.Visible = False
             End If
@@ -520,7 +523,7 @@ Imports System.IO
 
             If File.Exists(logo3) Then
                 Pic5.Visible = True
-                Pic5.Image = New Bitmap(logo3)
+                Pic5.Image = LoadImage(logo3)
             Else
                 Pic5.Visible = False
             End If
@@ -534,7 +537,7 @@ Imports System.IO
 
             If File.Exists(logo4) Then
                 Pic6.Visible = True
-                Pic6.Image = New Bitmap(logo4)
+                Pic6.Image = LoadImage(logo4)
             Else
                 Pic6.Visible = False
             End If
@@ -548,7 +551,7 @@ Imports System.IO
 
             If File.Exists(logo5) Then
                 Pic7.Visible = True
-                Pic7.Image = New Bitmap(logo5)
+                Pic7.Image = LoadImage(logo5)
             Else
                 Pic7.Visible = False
             End If
@@ -564,7 +567,7 @@ Imports System.IO
 
             If File.Exists(logo6) Then
                 Pic8.Visible = True
-                Pic8.Image = New Bitmap(logo6)
+                Pic8.Image = LoadImage(logo6)
             Else
                 Pic8.Visible = False
             End If
@@ -578,7 +581,7 @@ Imports System.IO
 
             If File.Exists(logo7) Then
                 Pic9.Visible = True
-                Pic9.Image = New Bitmap(logo7)
+                Pic9.Image = LoadImage(logo7)
             Else
                 Pic9.Visible = False
             End If
@@ -592,7 +595,7 @@ Imports System.IO
 
             If File.Exists(logo8) Then
                 Pic10.Visible = True
-                Pic10.Image = New Bitmap(logo8)
+                Pic10.Image = LoadImage(logo8)
             Else
                 Pic10.Visible = False
             End If
@@ -606,7 +609,7 @@ Imports System.IO
 
             If File.Exists(logo9) Then
                 Pic11.Visible = True
-                Pic11.Image = New Bitmap(logo9)
+                Pic11.Image = LoadImage(logo9)
             Else
                 Pic11.Visible = False
             End If
@@ -622,10 +625,16 @@ Imports System.IO
 
         If File.Exists(logoMultiPull) Then
             Pic2.Visible = True
-            Pic2.Image = New Bitmap(logoMultiPull)
+            Pic2.Image = LoadImage(logoMultiPull)
         Else
             Pic2.Visible = False
         End If
     End Sub
+
+    Private Shared Function LoadImage(path As String) As Bitmap
+        Using source As New Bitmap(path)
+            Return New Bitmap(source)
+        End Using
+    End Function
 
 End Class
