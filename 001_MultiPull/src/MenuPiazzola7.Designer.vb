@@ -559,7 +559,7 @@ Partial Public Class MenuPiazzola7
     Me.Label10.MultiLine = False
     Me.Label10.Name = "Label10"
     Me.Label10.Style = "font-size: 48pt; font-weight: bold; vertical-align: middle"
-    Me.Label10.Text = "Piattello 5"
+    Me.Label10.Text = "Piattello 6"
     Me.Label10.Top = 4.72441!
     Me.Label10.Width = 4.109056!
     '
