@@ -233,7 +233,7 @@ Partial Public Class MenuPiazzola8
         Me.Label12.MultiLine = False
         Me.Label12.Name = "Label12"
         Me.Label12.Style = "font-size: 45pt; font-weight: bold; vertical-align: middle"
-        Me.Label12.Text = "Piattello 7"
+        Me.Label12.Text = "Piattello 8"
         Me.Label12.Top = 6.062992!
         Me.Label12.Width = 4.355118!
         '
@@ -553,7 +553,7 @@ Partial Public Class MenuPiazzola8
         Me.Label10.MultiLine = False
         Me.Label10.Name = "Label10"
         Me.Label10.Style = "font-size: 45pt; font-weight: bold; vertical-align: middle"
-        Me.Label10.Text = "Piattello 5"
+        Me.Label10.Text = "Piattello 6"
         Me.Label10.Top = 4.330709!
         Me.Label10.Width = 4.379921!
         '
