@@ -125,8 +125,8 @@ Namespace MultiPullRankingModels
                         Else
                             ' Outside live mode the lane is searched in the same table, only among
                             ' series up to the current one.
-                            ryb = GetFastRowByID(sSql & " WHERE " &
-                            "corsia='" & row_prec & "' AND serie<=" & appo_sCorrente)
+                            ryb = GetFastRowByID("SELECT * FROM " & myTABLENAME & " WHERE " &
+                            "corsia='" & row_prec & "' AND serie<=" & appo_sCorrente & " ORDER BY pos")
                         End If
 
                         ' No row, or a negative first column, means the previous lane has no
@@ -145,8 +145,8 @@ Namespace MultiPullRankingModels
                             rxa = GetFastRowByID("SELECT * FROM calcolo_classifica1 WHERE " &
                             "corsia='" & row_corr & "'")
                         Else
-                            rxa = GetFastRowByID(sSql & " WHERE " &
-                            "corsia='" & row_corr & "' AND serie<=" & appo_sCorrente)
+                            rxa = GetFastRowByID("SELECT * FROM " & myTABLENAME & " WHERE " &
+                            "corsia='" & row_corr & "' AND serie<=" & appo_sCorrente & " ORDER BY pos")
                         End If
 
                         ' Each lane found without a placement raises appoUnord, which shrinks the
@@ -164,7 +164,7 @@ Namespace MultiPullRankingModels
                         MyTable.Rows(x).Item("pos_l") = 1
                     End If
 
-                    row_prec = row_corr
+                    If x > Start_pos Then row_prec = row_corr
                 Next
 
                 'la ricerca delle corsie libere va rifatta dopo che il calcolo delle pos_l è stabile
@@ -354,7 +354,7 @@ Namespace MultiPullRankingModels
                             RunSQLCommand(strUpdateDB)
                         End If
 
-                        r1 = GetFastRowByID(sSql & " AND layer > -1")
+                        r1 = GetFastRowByID(sSql)
                     End While
 
                 Next
@@ -426,6 +426,7 @@ Namespace MultiPullRankingModels
                                                          " layer = " & newLayer - 1 &
                                                          " AND (cognome NOT LIKE '' AND cognome NOT LIKE 'XXXX') AND serie = " & y &
                                                          " AND pos_l = " & row_pos_l - 1)
+                                If rowprev Is Nothing Then Continue For
                                 newLayer = rowprev.Item("n_eliminati")
                             End If
 
@@ -443,20 +444,20 @@ Namespace MultiPullRankingModels
 
                     Dim MyTable As DataTable
                     sSql = "SELECT * FROM calcolo_classifica3 " &
-                            "WHERE layer = -1 AND (cognome NOT LIKE '' AND cognome NOT LIKE 'XXXX') AND serie = " & i_ser & " ORDER BY pos"
+                            "WHERE layer = -1 AND (cognome NOT LIKE '' AND cognome NOT LIKE 'XXXX') AND serie = " & i_ser + 1 & " ORDER BY pos"
                     MyTable = GetTable(sSql)
                     For Each row As DataRow In MyTable.Rows
                         If (row.Item(0) >= 0) Then
 
                             Dim rowprev As DataRow
                             Dim row_pos_l As Integer = row.Item("pos_l")
-                            ' The held-back series is scanned again here, and a row at pos_l 1
+                            ' The current series, held back above, is scanned here, and a row at pos_l 1
                             ' keeps n_eliminati without the + 1.
                             Dim newLayer As Integer = row.Item("n_eliminati")
                             If row_pos_l <> 1 Then
                                 rowprev = GetFastRowByID("SELECT * FROM calcolo_classifica3 WHERE " &
                                                          " layer = " & newLayer - 1 &
-                                                         " AND (cognome NOT LIKE '' AND cognome NOT LIKE 'XXXX') AND serie = " & i_ser &
+                                                         " AND (cognome NOT LIKE '' AND cognome NOT LIKE 'XXXX') AND serie = " & i_ser + 1 &
                                                          " AND pos_l = " & row_pos_l - 1)
                                 newLayer = rowprev.Item("n_eliminati")
                             End If
@@ -517,7 +518,7 @@ Namespace MultiPullRankingModels
                 End If
                 ' The next row is found from the pos_l read before the swap, so a swapped row can
                 ' be visited again.
-                rx = GetFastRowByID(sSql & " AND pos_l > " & rx.Item("pos_l"))
+                rx = GetFastRowByID("SELECT * FROM calcolo_classifica WHERE serie=" & Configurazione.CurrentRound & " AND pos_l > " & rx.Item("pos_l") & " ORDER BY pos_l")
             End While
 
         End Sub
