@@ -241,6 +241,7 @@ Public Class Chip_Banditi_wifi
     
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Label4.Text = ""
+        If ComboBox2.SelectedIndex < 0 Then Exit Sub
        
         ' Only configurations 1 and 11 send anything; with any other value the button does
         ' nothing.
