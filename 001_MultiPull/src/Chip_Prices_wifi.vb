@@ -424,7 +424,8 @@ Public Class Chip_Prices_wifi
 
     Private Sub Chip_Prices_wifi_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
 
-
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
         MyBase.Dispose()
 
     End Sub
