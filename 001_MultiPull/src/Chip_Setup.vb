@@ -410,6 +410,7 @@ Public Class Chip_Setup
         params10.query_operate = "UPDATE tab_cfg SET porta_chip=" & vg_chip_n_porta & " WHERE riga_buona=" & 1
         U_OpenDB.operate_db_multi(params10)
 
+        If GenericChip.apri_tab_chip("SELECT * FROM chip_tab_setup").Rows.Count = 0 Then GenericChip.update_delete_insert_db_chip("INSERT INTO chip_tab_setup () VALUES ()")
         GenericChip.update_delete_insert_db_chip("UPDATE chip_tab_setup SET max_chip='" + vg_chip_massimo + "'")
         GenericChip.update_delete_insert_db_chip("UPDATE chip_tab_setup SET cauzione='" + vg_chip_cauzione + "'")
 
