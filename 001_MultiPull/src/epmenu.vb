@@ -651,6 +651,7 @@ Public Class epmenu
         f.ShowDialog()
         ' The deposit typed comes back in appo and is kept as Chip_Setup keeps its deposit box.
         If appo <> "" Then vg_chip_cauzione = appo
+        If GenericChip.apri_tab_chip("SELECT * FROM chip_tab_setup").Rows.Count = 0 Then GenericChip.update_delete_insert_db_chip("INSERT INTO chip_tab_setup () VALUES ()")
         Using cmd As New MySql.Data.MySqlClient.MySqlCommand("UPDATE chip_tab_setup SET cauzione=@p0", MySQL_conn_chipdb)
             cmd.Parameters.AddWithValue("@p0", vg_chip_cauzione)
             cmd.ExecuteNonQuery()
