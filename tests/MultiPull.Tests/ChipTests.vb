@@ -52,9 +52,9 @@ Public Class ChipTests
 
     ''' <summary>
     ''' The statement of the customer with that card code for 1 to 5 March 2024, printed from Chip Card
-    ''' -> Reports, as the lines its export writes.
+    ''' -> Reports (with residuo, the residual-on-chip print after it), as the lines its export writes.
     ''' </summary>
-    Private Shared Function EstrattoStampato(codice As Integer) As String()
+    Private Shared Function EstrattoStampato(codice As Integer, Optional residuo As Boolean = False) As String()
         Dim testo As String() = Nothing
         Risposta = Function(dialogo)
                        If Not TypeOf dialogo Is Multi_Pull.ReportViewer Then Return False
@@ -69,7 +69,7 @@ Public Class ChipTests
             Controllo(Of DateTimePicker)(f, "DateTimePicker2").Value = New DateTime(2024, 3, 5, 12, 0, 0)
             Dim clienti As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
             DoppioClic(clienti, RigaDiCodice(clienti, codice))
-            f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
+            If residuo Then f.ResiduoSuChipToolStripMenuItem.PerformClick() Else f.RapportoEstrattoDelClienteToolStripMenuItem.PerformClick()
         Finally
             f.Close()
         End Try
@@ -410,6 +410,18 @@ Public Class ChipTests
                 Assert.Equal({"50,00", "50,00"}, testo.Skip(senza_speso + 1).Take(2).ToArray())
                 Assert.Contains("5,00", testo.Skip(Array.IndexOf(testo, "Totale")))
                 Assert.DoesNotContain(testo, Function(t) t.EndsWith(",99"))
+            End Sub)
+    End Sub
+
+    ' The residual-on-chip print totals each customer's cash once, also after a statement.
+    <Fact>
+    Public Sub Residual_print_totals_the_cash_once()
+        ConProgramma(
+            Sub()
+                EseguiChip("INSERT INTO chip_tab_iscritti (codice, cognome, nome, tipologia, cod_tip) VALUES (@p0, @p1, @p2, @p3, 1)", 990016, "PROVACHIP", "Eva", "Tipo 1")
+                EseguiChip("INSERT INTO chip_tab_report (codice, data, device, saldo, importo, importo_cassa, codice_operazione, disciplina) VALUES (@p0, @p1, 'MP01', '50,00', '50,00', '50,00', 1, 1)", 990016, New DateTime(2024, 3, 1, 8, 0, 0))
+                Dim testo As String() = EstrattoStampato(990016, True)
+                Assert.Equal("50,00", testo(Array.IndexOf(testo, "Totale") + 2))
             End Sub)
     End Sub
 
