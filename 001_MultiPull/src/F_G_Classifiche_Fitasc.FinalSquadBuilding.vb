@@ -68,6 +68,11 @@ Partial Public Class F_G_Classifiche_Fitasc
             Next
         End If
 
+        If dt_classifica_no_ranking.Rows.Count = 0 Then
+            Me.Cursor = Cursors.Arrow
+            Exit Sub
+        End If
+
         ' The flag reset runs only for individual events and classification codes below 200, and
         ' it touches only members of series F.
         If vg_code_class_estratta < 200 Then
@@ -247,7 +252,8 @@ Partial Public Class F_G_Classifiche_Fitasc
         '--------------------------------------------------------------------------------------
         Select Case CInt(GestioneClassifiche.estrai_tipo_disciplina(vg_discipline_atene))
             Case 1, 2, 3
-                If dt_classifica_no_ranking.Rows(0).Item("tipo_finale") = 1 Then
+                If IsDBNull(dt_classifica_no_ranking.Rows(0).Item("tipo_finale")) = False AndAlso _
+                      dt_classifica_no_ranking.Rows(0).Item("tipo_finale") = 1 Then
                     Dim dv As DataView
                     Dim dt2 As DataTable
 
@@ -452,8 +458,12 @@ Partial Public Class F_G_Classifiche_Fitasc
                                             If numero_gruppo > numero_pettorali_gruppo(numero_squadra) Then
                                                 numero_gruppo = 1
                                                 numero_squadra = numero_squadra + 1
-                                                ReDim Preserve numero_pettorali_gruppo(numero_squadra + 1)
-                                                numero_pettorali_gruppo(numero_squadra) = 6    '  sicuramente di 6 
+                                                If UBound(numero_pettorali_gruppo) < numero_squadra + 1 Then
+                                                    ReDim Preserve numero_pettorali_gruppo(numero_squadra + 1)
+                                                End If
+                                                If numero_pettorali_gruppo(numero_squadra) = 0 Then
+                                                    numero_pettorali_gruppo(numero_squadra) = 6    '  sicuramente di 6 
+                                                End If
                                             End If
                                         End If
                                     End If
@@ -491,7 +501,7 @@ Partial Public Class F_G_Classifiche_Fitasc
                                     End If
                                     Mid(finale4, vg_code_class_estratta + 1, 1) = 1
                                     ds_tiratori.Rows(zz5).Item("finale") = finale4
-                                    ds_tiratori.Rows(zz5).Item("bib_finale") = ds_tiratori.Rows(zz5).Item("bib")
+                                    ds_tiratori.Rows(zz5).Item("bib_finale") = numero_gruppo
                                     ds_tiratori.AcceptChanges()
                                     Exit For
                                 End If
