@@ -9,31 +9,30 @@ Partial Public Class F_G_Tiratori_Fitasc
     ''' in Label13.
     ''' </summary>
     Private Sub formatta_eco()
-        Dim totale As Integer
+        Dim totale As Double
         Dim totale_eco As Double
         If Not IsDBNull(C_Mask1.MaskedTextBox1.Text) Then
-            ' Val reads only a leading number with a dot as decimal separator and ignores the
-            ' rest, while "{0:n2}" writes the current culture's group and decimal separators.
-            Dim n_temp As Double = Val(C_Mask1.MaskedTextBox1.Text)
+            ' conv_stringa_double reads the group and decimal separators that "{0:n2}" writes;
+            ' text that is no number (such as "---") counts as 0.
+            Dim n_temp As Double = If(IsNumeric(C_Mask1.MaskedTextBox1.Text), CsvUtil.conv_stringa_double(C_Mask1.MaskedTextBox1.Text), 0)
             C_Mask1.MaskedTextBox1.Text = String.Format("{0:n2}", n_temp)
         End If
         If Not IsDBNull(C_Mask2.MaskedTextBox1.Text) Then
-            Dim n_temp As Double = Val(C_Mask2.MaskedTextBox1.Text)
+            Dim n_temp As Double = If(IsNumeric(C_Mask2.MaskedTextBox1.Text), CsvUtil.conv_stringa_double(C_Mask2.MaskedTextBox1.Text), 0)
             C_Mask2.MaskedTextBox1.Text = String.Format("{0:n2}", n_temp)
         End If
         If Not IsDBNull(C_Mask3.MaskedTextBox1.Text) Then
-            Dim n_temp As Double = Val(C_Mask3.MaskedTextBox1.Text)
+            Dim n_temp As Double = If(IsNumeric(C_Mask3.MaskedTextBox1.Text), CsvUtil.conv_stringa_double(C_Mask3.MaskedTextBox1.Text), 0)
             C_Mask3.MaskedTextBox1.Text = String.Format("{0:n2}", n_temp)
         End If
         If Not IsDBNull(reintegro_CMASK7) Then
-            Dim n_temp As Double = Val(reintegro_CMASK7)
+            Dim n_temp As Double = If(IsNumeric(reintegro_CMASK7), CsvUtil.conv_stringa_double(reintegro_CMASK7), 0)
             reintegro_CMASK7 = String.Format("{0:n2}", n_temp)
         End If
 
-        ' CInt rounds the sum to a whole number, with halves going to the even side: 10.5 gives 10
-        ' and 11.5 gives 12. Label13 therefore always shows zero decimals.
-        totale = CInt(Val(C_Mask1.MaskedTextBox1.Text) + Val(C_Mask2.MaskedTextBox1.Text) + Val(C_Mask3.MaskedTextBox1.Text))
-        totale_eco = Val(CObj(totale))
+        ' The sum keeps its decimals, so Label13 shows the cents.
+        totale = CsvUtil.conv_stringa_double(C_Mask1.MaskedTextBox1.Text) + CsvUtil.conv_stringa_double(C_Mask2.MaskedTextBox1.Text) + CsvUtil.conv_stringa_double(C_Mask3.MaskedTextBox1.Text)
+        totale_eco = totale
         Label13.Text = String.Format("{0:n2}", totale_eco)
     End Sub
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
@@ -113,7 +112,9 @@ Partial Public Class F_G_Tiratori_Fitasc
                     Dim bandiera As New FileInfo(System.IO.Path.Combine((System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
                     If bandiera.Exists Then
                         ' Image.FromFile keeps the file open for as long as the image is alive.
+                        Dim vecchia_bandiera As System.Drawing.Image = PictureBox1.Image
                         PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
+                        If vecchia_bandiera IsNot Nothing Then vecchia_bandiera.Dispose()
                     Else
                         PictureBox1.Visible = False
                     End If
@@ -186,7 +187,9 @@ Partial Public Class F_G_Tiratori_Fitasc
                     PictureBox1.Location = New Point(134, 489)
                     Dim bandiera As New FileInfo(System.IO.Path.Combine((System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
                     If bandiera.Exists Then
+                        Dim vecchia_bandiera As System.Drawing.Image = PictureBox1.Image
                         PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
+                        If vecchia_bandiera IsNot Nothing Then vecchia_bandiera.Dispose()
                     Else
                         PictureBox1.Visible = False
                     End If
