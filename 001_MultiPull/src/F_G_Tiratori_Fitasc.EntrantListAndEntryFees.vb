@@ -174,9 +174,9 @@ Partial Public Class F_G_Tiratori_Fitasc
                 'iscrizione
                 For ii As Integer = 0 To dt_iscritti.Rows.Count - 1
                     If Not IsDBNull(dt_iscritti.Rows(ii).Item("pagato_iscriz")) Then
-                        ' Val reads only the leading number and uses '.' as the decimal point.
-                        ' "12.50" adds 12.5, "12,50" adds 12, and non-numeric text adds 0.
-                        ps += Val(dt_iscritti.Rows(ii).Item("pagato_iscriz"))
+                        ' conv_stringa_double reads the amounts as "{0:n2}" writes them ("1.500,00"
+                        ' adds 1500); text that is no number (such as "---") adds 0.
+                        ps += If(IsNumeric(dt_iscritti.Rows(ii).Item("pagato_iscriz")), CsvUtil.conv_stringa_double(dt_iscritti.Rows(ii).Item("pagato_iscriz")), 0)
                     End If
                 Next
                 Label26.Visible = True
@@ -188,7 +188,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                 'cauzione
                 For ii As Integer = 0 To dt_iscritti.Rows.Count - 1
                     If Not IsDBNull(dt_iscritti.Rows(ii).Item("pagato_cauzione")) Then
-                        ps += Val(dt_iscritti.Rows(ii).Item("pagato_cauzione"))
+                        ps += If(IsNumeric(dt_iscritti.Rows(ii).Item("pagato_cauzione")), CsvUtil.conv_stringa_double(dt_iscritti.Rows(ii).Item("pagato_cauzione")), 0)
                     End If
                 Next
                 Label51.Visible = True
@@ -196,7 +196,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                 ps = 0
                 For ii As Integer = 0 To dt_iscritti.Rows.Count - 1
                     If Not IsDBNull(dt_iscritti.Rows(ii).Item("pagato_serviziocampo")) Then
-                        ps += Val(dt_iscritti.Rows(ii).Item("pagato_serviziocampo"))
+                        ps += If(IsNumeric(dt_iscritti.Rows(ii).Item("pagato_serviziocampo")), CsvUtil.conv_stringa_double(dt_iscritti.Rows(ii).Item("pagato_serviziocampo")), 0)
                     End If
                 Next
                 Label52.Visible = True
