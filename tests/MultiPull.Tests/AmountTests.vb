@@ -40,6 +40,31 @@ Public Class AmountTests
             End Sub)
     End Sub
 
+    ' A fee of 12,50 typed at registration is shown again as 12,50, in its box and in the total,
+    ' when the shooter is opened.
+    <Fact>
+    Public Sub Entry_fee_with_cents_is_shown_again_unchanged()
+        Avvio(
+            Sub(principale)
+                SetupRegistrationTests.NuovaGara("CENTESIMI", 0, 50)
+                Dim form As New Multi_Pull.F_G_Tiratori_Fitasc()
+                form.Show()
+                Application.DoEvents()
+                Chiamo(form, "pulisci_nuova_iscrizione")
+                form.TextBox1.Text = "BIANCHI"
+                form.TextBox2.Text = "Luca"
+                form.TextBox4.Text = "BIA1"
+                form.C_Mask1.MaskedTextBox1.Text = "12,50"
+                Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
+                DoppioClic(form.DataGridView1, 0)
+                Dim quota As String = form.C_Mask1.MaskedTextBox1.Text
+                Dim totale As String = form.Label13.Text
+                form.Close()
+                Assert.Equal("12,50", quota)
+                Assert.Equal("12,50", totale)
+            End Sub)
+    End Sub
+
     ' A spend of 12,50 at a unit prints as -12,50 on the cash report by device of its day.
     <Fact>
     Public Sub Chip_cash_report_by_device_shows_the_spend()
