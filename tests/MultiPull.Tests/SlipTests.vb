@@ -92,6 +92,22 @@ Public Class SlipTests
               End Sub)
     End Sub
 
+    ''' <summary>Finals built from a ranking with nobody in it change nothing and give the cursor back.</summary>
+    <Fact>
+    Public Sub Finals_built_from_an_empty_ranking_give_the_cursor_back()
+        Avvio(Sub(principale)
+                  Gara("Vuota", M.nome_disciplina(0), 25, 1)
+                  Dim f As Multi_Pull.F_G_Classifiche_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_Classifiche_Fitasc
+                  f.Show()
+                  Application.DoEvents()
+                  DoppioClic(Controllo(Of DataGridView)(f, "DataGridView2"), 0)
+                  Chiamo(f, "Button6_Click", f.Button6, EventArgs.Empty)
+                  Dim cursore As Cursor = f.Cursor
+                  f.Close()
+                  Assert.Equal(Cursors.Arrow, cursore)
+              End Sub)
+    End Sub
+
     ''' <summary>A new unit cancelled leaves the current unit, under which the slides are saved.</summary>
     <Fact>
     Public Sub Cancelled_new_unit_keeps_the_current_scoreboard_unit()
