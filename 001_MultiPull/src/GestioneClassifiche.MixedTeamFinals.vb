@@ -120,13 +120,13 @@ Partial Public Class GestioneClassifiche
                             For ind As Integer = 0 To drTot_qua.Length - 1
 
 
-                                If Not IsDBNull(drTot_qua(0).Item("cod_class_SQ")) Then
-                                    Dim valori() As String = Split(drTot_qua(0).Item("cod_class_SQ"), ";")
+                                If Not IsDBNull(drTot_qua(ind).Item("cod_class_SQ")) Then
+                                    Dim valori() As String = Split(drTot_qua(ind).Item("cod_class_SQ"), ";")
                                     Dim arr_tot() As String = New String(5) {}
                                     ' totale is split on "+" and element 0 is never read here;
                                     ' shoot-off N sits at index N. For example, "24+3+2" yields 3
                                     ' for slot 1 and 2 for slot 2.
-                                    arr_tot = drTot_qua(0).Item("totale").Split("+")
+                                    arr_tot = drTot_qua(ind).Item("totale").Split("+")
                                     Dim pos As Integer = 1
                                     For y = 0 To valori.Length - 1
                                         ' Each "A" in cod_class_SQ moves on to the next shoot-off
@@ -186,13 +186,13 @@ Partial Public Class GestioneClassifiche
                                         End If
 
                                     Next
-                                    ' The shoot-off text is appended to the qualification view as
-                                    ' text, e.g. "48" becomes "48+3+2".
-                                    dt_lavorazione.Rows(i).Item("tot_qualifica_vista") = dt_lavorazione.Rows(i).Item("tot_qualifica_vista") & dt_lavorazione.Rows(i).Item("shoot_off_qua")
-                                    dt_lavorazione.AcceptChanges()
                                 End If
 
                             Next
+                            ' The shoot-off text of all the rows is appended once to the
+                            ' qualification view as text, e.g. "48" becomes "48+3+2".
+                            dt_lavorazione.Rows(i).Item("tot_qualifica_vista") = dt_lavorazione.Rows(i).Item("tot_qualifica_vista") & dt_lavorazione.Rows(i).Item("shoot_off_qua")
+                            dt_lavorazione.AcceptChanges()
                         End If
 
                     End If
@@ -213,10 +213,10 @@ Partial Public Class GestioneClassifiche
                             For ind As Integer = 0 To drTot_fin.Length - 1
 
 
-                                If Not IsDBNull(drTot_fin(0).Item("cod_class_SF")) Then
-                                    Dim valori() As String = Split(drTot_fin(0).Item("cod_class_SF"), ";")
+                                If Not IsDBNull(drTot_fin(ind).Item("cod_class_SF")) Then
+                                    Dim valori() As String = Split(drTot_fin(ind).Item("cod_class_SF"), ";")
                                     Dim arr_tot() As String = New String(5) {}
-                                    arr_tot = drTot_fin(0).Item("totale").Split("+")
+                                    arr_tot = drTot_fin(ind).Item("totale").Split("+")
                                     ' The slot rule is the same as for qualification: each "A" in
                                     ' cod_class_SF advances the slot, and a matching code reads
                                     ' index slot of totale split on "+".
@@ -269,12 +269,12 @@ Partial Public Class GestioneClassifiche
                                         End If
 
                                     Next
-                                    ' The final view receives the shoot-off text only when
-                                    ' cod_class_SF is present on the SF row.
-                                    dt_lavorazione.Rows(i).Item("tot_finale_vista") = dt_lavorazione.Rows(i).Item("tot_finale_vista") & dt_lavorazione.Rows(i).Item("shoot_off_fin")
                                 End If
 
                             Next
+                            ' The shoot-off text of all the SF rows is appended once to the
+                            ' final view.
+                            dt_lavorazione.Rows(i).Item("tot_finale_vista") = dt_lavorazione.Rows(i).Item("tot_finale_vista") & dt_lavorazione.Rows(i).Item("shoot_off_fin")
                         End If
                     End If
                 End If
