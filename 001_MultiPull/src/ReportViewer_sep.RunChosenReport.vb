@@ -78,8 +78,8 @@ Partial Public Class ReportViewer_sep
                     If vg_lett_num = 0 Then
                         campo_selezionato_append = Val(TextBox2.Text)
                     Else
-                        ' J and K have no entry here, so L maps to 10 and N to 12. This branch
-                        ' does not uppercase the input, so lowercase or unlisted letters leave 0.
+                        ' The letters A to L map to 1 to 12. This branch does not uppercase the
+                        ' input, so lowercase or unlisted letters leave 0.
                         Select Case TextBox2.Text
                             Case "A"
                                 campo_selezionato_append = 1
@@ -99,11 +99,11 @@ Partial Public Class ReportViewer_sep
                                 campo_selezionato_append = 8
                             Case "I"
                                 campo_selezionato_append = 9
-                            Case "L"
+                            Case "J"
                                 campo_selezionato_append = 10
-                            Case "M"
+                            Case "K"
                                 campo_selezionato_append = 11
-                            Case "N"
+                            Case "L"
                                 campo_selezionato_append = 12
                         End Select
                     End If
