@@ -89,6 +89,7 @@ Public Class SetupRegistrationTests
         ConProgramma(
             Sub()
                 Dim originale As Integer = NuovaGara("ORIGINE", 0, 50)
+                Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, '1', 1, 1, 1, '', 'ITA', '', 32400, 9999)", originale)
                 Dim form As New F_G_Gare_Fitasc()
                 Dim nuova As Integer
                 form.Show()
@@ -112,6 +113,8 @@ Public Class SetupRegistrationTests
                 form.Close()
                 Assert.Equal(50, CInt(U_OpenDB.GetTable("SELECT n_piatt_serie FROM tab_gare WHERE ID=" & nuova).Rows(0)(0)))
                 Assert.Equal(1, Conta("SELECT * FROM tab_gare_giorni WHERE gara=" & nuova & " AND serie=2"))
+                ' A squad column left empty stays empty in the copy.
+                Assert.True(IsDBNull(U_OpenDB.GetTable("SELECT scorrere_chiusa FROM tab_squadre WHERE gara=" & nuova & " AND orario=32400").Rows(0)(0)))
             End Sub)
     End Sub
 
