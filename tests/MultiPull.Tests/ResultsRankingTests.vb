@@ -108,6 +108,14 @@ Public Class ResultsRankingTests
 
                     Dim prima As DataTable = Classifica(gara, 1)
                     Assert.Equal("VERDI ANNA", prima.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("posizione"))).First()("nome").ToString)
+                    ' A team of three with at least two and at most three seniors counts all three.
+                    Esegui("UPDATE tab_tiratori SET team_speciale='SQUADRA' WHERE gara=@p0", gara)
+                    Esegui("INSERT INTO tab_gare_team_speciali (gara, cod_class, descrizione) VALUES (@p0, 301, 'SQUADRA')", gara)
+                    Esegui("INSERT INTO tab_gare_classifica (gara, cod_class, it) VALUES (@p0, 301, 0)", gara)
+                    Esegui("INSERT INTO tab_gare_classifiche_tipo (cod_class, gruppo, tipo_criterio, cod_criterio, n_tiratori, min, max, tipo_team, cb, finale) VALUES (301, 'Team', 'CAT', 'SEN', 3, 2, 3, 1, 0, 0)")
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    Dim team As DataTable = Multi_Pull.GestioneClassifiche.estrai_classifica(301, gara, 1000, "", "Team")
+                    Assert.Equal(3, team.Select("pettorale > 0").Length)
                 End Sub)
     End Sub
 
