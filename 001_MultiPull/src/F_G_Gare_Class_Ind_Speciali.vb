@@ -658,9 +658,8 @@ Public Class F_G_Gare_Class_Ind_Speciali
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         ' nuova classifica
         Dim dt_classifiche_ind As DataTable
-        dt_classifiche_ind = GetTable("SELECT * FROM tab_gare_classifiche_tipo WHERE n_tiratori=" & 1)
-        ' The limit counts criterion rows, not rankings, so a ranking with three criteria uses
-        ' three of the 49.
+        dt_classifiche_ind = GetTable("SELECT DISTINCT cod_class FROM tab_gare_classifiche_tipo WHERE n_tiratori=" & 1)
+        ' The limit counts rankings: a ranking with three criteria counts once.
         If dt_classifiche_ind.Rows.Count >= 49 Then
             Dim titolo As String = Global.Resources.Master.Resources.stringhe.epmenu_msginformazione
             Dim stile_msg As Integer = 2
