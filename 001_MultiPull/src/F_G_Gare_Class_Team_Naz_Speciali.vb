@@ -1117,7 +1117,9 @@ Public Class F_G_Gare_Class_Team_Naz_Speciali
         appo_num2 = 0
         '-----------------------------------
         aggiorna_premi()
-        salva_classifica()
+        If appo_num1 > 0 Then
+            salva_classifica()
+        End If
         aggiorna_premi_gara()
         If TextBox1.CanSelect Then
             TextBox1.Select()
