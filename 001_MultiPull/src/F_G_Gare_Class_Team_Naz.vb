@@ -368,6 +368,9 @@ Public Class F_G_Gare_Class_Team_Naz
     End Sub
 
     Private Sub TextBox1_Leave(sender As System.Object, e As System.EventArgs) Handles TextBox1.Leave
+        If appo_num1 = 0 Then
+            Exit Sub
+        End If
         If (IsDBNull(TextBox1.Text)) Then
             Exit Sub
         End If
@@ -740,7 +743,9 @@ Public Class F_G_Gare_Class_Team_Naz
         appo_num2 = 0
 
         Call aggiorna_premi()
-        Call salva_classifica()
+        If appo_num1 > 0 Then
+            Call salva_classifica()
+        End If
 
         aggiorna_premi_gara()
 
