@@ -347,7 +347,7 @@ Public Class F_G_Gare_Class_Team_Naz
             Next
             flag_activate = 1
             seleziono_classifica()
-
+            dt_classifiche_sel = U_OpenDB.GetTable("SELECT cod_class FROM tab_gare_classifica WHERE gara= " & vg_gara_sel & "AND it= " & 1)
             aggiorna_premi_gara()
         End If
         riga_selezionata = DataGridView1.CurrentRow.Index
