@@ -731,7 +731,8 @@ Public Class F_G_Gare_Class_Team_Naz
     End Sub
 
     Private Sub TextBox2_Leave(sender As System.Object, e As System.EventArgs) Handles TextBox2.Leave
-        ' Empty or non-numeric text raises an exception here.
+        ' An empty box keeps the size; non-numeric text raises an exception here.
+        If TextBox2.Text = "" Then Exit Sub
         n_tiratori = CInt(TextBox2.Text)
     End Sub
 
