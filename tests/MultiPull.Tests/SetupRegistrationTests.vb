@@ -284,6 +284,47 @@ Public Class SetupRegistrationTests
     End Sub
 
     ''' <summary>
+    ''' Prizes cleared or typed on the ranking screens before any ranking is opened are stored
+    ''' nowhere: no class 99999 appears and nothing is filed under code 0, the Open class.
+    ''' </summary>
+    <Fact>
+    Public Sub Prizes_entered_before_a_ranking_is_opened_are_not_stored()
+        ConProgramma(
+            Sub()
+                NuovaGara("CLASSI", 0, 50)
+                Dim individuali As New F_G_Gare_Class_Ind()
+                individuali.Show()
+                Application.DoEvents()
+                Chiamo(individuali, "Button1_Click", individuali.Button1, EventArgs.Empty)
+                individuali.Close()
+                Assert.Equal(0, U_OpenDB.GetTable("SELECT * FROM tab_gare_classifiche_tipo WHERE cod_class=99999").Rows.Count)
+                Dim speciali As New F_G_Gare_Class_Ind_Speciali()
+                speciali.Show()
+                Application.DoEvents()
+                speciali.TextBox1.Text = "100"
+                Chiamo(speciali, "TextBox1_Leave", speciali.TextBox1, EventArgs.Empty)
+                speciali.Close()
+                Assert.Equal(0, U_OpenDB.GetTable("SELECT * FROM tab_gare_classifiche_premi WHERE cod_class=0").Rows.Count)
+            End Sub)
+    End Sub
+
+    ''' <summary>A series choice saved with nothing ticked opens again with nothing ticked.</summary>
+    <Fact>
+    Public Sub Empty_series_choice_opens_again_unticked()
+        ConProgramma(
+            Sub()
+                appo1_appo1 = ""
+                Dim serie As New F_G_Gare_Class_Ind_serie("Juniores", 4)
+                serie.Show()
+                Application.DoEvents()
+                Assert.True(serie.CheckBox4.Visible)
+                Assert.False(serie.CheckBox1.Checked Or serie.CheckBox4.Checked)
+                serie.Close()
+                Assert.Equal("", appo1_appo1)
+            End Sub)
+    End Sub
+
+    ''' <summary>
     ''' A shooter registered with a category and a paid fee is saved in the
     ''' competition and in the shooter archive.
     ''' </summary>
