@@ -143,6 +143,12 @@ Public Class ResultsRankingTests
                     Dim righe As DataTable = Leggi("SELECT nome, totale, rank FROM tab_best WHERE codice=7 ORDER BY posizione")
                     Assert.Equal({"BIANCHI LUCA", "ROSSI MARIO", "VERDI ANNA"}, righe.Rows.Cast(Of DataRow).Select(Function(r) r("nome").ToString).ToArray())
                     Assert.Equal(1, CInt(righe.Rows(0)("rank")))
+                    ' A first linked ranking with no rows leaves the later ones counted.
+                    Esegui("INSERT INTO tab_best_classifiche (codice_best, codice_class, gara_class, regola) VALUES (8, 99, @p0, 0)", gara)
+                    Esegui("INSERT INTO tab_best_classifiche (codice_best, codice_class, gara_class, regola) VALUES (8, 0, @p0, 0)", gara)
+                    best.GetType().GetField("valore_codice", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(best, 8)
+                    Chiamo(best, "calcolo_class_speciale")
+                    Assert.Equal(3, Leggi("SELECT nome FROM tab_best WHERE codice=8").Rows.Count)
                     best.Dispose()
                 End Sub)
     End Sub
