@@ -193,6 +193,18 @@ Public Class SetupRegistrationTests
                 Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
                 criteri.TextBox2.Text = "lady shooters"
                 Chiamo(criteri, "TextBox2_Leave", criteri.TextBox2, EventArgs.Empty)
+                ' Up on a row below a gap left by a deletion puts it before the row above.
+                For Each codice As String In {"VET", "JUN"}
+                    criteri.TextBox1.Text = codice
+                    Chiamo(criteri, "TextBox1_Leave", criteri.TextBox1, EventArgs.Empty)
+                Next
+                Dim riga_di = Function(codice As String) criteri.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value.ToString = codice).Index
+                criteri.DataGridView2.CurrentCell = criteri.DataGridView2(0, riga_di("VET"))
+                Chiamo(criteri, "DataGridView2_KeyUp", criteri.DataGridView2, New KeyEventArgs(Keys.Delete))
+                DoppioClic(criteri.DataGridView2, riga_di("JUN"))
+                Chiamo(criteri, "DataGridView2_KeyUp", criteri.DataGridView2, New KeyEventArgs(Keys.Up))
+                Dim priorita = Function(codice As String) CInt(U_OpenDB.GetTable("SELECT priorita FROM tab_gare_criteri WHERE n=1 AND criterio='" & codice & "'").Rows(0)(0))
+                Assert.True(priorita("JUN") < priorita("LAD"))
                 criteri.Close()
                 Dim riga As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_criteri WHERE n=1 AND criterio='LAD'")
                 Assert.Equal(1, riga.Rows.Count)
