@@ -176,6 +176,12 @@ Public Class SetupRegistrationTests
                 Assert.Equal(1, listino.Rows.Count)
                 Assert.Equal("60", listino.Rows(0)("iscrizione"))
                 Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
+                ' The fee screen opens on the first list when the remembered one has no rows left.
+                vg_eco_iscrizione += 1
+                Dim eco As New F_G_Gare_eco()
+                eco.Show()
+                Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
+                eco.Close()
             End Sub)
     End Sub
 
