@@ -22,6 +22,7 @@ Public Class Bandiere_finali
             Bandiere_finali_sub.Report = _Bandiere_finaliSubReport
 
         End If
+        contatore = 1
         Dim logo_gara As New Picture
         logo_gara = Me.Sections("ReportHeader1").Controls("Picture1")
         Dim testata As New Label
