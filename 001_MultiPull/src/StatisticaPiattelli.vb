@@ -3,9 +3,8 @@ Public Class StatisticaPiattelli
     ' Istanza degli oggetti SubReport
     Dim _StatisticaPiattelliSubReport As StatisticaPiattelliSub = Nothing
     ''' <summary>
-    ''' Field number of the next detail record, matched against n_campo. Fields start at 1.
-    ''' ReportStart never resets it, so a second run of the same instance continues from the last
-    ''' value.
+    ''' Field number of the next detail record, matched against n_campo. Fields start at 1, and
+    ''' ReportStart sets it back to 1 for every run.
     ''' </summary>
     Dim contatore As Integer = 1
 
@@ -19,6 +18,7 @@ Public Class StatisticaPiattelli
             _StatisticaPiattelliSubReport = New Multi_Pull.StatisticaPiattelliSub()
             SubReport1.Report = _StatisticaPiattelliSubReport
         End If
+        contatore = 1
 
 
         ' -------------------------------------------------------------
