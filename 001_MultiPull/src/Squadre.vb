@@ -8,7 +8,7 @@ Partial Public Class Squadre
     Dim dt_squadre_report
     ''' <summary>
     ''' contatore is the next squad number to look up, and contatore_vero is the number of squads
-    ''' printed so far. Neither is reset in ReportStart, so both start at 1 only on a new instance.
+    ''' printed so far. ReportStart sets both back to 1 for every run.
     ''' </summary>
     Dim contatore As Integer = 1
     Dim contatore_vero As Integer = 1
@@ -24,6 +24,8 @@ Partial Public Class Squadre
             _SquadreSubReport = New SquadreSubRep
             Me.SquadreSubRep.Report = _SquadreSubReport
         End If
+        contatore = 1
+        contatore_vero = 1
 
         Dim PicLogo As New GrapeCity.ActiveReports.SectionReportModel.Picture
         PicLogo = DirectCast(Me.Sections("PageHeader1").Controls("Picture1"), GrapeCity.ActiveReports.SectionReportModel.Picture)
