@@ -25,6 +25,8 @@ Public Class Riassunto_Campi
             _aRiassunto_CampiSubRep = New Riassunto_CampiSubRep
             Riassunto_CampiSubRep.Report = _aRiassunto_CampiSubRep
         End If
+        contatore = 1
+        batteria_trovata = 0
 
         'personalizzo stampa con logo e intestazione
         Dim rptImage_elim As New GrapeCity.ActiveReports.SectionReportModel.Picture
