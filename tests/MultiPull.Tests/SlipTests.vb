@@ -108,13 +108,18 @@ Public Class SlipTests
               End Sub)
     End Sub
 
-    ''' <summary>A new unit cancelled leaves the current unit, under which the slides are saved.</summary>
-    <Fact>
-    Public Sub Cancelled_new_unit_keeps_the_current_scoreboard_unit()
+    ''' <summary>
+    ''' A new unit cancelled leaves the current unit, under which the slides are saved (also when
+    ''' the story's name holds an apostrophe).
+    ''' </summary>
+    <Theory>
+    <InlineData("Serata")>
+    <InlineData("Sera d'oro")>
+    Public Sub Cancelled_new_unit_keeps_the_current_scoreboard_unit(storia As String)
         Avvio(Sub(principale)
-                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'time', 0, 10, 1, 'Time', 0, 0)")
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', @p0, 'time', 0, 10, 1, 'Time', 0, 0)", storia)
                   ' The unit is the current one, as the settings name it after it was last chosen.
-                  M.vg_FGS_IP = "127.0.0.1" : M.vg_FGS_nome = "Tab1" : M.vg_FGS_story = "Serata"
+                  M.vg_FGS_IP = "127.0.0.1" : M.vg_FGS_nome = "Tab1" : M.vg_FGS_story = storia
                   Dim f As New Multi_Pull.FullGraphicScoreboard()
                   f.Show()
                   Application.DoEvents()
@@ -129,7 +134,26 @@ Public Class SlipTests
                   Evento(durata, "OnLeave", EventArgs.Empty)
                   Dim righe As DataTable = Leggi("SELECT IP, nome_tab, nome_story, durata FROM tab_FGS1")
                   Assert.Equal(1, righe.Rows.Count)
-                  Assert.Equal({"127.0.0.1", "Tab1", "Serata", "20"}, righe.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+                  Assert.Equal({"127.0.0.1", "Tab1", storia, "20"}, righe.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+                  f.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>A unit whose name holds a dash, deleted from the list, takes no other unit's slides with it.</summary>
+    <Fact>
+    Public Sub Deleting_a_unit_named_with_a_dash_keeps_the_other_units()
+        Avvio(Sub(principale)
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'time', 0, 10, 1, 'Time', 0, 0)")
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab-2', 'Notte', 'time', 0, 10, 1, 'Time', 0, 0)")
+                  M.vg_FGS_IP = "127.0.0.1" : M.vg_FGS_nome = "Tab1" : M.vg_FGS_story = "Serata"
+                  Dim f As New Multi_Pull.FullGraphicScoreboard()
+                  f.Show()
+                  Application.DoEvents()
+                  Dim unita As ComboBox = Controllo(Of ComboBox)(f, "ComboBox1")
+                  unita.SelectedIndex = unita.FindStringExact("127.0.0.1-Tab-2-Notte")
+                  Risposta = AddressOf Si
+                  Evento(unita, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+                  Assert.Equal(1, Leggi("SELECT * FROM tab_FGS1 WHERE nome_story = 'Serata'").Rows.Count)
                   f.Close()
               End Sub)
     End Sub
