@@ -322,9 +322,9 @@ Public Class F_T_wifi
                     C_Maschera_Campo_TMC1.aggiorna_tutto_griglia()
                     ProgressBar1.Visible = False
                     ' conta_giri_pausa_ms counts every 50 ms tick, so dividing by 20 gives
-                    ' seconds: 130 ticks show 6.5 sec. The failure text appears only once the
-                    ' total reaches 1000 ticks, about 50 seconds.
-                    If conta_giri_pausa_ms >= 1000 Then
+                    ' seconds: 130 ticks show 6.5 sec. The failure text appears when nothing arrived
+                    ' (tmax still 100) or once the total reaches 1000 ticks, about 50 seconds.
+                    If conta_giri_pausa_ms >= 1000 Or tmax = 100 Then
                         Label5.Text = "WiFi-NO OK"
                     Else
                         Label5.Text = "WiFi - OK " & conta_giri_pausa_ms / 20 & " sec. - " & Resources.Master.Resources.stringhe.Generic_Squadre & ": " & appo_num4
@@ -599,37 +599,38 @@ Public Class F_T_wifi
                                     ' squad's time. This way, repeating the click does not book
                                     ' the same charge twice.
                                     Dim array1 As DataTable = apri_tab_chip("SELECT * FROM db_chip.chip_tab_report WHERE codice_operazione=2 AND codice=" & bib_da_cercare & " ORDER BY data desc")
+                                    Dim esiste1 As Integer = 0
+                                    Dim appoooo As String
+                                    Dim appoooo1() As String
                                     If array1.Rows.Count > 0 Then
-                                        Dim esiste1 As Integer = 0
-                                        Dim appoooo As String
-                                        Dim appoooo1() As String
 
                                         For i_primo1 = 0 To array1.Rows.Count - 1
                                             Dim imposta_data As String = "yyyy-MM-dd-HH-mm-ss"
                                             Dim appoooo_trovato1 As String = Convert.ToDateTime(array1.Rows(i_primo1).Item("data")).ToString(imposta_data)
                                             appoooo1 = Split(appoooo_trovato1, "-")
-                                            ' orario1 holds a 12-digit yyMMddHHmmss stamp. Each
+                                            ' orarioN holds a 12-digit yyMMddHHmmss stamp. Each
                                             ' pair is compared with the matching part of the
                                             ' stored date, and the year is compared by its last
                                             ' two digits.
-                                            If Mid(appoooo1(0), 3, 2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario1"), 1, 2) And appoooo1(1) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario1"), 3, 2) And appoooo1(2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario1"), 5, 2) And appoooo1(3) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario1"), 7, 2) And appoooo1(4) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario1"), 9, 2) And appoooo1(5) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario1"), 11, 2) Then
+                                            If Mid(appoooo1(0), 3, 2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 1, 2) And appoooo1(1) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 3, 2) And appoooo1(2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 5, 2) And appoooo1(3) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 7, 2) And appoooo1(4) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 9, 2) And appoooo1(5) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 11, 2) Then
                                                 esiste1 = 1
                                             End If
                                             If esiste1 = 1 Then Exit For
                                         Next
+                                    End If
 
                                         If esiste1 = 0 Then
-                                            ' The first part of naz_speso1 is stored negated as
+                                            ' The first part of naz_spesoN is stored negated as
                                             ' importo and importo_cassa, and the second part as
                                             ' saldo. CDbl parses both with the current culture's
                                             ' decimal separator.
-                                            appoooo = dt_nomi_remoto.Rows(conta_i).Item("naz_speso1")                 'scompongo naz_speso1 = "12,34/ 0,33"
+                                            appoooo = dt_nomi_remoto.Rows(conta_i).Item("naz_speso" & conta_k)                 'scompongo naz_speso1 = "12,34/ 0,33"
                                             appoooo1 = Split(appoooo, "/")                                  ' -- appoooo1 = 12,34   appoooo1(1) = 0,33
                                             Dim app_importo1 As String = conv_double_stringa_2dec(-CDbl(appoooo1(0)))
                                             appo_naz_speso_wifi = conv_double_stringa_2dec(CDbl(appoooo1(1)))  '2 dec
                                             ' The "20" prefix turns the 12-digit stamp into the 14
                                             ' digits that str_to_date expects for '%Y%m%d%H%i%s'.
-                                            Dim strConvDT1 As String = "20" & dt_nomi_remoto.Rows(conta_i).Item("orario1")
+                                            Dim strConvDT1 As String = "20" & dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k)
 
                                             'Inserisco report
                                             update_delete_insert_db_chip("INSERT INTO chip_tab_report ( 
@@ -655,7 +656,6 @@ Public Class F_T_wifi
 
                                         End If
 
-                                    End If
                                 End If
                             End If
                         Next
@@ -1095,6 +1095,7 @@ Public Class F_T_wifi
     End Sub
 
     Private Sub F_T_wifi_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        epmenu.Timer1.Enabled = True
         Me.Dispose()
     End Sub
 End Class
