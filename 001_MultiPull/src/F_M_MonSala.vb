@@ -69,8 +69,8 @@ Public Class F_M_MonSala
 
                 If C_Mask2.MaskedTextBox1.Text > 0 And C_Mask2.MaskedTextBox1.Text < 9 Then
                     comando_ok = 1
-                    ' Fields above 5 are announced on the second serial line.
-                    If C_Mask2.MaskedTextBox1.Text > 5 Then
+                    ' Fields above 4 are announced on the second serial line.
+                    If C_Mask2.MaskedTextBox1.Text > 4 Then
                         tmp_n = 2
                     End If
                     cmd = "0" & C_Mask2.MaskedTextBox1.Text
@@ -78,7 +78,7 @@ Public Class F_M_MonSala
             Case 3
                 If C_Mask2.MaskedTextBox1.Text > 0 And C_Mask2.MaskedTextBox1.Text < 13 Then
                     comando_ok = 1
-                    If C_Mask2.MaskedTextBox1.Text > 5 Then
+                    If C_Mask2.MaskedTextBox1.Text > 6 Then
                         tmp_n = 2
                     End If
                     If C_Mask2.MaskedTextBox1.Text < 7 Then
@@ -206,10 +206,8 @@ Public Class F_M_MonSala
 
                 scambio_conc_new(Par_scambio_conc_new_monito, serialiDC)
                 If flag_scambio_concentratore = 1 Then
-                    ' And binds tighter than Or. Configuration 0, or configuration 2 with a field
-                    ' below 5, writes to the first port; every other case, configuration 3
-                    ' included, writes to the second.
-                    If vg_config_campi = 0 Or vg_config_campi = 2 And Val(C_Mask2.MaskedTextBox1.Text) < 5 Then
+                    ' The command goes on the line the STX went to.
+                    If n_seriale = 1 Then
 
                         _serialportDC1.Write(cmd, 0, l_invio)
 
@@ -226,7 +224,7 @@ Public Class F_M_MonSala
                     tmp_par_analizza_ack_nack.messaggio_positivo = "MONITOR OK"
                     tmp_par_analizza_ack_nack.messaggio_negativo = "MONITOR NO-OK"
                     ' The answer is read on the line the command went to.
-                    tmp_par_analizza_ack_nack.n_seriale_1_o_2 = If(vg_config_campi = 0 Or vg_config_campi = 2 And Val(C_Mask2.MaskedTextBox1.Text) < 5, 1, 2)
+                    tmp_par_analizza_ack_nack.n_seriale_1_o_2 = n_seriale
                     tmp_par_analizza_ack_nack.barra_delay = ProgressBar1
                     Dim serialiDC2 As New seriali_analizza
                     serialiDC2.seriale1 = _serialportDC1
