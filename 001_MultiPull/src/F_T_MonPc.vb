@@ -480,7 +480,7 @@ Public Class F_T_MonPc
         Dim n_seriale As Integer = 1
         ' Builds the two address digits for this range. Configs 1 and 11: range 7 gives "07" and
         ' range 12 gives "12". Config 3: range 9 gives "02" on the second serial line. Config 2:
-        ' ranges above 5 also move to the second serial line, with the digits unchanged.
+        ' ranges above 4 also move to the second serial line, with the digits unchanged.
         Select Case vg_config_campi
             Case Is = 0
                 cifre = "0" & _indice_aggiuntivo
@@ -491,12 +491,12 @@ Public Class F_T_MonPc
                     cifre = "1" & (_indice_aggiuntivo - 10)
                 End If
             Case Is = 2
-                If _indice_aggiuntivo > 5 Then
+                If _indice_aggiuntivo > 4 Then
                     n_seriale = 2
                 End If
                 cifre = "0" & _indice_aggiuntivo
             Case Is = 3
-                If _indice_aggiuntivo > 5 Then
+                If _indice_aggiuntivo > 6 Then
                     n_seriale = 2
                 End If
                 If _indice_aggiuntivo < 7 Then
