@@ -19,6 +19,8 @@ Public Class MainWindowSettingsTests
                       Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, squadra, serie, n_piattelli, desgara, giorno, nome1, bib1, pettorale1, naz1, qua1) VALUES (1, @p0, 0, @p0, '1', 25, 'Prova', 1, @p1, @p0, @p0, 'ITA', '0')",
                              batteria, "TIRATORE " & batteria)
                   Next
+                  ' The timetable row of squad 1 has no actual time yet.
+                  Esegui("INSERT INTO tab_orari (campo, batteria, ora_prevista) VALUES (1, 1, '09:00')")
                   Dim campo As Multi_Pull.C_Maschera_Campo = principale.C_Maschera_Campo1
                   Dim nome As Func(Of String) = Function() CStr(campo.DataGridView1.Rows(0).Cells(2).Value)
                   campo.aggiorna_griglia(1)
@@ -32,6 +34,35 @@ Public Class MainWindowSettingsTests
                   Assert.Equal("1", campo.NumeroBatteria)
                   Assert.Equal("TIRATORE 1", nome())
               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Removing the empty squad 1 of a field moves the later squads down; each result row then
+    ''' takes the shooter of its own stand.
+    ''' </summary>
+    <Fact>
+    Public Sub Field_panel_removing_an_empty_squad_keeps_each_stand_its_shooter()
+        Dim gestione As Integer = M.vg_gestigare
+        Try
+            Avvio(Sub(principale)
+                      M.vg_gestigare = 2
+                      For batteria As Integer = 2 To 3
+                          Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, squadra, serie, n_piattelli, desgara, giorno, bib1, bib2, pettorale1, pettorale2) VALUES (1, @p0, 0, @p0, '1', 25, 'Prova', 1, @p1, @p2, @p1, @p2)",
+                                 batteria, batteria * 10 + 1, batteria * 10 + 2)
+                          For posizione As Integer = 1 To 2
+                              Esegui("INSERT INTO tab_ep_risultati (n_campo, batteria, posizione, pettorale, flag) VALUES (1, @p0, @p1, 0, 0)", batteria, posizione)
+                          Next
+                      Next
+                      Dim campo As Multi_Pull.C_Maschera_Campo = principale.C_Maschera_Campo1
+                      campo.aggiorna_griglia(1)
+                      Evento(Controllo(Of Label)(campo, "Label170"), "OnDoubleClick", EventArgs.Empty)
+
+                      Dim stand As DataTable = Leggi("SELECT pettorale FROM tab_ep_risultati WHERE n_campo=1 AND batteria=2 ORDER BY posizione")
+                      Assert.Equal({31, 32}, stand.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
+                  End Sub)
+        Finally
+            M.vg_gestigare = gestione
+        End Try
     End Sub
 
     ''' <summary>The full reset, once confirmed, empties the competitions and restores the default settings.</summary>
@@ -95,11 +126,16 @@ Public Class MainWindowSettingsTests
                        nome.Text = "fossa nord"
                        Evento(nome, "OnLeave", EventArgs.Empty)
                        f.TextBox1.Text = "127.0.0.1"
+                       Dim tabellone As ComboBox = Controllo(Of ComboBox)(tab1, "ComboBox3")
+                       tabellone.SelectedIndex = 6
+                       Evento(tabellone, "OnSelectionChangeCommitted", EventArgs.Empty)
                        Controllo(Of Button)(f, "Button2").PerformClick()
 
                        Dim cfg As DataRow = Leggi("SELECT * FROM tab_cfg WHERE riga_buona=1").Rows(0)
                        Assert.Equal("FOSSA NORD", CStr(cfg("nome_campo1")))
                        Assert.Equal("127.0.0.1", CStr(cfg("mon_rete1")))
+                       ' The 384x128 board: code 8, digit 2 set.
+                       Assert.StartsWith("81", CStr(cfg("campo1")))
                        Assert.Equal(1, CInt(cfg("config_campi")))
                        Assert.Equal(1, M.flag_scambio_concentratore)
                        f.Close()
