@@ -245,12 +245,19 @@ Public Class FieldHardwareTests
 
     ''' <summary>
     ''' The transmitter screens (EP096TM-C and AG2W) on the mesh show OK once the field
-    ''' acknowledges the clock they set.
+    ''' acknowledges the clock they set; closed without a command, they leave the main window's
+    ''' poll running.
     ''' </summary>
     <Fact>
     Public Sub Transmitter_clock_set_is_confirmed_by_the_field()
         AvvioCampi(Sub(principale, dispositivo)
                          M.vg_config_campi = 11
+                         For Each f As Form In {New Multi_Pull.F_T_wifi(3, 1), New Multi_Pull.F_T_wifi_AG2W(3, 1)}
+                             f.Show()
+                             Application.DoEvents()
+                             f.Close()
+                             Assert.True(principale.Timer1.Enabled)
+                         Next
                          For Each f As Form In {New Multi_Pull.F_T_wifi(3, 1), New Multi_Pull.F_T_wifi_AG2W(3, 1)}
                              f.Show()
                              Application.DoEvents()
