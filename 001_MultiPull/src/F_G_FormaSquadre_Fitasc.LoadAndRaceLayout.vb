@@ -314,7 +314,7 @@ Partial Public Class F_G_FormaSquadre_Fitasc
             For ng = 0 To dt_gara_giorni.Rows.Count - 1
                 ' The series of all days must add up to numero_di_serie. For example, two days
                 ' with 2 and 1 series pass when numero_di_serie is 3.
-                serie_inserite = serie_inserite + dt_gara_giorni.Rows(ng).Item("serie")
+                If Not IsDBNull(dt_gara_giorni.Rows(ng).Item("serie")) Then serie_inserite = serie_inserite + dt_gara_giorni.Rows(ng).Item("serie")
             Next
 
             If serie_inserite <> numero_di_serie Then
