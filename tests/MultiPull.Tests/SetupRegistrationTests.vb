@@ -440,4 +440,54 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A later draw ends when an earlier squad holds more shooters than the squad size set since, and
+    ''' adds no empty stations to it. The draw runs under a watch that stops it after 30 s.
+    ''' </summary>
+    <Fact>
+    Public Sub Later_draw_ends_when_the_first_squad_is_larger_than_the_squad_size()
+        ConProgramma(
+            Sub()
+                vg_tir_squadra_2013_mattino = 7
+                Dim gara As Integer = NuovaGara("JS", 0, 50)
+                Esegui("UPDATE tab_gare SET discipline_atene=@p0 WHERE ID=@p1", nome_disciplina(15), gara)
+                ConfigHelper.setto_gara()
+                Dim iscrizioni As New F_G_Tiratori_Fitasc()
+                iscrizioni.Show()
+                Application.DoEvents()
+                Dim sorteggio As Action =
+                    Sub()
+                        Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
+                        squadre.Show()
+                        Application.DoEvents()
+                        Dim prova As Threading.Thread = Threading.Thread.CurrentThread
+                        Dim finito As Boolean = False
+                        Using guardia As New Threading.Timer(Sub() If Not finito Then prova.Abort(), Nothing, 30000, Threading.Timeout.Infinite)
+                            Try
+                                Chiamo(squadre, "Button2_Click", squadre.Button2, EventArgs.Empty)
+                                finito = True
+                            Catch ex As Threading.ThreadAbortException
+                                Threading.Thread.ResetAbort()
+                                Throw New Xunit.Sdk.XunitException("the draw never ended")
+                            End Try
+                        End Using
+                        squadre.Close()
+                    End Sub
+                For Each cognome As String In {"ALFA", "BETA", "GAMMA", "DELTA", "EPSILON", "ZETA", "ETA"}
+                    Iscrivo(iscrizioni, cognome, "Test", "", "")
+                Next
+                sorteggio()
+                Assert.Equal(7, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND squadra=1"))
+                Esegui("UPDATE tab_gare SET tir_squadra_2013=6 WHERE ID=" & gara)
+                ConfigHelper.setto_gara()
+                For Each cognome As String In {"TETA", "IOTA"}
+                    Iscrivo(iscrizioni, cognome, "Test", "", "")
+                Next
+                iscrizioni.Close()
+                sorteggio()
+                Assert.Equal(7, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND squadra=1"))
+                Assert.Equal(9, Conta("SELECT DISTINCT pettorale FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND pettorale>0"))
+            End Sub)
+    End Sub
+
 End Class
