@@ -490,4 +490,25 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The series-per-day screens and the squad screen open on a day whose series count is not
+    ''' set, and the Compak day cut left unset is saved as the default squad size, not 0.
+    ''' </summary>
+    <Fact>
+    Public Sub Series_per_day_screens_open_on_a_day_without_a_series_count()
+        ConProgramma(
+            Sub()
+                Dim gara As Integer = NuovaGara("GIORNI", 0, 50)
+                Esegui("UPDATE tab_gare_giorni SET serie=NULL, rot1=0, rot2=0 WHERE gara=" & gara)
+                vg_tir_squadra_2013_mattino = 0
+                vg_tir_squadra_2013_pomeriggio = 0
+                For Each schermo As Form In {Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc_Rot, Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc, Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc_Compak13}
+                    schermo.Show()
+                    Application.DoEvents()
+                    schermo.Close()
+                Next
+                Assert.Equal(6, CInt(U_OpenDB.GetTable("SELECT rot1 FROM tab_gare_giorni WHERE gara=" & gara).Rows(0)(0)))
+            End Sub)
+    End Sub
+
 End Class
