@@ -511,4 +511,23 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The rolling-squad fields dialog, opened and closed on a squad with its own saved fields,
+    ''' keeps them rather than the lowest squad's.
+    ''' </summary>
+    <Fact>
+    Public Sub Rolling_squad_fields_opened_and_closed_stay_as_saved()
+        ConProgramma(
+            Sub()
+                Dim gara As Integer = NuovaGara("CAMPI", 2, 50)
+                Esegui("INSERT INTO tab_odt_scorrere (gara, squadra, serie, campo, giorno) VALUES (" & gara & ", 1, 1, 1, 1), (" & gara & ", 1, 2, 2, 1), (" & gara & ", 2, 1, 3, 1), (" & gara & ", 2, 2, 1, 1)")
+                Dim dialogo As New F_G_FormaSquadre_scorrere_rot(2, 1)
+                dialogo.Show()
+                Application.DoEvents()
+                dialogo.Close()
+                Dim campi As DataTable = U_OpenDB.GetTable("SELECT campo FROM tab_odt_scorrere WHERE gara=" & gara & " AND squadra=2 ORDER BY serie")
+                Assert.Equal({3, 1}, campi.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("campo"))).ToArray())
+            End Sub)
+    End Sub
+
 End Class
