@@ -81,6 +81,28 @@ Public Class SetupRegistrationTests
         Chiamo(form, "Button6_Click", form.Button6, EventArgs.Empty)
     End Sub
 
+    ''' <summary>
+    ''' The squads drawn on the squad screen, under a watch that stops the draw after 30 s, so a
+    ''' draw that never ends fails the test instead of holding the run.
+    ''' </summary>
+    Private Shared Sub Sorteggio()
+        Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
+        squadre.Show()
+        Application.DoEvents()
+        Dim prova As Threading.Thread = Threading.Thread.CurrentThread
+        Dim finito As Boolean = False
+        Using guardia As New Threading.Timer(Sub() If Not finito Then prova.Abort(), Nothing, 30000, Threading.Timeout.Infinite)
+            Try
+                Chiamo(squadre, "Button2_Click", squadre.Button2, EventArgs.Empty)
+                finito = True
+            Catch ex As Threading.ThreadAbortException
+                Threading.Thread.ResetAbort()
+                Throw New Xunit.Sdk.XunitException("the draw never ended")
+            End Try
+        End Using
+        squadre.Close()
+    End Sub
+
 #End Region
 
     ''' <summary>A competition created on the competition screen is copied into a new one.</summary>
@@ -442,7 +464,7 @@ Public Class SetupRegistrationTests
 
     ''' <summary>
     ''' A later draw ends when an earlier squad holds more shooters than the squad size set since, and
-    ''' adds no empty stations to it. The draw runs under a watch that stops it after 30 s.
+    ''' adds no empty stations to it.
     ''' </summary>
     <Fact>
     Public Sub Later_draw_ends_when_the_first_squad_is_larger_than_the_squad_size()
@@ -455,28 +477,10 @@ Public Class SetupRegistrationTests
                 Dim iscrizioni As New F_G_Tiratori_Fitasc()
                 iscrizioni.Show()
                 Application.DoEvents()
-                Dim sorteggio As Action =
-                    Sub()
-                        Dim squadre As F_G_FormaSquadre_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc
-                        squadre.Show()
-                        Application.DoEvents()
-                        Dim prova As Threading.Thread = Threading.Thread.CurrentThread
-                        Dim finito As Boolean = False
-                        Using guardia As New Threading.Timer(Sub() If Not finito Then prova.Abort(), Nothing, 30000, Threading.Timeout.Infinite)
-                            Try
-                                Chiamo(squadre, "Button2_Click", squadre.Button2, EventArgs.Empty)
-                                finito = True
-                            Catch ex As Threading.ThreadAbortException
-                                Threading.Thread.ResetAbort()
-                                Throw New Xunit.Sdk.XunitException("the draw never ended")
-                            End Try
-                        End Using
-                        squadre.Close()
-                    End Sub
                 For Each cognome As String In {"ALFA", "BETA", "GAMMA", "DELTA", "EPSILON", "ZETA", "ETA"}
                     Iscrivo(iscrizioni, cognome, "Test", "", "")
                 Next
-                sorteggio()
+                Sorteggio()
                 Assert.Equal(7, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND squadra=1"))
                 Esegui("UPDATE tab_gare SET tir_squadra_2013=6 WHERE ID=" & gara)
                 ConfigHelper.setto_gara()
@@ -484,7 +488,7 @@ Public Class SetupRegistrationTests
                     Iscrivo(iscrizioni, cognome, "Test", "", "")
                 Next
                 iscrizioni.Close()
-                sorteggio()
+                Sorteggio()
                 Assert.Equal(7, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND squadra=1"))
                 Assert.Equal(9, Conta("SELECT DISTINCT pettorale FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND pettorale>0"))
             End Sub)
@@ -527,6 +531,29 @@ Public Class SetupRegistrationTests
                 dialogo.Close()
                 Dim campi As DataTable = U_OpenDB.GetTable("SELECT campo FROM tab_odt_scorrere WHERE gara=" & gara & " AND squadra=2 ORDER BY serie")
                 Assert.Equal({3, 1}, campi.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("campo"))).ToArray())
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A mixed-team draw ends when a team member has no partner; the pairs are placed together.
+    ''' </summary>
+    <Fact>
+    Public Sub Mixed_team_draw_ends_when_a_member_has_no_partner()
+        ConProgramma(
+            Sub()
+                Dim gara As Integer = NuovaGara("MISTA", 0, 50)
+                Esegui("UPDATE tab_gare SET tipo_team=1 WHERE ID=" & gara)
+                ConfigHelper.setto_gara()
+                Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CAT', 'VET', 'Veteran')")
+                For Each t As String() In {({"1", "M", "1"}), ({"2", "W", "1"}), ({"3", "W", "2"})}
+                    Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, team, n_team, pettorale, bib, squadra, orario, team_speciale) VALUES (@p0, @p1, 'VET', '', 'ITA', @p2, @p3, @p4, @p4, @p5, 0, '')",
+                           gara, "TIRATORE " & t(0), t(1), CInt(t(2)), CInt(t(0)), squadra_zero_base)
+                Next
+                ConfigHelper.setto_giorno()
+                Sorteggio()
+                Dim coppia As DataTable = U_OpenDB.GetTable("SELECT squadra FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND pettorale IN (1, 2)")
+                Assert.Equal(2, coppia.Rows.Count)
+                Assert.Equal(coppia.Rows(0)("squadra"), coppia.Rows(1)("squadra"))
             End Sub)
     End Sub
 
