@@ -557,4 +557,22 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The group-draw dialog opens on shooters whose club has an apostrophe, and offers that club.
+    ''' </summary>
+    <Fact>
+    Public Sub Group_draw_dialog_offers_a_club_with_an_apostrophe()
+        ConProgramma(
+            Sub()
+                Dim gara As Integer = NuovaGara("GRUPPI", 0, 50)
+                Esegui("INSERT INTO tab_gare_criteri (tipo_criterio, criterio, descrizione) VALUES ('CLU', @p0, @p1)", "L'AQUILA", "Tiro a volo L'Aquila")
+                Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, clu, pettorale, bib, squadra) VALUES (@p0, 'ROSSI, Mario', '', '', 'ITA', @p1, 1, 1, @p2)", gara, "L'AQUILA", squadra_zero_base)
+                Dim dialogo As New F_G_FormaSquadre_Gruppi(U_OpenDB.GetTable("SELECT * FROM tab_tiratori WHERE gara=" & gara))
+                dialogo.Show()
+                Application.DoEvents()
+                Assert.Equal("L'AQUILA", CStr(Controllo(Of DataGridView)(dialogo, "DataGridView7").Rows(0).Cells(0).Value))
+                dialogo.Close()
+            End Sub)
+    End Sub
+
 End Class
