@@ -267,7 +267,7 @@ Public Class Chip_Setup
                 Exit For
             End If
         Next
-        If trovato = 0 Then
+        If trovato = 0 AndAlso ComboBox1.Items.Count > 0 Then
             ComboBox1.SelectedIndex = 0
         End If
 
