@@ -221,7 +221,7 @@ Public Class F_G_Classifiche_Fitasc_SH
 
         Dim linea_atr As Integer
 
-        If vg_config_campi = 0 Or vg_config_campi = 1 Or vg_config_campi = 11 Or (vg_config_campi = 2 And Val(Me.C_Mask1.MaskedTextBox1.Text) < 5) Then
+        If vg_config_campi = 0 Or vg_config_campi = 1 Or vg_config_campi = 11 Or (vg_config_campi = 2 And Val(Me.C_Mask1.MaskedTextBox1.Text) < 5) Or (vg_config_campi = 3 And Val(Me.C_Mask1.MaskedTextBox1.Text) < 7) Then
             linea_atr = 1
         Else
             linea_atr = 2
