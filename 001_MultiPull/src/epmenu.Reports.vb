@@ -152,7 +152,7 @@ Partial Public Class epmenu
         Dim tiratori() As DataRow = ds_tiratori.Select("gara=" & vg_gara_sel, "attributo")
         For Each t As DataRow In tiratori
             Dim attributo As String = t("attributo").ToString
-            Dim pagato As Double = CsvUtil.conv_stringa_double(t("pagato_iscriz").ToString)
+            Dim pagato As Double = If(IsNumeric(t("pagato_iscriz")), CsvUtil.conv_stringa_double(t("pagato_iscriz").ToString), 0)
             If Not pagato_tipo.ContainsKey(attributo) Then
                 pagato_tipo(attributo) = 0
                 righe.Rows.Add(attributo, 0, "")
@@ -160,8 +160,8 @@ Partial Public Class epmenu
             Dim r As DataRow = righe.Select("attributo='" & Replace(attributo, "'", "''") & "'")(0)
             r("numero") += 1
             pagato_tipo(attributo) += pagato
-            incassato += pagato + CsvUtil.conv_stringa_double(t("pagato_serviziocampo").ToString)
-            reintegri += CsvUtil.conv_stringa_double(t("pagato_reintegro").ToString)
+            incassato += pagato + If(IsNumeric(t("pagato_serviziocampo")), CsvUtil.conv_stringa_double(t("pagato_serviziocampo").ToString), 0)
+            reintegri += If(IsNumeric(t("pagato_reintegro")), CsvUtil.conv_stringa_double(t("pagato_reintegro").ToString), 0)
             For Each p As DataRow In prezzi.Select("attributo='" & Replace(attributo, "'", "''") & "'")
                 iscrizioni += CsvUtil.conv_stringa_double(p("iscrizione").ToString)
                 servizio += CsvUtil.conv_stringa_double(p("serviziocampo").ToString)

@@ -93,6 +93,7 @@ Public Class ResultsPrintParadeTests
                     Assert.Equal(String.Format("{0:n2}", 10), cifra("Balance"))
                     Esegui("INSERT INTO tab_gare_iscrizioni (cod_iscriz, attributo, iscrizione, serviziocampo, finali) VALUES (@p0, 'Entry', '60,00', '5,50', '2')", M.vg_eco_iscrizione)
                     Esegui("UPDATE tab_tiratori SET pagato_serviziocampo='5,50', pagato_reintegro='10' WHERE gara=@p0 AND pettorale=1", gara)
+                    Esegui("UPDATE tab_tiratori SET pagato_reintegro='---' WHERE gara=@p0 AND pettorale<>1", gara)
                     Multi_Pull.ConfigHelper.setto_giorno()
                     economico = Righe(Multi_Pull.epmenu.report_resoconto_economico().Document)
                     Assert.Equal({"202,50", "180,00", "16,50", "6,00", "155,50", "47,00", "150,00", "140,00", "10,00", "5,50"},
