@@ -27,11 +27,7 @@ Public Class F_R_Best_regole
         Me.RadioButton2.Text = Resources.Master.Resources.stringhe.best_6
         Me.RadioButton3.Text = Resources.Master.Resources.stringhe.Generic_Punti
 
-        Dim tabella_classifica As New DataTable
-        Using cmd As New SqlServerCe.SqlCeCommand("SELECT regola FROM tab_best_classifiche WHERE codice_best = @codice", connessione_db)
-            cmd.Parameters.AddWithValue("@codice", _valore_codice)
-            tabella_classifica.Load(cmd.ExecuteReader())
-        End Using
+        Dim tabella_classifica As DataTable = epmenu.leggo("SELECT regola FROM tab_best_classifiche WHERE codice_best=@p0", _valore_codice)
         If tabella_classifica.Rows.Count > 0 AndAlso Not IsDBNull(tabella_classifica.Rows(0).Item("regola")) Then
             valore_regola = CInt(tabella_classifica.Rows(0).Item("regola"))
         End If

@@ -1,6 +1,5 @@
 Imports System.Threading.Thread
 Imports System.IO
-Imports System.Data.SqlServerCe
 Imports MultiPullMessage
 Imports MultiPullObjectModelSpotLight.console
 Imports MultiPullObjectModelSpotLight.model
@@ -49,29 +48,17 @@ Partial Public Class FullGraphicScoreboard
     ''' logged and shown, as U_OpenDB.operate_db_multi does.
     ''' </summary>
     Private Sub esegui_fgs(query As String, ParamArray valori() As Object)
-        Using cmd As New SqlCeCommand(query, connessione_db)
-            For k = 0 To valori.Length - 1
-                cmd.Parameters.AddWithValue("@p" & k, valori(k))
-            Next
-            Try
-                cmd.ExecuteNonQuery()
-            Catch ex As Exception
-                log.Error(query, ex)
-                MessageBox.Show(ex.Message)
-            End Try
-        End Using
+        Try
+            epmenu.eseguo(query, valori)
+        Catch ex As Exception
+            log.Error(query, ex)
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>The stored slides of the chosen unit (appo, appo1, appo2).</summary>
     Private Function leggo_storyboard() As DataTable
-        Dim tabella As New DataTable
-        Using cmd As New SqlCeCommand("SELECT * FROM tab_FGS1 WHERE IP=@p0 AND nome_tab=@p1 AND nome_story=@p2", connessione_db)
-            cmd.Parameters.AddWithValue("@p0", appo)
-            cmd.Parameters.AddWithValue("@p1", appo1)
-            cmd.Parameters.AddWithValue("@p2", appo2)
-            tabella.Load(cmd.ExecuteReader())
-        End Using
-        Return tabella
+        Return epmenu.leggo("SELECT * FROM tab_FGS1 WHERE IP=@p0 AND nome_tab=@p1 AND nome_story=@p2", appo, appo1, appo2)
     End Function
 
     Private Sub MaskedTextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTextBox1.Leave

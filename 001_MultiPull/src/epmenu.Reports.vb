@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Data.SqlServerCe
 Imports GrapeCity.ActiveReports
 
 ''' <summary>
@@ -44,20 +43,6 @@ Partial Public Class epmenu
             If s.Controls(nome) IsNot Nothing Then CType(s.Controls(nome), SectionReportModel.Label).Text = testo
         Next
     End Sub
-
-    ''' <summary>
-    ''' Rows of a query on the competition database, the values given as @p0, @p1...
-    ''' </summary>
-    Private Shared Function tabella(ByVal sql As String, ParamArray valori() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cmd As New SqlCeCommand(sql, connessione_db)
-            For i As Integer = 0 To valori.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valori(i))
-            Next
-            dt.Load(cmd.ExecuteReader())
-        End Using
-        Return dt
-    End Function
 
     ''' <summary>
     ''' Squads of series 1, horizontal (Squadre) or vertical (SquadreVertical); both read ds_squadre.
@@ -142,7 +127,7 @@ Partial Public Class epmenu
     ''' balance (collected less prizes). A box with nothing to sum (no price list, no prizes) is blank.
     ''' </summary>
     Public Shared Function report_resoconto_economico() As SectionReport
-        Dim prezzi As DataTable = tabella("SELECT * FROM tab_gare_iscrizioni WHERE cod_iscriz=@p0", vg_eco_iscrizione)
+        Dim prezzi As DataTable = leggo("SELECT * FROM tab_gare_iscrizioni WHERE cod_iscriz=@p0", vg_eco_iscrizione)
         Dim righe As New DataTable
         righe.Columns.Add("attributo")
         righe.Columns.Add("numero", GetType(Integer))
@@ -172,8 +157,8 @@ Partial Public Class epmenu
         For Each r As DataRow In righe.Rows
             r("importo") = String.Format("{0:n2}", pagato_tipo(r("attributo").ToString))
         Next
-        Dim team_paganti As Integer = tabella("SELECT pagato_iscrizione FROM tab_iscriz_team WHERE gara=@p0", vg_gara_sel).Rows.Cast(Of DataRow).Count(Function(t) Val(t("pagato_iscrizione").ToString) > 0)
-        Dim premi_classifiche As DataTable = tabella("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel)
+        Dim team_paganti As Integer = leggo("SELECT pagato_iscrizione FROM tab_iscriz_team WHERE gara=@p0", vg_gara_sel).Rows.Cast(Of DataRow).Count(Function(t) Val(t("pagato_iscrizione").ToString) > 0)
+        Dim premi_classifiche As DataTable = leggo("SELECT premio FROM tab_gare_classifiche_premi WHERE cod_class IN (SELECT cod_class FROM tab_gare_classifica WHERE gara=@p0)", vg_gara_sel)
         Dim premi As Double = premi_classifiche.Rows.Cast(Of DataRow).Sum(Function(p) Val(p("premio").ToString))
         Dim previsto As Double = iscrizioni + servizio + finali
         Dim listino As Boolean = prezzi.Rows.Count > 0
@@ -259,7 +244,7 @@ Partial Public Class epmenu
             dt_appoggio_report.Columns.Add("descrizione" & i)
             dt_appoggio_report.Columns.Add("bandiera" & i, GetType(Byte()))
         Next
-        Dim podi As DataTable = tabella("SELECT * FROM tab_classifiche WHERE gara=@p0 AND rank>=1 AND rank<=3 ORDER BY cod_gruppo, rank", vg_gara_sel)
+        Dim podi As DataTable = leggo("SELECT * FROM tab_classifiche WHERE gara=@p0 AND rank>=1 AND rank<=3 ORDER BY cod_gruppo, rank", vg_gara_sel)
         Dim ordine As Integer = 0
         For Each g In podi.Rows.Cast(Of DataRow).GroupBy(Function(r) r("cod_gruppo").ToString & ";" & r("gruppo").ToString)
             ordine += 1
@@ -313,7 +298,7 @@ Partial Public Class epmenu
     ''' and place.
     ''' </summary>
     Public Shared Function report_premi() As SectionReport
-        Dim righe As DataTable = tabella("SELECT * FROM tab_classifiche WHERE gara=@p0 AND premiato<>'' ORDER BY cod_gruppo, rank", vg_gara_sel)
+        Dim righe As DataTable = leggo("SELECT * FROM tab_classifiche WHERE gara=@p0 AND premiato<>'' ORDER BY cod_gruppo, rank", vg_gara_sel)
         righe.Columns.Add("bandiera", GetType(Byte()))
         For Each r As DataRow In righe.Rows
             r("bandiera") = bandiera(r("naz").ToString)

@@ -1050,7 +1050,7 @@ Public Class epmenu
         Return riga(colonna)
     End Function
 
-    Private Shared Function leggo(ByVal query As String, ParamArray valori() As Object) As DataTable
+    Friend Shared Function leggo(ByVal query As String, ParamArray valori() As Object) As DataTable
         Dim dt As New DataTable
         Using cmd As New SqlCeCommand(query, connessione_db)
             For i As Integer = 0 To valori.Length - 1
@@ -1063,7 +1063,7 @@ Public Class epmenu
         Return dt
     End Function
 
-    Private Shared Sub eseguo(ByVal query As String, ParamArray valori() As Object)
+    Friend Shared Sub eseguo(ByVal query As String, ParamArray valori() As Object)
         Using cmd As New SqlCeCommand(query, connessione_db)
             For i As Integer = 0 To valori.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, valori(i))
