@@ -310,14 +310,10 @@ Partial Public Class F_G_Tiratori_Fitasc
                 ' In this mode slot 3 is the nation, so the flag picture follows it. When
                 ' Flags/<value>.jpg is missing, blank.jpg is shown instead.
                 If vista_criteri = 0 And (vg_flag_vis = 3 Or vg_flag_vis = 13) Then
-                    Dim vecchia_immagine As Image = PictureBox1.Image
                     If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", tmp & ".jpg")) Then
-                        PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", tmp & ".jpg"))
+                        Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", tmp & ".jpg")))
                     Else
-                        PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", "blank.jpg"))
-                    End If
-                    If vecchia_immagine IsNot Nothing Then
-                        vecchia_immagine.Dispose()
+                        Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", "blank.jpg")))
                     End If
                 End If
 
@@ -680,14 +676,10 @@ Partial Public Class F_G_Tiratori_Fitasc
             End If
 
             PictureBox1.Visible = True
-            Dim vecchia_immagine As Image = PictureBox1.Image
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", vg_club_nazione & ".jpg")) Then
-                PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", vg_club_nazione & ".jpg"))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", vg_club_nazione & ".jpg")))
             Else
-                PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", "blank.jpg"))
-            End If
-            If vecchia_immagine IsNot Nothing Then
-                vecchia_immagine.Dispose()
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Flags/", "blank.jpg")))
             End If
 
         End If

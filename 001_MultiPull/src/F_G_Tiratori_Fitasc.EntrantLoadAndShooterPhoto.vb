@@ -52,8 +52,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                         ' that file is missing, the picture box is hidden.
                         FileExists = New System.IO.FileInfo(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
                         If FileExists.Exists Then
-                            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
-                            PictureBox1.Image = Image.FromFile(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
+                            Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg")))
                         Else
                             PictureBox1.Visible = False
                         End If
@@ -72,8 +71,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                         Dim FileExists As System.IO.FileInfo
                         FileExists = New System.IO.FileInfo(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
                         If FileExists.Exists Then
-                            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
-                            PictureBox1.Image = Image.FromFile(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
+                            Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg")))
                         Else
                             PictureBox1.Visible = False
                         End If

@@ -112,9 +112,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                     Dim bandiera As New FileInfo(System.IO.Path.Combine((System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
                     If bandiera.Exists Then
                         ' Image.FromFile keeps the file open for as long as the image is alive.
-                        Dim vecchia_bandiera As System.Drawing.Image = PictureBox1.Image
-                        PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
-                        If vecchia_bandiera IsNot Nothing Then vecchia_bandiera.Dispose()
+                        Generiche_Tutte.sostituisco_immagine(PictureBox1, System.Drawing.Image.FromFile(Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg")))
                     Else
                         PictureBox1.Visible = False
                     End If
@@ -187,9 +185,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                     PictureBox1.Location = New Point(134, 489)
                     Dim bandiera As New FileInfo(System.IO.Path.Combine((System.AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
                     If bandiera.Exists Then
-                        Dim vecchia_bandiera As System.Drawing.Image = PictureBox1.Image
-                        PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg"))
-                        If vecchia_bandiera IsNot Nothing Then vecchia_bandiera.Dispose()
+                        Generiche_Tutte.sostituisco_immagine(PictureBox1, System.Drawing.Image.FromFile(Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "/Flags/"), criterio_tiratore(3) & ".jpg")))
                     Else
                         PictureBox1.Visible = False
                     End If

@@ -106,9 +106,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                         ' file open while the image is in use.
                         Dim myfile As New FileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
                         If myfile.Exists = True Then
-                            Dim vecchia_immagine As Image = PictureBox1.Image
-                            PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
-                            If vecchia_immagine IsNot Nothing Then vecchia_immagine.Dispose()
+                            Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg")))
                         Else
                             PictureBox1.Visible = False
                         End If
@@ -127,9 +125,7 @@ Partial Public Class F_G_Tiratori_Fitasc
                         PictureBox1.Visible = True
                         Dim myfile As New FileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
                         If myfile.Exists = True Then
-                            Dim vecchia_immagine As Image = PictureBox1.Image
-                            PictureBox1.Image = Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg"))
-                            If vecchia_immagine IsNot Nothing Then vecchia_immagine.Dispose()
+                            Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/Flags/", criterio_tiratore(3) & ".jpg")))
                         Else
                             PictureBox1.Visible = False
                         End If

@@ -17,19 +17,19 @@ Partial Public Class FullGraphicScoreboard
                 ' file is read relative to the application's base directory. Image.FromFile throws
                 ' if the file is missing or is not an image. The slot's arrays are then left as
                 ' they were, because they are written after the load.
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/squads.jpg")))
         End Select
         ' Only when 1 does the call also fill the editing fields. Any other value just records the
         ' slot, so slots can be loaded without disturbing the one being edited.
@@ -57,19 +57,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_entry_pict(indice As Integer, pettorale As Integer, gara As Integer, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/finalist.jpg")))
         End Select
 
         Dim row_cerca() As DataRow
@@ -106,19 +106,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_odt_pict(indice As Integer, giorno As Integer, gara As Integer, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/odt.jpg")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = Global.Resources.Master.Resources.stringhe.Generic_Giorno & ": " & giorno
@@ -139,19 +139,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_time_pict(indice As Integer, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/Time.jpg")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = Global.Resources.Master.Resources.stringhe.Generic_Orario
@@ -171,19 +171,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_image_video(indice As Integer, directory As String, descrizione As String, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/video.jpg")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = descrizione
@@ -205,19 +205,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_results_pict(indice As Integer, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/workout.png")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = Global.Resources.Master.Resources.stringhe.Generic_Risultati
@@ -238,19 +238,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_winners_pict(indice As Integer, descrizione As String, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/winners.jpg")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = descrizione
@@ -272,19 +272,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_shooterfinal_pict(indice As Integer, durata As Integer, centralle_si_no As Integer, pos As Integer)
         Select Case indice
             Case 1
-                sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
             Case 2
-                sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
             Case 3
-                sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
             Case 4
-                sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
             Case 5
-                sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
             Case 6
-                sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
             Case 7
-                sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
+                Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/shooterfinal.png")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = Global.Resources.Master.Resources.stringhe.Generic_Finale

@@ -288,26 +288,20 @@ Partial Public Class FullGraphicScoreboard
         'METTE L'IMMAGINE NO IMAGE
         Select Case valore_identity
             Case 1
-                Call sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 2
-                Call sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 3
-                Call sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 4
-                Call sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 5
-                Call sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 6
-                Call sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
             Case 7
-                Call sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/noimage.JPG")))
         End Select
-    End Sub
-
-    Private Sub sostituisco_immagine(ByVal pb As PictureBox, ByVal nuova As Image)
-        Dim vecchia As Image = pb.Image
-        pb.Image = nuova
-        If vecchia IsNot Nothing AndAlso vecchia IsNot nuova Then vecchia.Dispose()
     End Sub
 
     ''' <summary>
@@ -363,19 +357,19 @@ Partial Public Class FullGraphicScoreboard
     Private Sub servizio_carico_class_pict(ByVal indice As Integer, ByVal descrizione As String, ByVal durata As Integer, ByVal centralle_si_no As Integer, ByVal pos As Integer)
         Select Case indice
             Case 1
-                Call sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 2
-                Call sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 3
-                Call sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 4
-                Call sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 5
-                Call sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 6
-                Call sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
             Case 7
-                Call sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
+                Call Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "/Miscellaneus/classifica.png")))
         End Select
         If centralle_si_no = 1 Then
             Label3.Text = descrizione
@@ -405,19 +399,19 @@ Partial Public Class FullGraphicScoreboard
             Select Case indice
                 Case 1
                     ' Image.FromFile keeps the file open while the returned Image exists.
-                    Call sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox1, Image.FromFile(Path.Combine(directory)))
                 Case 2
-                    Call sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox2, Image.FromFile(Path.Combine(directory)))
                 Case 3
-                    Call sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox3, Image.FromFile(Path.Combine(directory)))
                 Case 4
-                    Call sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox4, Image.FromFile(Path.Combine(directory)))
                 Case 5
-                    Call sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox5, Image.FromFile(Path.Combine(directory)))
                 Case 6
-                    Call sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox6, Image.FromFile(Path.Combine(directory)))
                 Case 7
-                    Call sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(directory)))
+                    Call Generiche_Tutte.sostituisco_immagine(PictureBox7, Image.FromFile(Path.Combine(directory)))
             End Select
         Catch ex As Exception
             Call servizio_cancello_immagine(indice)

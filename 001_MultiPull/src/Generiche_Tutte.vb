@@ -19,6 +19,16 @@ Public Class Generiche_Tutte
     End Function
 
     ''' <summary>
+    ''' Shows a new image in the picture box and releases the one it replaces (an image from a file
+    ''' keeps that file open while it lives).
+    ''' </summary>
+    Public Shared Sub sostituisco_immagine(ByVal pb As PictureBox, ByVal nuova As Image)
+        Dim vecchia As Image = pb.Image
+        pb.Image = nuova
+        If vecchia IsNot Nothing AndAlso vecchia IsNot nuova Then vecchia.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Returns 1 at the first criterion row of ranking codice_class_team whose code equals the
     ''' shooter's value of that row's type, otherwise 0. A code of 0 or less, a ranking without
     ''' rows, or an empty value never matches.
