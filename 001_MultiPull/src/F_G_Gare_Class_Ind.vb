@@ -474,12 +474,9 @@ Public Class F_G_Gare_Class_Ind
 
 
         Dim appo_valore As Double
-        ' CDbl reads the text in the current culture and raises an error when it is not a number.
-        Try
-            appo_valore = CDbl(TextBox1.Text)
-        Catch ex As Exception
-            Exit Sub
-        End Try
+        ' CDbl reads the text in the current culture; text that is not a number is ignored.
+        If Not IsNumeric(TextBox1.Text) Then Exit Sub
+        appo_valore = CDbl(TextBox1.Text)
         ' Prizes are kept as formatted text, e.g. 1234.5 becomes "1.234,50" under it-IT.
         TextBox1.Text = String.Format("{0:n2}", appo_valore)
         Dim appo_nuova_riga As Integer = 1

@@ -414,11 +414,8 @@ Public Class F_G_Gare_Class_Ind_Speciali
             Exit Sub
         End If
         Dim valore As Double
-        Try
-            valore = CDbl(TextBox1.Text)
-        Catch ex As Exception
-            Exit Sub
-        End Try
+        If Not IsNumeric(TextBox1.Text) Then Exit Sub
+        valore = CDbl(TextBox1.Text)
         ' The stored prize keeps this formatted text. In en-US, 1500 becomes "1,500.00", which
         ' Double.Parse later reads back in the same culture.
         TextBox1.Text = String.Format("{0:n2}", valore)

@@ -788,7 +788,7 @@ Public Class F_G_Gare_Class_PremiRiservati
     ''' "50,00" with comma decimals. Text that is not a number also becomes 0.
     ''' </summary>
     Private Sub TextBox1_Leave(sender As Object, e As EventArgs) Handles TextBox1.Leave
-        If TextBox1.Text = "" Or Not IsNumeric(TextBox1.Text) Then
+        If Not IsNumeric(TextBox1.Text) Then
             TextBox1.Text = 0
         End If
         Dim number As Double = CDbl(TextBox1.Text)

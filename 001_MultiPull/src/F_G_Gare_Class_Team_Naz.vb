@@ -380,10 +380,8 @@ Public Class F_G_Gare_Class_Team_Naz
         ' The text is converted under the current culture, and non-numeric text is ignored
         ' here. n2 then shows two decimals, so 1234.5 becomes "1.234,50" under Italian
         ' settings.
-        Dim valore As Double
-        If Not Double.TryParse(TextBox1.Text, valore) Then
-            Exit Sub
-        End If
+        If Not IsNumeric(TextBox1.Text) Then Exit Sub
+        Dim valore As Double = TextBox1.Text
         TextBox1.Text = String.Format("{0:n2}", valore)
         'Nessuna Posizione Selezionata: voglio aggiungere nuova posizione e nuovo premio
         Dim nuova_posizione As Integer = 1

@@ -402,7 +402,6 @@ Public Class F_G_Gare_eco
 
     Private Sub TextBox1_Leave(sender As Object, e As EventArgs) Handles TextBox1.Leave
         ' A blank or non-numeric box becomes 0 so CDbl does not fail on it.
-        If TextBox1.Text = "" Then TextBox1.Text = 0
         If Not IsNumeric(TextBox1.Text) Then TextBox1.Text = 0
         Dim num As Double = CDbl(TextBox1.Text)
         ' n2 uses the current culture: 12 becomes "12.00" under en-US and "12,00" under it-IT, and
@@ -428,7 +427,6 @@ Public Class F_G_Gare_eco
     End Sub
 
     Private Sub TextBox2_Leave(sender As Object, e As EventArgs) Handles TextBox2.Leave
-        If TextBox2.Text = "" Then TextBox2.Text = 0
         If Not IsNumeric(TextBox2.Text) Then TextBox2.Text = 0
         Dim num As Double = CDbl(TextBox2.Text)
         TextBox2.Text = String.Format("{0:n2}", num)
@@ -449,7 +447,6 @@ Public Class F_G_Gare_eco
         End If
     End Sub
     Private Sub TextBox3_Leave(sender As Object, e As EventArgs) Handles TextBox3.Leave
-        If TextBox3.Text = "" Then TextBox3.Text = 0
         If Not IsNumeric(TextBox3.Text) Then TextBox3.Text = 0
         Dim num As Double = CDbl(TextBox3.Text)
         TextBox3.Text = String.Format("{0:n2}", num)
@@ -471,7 +468,6 @@ Public Class F_G_Gare_eco
         End If
     End Sub
     Private Sub TextBox4_Leave(sender As Object, e As EventArgs) Handles TextBox4.Leave
-        If TextBox4.Text = "" Then TextBox4.Text = 0
         If Not IsNumeric(TextBox4.Text) Then TextBox4.Text = 0
         Dim num As Double = CDbl(TextBox4.Text)
         TextBox4.Text = String.Format("{0:n2}", num)
@@ -494,7 +490,6 @@ Public Class F_G_Gare_eco
     End Sub
 
     Private Sub TextBox5_Leave(sender As Object, e As EventArgs) Handles TextBox5.Leave
-        If TextBox5.Text = "" Then TextBox5.Text = 0
         If Not IsNumeric(TextBox5.Text) Then TextBox5.Text = 0
         Dim num As Double = CDbl(TextBox5.Text)
         TextBox5.Text = String.Format("{0:n2}", num)
@@ -517,7 +512,6 @@ Public Class F_G_Gare_eco
     End Sub
 
     Private Sub TextBox6_Leave(sender As Object, e As EventArgs) Handles TextBox6.Leave
-        If TextBox6.Text = "" Then TextBox6.Text = 0
         If Not IsNumeric(TextBox6.Text) Then TextBox6.Text = 0
         Dim num As Double = CDbl(TextBox6.Text)
         TextBox6.Text = String.Format("{0:n2}", num)
