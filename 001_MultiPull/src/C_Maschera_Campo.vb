@@ -56,7 +56,6 @@ Partial Public Class C_Maschera_Campo
     Friend WithEvents ProgressBar1 As ProgressBar
     Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
     Friend WithEvents Label3 As Label
-    Private immagini_campo As ImageList
 
     ''' <summary>
     ''' Al caricamnto del  campo setta dei DEFAULT
@@ -109,8 +108,7 @@ Partial Public Class C_Maschera_Campo
         Label3.Text = ""
 
         Dim images As New ImageList()
-        Dim vecchie As ImageList = immagini_campo
-        immagini_campo = images
+        Dim vecchie As ImageList = Label171.ImageList
         ' Both icons are read from the application folder, and FromFile throws if either file is
         ' missing.
         Using img As Drawing.Image = Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "delete.ico"))

@@ -393,11 +393,7 @@ Public Class Chip_Banditi_wifi
     End Sub
 
     Private Sub Chip_Banditi_wifi_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If PictureBox1.Image IsNot Nothing Then
-            Dim appo_img As Image = PictureBox1.Image
-            PictureBox1.Image = Nothing
-            appo_img.Dispose()
-        End If
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         MyBase.Dispose()
     End Sub
 

@@ -79,17 +79,17 @@ Public Class F_G_Gare_Class_Team_Intern_Nomiapiacere
             ' exists.
             Dim perc_vert As Integer = DataGridView2.FirstDisplayedScrollingRowIndex
             Dim nuovo_num As Integer = vecchia_num
+            'INIZIO VERIFICA CRITERIO
+            Dim vg_team_ins As Integer = 1
+            If dt_nomi_team.Rows.Count > 0 Then
+                For X As Integer = 0 To dt_nomi_team.Rows.Count - 1
+                    If dt_nomi_team.Rows(X).Item("criterio") = TextBox1.Text Then
+                        vg_team_ins += 1
+                    End If
+                Next
+            End If
+            'FINE VERIFICA CRITERIO
             If RadioButton1.Checked = True Then
-                'INIZIO VERIFICA CRITERIO
-                Dim vg_team_ins As Integer = 1
-                If dt_nomi_team.Rows.Count > 0 Then
-                    For X As Integer = 0 To dt_nomi_team.Rows.Count - 1
-                        If dt_nomi_team.Rows(X).Item("criterio") = TextBox1.Text Then
-                            vg_team_ins += 1
-                        End If
-                    Next
-                End If
-                'FINE VERIFICA CRITERIO
                 parametri_query.query_operate = "INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) values (" & vg_gara_sel & ", '" & Testo_Sql(TextBox1.Text) & "' ,'" & Testo_Sql(TextBox2.Text) & "' ," & vg_team_ins & ")"
                 operate_db_multi(parametri_query)
             Else
@@ -103,14 +103,7 @@ Public Class F_G_Gare_Class_Team_Intern_Nomiapiacere
                     parametri_query3.query_operate = "DELETE FROM tab_gare_criterio_speciale WHERE gara = " & vg_gara_sel & " AND criterio='" & Testo_Sql(vecchio_criterio) & "' AND descrizione='" & Testo_Sql(vecchia_descriz) & "' AND n_team=" & vecchia_num
                     operate_db_multi(parametri_query3)
 
-                    If TextBox1.Text <> vecchio_criterio Then
-                        nuovo_num = 1
-                        For X As Integer = 0 To dt_nomi_team.Rows.Count - 1
-                            If dt_nomi_team.Rows(X).Item("criterio") = TextBox1.Text Then
-                                nuovo_num += 1
-                            End If
-                        Next
-                    End If
+                    If TextBox1.Text <> vecchio_criterio Then nuovo_num = vg_team_ins
                     parametri_query.query_operate = "INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) values (" & vg_gara_sel & ", '" & Testo_Sql(TextBox1.Text) & "' ,'" & Testo_Sql(TextBox2.Text) & "' ," & nuovo_num & ")"
                     operate_db_multi(parametri_query)
                 Else

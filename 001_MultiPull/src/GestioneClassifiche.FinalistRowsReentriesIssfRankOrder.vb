@@ -213,11 +213,11 @@ Partial Public Class GestioneClassifiche
                 vt_totale_new = totale_new_calcolato.Split(";")
 
                 Dim diffe As Integer = 0
+                Dim sep_dec As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
 
                 For jj As Integer = 0 To 21
                     ' Fields are compared by numeric value, not as text, so "10" and "10.0" count
                     ' as equal.
-                    Dim sep_dec As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
                     If Val(Replace(vt_totale_old(jj), sep_dec, ".")) = Val(Replace(vt_totale_new(jj), sep_dec, ".")) Then
                     Else
                         diffe = 1
