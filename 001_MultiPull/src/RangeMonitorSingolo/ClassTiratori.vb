@@ -60,7 +60,7 @@ Public Class tab_tiratori_factory
     Public Function getNew(ByVal NomeFormChip As String) As tab_tiratori
         Dim tr As tab_tiratori
         tr = New tab_tiratori With {
-                        .batteria = seqBatteria, .bib = seqTir, .pettorale = seqTir, .cat = "CHIP", .ID = seqTir, .naz = "CHP", .num = seqTir, .odt13 = seqTir, .serie = 1}
+                        .batteria = seqBatteria, .pedana = seqPedana, .bib = seqTir, .pettorale = seqTir, .cat = "CHIP", .ID = seqTir, .naz = "CHP", .num = seqTir, .odt13 = seqTir, .serie = 1}
         If campo <> -1 Then
             tr.campo = campo
         End If
