@@ -158,7 +158,7 @@ Public Class RankingModelFactory
 
         Try
             Dim hdr_config_file As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "/S_Stampe/Rank-Layouts/class" & num_class & "_header.txt")
-            Dim reader As New StreamReader(hdr_config_file)
+            Using reader As New StreamReader(hdr_config_file)
             While reader.Peek() <> -1
                 Dim line As String = reader.ReadLine()
                 If line = Nothing OrElse line.Length = 0 Then Continue While
@@ -168,7 +168,7 @@ Public Class RankingModelFactory
                 Dim attr_value As String = line.Split("="c)(1)
                 attributes.Add(key, attr_value)
             End While
-            reader.Close()
+            End Using
         Catch ex As Exception
             'fail to read header attributes
 
