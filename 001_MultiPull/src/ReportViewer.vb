@@ -141,9 +141,9 @@ Partial Public Class ReportViewer
         ' ToList takes the rows present in the model at the moment the report asks for data, so
         ' rows added later do not reach this run.
         args.Data = model.RowsSet.ToList()
-        ' First throws when RowsSet is empty, and ElementAt(0) throws when the first row has no
-        ' RowDataSet entries, so this handler needs at least one row with data.
-        Dim c As RankingModelUWP.generic.RowData = model.RowsSet.First.RowDataSet.ElementAt(0)
+        ' c is Nothing when RowsSet is empty or the first row has no RowDataSet entries, so an
+        ' empty ranking still reaches the report.
+        Dim c As RankingModelUWP.generic.RowData = model.RowsSet.FirstOrDefault()?.RowDataSet.ElementAtOrDefault(0)
 
     End Sub
 End Class
