@@ -288,11 +288,11 @@ Partial Public Class ReportViewer_sep
                                     ' contain a single quote.
                                     Dim drr() As DataRow = ds_squadre.Select("gara=" & vg_gara_sel & " AND sottosquadra=" & dtrr.Rows(i).Item("squadra") & " AND serie='" & dtrr.Rows(i).Item("serie") & "'")
                                     If drr.Length > 0 Then
-                                        ' Only the first heat creates dt_att and adds the four
-                                        ' lookup columns. Later heats are appended into that
-                                        ' schema with ImportRow, so dt_att ends up ordered by heat
-                                        ' and, within each heat, by pedana.
-                                        If i = 0 Then
+                                        ' Only the first heat with squad rows creates dt_att and
+                                        ' adds the four lookup columns. Later heats are appended
+                                        ' into that schema with ImportRow, so dt_att ends up
+                                        ' ordered by heat and, within each heat, by pedana.
+                                        If dt_att.Columns.Count = 0 Then
                                             dt_att = drr.CopyToDataTable
                                             Dim dv1 As DataView = dt_att.DefaultView
                                             dv1.Sort = "pedana ASC"
@@ -453,6 +453,7 @@ Partial Public Class ReportViewer_sep
                         ' anything.
                         Select Case calcolo_campi_usati()
                             Case Is = 0
+                                Me.Cursor = Cursors.Arrow
                                 Exit Sub
                             Case 1, 2, 3, 4
                                 appo_num2 = 4
@@ -653,6 +654,7 @@ Partial Public Class ReportViewer_sep
                             Next
                         Else
                             ' With no timetable rows nothing is shown.
+                            Me.Cursor = Cursors.Arrow
                             Exit Sub
                         End If
                         Dim ncam As Integer = 0
