@@ -138,9 +138,9 @@ Partial Public Class ReportViewer_sep
             myView_TR.Sort = "bib ASC"
 
             If ds_tiratori_ATT.Rows.Count > 0 Then
-                ' Rows per group, rounded by CInt to the nearest even integer on a .5 tie.
-                ' Examples: 10 rows / 3 groups gives 3, 10 / 4 gives 2 and 14 / 4 gives 4.
-                Dim righe_da_togliere As Integer = CInt(ds_tiratori_ATT.Rows.Count / CDbl(C_Mask2.MaskedTextBox1.Text))
+                ' Rows per group, rounded down.
+                ' Examples: 10 rows / 3 groups gives 3, 10 / 4 gives 2 and 14 / 4 gives 3.
+                Dim righe_da_togliere As Integer = CInt(Math.Floor(ds_tiratori_ATT.Rows.Count / CDbl(C_Mask2.MaskedTextBox1.Text)))
 
                 ' Deleted rows leave the view, so every loop runs downwards to keep the lower
                 ' indices valid. With 10 rows and 3 groups, group 1 keeps indices 0-2.
