@@ -2,6 +2,26 @@ Partial Public Class ReportViewer_sep
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The highest slot (1 to 10) of the station row that holds a target, or 0. A "-" slot below
+    ''' it gets "-" and throw type 0 back, as the compak branch copies it, since the layout reads
+    ''' the throw type of every slot it prints as a number.
+    ''' </summary>
+    Private Shared Function ultimo_piattello(ByVal dt_appoggio As DataTable) As Integer
+        For k As Integer = 10 To 1 Step -1
+            If Not IsDBNull(dt_appoggio.Rows(0).Item("piattello" & k)) Then
+                For v As Integer = 1 To k - 1
+                    If IsDBNull(dt_appoggio.Rows(0).Item("piattello" & v)) Then
+                        dt_appoggio.Rows(0).Item("piattello" & v) = "-"
+                        dt_appoggio.Rows(0).Item("tipo_lancio" & v) = 0
+                    End If
+                Next
+                Return k
+            End If
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
     ''' Builds the shooting-order report for field n_campo and puts it in Viewer1. giorno is used
     ''' only to look up the field's name. The compak-style disciplines get a cover page plus station
     ''' pages built from five station rows. Sporting gets a cover page plus pages for up to eight
@@ -371,8 +391,9 @@ Partial Public Class ReportViewer_sep
                 ' combined document.
                 MenuCampo.Run()
 
-                ' cont_piattelli counts the targets of station 1 that are not "-". The count picks
-                ' which of the eight layouts, from three to ten columns, prints the station.
+                ' cont_piattelli counts the targets of station 1 that are not "-", and is then set to
+                ' the highest filled slot. That value picks which of the eight layouts, from three to
+                ' ten columns, prints the station.
                 Dim cont_piattelli As Integer = 0
                 Dim dt_appoggio As New DataSet_mp.tab_menu_campoDataTable
                 Dim myRow As DataRow
@@ -389,8 +410,9 @@ Partial Public Class ReportViewer_sep
                     cont_piattelli = cont_piattelli + 1
                 End If
                 ' A "-" target leaves its slot DBNull, and later targets keep their own slot
-                ' numbers rather than moving up. So the count is not always the highest filled
-                ' slot. For example, slots 1, 2, 3 and 5 filled give a count of 4.
+                ' numbers rather than moving up. So the count alone is not always the highest filled
+                ' slot. For example, slots 1, 2, 3 and 5 filled give a count of 4, which is raised to
+                ' 5 before the layout is chosen.
                 If dt_appoggio_report.Rows(0).Item("piattello2") <> "-" Then
                     myRow.Item("piattello2") = dt_appoggio_report.Rows(0).Item("piattello2")
                     myRow.Item("tipo_lancio2") = dt_appoggio_report.Rows(0).Item("tipo_lancio2")
@@ -525,6 +547,8 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola8 As New MenuPiazzola8
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
+
+                    cont_piattelli = ultimo_piattello(dt_appoggio)
 
                     ' A count below 3 matches no case, so that station adds no page. Ten is the
                     ' most a station can hold, so every count from 3 to 10 has a layout.
@@ -764,6 +788,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli1 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli1
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -995,6 +1020,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli2 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli2
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -1223,6 +1249,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli3 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli3
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -1451,6 +1478,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli4 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli4
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -1681,6 +1709,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli5 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli5
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -1910,6 +1939,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli6 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli6
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -2137,6 +2167,7 @@ Partial Public Class ReportViewer_sep
                     Dim MenuPiazzola9 As New MenuPiazzola9
                     Dim MenuPiazzola10 As New MenuPiazzola10
 
+                    cont_piattelli7 = ultimo_piattello(dt_appoggio)
                     Select Case cont_piattelli7
                         Case 3
                             Dim myLabel3 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -2223,7 +2254,7 @@ Partial Public Class ReportViewer_sep
                 End If
 
                 ' The document holds the cover and then stations 1 to 8 in order, leaving out any
-                ' station with fewer than three targets.
+                ' station whose last target is in a slot below 3.
                 Viewer1.Document = MenuCampo.Document
 
                 ' This is released only after every station report has run and its pages are in
