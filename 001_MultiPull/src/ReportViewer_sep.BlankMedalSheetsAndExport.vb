@@ -268,6 +268,8 @@ Partial Public Class ReportViewer_sep
         SaveFileDialog1.RestoreDirectory = True
         SaveFileDialog1.CheckPathExists = True
         SaveFileDialog1.FileName = "Export"
+        SaveFileDialog1.DefaultExt = "pdf"
+        SaveFileDialog1.AddExtension = True
         SaveFileDialog1.ShowDialog()
 
     End Sub
@@ -281,17 +283,17 @@ Partial Public Class ReportViewer_sep
             nome_report = Trim(SaveFileDialog1.FileName)
             lung_nome_report = Len(nome_report)
             ' Exports are picked from the typed name's ending, not the filter chosen in the
-            ' dialog. The match is case-sensitive, so a name ending in ".PDF" or ".Xls" writes no
-            ' file.
-            If Mid(nome_report, lung_nome_report - 3, 4) = ".xls" Then
+            ' dialog. The match ignores case, so a name ending in ".PDF" or ".Xls" is also
+            ' exported.
+            If LCase(Mid(nome_report, lung_nome_report - 3, 4)) = ".xls" Then
                 Dim export As New GrapeCity.ActiveReports.Export.Excel.Section.XlsExport
                 export.Export(Viewer1.Document, nome_report)
             End If
-            If Mid(nome_report, lung_nome_report - 4, 5) = ".html" Then
+            If LCase(Mid(nome_report, lung_nome_report - 4, 5)) = ".html" Then
                 Dim export As New GrapeCity.ActiveReports.Export.Html.Section.HtmlExport
                 export.Export(Viewer1.Document, nome_report)
             End If
-            If Mid(nome_report, lung_nome_report - 3, 4) = ".pdf" Then
+            If LCase(Mid(nome_report, lung_nome_report - 3, 4)) = ".pdf" Then
                 Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
                 export.Version = CType(0, GrapeCity.ActiveReports.Export.Pdf.Section.PdfVersion)
 
