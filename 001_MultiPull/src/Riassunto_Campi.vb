@@ -536,17 +536,19 @@ Public Class Riassunto_Campi
                 Label1.Text = Resources.Master.Resources.stringhe.Generic_Squadra & ": "
                 'aggiungdo datasource al sub-report
                 Riassunto_CampiSubRep.Report.DataSource = dt_squadre_report_sub
-
-                ' contatore counts from 1, so squads 4, 8, 12 and so on end a page. Four details
-                ' need 4 × 1.77 = 7.09 in. The first page has 11.69 − 0.59 − 0.71 − 0.47 − 0.67 −
-                ' 1.18 = 8.07 in, so four squads fit even below the report header.
-                If contatore Mod 4 = 0 Then
-                    Detail1.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
-                End If
-
-                ' contatore moves on only after a squad whose shooter rows were found.
-                contatore += 1
+            Else
+                Riassunto_CampiSubRep.Report.DataSource = New DataTable
             End If
+
+            ' contatore counts from 1, so squads 4, 8, 12 and so on end a page. Four details
+            ' need 4 × 1.77 = 7.09 in. The first page has 11.69 − 0.59 − 0.71 − 0.47 − 0.67 −
+            ' 1.18 = 8.07 in, so four squads fit even below the report header.
+            If contatore Mod 4 = 0 Then
+                Detail1.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
+            End If
+
+            ' contatore moves on after every squad placed.
+            contatore += 1
         End If
 
     End Sub
