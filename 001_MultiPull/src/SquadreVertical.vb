@@ -10,6 +10,7 @@ Public Class SquadreVertical
     ''' disposes it and sets it back to Nothing, so a rerun builds a new one here.
     ''' </summary>
     Private Sub SquadreVertical_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
+        Me.contatore = 1
         If _SquadreSubRep1 Is Nothing Then
             _SquadreSubRep1 = New SquadreSubRepVertical()
             Me.SquadreSubRep.Report = _SquadreSubRep1
@@ -235,7 +236,7 @@ Public Class SquadreVertical
         ' main report, one detail row per squad.
         dr = ds_squadre.Select("gara=" & vg_gara_sel)
         Dim dt_rag As New DataTable
-        Dim squadre_dist_dt
+        Dim squadre_dist_dt = ds_squadre.Clone().DefaultView.ToTable(True, "squadra")
         If dr.Length > 0 Then
             dt_rag = dr.CopyToDataTable
             squadre_dist_dt = dt_rag.DefaultView.ToTable(True, "squadra")
