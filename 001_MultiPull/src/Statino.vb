@@ -183,14 +183,14 @@ Public Class Statino
                 'spostamento barrette riemolucciate a seconda dei tiri eseguiti
                 If dt_appoggio_report.Rows.Count > 0 Then
 
-                    Dim cont_pia(8) As Integer
+                    Dim cont_pia(80) As Integer
                     For i = 1 To 8
                         cont_pia(i) = 0
                     Next
                     Dim j As Integer = 1
                     Dim cont_aiut As Integer = 0
-                    ' Scan of the first row's piattello1..piattello80 splits the targets into up
-                    ' to eight groups. A value other than "-" adds 1 to the current group if it is
+                    ' Scan of the first row's piattello1..piattello80 splits the targets into
+                    ' groups, of which the first eight are drawn. A value other than "-" adds 1 to the current group if it is
                     ' one character long, or 2 if longer. A "-" or a DBNull closes the current
                     ' group. cont_aiut makes a run of consecutive separators advance j only once,
                     ' and it is reset by the next real value.
@@ -198,9 +198,9 @@ Public Class Statino
                         If Not IsDBNull(dt_appoggio_report.Rows(0).Item("piattello" & i)) Then
 
                             If dt_appoggio_report.Rows(0).Item("piattello" & i) <> "-" Then
-                                ' A group moves on only when it holds exactly 10. A two-character
-                                ' value that takes it from 9 to 11 keeps it in the same group.
-                                If cont_pia(j) = 10 Then
+                                ' A group moves on once it holds 10 or more. A two-character
+                                ' value that takes it from 9 to 11 also closes it.
+                                If cont_pia(j) >= 10 Then
                                     j = j + 1
                                 End If
                                 cont_aiut = 0
@@ -313,8 +313,8 @@ Public Class Statino
                                 Shape9.Location = New System.Drawing.PointF(2.952756 + (0.19685 * (cont_pia(1) + cont_pia(2) + cont_pia(3) + cont_pia(4) + cont_pia(5) + cont_pia(6) + cont_pia(7))), 2.091339)
                                 Label23.Location = New System.Drawing.PointF(2.952756 + (0.19685 * (cont_pia(1) + cont_pia(2) + cont_pia(3) + cont_pia(4) + cont_pia(5) + cont_pia(6) + cont_pia(7))), 2.091339)
                                 ' The designer text of Label23 is "4", so it must be overwritten
-                                ' with "8". Shape10/Label24 stay hidden because there are at most
-                                ' eight groups.
+                                ' with "8". Shape10/Label24 stay hidden because only eight groups
+                                ' are drawn.
                                 Label23.Text = "8"
 
                                 If cont_pia(8) > 0 Then
@@ -749,7 +749,7 @@ Public Class Statino
         lab11.Text = Global.Resources.Master.Resources.stringhe.intest_p & ": "
         lab12.Text = Global.Resources.Master.Resources.stringhe.Generic_Giudici & ": " ' "REFEREE: "
         ' This is keyed on vg_discipline_atene, not appo1. Detail1_Format sets Label21.Visible
-        ' again for every record from timeint, overriding the value here.
+        ' again for every record from timeint, and keeps it hidden for these disciplines.
         If vg_discipline_atene = Multi_Pull.nome_disciplina(9) Or vg_discipline_atene = Multi_Pull.nome_disciplina(15) Then
             Label7.Visible = False
             Label21.Visible = False
@@ -772,7 +772,7 @@ Public Class Statino
         txttimeint1.Visible = False
         ' Empty timeint hides the time. Non-numeric text reaches calcolo_time as 0, because Val
         ' returns 0.
-        If txttimeint1.Text = "" Then
+        If txttimeint1.Text = "" Or vg_discipline_atene = Multi_Pull.nome_disciplina(9) Or vg_discipline_atene = Multi_Pull.nome_disciplina(15) Then
             Label21.Visible = False
         Else
             Dim appoo As Integer
@@ -805,7 +805,7 @@ Public Class Statino
         dt_file_rep_ext_mp = dt_ep_nomi_statini.Select("n_campo =" & txtn_campo1.Text & " AND batteria= " & txtbatteria1.Text)
 
         ' CopyToDataTable needs at least one row, hence this check. With no match, DataSource is
-        ' left as it was for the previous record.
+        ' set to the cleared empty table.
         If dt_file_rep_ext_mp.Length > 0 Then
             ' Copy the selected rows to a DataTable.
             Dim tableDR As DataTable
@@ -874,7 +874,8 @@ Public Class Statino
             ' The counter is reset to 1 for every squad before the sub-report is given its rows.
             contatore_statino = 1
             StatinoSubRep.Report.DataSource = tableDR
-
+        Else
+            StatinoSubRep.Report.DataSource = dt_Statinosubreport
         End If
 
 
