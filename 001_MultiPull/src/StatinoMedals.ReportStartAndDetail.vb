@@ -439,7 +439,7 @@ Partial Public Class StatinoMedals
         Label21.Text = appo
 
         ' A time of 0 hides both the time value and its caption.
-        If txttimeint1.Text = 0 Then
+        If c = 0 Then
             Label21.Visible = False
             Label7.Visible = False
         Else
