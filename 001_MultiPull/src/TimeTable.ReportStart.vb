@@ -73,12 +73,12 @@ Partial Public Class TimeTable
                     Dim RsGare As DataTable = U_OpenDB.GetTable("SELECT desgara FROM tab_gare WHERE ID=" & rs_giorni.Rows(w)("gara"))
                     If RsGare.Rows.Count > 0 Then
 
-                        ' Only the row at index 0 sets the title outright; later rows go through
-                        ' the duplicate check.
-                        If w = 0 Then
+                        ' The first matching row sets the title outright while it is still empty;
+                        ' later rows go through the duplicate check.
+                        If titolo_gara.Text = "" Then
                             titolo_gara.Text = Mid(RsGare.Rows(0)("desgara"), 1, 47)
                         Else
-                            ' From the second event of the day onward, a name is appended only if
+                            ' Once the title holds a name, a later name is appended only if
                             ' it is not already in the title. The title is split on "/" and each
                             ' piece is trimmed. The trim strips the spaces added by the " / "
                             ' separator, so the pieces compare equal to a bare name. Example: the
