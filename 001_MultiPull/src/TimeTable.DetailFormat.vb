@@ -343,7 +343,8 @@ Partial Public Class TimeTable
 
         ' Val reads only leading digits, so every letter code, an empty string and "0" all give 0.
         ' "2222" gives 2222 and "3abc" gives 3. Values not listed here, such as 9, leave the
-        ' cell's visibility and colours as they were.
+        ' cell's visibility and background colour as they were.
+        txtcampo_11.ForeColor = Color.Black
         Select Case Val(TxtSerie1.Text)
             Case 0
                 ' In the 0 branch, letter codes are told apart from empty or unknown text by
@@ -414,6 +415,7 @@ Partial Public Class TimeTable
 
         ' Columns 2 to 4 repeat the column 1 logic with no appo_num2 guard. They are coloured and
         ' made visible whenever their value matches, even in the narrow layouts.
+        txtcampo_21.ForeColor = Color.Black
         Select Case Val(Txtserie2.Text)
             Case 0
                 If Txtserie2.Text = "FA" Or Txtserie2.Text = "FB" Or Txtserie2.Text = "FC" Or
@@ -464,6 +466,7 @@ Partial Public Class TimeTable
 
         End Select
 
+        txtcampo_31.ForeColor = Color.Black
         Select Case Val(TxtSerie3.Text)
             Case 0
 
@@ -514,6 +517,7 @@ Partial Public Class TimeTable
 
         End Select
 
+        txtcampo_41.ForeColor = Color.Black
         Select Case Val(Txtserie4.Text)
             Case 0
                 If Txtserie4.Text = "FA" Or Txtserie4.Text = "FB" Or Txtserie4.Text = "FC" Or
@@ -573,6 +577,7 @@ Partial Public Class TimeTable
 
             ' This runs only when appo_num2 is above 4. For values 5 and 6 the cells were resized
             ' above, and for 7 and 8 they keep the designer geometry.
+            txtcampo_51.ForeColor = Color.Black
             Select Case Val(Txtserie5.Text)
                 Case 0
                     If Txtserie5.Text = "FA" Or Txtserie5.Text = "FB" Or Txtserie5.Text = "FC" Or
@@ -622,6 +627,7 @@ Partial Public Class TimeTable
 
 
             End Select
+            txtcampo_61.ForeColor = Color.Black
             Select Case Val(Txtserie6.Text)
                 Case 0
                     If Txtserie6.Text = "FA" Or Txtserie6.Text = "FB" Or Txtserie6.Text = "FC" Or
@@ -678,6 +684,7 @@ Partial Public Class TimeTable
         ' all eight cells then use the designer's sizes and positions. For 5 and 6 this guard
         ' leaves columns 7 and 8 hidden, as set in the layout step.
         If appo_num2 > 6 Then
+            txtcampo_71.ForeColor = Color.Black
             Select Case Val(Txtserie7.Text)
                 Case 0
                     If Txtserie7.Text = "FA" Or Txtserie7.Text = "FB" Or Txtserie7.Text = "FC" Or
@@ -728,6 +735,7 @@ Partial Public Class TimeTable
 
             End Select
 
+            txtcampo_81.ForeColor = Color.Black
             Select Case Val(Txtserie8.Text)
                 Case 0
                     If Txtserie8.Text = "FA" Or Txtserie8.Text = "FB" Or Txtserie8.Text = "FC" Or
