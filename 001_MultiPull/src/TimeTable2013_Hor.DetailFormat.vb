@@ -271,7 +271,7 @@ Partial Public Class TimeTable2013_Hor
             Case 4
                 txtcampo_11.BackColor = Drawing.Color.LightSkyBlue
                 txtcampo_11.Visible = True
-                txttime1.BackColor = Drawing.Color.LightBlue
+                txttime1.BackColor = Drawing.Color.LightSkyBlue
                 txttime1.Visible = True
 
             Case 5
