@@ -792,7 +792,7 @@ Partial Public Class TimeTable2013_Hor
         Me.txttime3.Style = "text-align: center"
         Me.txttime3.Text = "time3"
         Me.txttime3.Top = 0.02440945!
-        Me.txttime3.Visible = False
+        Me.txttime3.Visible = True
         Me.txttime3.Width = 0.5905512!
         '
         'txttime4
