@@ -465,10 +465,10 @@ Partial Public Class TimeTable2013_Hor
                 lblsbarraturaOrario5.Size = New SizeF(0.78740156, 0.2)
                 lblsbarraturaOrario6.Size = New SizeF(0.78740156, 0.2)
 
-                ' Right sub-headings are placed at 2.2, 7.5, 10.8, 15.1, 19.4 and 23.7 cm. The
+                ' Right sub-headings are placed at 2.2, 6.5, 10.8, 15.1, 19.4 and 23.7 cm. The
                 ' last one ends at 25.7 cm, level with the sixth heading.
                 lblsbarraturaOrario1.Location = New PointF(0.86614174, 0.57086617)
-                lblsbarraturaOrario2.Location = New PointF(2.952756, 0.57086617)
+                lblsbarraturaOrario2.Location = New PointF(2.5590551, 0.57086617)
                 lblsbarraturaOrario3.Location = New PointF(4.2519684, 0.57086617)
                 lblsbarraturaOrario4.Location = New PointF(5.944882, 0.57086617)
                 lblsbarraturaOrario5.Location = New PointF(7.6377954, 0.57086617)
