@@ -73,10 +73,10 @@ nextstep:
         ' new rows are then taken from ds_odt in memory. If ds_odt has no matching rows, the
         ' layout ends up removed with nothing written back.
         If finale = 0 Then 'se inseriscirequest di una semifinale o qualificazione: CANCELLO TUTTO IL LAYOUT ESISTENTE DI QUELLA SQUADRA
-            query.query_operate = "DELETE FROM tab_ep_nomi WHERE squadra = " & squadra & " AND gara=" & vg_gara_sel & " AND (serie<>'F' OR serie<>'SF' OR serie<>'SQ' OR serie<>'F1' OR serie<>'F2' OR serie<>'F3' OR serie<>'F4')"
+            query.query_operate = "DELETE FROM tab_ep_nomi WHERE squadra = " & squadra & " AND gara=" & vg_gara_sel & " AND (serie<>'F' AND serie<>'SF' AND serie<>'SQ' AND serie<>'F1' AND serie<>'F2' AND serie<>'F3' AND serie<>'F4')"
             operate_db_multi(query)
 
-            Dim rows() As DataRow = ds_odt.Select("gara=" & vg_gara_sel & " AND squadra=" & squadra & " AND (serie<>'F' OR serie<>'SF' OR serie<>'SQ' OR serie<>'F1' OR serie<>'F2' OR serie<>'F3' OR serie<>'F4')")
+            Dim rows() As DataRow = ds_odt.Select("gara=" & vg_gara_sel & " AND squadra=" & squadra & " AND (serie<>'F' AND serie<>'SF' AND serie<>'SQ' AND serie<>'F1' AND serie<>'F2' AND serie<>'F3' AND serie<>'F4')")
 
             If rows.Length > 0 Then dt_da_fare_insert = rows.CopyToDataTable
 
