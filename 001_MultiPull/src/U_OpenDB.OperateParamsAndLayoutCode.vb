@@ -43,7 +43,12 @@ Partial Public Class U_OpenDB
                     If serie = "S1" Or serie = "S2" Or serie = "S3" Or serie = "S4" Or serie = "MB" Or serie = "MG" Then
                         codice_layout = 47
                     Else
-                        codice_layout = Hex(Val(serie))
+                        ' Capping at 9 keeps Hex to one digit, as for individual competitions.
+                        If Val(serie) > 9 Then
+                            codice_layout = 9
+                        Else
+                            codice_layout = Hex(Val(serie))
+                        End If
                     End If
                 ElseIf tipo_team = 0 Then
 
