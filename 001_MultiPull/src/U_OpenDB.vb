@@ -104,6 +104,7 @@ Partial Public Class U_OpenDB
                 .Connection = conn
             End With
             cmd.ExecuteNonQuery()
+            r = True
 
 
         Catch ex As Exception
