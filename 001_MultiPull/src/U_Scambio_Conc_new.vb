@@ -263,7 +263,7 @@ Public Class U_Scambio_Conc_new
 
                 For c2 = 1 To inizio Step 2
 
-                    If Mid(lettura_multi_pull, c2, 2) = "FF" Or Mid(lettura_multi_pull, c2, 2) = "00" Then
+                    If Mid(lettura_multi_pull, 1, 2) = "FF" Or Mid(lettura_multi_pull, 1, 2) = "00" Then
 
                         lettura_multi_pull = Mid(lettura_multi_pull, 3, inizio - 2)
 
@@ -277,10 +277,10 @@ Public Class U_Scambio_Conc_new
 
                 inizio = Len(lettura_multi_pull)
 
-                ' The pair is looked for two characters past c3, so at least one byte must come
-                ' before it. On a match c keeps that byte's position, and ci = 333 ends the outer
-                ' loop.
-                For c3 = 1 To inizio Step 2
+                ' The pair is looked for two characters past c3, from c3 = -1 so that a reply left
+                ' as a bare ACK/EOT once its padding is stripped is found too. On a match c keeps
+                ' the position of the byte before it, and ci = 333 ends the outer loop.
+                For c3 = -1 To inizio Step 2
 
                     If inizio >= 4 And Mid(lettura_multi_pull, c3 + 2, 2) = "06" And Mid(lettura_multi_pull, c3 + 4, 2) = "04" Then
                         ci1 = 1
