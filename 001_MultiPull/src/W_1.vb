@@ -83,6 +83,10 @@ Public Class W_1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Until the fade-out ends, the controls still belong to the previous step.
+        If Timer1.Enabled AndAlso verso = "scende" Then
+            Exit Sub
+        End If
         Select Case _tipo_wizard
             Case Is = "Economical"
                 Select Case flag_wizard
@@ -313,7 +317,7 @@ Public Class W_1
         stringa = stringa + ";" + ";" + ";" + ";" + ";" + ";" + ";" + ";"
         stringa = stringa + ";" & "0"
         stringa = stringa & ";" & Resources.Master.Resources.stringhe.wizard_listino2 & ";" & ";" & ";" & ";" & ";"
-        stringa = stringa & ";" & stringa_wizard(1) & ";" & ";" & ";" & ";" & ";"
+        stringa = stringa & ";" & Replace(stringa_wizard(1) & "", ";", ChrW(31)) & ";" & ";" & ";" & ";" & ";"
         stringa = stringa & ";" & "10;1;" & "1"
         stringa = stringa + ";"
         stringa = stringa & ";" & ";"
@@ -393,7 +397,7 @@ Public Class W_1
     ''' </summary>
     Private Sub eco_scelta_vecchio_listino()
         flag_wizard = 7
-        stringa = dt_listini_esistenti.Rows(indice_tipo).Item("tipologia") & " ?"
+        stringa = Replace(dt_listini_esistenti.Rows(indice_tipo).Item("tipologia") & " ?", ";", ChrW(31))
         stringa = stringa & ";" & Resources.Master.Resources.stringhe.DC_Squadre_msg4
         stringa = stringa & ";" & Resources.Master.Resources.stringhe.DC_Squadre_msg5
         stringa = stringa + ";" + ";" + ";" + ";" + ";" + ";"
@@ -492,9 +496,12 @@ Public Class W_1
             Me.Opacity = dissolvenza
             If dissolvenza <= 0 Then
                 ' Fields 26 and 27 belong to TextBox7 and are passed out of order. Every step
-                ' string needs at least 28 fields, and no field text may contain a semicolon, or
-                ' all later fields shift.
+                ' string needs at least 28 fields. A semicolon inside a field text is written as
+                ' ChrW(31) and restored here, or all later fields would shift.
                 Dim vettore_() As String = Split(stringa, ";")
+                For i As Integer = 0 To vettore_.Length - 1
+                    vettore_(i) = vettore_(i).Replace(ChrW(31), ";")
+                Next
                 aggiorno_form(vettore_(0), vettore_(1), vettore_(2), vettore_(3), vettore_(4), vettore_(5), vettore_(6), vettore_(7), vettore_(8), Val(vettore_(9)), vettore_(10), vettore_(11), vettore_(12), vettore_(13), vettore_(14), vettore_(15), vettore_(26), vettore_(16), vettore_(17), vettore_(18), vettore_(19), vettore_(20), vettore_(21), vettore_(27), Val(vettore_(22)), Val(vettore_(23)), Val(vettore_(24)), vettore_(25))
                 verso = "sale"
             End If
@@ -710,7 +717,7 @@ Public Class W_1
     ''' 1234,5 becomes 1.234,50.
     ''' </summary>
     Private Sub TextBox2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.Leave
-        If TextBox2.Text = "" Then
+        If Not IsNumeric(TextBox2.Text) Then
             TextBox2.Text = 0
         End If
         Dim u As Double = TextBox2.Text
@@ -744,7 +751,7 @@ Public Class W_1
 
     End Sub
     Private Sub TextBox3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.Leave
-        If TextBox3.Text = "" Then
+        If Not IsNumeric(TextBox3.Text) Then
             TextBox3.Text = 0
         End If
         Dim u As Double = TextBox3.Text
@@ -778,7 +785,7 @@ Public Class W_1
 
     End Sub
     Private Sub TextBox4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.Leave
-        If TextBox4.Text = "" Then
+        If Not IsNumeric(TextBox4.Text) Then
             TextBox4.Text = 0
         End If
         Dim u As Double = TextBox4.Text
@@ -812,7 +819,7 @@ Public Class W_1
 
     End Sub
     Private Sub TextBox5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.Leave
-        If TextBox5.Text = "" Then
+        If Not IsNumeric(TextBox5.Text) Then
             TextBox5.Text = 0
         End If
         Dim u As Double = TextBox5.Text
@@ -846,7 +853,7 @@ Public Class W_1
 
     End Sub
     Private Sub TextBox6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox6.Leave
-        If TextBox6.Text = "" Then
+        If Not IsNumeric(TextBox6.Text) Then
             TextBox6.Text = 0
         End If
         Dim u As Double = TextBox6.Text
@@ -880,7 +887,7 @@ Public Class W_1
 
     End Sub
     Private Sub TextBox7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.Leave
-        If TextBox7.Text = "" Then
+        If Not IsNumeric(TextBox7.Text) Then
             TextBox7.Text = 0
         End If
         Dim u As Double = TextBox7.Text
@@ -904,6 +911,7 @@ Public Class W_1
     End Sub
 
     Private Sub W_1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        Generiche_Tutte.sostituisco_immagine(PictureBox1, Nothing)
         MyBase.Dispose()
     End Sub
 End Class
