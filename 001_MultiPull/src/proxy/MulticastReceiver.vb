@@ -253,19 +253,27 @@ Public NotInheritable Class MulticastReceiver
 
 
         Catch ex As Exception
+            log.Error("MulticastReceiver : Errori durante la ricezione", ex)
+            Try
+                Dim retryState As Object() = CType(result.AsyncState, Object())
+                CType(retryState(0), UdpClient).BeginReceive(AddressOf OnReceiveSink, retryState)
+            Catch ex2 As Exception
+            End Try
         End Try
     End Sub
 
     Public Sub sendToRu(ipAdress As String, mpAliveResponse As MpAliveResponse)
         Dim mpAliveResponseQueue As ConcurrentQueue(Of MpAliveResponse) = Nothing
 
-        If Not sendQueue.TryGetValue(ipAdress, mpAliveResponseQueue) Then
-            mpAliveResponseQueue = New ConcurrentQueue(Of MpAliveResponse)()
-            mpAliveResponseQueue.Enqueue(mpAliveResponse)
-            sendQueue.Add(ipAdress, mpAliveResponseQueue)
-        Else
-            mpAliveResponseQueue.Enqueue(mpAliveResponse)
-        End If
+        SyncLock sendQueue
+            If Not sendQueue.TryGetValue(ipAdress, mpAliveResponseQueue) Then
+                mpAliveResponseQueue = New ConcurrentQueue(Of MpAliveResponse)()
+                mpAliveResponseQueue.Enqueue(mpAliveResponse)
+                sendQueue.Add(ipAdress, mpAliveResponseQueue)
+            Else
+                mpAliveResponseQueue.Enqueue(mpAliveResponse)
+            End If
+        End SyncLock
 
 
     End Sub
@@ -273,20 +281,22 @@ Public NotInheritable Class MulticastReceiver
     Private Function getNextMessageForRu(ipAdress As String) As MpAliveResponse
         Dim mpAliveResponseQueue As ConcurrentQueue(Of MpAliveResponse) = Nothing
 
-        If Not sendQueue.TryGetValue(ipAdress, mpAliveResponseQueue) Then
-            mpAliveResponseQueue = New ConcurrentQueue(Of MpAliveResponse)()
-            sendQueue.Add(ipAdress, mpAliveResponseQueue)
-        Else
-            If mpAliveResponseQueue.Count > 0 Then
+        SyncLock sendQueue
+            If Not sendQueue.TryGetValue(ipAdress, mpAliveResponseQueue) Then
+                mpAliveResponseQueue = New ConcurrentQueue(Of MpAliveResponse)()
+                sendQueue.Add(ipAdress, mpAliveResponseQueue)
+            Else
+                If mpAliveResponseQueue.Count > 0 Then
 
-                Dim nextMessage As MpAliveResponse = Nothing
-                If mpAliveResponseQueue.TryDequeue(nextMessage) Then
-                    Return nextMessage
+                    Dim nextMessage As MpAliveResponse = Nothing
+                    If mpAliveResponseQueue.TryDequeue(nextMessage) Then
+                        Return nextMessage
+                    End If
+
                 End If
 
             End If
-
-        End If
+        End SyncLock
 
         Return Nothing
 
