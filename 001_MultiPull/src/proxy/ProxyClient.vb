@@ -36,6 +36,7 @@ Public Class ProxyClient
                 info_socket = "ProxyClient ON: " & IP & " - " & n_porta
 
             Catch ex As Exception
+                client = Nothing
                 info_socket = "ProxyClient OFF"
             End Try
         End If
