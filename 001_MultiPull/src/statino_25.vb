@@ -79,7 +79,7 @@ Public Class Statino_25
                         c = c & dt_appoggio_report.Rows(0)("piattello" & i)
                         ' A series holds at most 10 counted characters, so the 11th result opens
                         ' the next series before it is counted.
-                        If conta(classe) = 10 Then
+                        If conta(classe) >= 10 And classe < 8 Then
                             classe += 1
                         End If
                         stop_conta = 0
@@ -93,13 +93,13 @@ Public Class Statino_25
                         ' A "-" or null closes the current series only once. stop_conta keeps a
                         ' run of gaps from skipping several series, and the next real result
                         ' resets it.
-                        If stop_conta = 0 Then
+                        If stop_conta = 0 And classe < 8 Then
                             classe += 1
                             stop_conta = 1
                         End If
                     End If
                 Else
-                    If stop_conta = 0 Then
+                    If stop_conta = 0 And classe < 8 Then
                         classe += 1
                         stop_conta = 1
                     End If
