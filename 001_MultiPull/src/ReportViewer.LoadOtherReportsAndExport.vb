@@ -202,6 +202,7 @@ Partial Public Class ReportViewer
         SaveFileDialog1.RestoreDirectory = True
         SaveFileDialog1.CheckPathExists = True
         SaveFileDialog1.FileName = "Export"
+        SaveFileDialog1.DefaultExt = "pdf"
         SaveFileDialog1.ShowDialog()
     End Sub
 
@@ -212,15 +213,15 @@ Partial Public Class ReportViewer
         If String.IsNullOrEmpty(SaveFileDialog1.FileName) Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Dim nome_report As String = Trim(SaveFileDialog1.FileName)
-        If nome_report.EndsWith(".xls") Then
+        If nome_report.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) Then
             Dim export As New GrapeCity.ActiveReports.Export.Excel.Section.XlsExport
             export.Export(Viewer1.Document, nome_report)
         End If
-        If nome_report.EndsWith(".html") Then
+        If nome_report.EndsWith(".html", StringComparison.OrdinalIgnoreCase) Then
             Dim export As New GrapeCity.ActiveReports.Export.Html.Section.HtmlExport
             export.Export(Viewer1.Document, nome_report)
         End If
-        If nome_report.EndsWith(".pdf") Then
+        If nome_report.EndsWith(".pdf", StringComparison.OrdinalIgnoreCase) Then
             Dim export As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport
             export.Version = CType(0, GrapeCity.ActiveReports.Export.Pdf.Section.PdfVersion)
             export.Export(Viewer1.Document, nome_report)
