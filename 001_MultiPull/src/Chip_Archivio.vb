@@ -318,6 +318,7 @@ Public Class Chip_Archivio
 		SaveFileDialog1.RestoreDirectory = True
 		SaveFileDialog1.CheckPathExists = True
 		SaveFileDialog1.FileName = "Chip Card DataBase Export"
+		SaveFileDialog1.DefaultExt = "xlsx"
 		SaveFileDialog1.ShowDialog()
 	End Sub
 
@@ -328,9 +329,9 @@ Public Class Chip_Archivio
 		If Not String.IsNullOrEmpty(SaveFileDialog1.FileName) Then
 			Dim appo1 As String = Trim(SaveFileDialog1.FileName)
 			Dim lentx As Integer = Len(appo1)
-			' Only a name ending in ".xlsx" is exported. Mid from position len-4 takes the last
-			' five characters, so "list.xlsx" gives ".xlsx".
-			If Mid(appo1, lentx - 4, 5) = ".xlsx" Then
+			' Only a name ending in ".xlsx", in any case, is exported. Mid from position len-4 takes
+			' the last five characters, so "list.xlsx" gives ".xlsx".
+			If LCase(Mid(appo1, lentx - 4, 5)) = ".xlsx" Then
 				ExportToExcel(dt_iscritti, appo1)
 			End If
 		End If
