@@ -167,7 +167,10 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
-    ''' <summary>The print centre's entry list (one group) lists the competition's shooters.</summary>
+    ''' <summary>
+    ''' The print centre's entry list (one group) lists the competition's shooters and exports by
+    ''' the name typed; the last of five groups keeps the remainder.
+    ''' </summary>
     <Fact>
     Public Sub Print_centre_entry_list_lists_the_shooters()
         ConGara(Sub(gara)
@@ -180,6 +183,16 @@ Public Class ResultsRankingTests
                     Dim testo As String = Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document)
                     Assert.Contains("ROSSI MARIO", testo)
                     Assert.Contains("VERDI ANNA", testo)
+                    ' A name typed with its ending in capitals is exported too.
+                    Dim file As String = Path.Combine(Path.GetTempPath(), "mp_tav_" & Guid.NewGuid().ToString("N") & ".PDF")
+                    centro.SaveFileDialog1.FileName = file
+                    Chiamo(centro, "SaveFileDialog1_FileOk", Nothing, New System.ComponentModel.CancelEventArgs())
+                    Assert.Contains("ROSSI MARIO", System.IO.File.ReadAllText(file))
+                    ' The last of five groups of three shooters keeps the remainder.
+                    Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask2"), "MaskedTextBox1").Text = "5"
+                    Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask3"), "MaskedTextBox1").Text = "5"
+                    DirectCast(Controllo(Of Control)(centro, "Button4"), Button).PerformClick()
+                    Assert.Contains("VERDI ANNA", Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document))
                     centro.Close()
                 End Sub)
     End Sub
