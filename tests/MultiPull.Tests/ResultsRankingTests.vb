@@ -216,6 +216,11 @@ Public Class ResultsRankingTests
                     Dim testo As String = System.IO.File.ReadAllText(file)
                     Assert.True(testo.IndexOf("BIANCHI LUCA") < testo.IndexOf("ROSSI MARIO") AndAlso testo.IndexOf("ROSSI MARIO") < testo.IndexOf("VERDI ANNA"))
                     Assert.Contains("48", testo)
+                    ' A name typed with its ending in capitals is exported too.
+                    Dim maiuscolo As String = Path.Combine(Path.GetTempPath(), "mp_class_" & Guid.NewGuid().ToString("N") & ".PDF")
+                    viewer.SaveFileDialog1.FileName = maiuscolo
+                    Chiamo(viewer, "SaveFileDialog1_FileOk", Nothing, New System.ComponentModel.CancelEventArgs())
+                    Assert.Contains("BIANCHI LUCA", System.IO.File.ReadAllText(maiuscolo))
                     viewer.Close()
                 End Sub)
     End Sub
