@@ -198,6 +198,24 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>
+    ''' The shooting order of a sporting field prints station 1's targets up to the last one,
+    ''' past a "-" slot: targets A, B, C, - and DE print DE too.
+    ''' </summary>
+    <Fact>
+    Public Sub Shooting_order_of_a_sporting_field_prints_a_station_up_to_its_last_target()
+        ConGara(Sub(gara)
+                    M.vg_discipline_atene = M.nome_disciplina(1)
+                    Dim piattelli = Enumerable.Range(1, 80).Select(Function(k) If(k <= 5, {"A", "B", "C", "-", "DE"}(k - 1), "-")).ToArray()
+                    Esegui("INSERT INTO tab_schemi_sporting (codice, descrizione, " & String.Join(", ", Enumerable.Range(1, 80).Select(Function(k) "piattello" & k & ", tipo_lancio" & k)) & ") VALUES (7, 'Percorso', " & String.Join(", ", Enumerable.Range(0, 80).Select(Function(k) "@p" & k & ", 0")) & ")", piattelli)
+                    Esegui("INSERT INTO tab_gare_schemi (gara, giorno, campo1) VALUES (@p0, 1, 7)", gara)
+                    Dim centro As New Multi_Pull.ReportViewer_sep("Tavoli", 0, "")
+                    Chiamo(centro, "stampa_campo", 1, 1)
+                    Assert.Contains("D-E", Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document))
+                    centro.Dispose()
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The report viewer runs a ranking through its layout and exports it by the file name
     ''' typed: names in ranking order with their totals.
     ''' </summary>
