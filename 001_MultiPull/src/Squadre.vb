@@ -248,6 +248,7 @@ Partial Public Class Squadre
         Dim dt_report_squadre As New DataTable
         Dim dt_report_squadre1
 
+        dt_squadre_report = dt_report_squadre
         If dr_squadre.Length > 0 Then
             dt_report_squadre = dr_squadre.CopyToDataTable
             ' This keeps one row per squad number, since ds_squadre has one row per shooter.
@@ -305,7 +306,7 @@ Partial Public Class Squadre
             dt_squadre_report = sortedDT
         End If
 
-        ' If series '1' has no rows for this race, dt_squadre_report is never set here.
+        ' If series '1' has no rows for this race, dt_squadre_report stays an empty table.
         Me.DataSource = dt_squadre_report
     End Sub
 
@@ -313,6 +314,7 @@ Partial Public Class Squadre
         ' NewPage keeps its value between Format calls. It is reset here so a break set for one
         ' squad does not repeat on every squad after it.
         Detail1.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.None
+        Detail1.Visible = True
         ' Each pass looks up squad number contatore for the current series. A squad with no rows
         ' is skipped when appo_num is not 0, and it is printed as six blank stations when appo_num
         ' is 0, so the squad numbers on the sheet stay unbroken.
@@ -444,8 +446,9 @@ Partial Public Class Squadre
             contatore = contatore + 1
             ' This stops the search after squad 1000 so a missing squad cannot loop forever.
             ' Leaving early also skips the page-break logic and the contatore_vero increment for
-            ' this record.
+            ' this record, and the record is hidden because it has no squad to show.
             If contatore > 1000 Then
+                Detail1.Visible = False
                 Exit Sub
             End If
 
