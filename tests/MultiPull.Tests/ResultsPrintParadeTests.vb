@@ -71,6 +71,45 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
+    ''' Squad sheets of series 2 (horizontal), VERDI moved to squad 2 in series 1 only: squad 1
+    ''' prints once and squad 2, empty in series 2, not at all. With no squads the vertical sheets run.
+    ''' </summary>
+    <Fact>
+    Public Sub Squad_sheets_print_each_squad_once()
+        ConGara(Sub(gara)
+                    Esegui("UPDATE tab_squadre SET squadra=2 WHERE gara=@p0 AND pettorale=3 AND serie='1'", gara)
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    M.appo_num = 1
+                    M.appo_num1 = 2
+                    Dim righe As String() = ResultsRankingTests.Righe(Multi_Pull.epmenu.report_squadre(False).Document)
+                    Assert.Single(righe, Function(t) t.Contains("ROSSI MARIO"))
+                    Esegui("DELETE FROM tab_squadre WHERE gara=@p0", gara)
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    Multi_Pull.epmenu.report_squadre(True)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Prints → by field: field 1, day 1, whose first squad (batteria 1) has no shooters: the
+    ''' next one still prints its own shooters.
+    ''' </summary>
+    <Fact>
+    Public Sub Field_summary_prints_the_squads_after_an_empty_one()
+        ConGara(Sub(gara)
+                    Esegui("UPDATE tab_odt SET squadra=2 WHERE gara=@p0 AND batteria=1", gara)
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    Dim centro As New Multi_Pull.ReportViewer_sep("riassunto_per_campi", 0, "")
+                    centro.Show()
+                    Application.DoEvents()
+                    Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask1"), "MaskedTextBox1").Text = "1"
+                    Controllo(Of Control)(centro, "TextBox2").Text = "1"
+                    DirectCast(Controllo(Of Control)(centro, "Button1"), Button).PerformClick()
+                    Assert.Contains("ROSSI MARIO", Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(centro, "Viewer1").Document))
+                    centro.Close()
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The economic summary puts each figure beside its caption (teams that
     ''' paid; fees due from the price list: entry, field service, finals; collected, to collect;
     ''' prizes of the rankings and re-entries; balance) and prints no design text; the target
