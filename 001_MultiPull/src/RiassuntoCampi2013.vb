@@ -12,6 +12,8 @@ Public Class RiassuntoCampi2013
     ''' designer Name strings, so renaming a control in the designer breaks the lookup here.
     ''' </summary>
     Private Sub RiassuntoCampi2013_ReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
+        contatore = 0
+        prima_pagina = 1
         Dim pic1 As New GrapeCity.ActiveReports.SectionReportModel.Picture
         pic1 = Sections("ReportHeader1").Controls("Picture1")
         Dim txt1 As New GrapeCity.ActiveReports.SectionReportModel.Label
@@ -474,8 +476,8 @@ Public Class RiassuntoCampi2013
             If contatore = 21 Then
                 Detail1.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
                 contatore = 0
-                ' From here on every page takes 25 rows. prima_pagina is only ever set back to 1
-                ' by a new instance.
+                ' From here on every page takes 25 rows. ReportStart sets prima_pagina back to 1
+                ' for the next run.
                 prima_pagina = 0
             End If
         Else
