@@ -12,7 +12,7 @@ Public Class RiassuntoCampi2013orizz
 
     ''' <summary>
     ''' Rows formatted since the last forced page break, kept between 0 and 11 between rows. It
-    ''' starts at 0 with each new instance of the report.
+    ''' starts at 0 with each run of the report.
     ''' </summary>
     Private contatore As Integer
 
@@ -26,6 +26,7 @@ Public Class RiassuntoCampi2013orizz
     ''' </summary>
     Private Sub RiassuntoCampi2013orizz_ReportStart(ByVal sender As Object, ByVal e As EventArgs) _
             Handles MyBase.ReportStart
+        contatore = 0
 
         Dim pic_logo_fed As New GrapeCity.ActiveReports.SectionReportModel.Picture
         Dim lbl_int As New GrapeCity.ActiveReports.SectionReportModel.Label
