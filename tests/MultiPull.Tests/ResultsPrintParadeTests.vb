@@ -110,6 +110,28 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
+    ''' Prints → timetable, day 1, notes yes: the title names the day's competition alone, also
+    ''' when the day's first row belongs to a competition no longer on the list.
+    ''' </summary>
+    <Fact>
+    Public Sub Timetable_title_names_the_competitions_of_the_day()
+        ConGara(Sub(gara)
+                    Esegui("DELETE FROM tab_gare_giorni WHERE gara=@p0", gara)
+                    For Each g As Integer In {gara + 1, gara}
+                        Esegui("INSERT INTO tab_gare_giorni (gara, giorno, data_num, serie, rot1, rot2, rot3, rot4, rot5, rot6, serie_giorno_diversi) VALUES (@p0, 1, @p1, 2, 1, 2, 3, 4, 5, 6, 0)", g, M.vg_ddg)
+                    Next
+                    Risposta = Function(f) Si(f) OrElse TypeOf f Is Multi_Pull.SquadraSuTimeTable
+                    Dim centro As New Multi_Pull.ReportViewer_sep("time_table", 0, "")
+                    centro.Show()
+                    Application.DoEvents()
+                    Controllo(Of Button)(centro, "Button1").PerformClick()
+                    Dim titolo As String() = Righe(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(centro, "Viewer1").Document)
+                    Assert.Contains("Coppa Prova", titolo)
+                    centro.Close()
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The economic summary puts each figure beside its caption (teams that
     ''' paid; fees due from the price list: entry, field service, finals; collected, to collect;
     ''' prizes of the rankings and re-entries; balance) and prints no design text; the target
