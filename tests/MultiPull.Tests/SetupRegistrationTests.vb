@@ -459,6 +459,11 @@ Public Class SetupRegistrationTests
                 U_OpenDB.estrai_tutto()
                 giorno.Close()
                 Assert.Equal(n_squadre * 2, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
+                ' Rebuilding squad 1's day after an edit keeps its final.
+                Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, giorno, squadra, serie) VALUES (9, 99, @p0, 1, 1, 'F')", gara)
+                U_OpenDB.estrai_solo_una_squadra(1, 0, 25)
+                Assert.Equal(1, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara & " AND squadra=1 AND serie='F'"))
+                Assert.Equal(n_squadre * 2 + 1, Conta("SELECT * FROM tab_ep_nomi WHERE gara=" & gara))
             End Sub)
     End Sub
 
