@@ -189,14 +189,21 @@ Public Class SetupRegistrationTests
                 wizard.Button1.PerformClick()
                 passo()
                 wizard.RadioButton1.Checked = True
+                ' A second press of Next during the fade is ignored.
+                wizard.Button1.PerformClick()
                 wizard.Button1.PerformClick()
                 passo()
+                Assert.False(wizard.IsDisposed)
                 wizard.TextBox2.Text = "60"
                 wizard.TextBox3.Text = "50"
+                ' A lone separator left in a price box counts as 0.
+                wizard.TextBox4.Text = ","
+                Chiamo(wizard, "TextBox4_Leave", wizard.TextBox4, EventArgs.Empty)
                 wizard.Button1.PerformClick()
                 Dim listino As DataTable = U_OpenDB.GetTable("SELECT * FROM tab_gare_iscrizioni WHERE tipologia='" & nome & "'")
                 Assert.Equal(1, listino.Rows.Count)
                 Assert.Equal("60", listino.Rows(0)("iscrizione"))
+                Assert.Equal("0,00", listino.Rows(0)("serviziocampo"))
                 Assert.Equal(CInt(listino.Rows(0)("cod_iscriz")), vg_eco_iscrizione)
                 ' The fee screen opens on the first list when the remembered one has no rows left.
                 vg_eco_iscrizione += 1
