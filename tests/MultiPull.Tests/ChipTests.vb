@@ -101,6 +101,8 @@ Public Class ChipTests
                 Dim ricevuto As MultiPullMessage.model.Message = Nothing
                 AddHandler client.ProxyMessageReceive, Sub(m) ricevuto = m
                 Try
+                    ' Started before the server is up, the client connects on the next start.
+                    client.Start("127.0.0.1", porta)
                     setup.Show()
                     Application.DoEvents()
                     client.Start("127.0.0.1", porta)
