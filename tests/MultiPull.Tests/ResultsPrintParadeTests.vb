@@ -43,7 +43,8 @@ Public Class ResultsPrintParadeTests
 
     ''' <summary>
     ''' Prints → score sheets → field 1, qualification, on the competition's day: the sheets
-    ''' name the shooters of the field's squads.
+    ''' name the shooters of the field's squads, also on a Sporting field whose scheme parts its
+    ''' targets into more than eight groups.
     ''' </summary>
     <Fact>
     Public Sub Score_sheets_of_a_field_print_the_names_of_its_squads()
@@ -51,10 +52,10 @@ Public Class ResultsPrintParadeTests
                     Esegui("UPDATE tab_squadre SET tipo_finale=0, sottosquadra=0, sottopedana=0 WHERE gara=@p0", gara)
                     Dim testo As String = Nothing
                     ' The day dialog opens inside the viewer's answer, where the watch does not tick: its
-                    ' first day (the competition's) is confirmed as it is shown.
+                    ' first day (the competition's) is confirmed each time it is shown.
                     Dim giorno As Form = Multi_Pull.My.MyProject.Forms.F_G_DataStatini
-                    Dim confermo As EventHandler = Sub(d, e) Controllo(Of Button)(giorno, "Button1").PerformClick()
-                    AddHandler giorno.Shown, confermo
+                    Dim confermo As EventHandler = Sub(d, e) If giorno.Visible Then Controllo(Of Button)(giorno, "Button1").PerformClick()
+                    AddHandler giorno.VisibleChanged, confermo
                     Risposta = Function(f)
                                    If Si(f) Then Return True
                                    If TypeOf f IsNot Multi_Pull.ReportViewer_sep Then Return False
@@ -63,10 +64,20 @@ Public Class ResultsPrintParadeTests
                                    Return True
                                End Function
                     Principale.StatiniToolStripMenuItem.DropDownItems(0).PerformClick()
-                    RemoveHandler giorno.Shown, confermo
                     Assert.Equal({"U_MsgBox_sino", "ReportViewer_sep"}, Risposte)
                     Assert.Contains("ROSSI MARIO", testo)
                     Assert.Contains("BIANCHI LUCA", testo)
+
+                    ' Sporting, field 1's scheme five stands of A, -, B, -, C: its targets fall in eleven groups.
+                    Esegui("UPDATE tab_gare SET discipline_atene=@p1 WHERE ID=@p0", gara, M.nome_disciplina(1))
+                    Multi_Pull.ConfigHelper.setto_gara()
+                    Esegui("INSERT INTO tab_gare_schemi (gara, giorno, campo1) VALUES (@p0, 1, 1)", gara)
+                    Esegui("INSERT INTO tab_schemi_sporting (codice, descrizione, " & String.Join(", ", Enumerable.Range(1, 25).Select(Function(i) "piattello" & i)) & ") VALUES (1, 'STANDS', " &
+                           String.Join(", ", Enumerable.Range(0, 25).Select(Function(i) "@p" & i)) & ")", Enumerable.Range(0, 25).Select(Function(i) CObj("A-B-C"(i Mod 5).ToString())).ToArray())
+                    testo = Nothing
+                    Principale.StatiniToolStripMenuItem.DropDownItems(0).PerformClick()
+                    RemoveHandler giorno.VisibleChanged, confermo
+                    Assert.Contains("ROSSI MARIO", testo)
                 End Sub)
     End Sub
 
