@@ -19,6 +19,16 @@ Public Class Generiche_Tutte
     End Function
 
     ''' <summary>
+    ''' A copy of the picture in the file at percorso, so the file is not kept open while the
+    ''' picture is shown.
+    ''' </summary>
+    Public Shared Function carico_immagine(ByVal percorso As String) As Bitmap
+        Using origine As New Bitmap(percorso)
+            Return New Bitmap(origine)
+        End Using
+    End Function
+
+    ''' <summary>
     ''' Shows a new image in the picture box and releases the one it replaces (an image from a file
     ''' keeps that file open while it lives).
     ''' </summary>

@@ -424,7 +424,7 @@ Imports System.IO
         If Disciplina = "" Then
             Pic14.Visible = False
         Else
-            Pic14.Image = LoadImage(Disciplina)
+            Pic14.Image = Generiche_Tutte.carico_immagine(Disciplina)
         End If
 
 
@@ -444,7 +444,7 @@ Imports System.IO
         ' the picture instead of failing.
         If File.Exists(logo1) Then
             PicSponsorFed.Visible = True
-            PicSponsorFed.Image = LoadImage(logo1)
+            PicSponsorFed.Image = Generiche_Tutte.carico_immagine(logo1)
         Else
             PicSponsorFed.Visible = False
         End If
@@ -464,7 +464,7 @@ Imports System.IO
 
         If File.Exists(logo) Then
             PictLog.Visible = True
-            PictLog.Image = LoadImage(logo)
+            PictLog.Image = Generiche_Tutte.carico_immagine(logo)
         Else
             PictLog.Visible = False
         End If
@@ -488,7 +488,7 @@ Imports System.IO
 
             If File.Exists(logoUnico) Then
                 SponsorUnico.Visible = True
-                SponsorUnico.Image = LoadImage(logoUnico)
+                SponsorUnico.Image = Generiche_Tutte.carico_immagine(logoUnico)
                 ' Stretch replaces the layout's Zoom, so the banner fills its whole 4.626 by 0.512
                 ' inch box without keeping its aspect ratio. The box spans from 1.575 to 6.201
                 ' inches, covering the slot row but stopping before Picture3 at 6.299.
@@ -509,7 +509,7 @@ Imports System.IO
             ' 1.526 and Picture5 at 2.122.
             If File.Exists(logo2) Then
                 Pic4.Visible = True
-                Pic4.Image = LoadImage(logo2)
+                Pic4.Image = Generiche_Tutte.carico_immagine(logo2)
             Else
                 Pic4.Visible = False
             End If
@@ -523,7 +523,7 @@ Imports System.IO
 
             If File.Exists(logo3) Then
                 Pic5.Visible = True
-                Pic5.Image = LoadImage(logo3)
+                Pic5.Image = Generiche_Tutte.carico_immagine(logo3)
             Else
                 Pic5.Visible = False
             End If
@@ -537,7 +537,7 @@ Imports System.IO
 
             If File.Exists(logo4) Then
                 Pic6.Visible = True
-                Pic6.Image = LoadImage(logo4)
+                Pic6.Image = Generiche_Tutte.carico_immagine(logo4)
             Else
                 Pic6.Visible = False
             End If
@@ -551,7 +551,7 @@ Imports System.IO
 
             If File.Exists(logo5) Then
                 Pic7.Visible = True
-                Pic7.Image = LoadImage(logo5)
+                Pic7.Image = Generiche_Tutte.carico_immagine(logo5)
             Else
                 Pic7.Visible = False
             End If
@@ -567,7 +567,7 @@ Imports System.IO
 
             If File.Exists(logo6) Then
                 Pic8.Visible = True
-                Pic8.Image = LoadImage(logo6)
+                Pic8.Image = Generiche_Tutte.carico_immagine(logo6)
             Else
                 Pic8.Visible = False
             End If
@@ -581,7 +581,7 @@ Imports System.IO
 
             If File.Exists(logo7) Then
                 Pic9.Visible = True
-                Pic9.Image = LoadImage(logo7)
+                Pic9.Image = Generiche_Tutte.carico_immagine(logo7)
             Else
                 Pic9.Visible = False
             End If
@@ -595,7 +595,7 @@ Imports System.IO
 
             If File.Exists(logo8) Then
                 Pic10.Visible = True
-                Pic10.Image = LoadImage(logo8)
+                Pic10.Image = Generiche_Tutte.carico_immagine(logo8)
             Else
                 Pic10.Visible = False
             End If
@@ -609,7 +609,7 @@ Imports System.IO
 
             If File.Exists(logo9) Then
                 Pic11.Visible = True
-                Pic11.Image = LoadImage(logo9)
+                Pic11.Image = Generiche_Tutte.carico_immagine(logo9)
             Else
                 Pic11.Visible = False
             End If
@@ -625,16 +625,10 @@ Imports System.IO
 
         If File.Exists(logoMultiPull) Then
             Pic2.Visible = True
-            Pic2.Image = LoadImage(logoMultiPull)
+            Pic2.Image = Generiche_Tutte.carico_immagine(logoMultiPull)
         Else
             Pic2.Visible = False
         End If
     End Sub
-
-    Private Shared Function LoadImage(path As String) As Bitmap
-        Using source As New Bitmap(path)
-            Return New Bitmap(source)
-        End Using
-    End Function
 
 End Class

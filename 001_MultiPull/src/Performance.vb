@@ -4,14 +4,6 @@ Partial Public Class Performance
     ''' </summary>
     Private contatore As Integer
 
-    Private Shared Function CaricaBitmap(percorso As String) As System.Drawing.Bitmap
-        Using fs As New IO.FileStream(percorso, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
-            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
-                Return New System.Drawing.Bitmap(img)
-            End Using
-        End Using
-    End Function
-
     Private Sub Performance_ReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         Dim logoSquadra As New GrapeCity.ActiveReports.SectionReportModel.Picture
         ' Controls are found by their designer Name string. Renaming a control in the designer
@@ -26,7 +18,7 @@ Partial Public Class Performance
         If PathImmagJpg = "" Then
             logoSquadra.Visible = False
         Else
-            logoSquadra.Image = CaricaBitmap(PathImmagJpg)
+            logoSquadra.Image = Generiche_Tutte.carico_immagine(PathImmagJpg)
         End If
 
         Dim intestazione As String = scelta_intestazione_stampa()
@@ -41,7 +33,7 @@ Partial Public Class Performance
         ' page shows a blank slot rather than an empty frame.
         If IO.File.Exists(Path) Then
             logo.Visible = True
-            logo.Image = CaricaBitmap(Path)
+            logo.Image = Generiche_Tutte.carico_immagine(Path)
         Else
             logo.Visible = False
         End If
@@ -56,7 +48,7 @@ Partial Public Class Performance
         path_logo_club = vg_club_logo
         If IO.File.Exists(path_logo_club) Then
             logo_club.Visible = True
-            logo_club.Image = CaricaBitmap(path_logo_club)
+            logo_club.Image = Generiche_Tutte.carico_immagine(path_logo_club)
         Else
             logo_club.Visible = False
         End If
@@ -78,7 +70,7 @@ Partial Public Class Performance
             path_sponsor1 = vg_club_sponsor1
             If IO.File.Exists(path_sponsor1) Then
                 SponsorUnico.Visible = True
-                SponsorUnico.Image = CaricaBitmap(path_sponsor1)
+                SponsorUnico.Image = Generiche_Tutte.carico_immagine(path_sponsor1)
                 ' This overrides the designer's Zoom setting, so the banner fills the whole 4.626
                 ' by 0.512 box whatever the image's proportions are.
                 SponsorUnico.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Stretch
@@ -96,7 +88,7 @@ Partial Public Class Performance
             path_logo_sponsor1 = vg_club_sponsor1
             If IO.File.Exists(path_logo_sponsor1) Then
                 logo_sponsor1.Visible = True
-                logo_sponsor1.Image = CaricaBitmap(path_logo_sponsor1)
+                logo_sponsor1.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor1)
             Else
                 logo_sponsor1.Visible = False
             End If
@@ -107,7 +99,7 @@ Partial Public Class Performance
             path_logo_sponsor2 = vg_club_sponsor2
             If IO.File.Exists(path_logo_sponsor2) Then
                 logo_sponsor2.Visible = True
-                logo_sponsor2.Image = CaricaBitmap(path_logo_sponsor2)
+                logo_sponsor2.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor2)
             Else
                 logo_sponsor2.Visible = False
             End If
@@ -118,7 +110,7 @@ Partial Public Class Performance
             path_logo_sponsor3 = vg_club_sponsor3
             If IO.File.Exists(path_logo_sponsor3) Then
                 logo_sponsor3.Visible = True
-                logo_sponsor3.Image = CaricaBitmap(path_logo_sponsor3)
+                logo_sponsor3.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor3)
             Else
                 logo_sponsor3.Visible = False
             End If
@@ -129,7 +121,7 @@ Partial Public Class Performance
             path_logo_sponsor4 = vg_club_sponsor4
             If IO.File.Exists(path_logo_sponsor4) Then
                 logo_sponsor4.Visible = True
-                logo_sponsor4.Image = CaricaBitmap(path_logo_sponsor4)
+                logo_sponsor4.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor4)
             Else
                 logo_sponsor4.Visible = False
             End If
@@ -141,7 +133,7 @@ Partial Public Class Performance
             path_logo_sponsor5 = vg_club_sponsor5
             If IO.File.Exists(path_logo_sponsor5) Then
                 logo_sponsor5.Visible = True
-                logo_sponsor5.Image = CaricaBitmap(path_logo_sponsor5)
+                logo_sponsor5.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor5)
             Else
                 logo_sponsor5.Visible = False
             End If
@@ -152,7 +144,7 @@ Partial Public Class Performance
             path_logo_sponsor6 = vg_club_sponsor6
             If IO.File.Exists(path_logo_sponsor6) Then
                 logo_sponsor6.Visible = True
-                logo_sponsor6.Image = CaricaBitmap(path_logo_sponsor6)
+                logo_sponsor6.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor6)
             Else
                 logo_sponsor6.Visible = False
             End If
@@ -163,7 +155,7 @@ Partial Public Class Performance
             path_logo_sponsor7 = vg_club_sponsor7
             If IO.File.Exists(path_logo_sponsor7) Then
                 logo_sponsor7.Visible = True
-                logo_sponsor7.Image = CaricaBitmap(path_logo_sponsor7)
+                logo_sponsor7.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor7)
             Else
                 logo_sponsor7.Visible = False
             End If
@@ -174,7 +166,7 @@ Partial Public Class Performance
             path_logo_sponsor8 = vg_club_sponsor8
             If IO.File.Exists(path_logo_sponsor8) Then
                 logo_sponsor8.Visible = True
-                logo_sponsor8.Image = CaricaBitmap(path_logo_sponsor8)
+                logo_sponsor8.Image = Generiche_Tutte.carico_immagine(path_logo_sponsor8)
             Else
                 logo_sponsor8.Visible = False
             End If
@@ -188,7 +180,7 @@ Partial Public Class Performance
         Dim pathLogo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If IO.File.Exists(pathLogo) Then
             Logo404.Visible = True
-            Logo404.Image = CaricaBitmap(pathLogo)
+            Logo404.Image = Generiche_Tutte.carico_immagine(pathLogo)
         Else
             Logo404.Visible = False
         End If
