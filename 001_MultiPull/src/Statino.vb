@@ -190,10 +190,10 @@ Public Class Statino
                     Dim j As Integer = 1
                     Dim cont_aiut As Integer = 0
                     ' Scan of the first row's piattello1..piattello80 splits the targets into
-                    ' groups, of which the first eight are drawn. A value other than "-" adds 1 to the current group if it is
-                    ' one character long, or 2 if longer. A "-" or a DBNull closes the current
-                    ' group. cont_aiut makes a run of consecutive separators advance j only once,
-                    ' and it is reset by the next real value.
+                    ' groups, of which the first eight are drawn. A value other than "-" adds 1 to
+                    ' the current group if it is one character long, or 2 if longer. A "-" or a
+                    ' DBNull closes the current group. cont_aiut makes a run of consecutive
+                    ' separators advance j only once, and it is reset by the next real value.
                     For i = 1 To 80
                         If Not IsDBNull(dt_appoggio_report.Rows(0).Item("piattello" & i)) Then
 

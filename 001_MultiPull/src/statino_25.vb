@@ -77,8 +77,8 @@ Public Class Statino_25
                 If Not IsDBNull(dt_appoggio_report.Rows(0)("piattello" & i)) Then
                     If dt_appoggio_report.Rows(0)("piattello" & i) <> "-" Then
                         c = c & dt_appoggio_report.Rows(0)("piattello" & i)
-                        ' A series holds at most 10 counted characters, so the 11th result opens
-                        ' the next series before it is counted.
+                        ' A series is closed once it counts 10 characters or more, so the next
+                        ' result opens the next series before it is counted; series 8 takes the rest.
                         If conta(classe) >= 10 And classe < 8 Then
                             classe += 1
                         End If
