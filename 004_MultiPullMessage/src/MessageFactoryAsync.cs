@@ -168,7 +168,7 @@ namespace MultiPullMessage
           //attendi inserimento nella coda
             Thread.Sleep(200);
           //lista dei messaggi da promuovere
-          List<Message> msgToPromote = msgToPromote = new List<Message>();
+          List<Message> msgToPromote = new List<Message>();
           // Keeps the queue length from the last inner iteration. It is stored with guesses and
           // stops the timeout from dropping bytes when the pass found the queue empty.
           int countQueueItem = 0;
