@@ -97,9 +97,7 @@ namespace MultiPullObjectModelSpotLight.console
             memStream.Seek(0, System.IO.SeekOrigin.Begin);
 
             formatter.Binder = new RemoteTypeBinder();
-            var MSG =  formatter.Deserialize(memStream);
-
-            return MSG;
+            return formatter.Deserialize(memStream);
         }
         public static MultiPullObjectModelSpotLight.model.RemoteMessage deserializedMsg(byte[] bytes)
         {
@@ -109,9 +107,7 @@ namespace MultiPullObjectModelSpotLight.console
             memStream.Seek(0, System.IO.SeekOrigin.Begin);
 
             formatter.Binder = new RemoteTypeBinder();
-            MultiPullObjectModelSpotLight.model.RemoteMessage MSG = (MultiPullObjectModelSpotLight.model.RemoteMessage)formatter.Deserialize(memStream);
-            
-            return MSG;
+            return (MultiPullObjectModelSpotLight.model.RemoteMessage)formatter.Deserialize(memStream);
         }
     }
 
