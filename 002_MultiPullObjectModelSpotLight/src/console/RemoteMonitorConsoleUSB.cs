@@ -62,7 +62,7 @@ namespace MultiPullObjectModelSpotLight.console
         private Queue TxMeshQueue = Queue.Synchronized(new Queue()); //Coda dei messaggi per il dispositivo mesh in uscita
         private Queue TxMeshQueueSB = Queue.Synchronized(new Queue()); //Coda dei messaggi per il dispositivo mesh in uscita SLIDEBOARD
         private Queue DeleayWriteQueue = Queue.Synchronized(new Queue()); //Coda dei messaggi di ritardo per il blocco della scrittura    
-        private int waitForMeshHandShake = 0;
+        private int waitForMeshHandShake = MESH_HANDASHAKE_PHASE_NONE;
         private int AcualWaitCicleForCDReply = 0;
         private bool resetHandShake = false;
         private MessageFactoryAsync MF;

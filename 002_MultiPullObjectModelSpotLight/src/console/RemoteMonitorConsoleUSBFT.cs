@@ -47,7 +47,7 @@ namespace MultiPullObjectModelSpotLight.console
         MultiPullObjectModelSpotLight.helpers.SlideManager SM;
         private Random TIDGen = new Random();
         private int packetSizeHeader = 7;
-        private int packetSize = 40;
+        private int packetSize = MESH_PACKED_SIZE;
 
         /// <summary>
         /// LOGGER
@@ -71,7 +71,7 @@ namespace MultiPullObjectModelSpotLight.console
         public const int MESH_HANDASHAKE_PHASE_WAIT_ACK = 4;
         public const int MESH_READ_FT_TIMEOUT = 1000;
         public const int MESH_WRITE_FT_TIMEOUT = 1000;
-        private int waitForMeshHandShake = 0;
+        private int waitForMeshHandShake = MESH_HANDASHAKE_PHASE_NONE;
         const int MaxWaitCicleForCDReply = 20;
         int AcualWaitCicleForCDReply = 0;
         private bool resetHandShake = false;

@@ -19,18 +19,18 @@ namespace MultiPullObjectModelSpotLight.helpers
         public static byte[] SRM_PATTERN_READ = new byte[] { 0x00, 0x17, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00 }; //pattern di lettura della smart remote message
         public static byte[] SRM_PATTERN_WRITE = new byte[] { 0x17, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00 }; //pattern di scrittura della smart remote message
 
-        public const uint CONNECT = 0x0;
-        public const uint STANDBY = 0x3;
-        public const uint ONLINE = 0x4;
-        public const uint DISCONNECT = 0x5;
-        public const uint RESET = 0x6;
-        public const uint SHOOTHER_FORWARD = 0xd;
-        public const uint SHOOTHER_BACKWARD = 0xe;
-        public const uint EXEC_MESSAGE_GATHERING = 19;
-        public const uint START_LIVECAM_JVC = 33;
-        public const uint STOP_LIVECAM_JVC = 34;
-        public const uint EXEC_STORYBOARD = 37;
-        public const uint SETUP_LAYOUT = 10;
+        public const uint CONNECT = RemoteMonitorStatus.CONNECT;
+        public const uint STANDBY = RemoteMonitorStatus.STANDBY;
+        public const uint ONLINE = RemoteMonitorStatus.ONLINE;
+        public const uint DISCONNECT = RemoteMonitorStatus.DISCONNECT;
+        public const uint RESET = RemoteMonitorStatus.RESET;
+        public const uint SHOOTHER_FORWARD = RemoteMonitorCommand.SHOOTHER_FORWARD;
+        public const uint SHOOTHER_BACKWARD = RemoteMonitorCommand.SHOOTHER_BACKWARD;
+        public const uint EXEC_MESSAGE_GATHERING = RemoteMonitorCommand.EXEC_MESSAGE_GATHERING;
+        public const uint START_LIVECAM_JVC = RemoteMonitorCommand.START_LIVECAM_JVC;
+        public const uint STOP_LIVECAM_JVC = RemoteMonitorCommand.STOP_LIVECAM_JVC;
+        public const uint EXEC_STORYBOARD = RemoteMonitorCommand.EXEC_STORYBOARD;
+        public const uint SETUP_LAYOUT = RemoteMonitorCommand.SETUP_LAYOUT;
 
         //dizionario OSD - scoreboard
         public static Dictionary<string, string> LAYOUT_DICTONARY = new Dictionary<string, string>{
