@@ -114,7 +114,7 @@ Public Class ChipTests
                     Assert.Equal(3, ricevuto.mclass)
                 Finally
                     client.Stop()
-                    DirectCast(M.ProxyServer, Multi_Pull.proxy.ProxyServer).Stop()
+                    M.ProxyServer.Stop()
                     Multi_Pull.proxy.MulticastReceiver.Instance.Stop()
                     M.vg_chipserverclient_connect = 10
                     setup.Close()

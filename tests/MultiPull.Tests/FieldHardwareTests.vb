@@ -38,12 +38,12 @@ Public Class FieldHardwareTests
     Public Sub Ceremony_plays_the_anthem_of_the_nation_picked()
         AvvioCampi(Sub(principale, dispositivo)
                          M.vg_gara_sel = 1
-                         Dim gare As DataTable = DirectCast(M.dt_gare_ddg, DataTable)
+                         Dim gare As DataTable = M.dt_gare_ddg
                          Dim gara As DataRow = gare.NewRow()
                          gara("gara") = 1
                          gara("desgara") = "Prova"
                          gare.Rows.Add(gara)
-                         Dim tiratori As DataTable = DirectCast(M.ds_tiratori, DataTable)
+                         Dim tiratori As DataTable = M.ds_tiratori
                          Dim tiratore As DataRow = tiratori.NewRow()
                          tiratore("gara") = 1
                          tiratore("pettorale") = 1
@@ -199,13 +199,13 @@ Public Class FieldHardwareTests
                      End Sub, cartella)
         AvvioCampi(Sub(principale, dispositivo)
                          M.vg_gara_sel = 1
-                         Dim tiratori As DataTable = DirectCast(M.ds_tiratori, DataTable)
+                         Dim tiratori As DataTable = M.ds_tiratori
                          Dim tiratore As DataRow = tiratori.NewRow()
                          tiratore("gara") = 1
                          tiratore("bib") = 21
                          tiratore("pettorale") = 5
                          tiratori.Rows.Add(tiratore)
-                         Dim risultati As DataTable = DirectCast(M.ds_risultati, DataTable)
+                         Dim risultati As DataTable = M.ds_risultati
                          Dim risultato As DataRow = risultati.NewRow()
                          risultato("gara") = 1
                          risultato("pettorale") = 5

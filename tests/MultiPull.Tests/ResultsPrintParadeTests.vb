@@ -114,7 +114,7 @@ Public Class ResultsPrintParadeTests
                     Application.DoEvents()
                     Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask1"), "MaskedTextBox1").Text = "1"
                     Controllo(Of Control)(centro, "TextBox2").Text = "1"
-                    DirectCast(Controllo(Of Control)(centro, "Button1"), Button).PerformClick()
+                    Controllo(Of Button)(centro, "Button1").PerformClick()
                     Assert.Contains("ROSSI MARIO", Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(centro, "Viewer1").Document))
                     centro.Close()
                 End Sub)

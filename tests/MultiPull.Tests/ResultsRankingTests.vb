@@ -52,8 +52,8 @@ Public Class ResultsRankingTests
     ''' <summary>A series of a shooter saved as the program saves it (the squad result screen's writer).</summary>
     Friend Shared Sub Serie(gara As Integer, pettorale As Integer, serie As String, colpiti As Integer)
         Dim piattelli As String = New String("1"c, colpiti) & New String("0"c, 25 - colpiti) & New String("2"c, 25)
-        Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, pettorale, serie, piattelli, CStr(M.macchine_vuota), CStr(M.delay_vuota),
-                                                                                 CStr(M.rt_vuota), CStr(M.rt_vuota), 82, 0, 0, "normale", 0, 1, "", 9999)
+        Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, pettorale, serie, piattelli, M.macchine_vuota, M.delay_vuota,
+                                                                                 M.rt_vuota, M.rt_vuota, 82, 0, 0, "normale", 0, 1, "", 9999)
     End Sub
 
     ''' <summary>The open ranking (code 0) of the competition up to serie_finale (1000 = all series).</summary>
@@ -179,8 +179,8 @@ Public Class ResultsRankingTests
                     Application.DoEvents()
                     Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask2"), "MaskedTextBox1").Text = "1"
                     Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask3"), "MaskedTextBox1").Text = "1"
-                    DirectCast(Controllo(Of Control)(centro, "Button4"), Button).PerformClick()
-                    Dim testo As String = Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document)
+                    Controllo(Of Button)(centro, "Button4").PerformClick()
+                    Dim testo As String = Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(centro, "Viewer1").Document)
                     Assert.Contains("ROSSI MARIO", testo)
                     Assert.Contains("VERDI ANNA", testo)
                     ' A name typed with its ending in capitals is exported too.
@@ -191,8 +191,8 @@ Public Class ResultsRankingTests
                     ' The last of five groups of three shooters keeps the remainder.
                     Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask2"), "MaskedTextBox1").Text = "5"
                     Controllo(Of Control)(Controllo(Of Control)(centro, "C_Mask3"), "MaskedTextBox1").Text = "5"
-                    DirectCast(Controllo(Of Control)(centro, "Button4"), Button).PerformClick()
-                    Assert.Contains("VERDI ANNA", Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document))
+                    Controllo(Of Button)(centro, "Button4").PerformClick()
+                    Assert.Contains("VERDI ANNA", Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(centro, "Viewer1").Document))
                     centro.Close()
                 End Sub)
     End Sub
@@ -210,7 +210,7 @@ Public Class ResultsRankingTests
                     Esegui("INSERT INTO tab_gare_schemi (gara, giorno, campo1) VALUES (@p0, 1, 7)", gara)
                     Dim centro As New Multi_Pull.ReportViewer_sep("Tavoli", 0, "")
                     Chiamo(centro, "stampa_campo", 1, 1)
-                    Assert.Contains("D-E", Testi(DirectCast(Controllo(Of Control)(centro, "Viewer1"), GrapeCity.ActiveReports.Viewer.Win.Viewer).Document))
+                    Assert.Contains("D-E", Testi(Controllo(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(centro, "Viewer1").Document))
                     centro.Dispose()
                 End Sub)
     End Sub
@@ -254,7 +254,7 @@ Public Class ResultsRankingTests
                     Dim testo As String = Testi(Multi_Pull.epmenu.report_statistica_piattelli().Document)
                     Assert.Contains("91", testo)
                     Assert.Contains("SEN", testo)
-                    Dim righe As DataTable = DirectCast(M.dt_appoggio_report, DataTable)
+                    Dim righe As DataTable = M.dt_appoggio_report
                     Assert.Equal(137, CInt(righe.Rows(0)("risultati_fatti")))
                     Assert.Equal(6, CInt(righe.Rows(0)("numero_risultati")))
                 End Sub)

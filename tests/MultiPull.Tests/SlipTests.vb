@@ -19,7 +19,7 @@ Public Class SlipTests
                   Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, '1', 32400, 1800)", gara)
                   Multi_Pull.ConfigHelper.setto_giorno()
                   Dim rt As String = String.Concat(Enumerable.Repeat((0.41).ToString("0.00"), 24)) & (0.99).ToString("0.00") & String.Concat(Enumerable.Repeat("0.00", 25))
-                  Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, 1, "1", New String("1"c, 25) & New String("2"c, 25), CStr(M.macchine_vuota), CStr(M.delay_vuota), rt, rt, 82, 0, 0, "normale", 0, 1, "", 9999)
+                  Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, 1, "1", New String("1"c, 25) & New String("2"c, 25), M.macchine_vuota, M.delay_vuota, rt, rt, 82, 0, 0, "normale", 0, 1, "", 9999)
 
                   Dim f As New Multi_Pull.F_R_Performances()
                   f.Show()
