@@ -1029,7 +1029,7 @@ Module ConfigHelper
         If vg_ddg <> "" Then
             ' vg_ddg is passed as a string parameter and compared with data_num. The same text is
             ' later cut into three parts for the menu title in setto_gara.
-            dt_appo = GetTableParametri("SELECT *" & " FROM tab_gare_giorni WHERE " & "data_num=@data_num", New SqlCeParameter("@data_num", CStr(vg_ddg)))
+            dt_appo = GetTableParametri("SELECT *" & " FROM tab_gare_giorni WHERE " & "data_num=@data_num", New SqlCeParameter("@data_num", vg_ddg))
             If dt_appo.Rows.Count > 0 Then
                 For i = 0 To dt_appo.Rows.Count - 1
                     Dim r As DataRow

@@ -12,7 +12,7 @@ Public Class Generiche_Tutte
         Dim path_immagine As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "Miscellaneus/helpicona.jpeg")
         Using immagine_file As Image = Image.FromFile(path_immagine)
             Using immagine_originale As New Bitmap(immagine_file)
-                Dim immagine_ridotta As New Bitmap(CType(immagine_originale, Image), CInt(button_with), CInt(button_height))
+                Dim immagine_ridotta As New Bitmap(immagine_originale, CInt(button_with), CInt(button_height))
                 Return immagine_ridotta
             End Using
         End Using
@@ -194,16 +194,16 @@ Public Class U_analizza_ack_nack
                     ' The first payload replaces coda_atr and sets the flag, and later payloads
                     ' are appended. The other port uses coda_atr1 the same way.
                     If indice_coda_atr = 1 Then
-                        coda_atr &= Mid(corpo_messaggio_ricevuto, 5, CInt(Len(corpo_messaggio_ricevuto) - 4))
+                        coda_atr &= Mid(corpo_messaggio_ricevuto, 5, Len(corpo_messaggio_ricevuto) - 4)
                     Else
-                        coda_atr = Mid(corpo_messaggio_ricevuto, 5, CInt(Len(corpo_messaggio_ricevuto) - 4))
+                        coda_atr = Mid(corpo_messaggio_ricevuto, 5, Len(corpo_messaggio_ricevuto) - 4)
                         indice_coda_atr = 1
                     End If
                 Else
                     If indice_coda_atr1 = 1 Then
-                        coda_atr1 &= Mid(corpo_messaggio_ricevuto, 5, CInt(Len(corpo_messaggio_ricevuto) - 4))
+                        coda_atr1 &= Mid(corpo_messaggio_ricevuto, 5, Len(corpo_messaggio_ricevuto) - 4)
                     Else
-                        coda_atr1 = Mid(corpo_messaggio_ricevuto, 5, CInt(Len(corpo_messaggio_ricevuto) - 4))
+                        coda_atr1 = Mid(corpo_messaggio_ricevuto, 5, Len(corpo_messaggio_ricevuto) - 4)
                         indice_coda_atr1 = 1
                     End If
                 End If
