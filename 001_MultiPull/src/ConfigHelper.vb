@@ -2153,8 +2153,7 @@ Module ConfigHelper
     ''' </summary>
     Sub setto_schemi_compak()
 
-        Dim fileName As String = AppDomain.CurrentDomain.BaseDirectory + "Compak.csv"
-        Dim file As String = fileName
+        Dim file As String = AppDomain.CurrentDomain.BaseDirectory + "Compak.csv"
 
         If Not String.IsNullOrEmpty(file) Then
             ' Path.Combine with a single argument returns it unchanged.
@@ -2204,8 +2203,7 @@ Module ConfigHelper
     ''' and 15 altezza values are quoted, and n_schema goes in bare.
     ''' </summary>
     Sub setto_schemi_trap()
-        Dim fileName As String = AppDomain.CurrentDomain.BaseDirectory + "Trap.csv"
-        Dim file As String = fileName
+        Dim file As String = AppDomain.CurrentDomain.BaseDirectory + "Trap.csv"
 
         If Not String.IsNullOrEmpty(file) Then
             Dim appoDT As DataTable = CsvUtil.GetTableFromCSV(IO.Path.Combine(file))

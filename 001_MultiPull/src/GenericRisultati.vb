@@ -13,10 +13,8 @@ Public Class GenericRisultati
     'serve per identificare il campo e il numero di target del campo scelto
     Public Shared Function lettera_campo(n_campo As Integer)
         Dim nome_campi As String
-        Dim numero_campo As String
         nome_campi = "ABCDEFGHIJKL"
-        numero_campo = Mid(nome_campi, n_campo, 1)
-        Return numero_campo
+        Return Mid(nome_campi, n_campo, 1)
     End Function
     ''' <summary>
     ''' Letters with no case give 0, as does any other text.
@@ -362,7 +360,6 @@ Public Class GenericRisultati
         Return codice_disciplina
     End Function
     Public Shared Function estraggo_dati_da_tabcodici_con_codice_disciplina(codice As Integer)
-        Dim dati_oggetto As String
         Dim flag_c As Integer = 1 'se a 0 non si pùo scegliere una gara con la disciplina
         Dim descrizione As String = ""
         Dim n_piatti As Integer = 25
@@ -378,9 +375,7 @@ Public Class GenericRisultati
         End If
         ' With no matching row the defaults give "1;;25;". A ";" inside descrizione or codifica
         ' would shift the fields for anyone splitting on ";". A null column throws when converted.
-        dati_oggetto = flag_c & ";" & descrizione & ";" & n_piatti & ";" & codifica
-
-        Return dati_oggetto
+        Return flag_c & ";" & descrizione & ";" & n_piatti & ";" & codifica
     End Function
     ''' <summary>
     ''' Reads 2 * n_piatti characters but never past 50, so n_piatti 25 and n_piatti 30 both read
