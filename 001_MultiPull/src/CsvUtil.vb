@@ -62,14 +62,14 @@ Module CsvUtil
                 Throw New FileNotFoundException()
             End If
 
-            Dim messaggioh As String = Resources.Master.Resources.stringhe.epmenu_msgrichiesta
-            Dim l_prensel As Integer = 3
-            Dim markusubgod As String = Resources.Master.Resources.stringhe.File_csv
-            Dim markusubtri As String = Resources.Master.Resources.stringhe.epmenu_msgprocedere
+            Dim titolo As String = Resources.Master.Resources.stringhe.epmenu_msgrichiesta
+            Dim grandezza As Integer = 3
+            Dim messaggio As String = Resources.Master.Resources.stringhe.File_csv
+            Dim nota As String = Resources.Master.Resources.stringhe.epmenu_msgprocedere
             Dim preselez1 As String = ";"
             Dim preselez2 As String = ","
 
-            Dim form As New U_MsgBox_sino(messaggioh, l_prensel, markusubgod, markusubtri, preselez1, preselez2)
+            Dim form As New U_MsgBox_sino(titolo, grandezza, messaggio, nota, preselez1, preselez2)
 
             form.ShowDialog()
             Using reader As StreamReader = New StreamReader(csvFilePath, Encoding.GetEncoding("iso-8859-1"))
