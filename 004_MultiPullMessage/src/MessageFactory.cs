@@ -71,7 +71,7 @@ namespace MultiPullMessage
                         return null;	
                     }
                     var returnValue = new List<Message>();
-                    byte test;
+                    byte headByte;
 
                     Buffer.ToList().ForEach(b =>recievedData.Enqueue(b));
                     log.Debug("Accodati " + Buffer.Length + " bytes");
@@ -81,13 +81,13 @@ namespace MultiPullMessage
                     {
                         if (recievedData.Count == 0 ) break;
                         log.Debug("lunghezza coda " + recievedData.Count);
-                        test = recievedData.Peek();
+                        headByte = recievedData.Peek();
          
                         var msgFilter = new List<Message>();
                         // Candidates are messages whose identity field at position 0 has a value
                         // equal to the head byte of the queue; the Count() == 1 test relies on
                         // positions being unique within a message.
-                        msgFilter.AddRange(DB.Where(d => d.fields.Where(f => f.position == 0 && f.isIdentity && f.value == test).Count() == 1).ToList().AsReadOnly());
+                        msgFilter.AddRange(DB.Where(d => d.fields.Where(f => f.position == 0 && f.isIdentity && f.value == headByte).Count() == 1).ToList().AsReadOnly());
                         if (msgFilter.Count() == 0)
                         {
                             // No message can start with this byte, so it is discarded one at a
@@ -157,13 +157,13 @@ namespace MultiPullMessage
                                 int length = msgFilter[0].fields.Select(t => t.length).Sum();
                                 if (recievedData.Count >= length)
                                 {
-                                    var msguno = getMessageStructure(msgFilter[0].name);
+                                    var msgToConsume = getMessageStructure(msgFilter[0].name);
                                     // Dequeues exactly length bytes in order, consuming the
                                     // message from the queue; the identity bytes are included in
                                     // content.
-                                    msguno.content = Enumerable.Range(0, length).Select(i => recievedData.Dequeue()).ToArray();
-                                    returnValue.Add(msguno);
-                                    log.Debug("Messaggio " + msguno.name + " promosso per completa disponibilità nella coda del suo contenuto.");
+                                    msgToConsume.content = Enumerable.Range(0, length).Select(i => recievedData.Dequeue()).ToArray();
+                                    returnValue.Add(msgToConsume);
+                                    log.Debug("Messaggio " + msgToConsume.name + " promosso per completa disponibilità nella coda del suo contenuto.");
                                 }
                                 else
                                 {
@@ -185,9 +185,9 @@ namespace MultiPullMessage
                                 int length = msgFilter.Where(m => m.name == msgToKeep.name).First().fields.Select(t => t.length).Sum();
                                 if (recievedData.Count >= length)
                                 {
-                                    var msgdue = getMessageStructure((msgFilter.Where(m => m.name == msgToKeep.name)).First().name);
-                                    msgdue.content = Enumerable.Range(0, length).Select(i => recievedData.Dequeue()).ToArray();
-                                    returnValue.Add(msgdue);
+                                    var msgToConsume = getMessageStructure((msgFilter.Where(m => m.name == msgToKeep.name)).First().name);
+                                    msgToConsume.content = Enumerable.Range(0, length).Select(i => recievedData.Dequeue()).ToArray();
+                                    returnValue.Add(msgToConsume);
                                     log.Debug("Messaggio " + msgFilter.Where(m => m.name == msgToKeep.name).First().name + " promosso per completa disponibilità nella coda del suo contenuto.");
                                 }
                                 else
@@ -547,10 +547,10 @@ namespace MultiPullMessage
                 if (Fields[0].length == 1)
                 {
                     value = new Byte[1];
-                    int xx;
-                    if (Int32.TryParse(fieldValue, out xx))
+                    int intValue;
+                    if (Int32.TryParse(fieldValue, out intValue))
                     {
-                        value[0] = (Byte)xx;
+                        value[0] = (Byte)intValue;
 					}
 					else
 					{
