@@ -129,13 +129,13 @@ Public Class GenericChip
                     ' The start uses 00:00:00 and the end 23:59:59, so both end days are included
                     ' whole. Day, month and year are read as d/m/Y, so each part must be a plain
                     ' number.
-                    Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                    Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione>0 AND r.codice= {6}) ORDER BY data desc"
                     ' The date parts are escaped and sit inside quotes. cod_sel is an Integer and
                     ' goes in unquoted.
-                    Dim recpresoachip As String = String.Format(sdachip, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), cod_sel)
-                    dt_reports_out = apri_tab_chip(recpresoachip)
+                    Dim query As String = String.Format(formato_query, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), cod_sel)
+                    dt_reports_out = apri_tab_chip(query)
                     ' uso_setup is assigned only when a setup exists; otherwise it keeps the
                     ' caller's value.
                     If chip_setup_si_no > 0 Then
@@ -176,11 +176,11 @@ Public Class GenericChip
                     dt_reports_out_temp.Columns.Add("bonus")
                     dt_reports_out_temp.Columns.Add("premio")
                     dt_reports_out_temp.Columns.Add("cauzione")
-                    Dim sdachip1 As String = "SELECT * FROM db_chip.chip_tab_report r 
+                    Dim formato_query1 As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione>0 ) ORDER BY data desc"
-                    Dim recpresoachip1 As String = String.Format(sdachip1, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno))
-                    Dim dt_reports_out_temp1 As DataTable = apri_tab_chip(recpresoachip1)
+                    Dim query1 As String = String.Format(formato_query1, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno))
+                    Dim dt_reports_out_temp1 As DataTable = apri_tab_chip(query1)
                     ' This gives the distinct devices with at least one operation in the range.
                     ' Each device is then queried again on its own.
                     Dim dtgroup1 As DataTable = dt_reports_out_temp1.DefaultView.ToTable(True, "device")
@@ -189,11 +189,11 @@ Public Class GenericChip
                     If dtgroup1.Rows.Count > 0 Then
                         For zz = 0 To dtgroup1.Rows.Count - 1
 
-                            Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                            Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione>0 AND r.device= '{6}') ORDER BY data desc"
-                            Dim recpresoachip As String = String.Format(sdachip, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
-                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(recpresoachip)
+                            Dim query As String = String.Format(formato_query, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
+                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(query)
                             If dt_reports_out_temp2.Rows.Count > 0 Then
                                 Dim importo As Double = 0
                                 Dim importo_cassa As Double = 0
@@ -238,23 +238,23 @@ Public Class GenericChip
                     dt_reports_out_temp.Columns.Add("disciplina")
                     ' The device list takes every discipline above 0. Only the codes in the five
                     ' groups below are summed, so a listed device may get no row at all.
-                    Dim sdachip1 As String = "SELECT * FROM db_chip.chip_tab_report r 
+                    Dim formato_query1 As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione=2 AND r.disciplina>0 ) ORDER BY data desc"
-                    Dim recpresoachip1 As String = String.Format(sdachip1, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno))
-                    Dim dt_reports_out_temp1 As DataTable = apri_tab_chip(recpresoachip1)
+                    Dim query1 As String = String.Format(formato_query1, sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno))
+                    Dim dt_reports_out_temp1 As DataTable = apri_tab_chip(query1)
                     Dim dtgroup1 As DataTable = dt_reports_out_temp1.DefaultView.ToTable(True, "device")
                     If dtgroup1.Rows.Count > 0 Then
                         For zz = 0 To dtgroup1.Rows.Count - 1
                             ' There is one pass per discipline group, so output rows are ordered
                             ' by group and then by device, not gathered by device.
-                            Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                            Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione=2 AND (r.disciplina=1 OR r.disciplina=17 OR r.disciplina=34 OR r.disciplina=6 OR r.disciplina=7 OR r.disciplina=8 OR r.disciplina=9 OR r.disciplina=19) 
                                 AND r.device= '{6}') ORDER BY data desc"
-                            Dim recpresoachip As String = String.Format(sdachip,
+                            Dim query As String = String.Format(formato_query,
                                                                 sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
-                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(recpresoachip)
+                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(query)
                             If dt_reports_out_temp2.Rows.Count > 0 Then
                                 Dim importo As Double = 0
                                 For zzz = 0 To dt_reports_out_temp2.Rows.Count - 1
@@ -273,13 +273,13 @@ Public Class GenericChip
                     End If
                     If dtgroup1.Rows.Count > 0 Then
                         For zz = 0 To dtgroup1.Rows.Count - 1
-                            Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                            Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione=2 AND (r.disciplina=78 OR r.disciplina=95 OR r.disciplina=111 OR r.disciplina=77) 
                                 AND r.device= '{6}') ORDER BY data desc"
-                            Dim recpresoachip As String = String.Format(sdachip,
+                            Dim query As String = String.Format(formato_query,
                                                         sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
-                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(recpresoachip)
+                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(query)
                             If dt_reports_out_temp2.Rows.Count > 0 Then
                                 Dim importo As Double = 0
                                 For zzz = 0 To dt_reports_out_temp2.Rows.Count - 1
@@ -296,13 +296,13 @@ Public Class GenericChip
                     End If
                     If dtgroup1.Rows.Count > 0 Then
                         For zz = 0 To dtgroup1.Rows.Count - 1
-                            Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                            Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione=2 AND (r.disciplina=81 OR r.disciplina=82) 
                                 AND r.device= '{6}') ORDER BY data desc"
-                            Dim recpresoachip As String = String.Format(sdachip,
+                            Dim query As String = String.Format(formato_query,
                                         sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
-                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(recpresoachip)
+                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(query)
                             If dt_reports_out_temp2.Rows.Count > 0 Then
                                 Dim importo As Double = 0
                                 For zzz = 0 To dt_reports_out_temp2.Rows.Count - 1
@@ -319,13 +319,13 @@ Public Class GenericChip
                     End If
                     If dtgroup1.Rows.Count > 0 Then
                         For zz = 0 To dtgroup1.Rows.Count - 1
-                            Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                            Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione=2 AND (r.disciplina=134 OR r.disciplina=135 OR r.disciplina=138 OR r.disciplina=148) 
                                 AND r.device= '{6}') ORDER BY data desc"
-                            Dim recpresoachip As String = String.Format(sdachip,
+                            Dim query As String = String.Format(formato_query,
                                                                         sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
-                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(recpresoachip)
+                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(query)
                             If dt_reports_out_temp2.Rows.Count > 0 Then
                                 Dim importo As Double = 0
                                 For zzz = 0 To dt_reports_out_temp2.Rows.Count - 1
@@ -342,13 +342,13 @@ Public Class GenericChip
                     End If
                     If dtgroup1.Rows.Count > 0 Then
                         For zz = 0 To dtgroup1.Rows.Count - 1
-                            Dim sdachip As String = "SELECT * FROM db_chip.chip_tab_report r 
+                            Dim formato_query As String = "SELECT * FROM db_chip.chip_tab_report r 
                                 WHERE (r.data >= str_to_date('{0}/{1}/{2} 00:00:00', '%d/%m/%Y %H:%i:%s') AND r.data <= str_to_date('{3}/{4}/{5} 23:59:59', '%d/%m/%Y %H:%i:%s')
                                 AND r.codice_operazione=2 AND (r.disciplina=2 OR r.disciplina=30) 
                                 AND r.device= '{6}') ORDER BY data desc"
-                            Dim recpresoachip As String = String.Format(sdachip,
+                            Dim query As String = String.Format(formato_query,
                                                                         sql_esc(da_giorno), sql_esc(da_mese), sql_esc(da_anno), sql_esc(a_giorno), sql_esc(a_mese), sql_esc(a_anno), sql_esc(dtgroup1.Rows(zz).Item("device")))
-                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(recpresoachip)
+                            Dim dt_reports_out_temp2 As DataTable = apri_tab_chip(query)
                             If dt_reports_out_temp2.Rows.Count > 0 Then
                                 Dim importo As Double = 0
                                 For zzz = 0 To dt_reports_out_temp2.Rows.Count - 1
@@ -368,7 +368,7 @@ Public Class GenericChip
                         Exit Sub
                     End If
             End Select
-            Dim cellulare_pass As Double = 0
+            Dim importo_tot As Double = 0
             Dim totalone As Double = 0
             Dim bonus_tot As Double = 0
             Dim premiotot As Double = 0
@@ -406,7 +406,7 @@ Public Class GenericChip
                     bonus_tot += bonus
                     totalone += importo_cassa
                     premiotot += premio
-                    cellulare_pass += importo
+                    importo_tot += importo
                     If Not IsDBNull(dt_reports_out.Rows(z).Item("saldo")) Then
                         dt_reports_out.Rows(z).Item("saldo") = aggiusta_euro(dt_reports_out.Rows(z).Item("saldo"))
                     End If
@@ -415,7 +415,7 @@ Public Class GenericChip
             saldo_cassa = conv_double_stringa_2dec(totalone)
             ' This is the part of the charged amount not covered by cash, bonus or prizes.
             ' Example: importo 50,00, cassa 30,00, bonus 10,00 and premi 5,00 give 5,00.
-            scoperto_cassa = conv_double_stringa_2dec(cellulare_pass - totalone - bonus_tot - premiotot)
+            scoperto_cassa = conv_double_stringa_2dec(importo_tot - totalone - bonus_tot - premiotot)
             saldo_bonus = conv_double_stringa_2dec(bonus_tot)
             saldo_premi = conv_double_stringa_2dec(premiotot)
             Exit Sub
