@@ -102,10 +102,10 @@ Public Class GenericRankingReport
                 Picture4.Visible = False : Picture5.Visible = False : Picture6.Visible = False : Picture7.Visible = False
                 Picture9.Visible = False : Picture10.Visible = False : Picture11.Visible = False : Picture12.Visible = False
 
-                Dim immagineSpualeSponsorUnico As String = vg_club_sponsor1
-                If IO.File.Exists(immagineSpualeSponsorUnico) Then
+                Dim immagineSponsorUnico As String = vg_club_sponsor1
+                If IO.File.Exists(immagineSponsorUnico) Then
                     SponsorUnico.Visible = True
-                    SponsorUnico.Image = New System.Drawing.Bitmap(immagineSpualeSponsorUnico)
+                    SponsorUnico.Image = New System.Drawing.Bitmap(immagineSponsorUnico)
                     ' Stretch replaces the designer's Zoom so the banner fills the whole strip
                     ' whatever its aspect ratio.
                     SponsorUnico.SizeMode = SizeModes.Stretch
@@ -285,11 +285,11 @@ Public Class GenericRankingReport
 
     End Sub
 
-    Private Sub DataFieldExpressionsReport_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
+    Private Sub GenericRankingReport_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
 
     End Sub
 
-    Private Sub DataFieldExpressionsReport_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub GenericRankingReport_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
     End Sub
 
@@ -298,7 +298,7 @@ Public Class GenericRankingReport
     ''' once per printed detail row. Each draw lands at the same page coordinates, so repeated draws
     ''' overlay the same spot.
     ''' </summary>
-    Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.BeforePrint
+    Private Sub Detail1_BeforePrint(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.BeforePrint
         If draft = True Then
             ' creiamo il font per la scritta diagonale DRAFT
             Me.CurrentPage.ForeColor = System.Drawing.Color.FromArgb(10, 197, 207, 24)
