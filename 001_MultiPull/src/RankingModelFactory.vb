@@ -111,7 +111,7 @@ Public Class RankingModelFactory
                         prop.SetValue(h, str_value)
                     End If
 
-                Catch RowDataException As Exception
+                Catch ex As Exception
                 End Try
             End While
 

@@ -65,7 +65,7 @@ Public Class U_Scambio_Conc_new
                     Try
                         seriali1_2.seriale1.Open()
 
-                    Catch cereal As Exception
+                    Catch ex As Exception
 
                         seriali1_2.seriale1.Close()
                         vg_porta1 = 0
@@ -96,7 +96,7 @@ Public Class U_Scambio_Conc_new
                     Try
                         seriali1_2.seriale2.Open()
 
-                    Catch cereal As Exception
+                    Catch ex As Exception
 
                         seriali1_2.seriale2.Close()
                         vg_porta2 = 0
