@@ -1716,12 +1716,12 @@ Module ConfigHelper
         ' configuration, entries, records, teams and the shooter archive, then reloads defaults.
         ' With "gare" those are kept and only csid in tab_cfg is cleared. Any other value leaves
         ' the prompt without text and, on Yes, runs only the deletions common to both.
-        Dim vvv
-        If tipo = "tutto" Then vvv = Resources.Master.Resources.stringhe.F_Setup_msg1
-        If tipo = "gare" Then vvv = Resources.Master.Resources.stringhe.F_Setup_msg3
+        Dim messaggio
+        If tipo = "tutto" Then messaggio = Resources.Master.Resources.stringhe.F_Setup_msg1
+        If tipo = "gare" Then messaggio = Resources.Master.Resources.stringhe.F_Setup_msg3
 
         ' Nothing is deleted unless the dialog returns Yes.
-        Dim a = MsgBox(vvv, 276, "Warning ! Data Base Reset")
+        Dim a = MsgBox(messaggio, 276, "Warning ! Data Base Reset")
             If a = MsgBoxResult.Yes Then
                 Dim app_param_db As New U_OpenDB.parametri_operate_db
 

@@ -1677,9 +1677,9 @@ Public Class GestioneFgs
                     Case "names"
 
                         sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Final")})
-                        Dim balla As WorkoutRows
-                        balla = estrai_nomi_FGS(1, 1, 0)
-                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_WORKOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.WORKOUT_NOMI, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(balla)})
+                        Dim nomi As WorkoutRows
+                        nomi = estrai_nomi_FGS(1, 1, 0)
+                        sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_WORKOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.WORKOUT_NOMI, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(nomi)})
 
                         sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})
 
