@@ -1721,7 +1721,7 @@ Module ConfigHelper
         If tipo = "gare" Then messaggio = Resources.Master.Resources.stringhe.F_Setup_msg3
 
         ' Nothing is deleted unless the dialog returns Yes.
-        Dim a = MsgBox(messaggio, 276, "Warning ! Data Base Reset")
+        Dim a = MsgBox(messaggio, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Warning ! Data Base Reset")
             If a = MsgBoxResult.Yes Then
                 Dim app_param_db As New U_OpenDB.parametri_operate_db
 
