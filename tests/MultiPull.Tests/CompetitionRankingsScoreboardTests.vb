@@ -4,10 +4,10 @@ Imports MultiPull.Tests.ProgramHost
 Imports M = Multi_Pull.Module1
 
 ''' <summary>
-''' Slips seen to give wrong results on good input, and a cancelled new scoreboard unit, each
-''' through the screen a user works in.
+''' The performances chart, a competition's ranges and bib numbering, the rankings list and its
+''' finals, and the full-graphic scoreboard units, each through the screen a user works in.
 ''' </summary>
-Public Class SlipTests
+Public Class CompetitionRankingsScoreboardTests
 
     ''' <summary>The chart of a series shows all 25 reaction times, the 25th shot's too.</summary>
     <Fact>
