@@ -26,8 +26,7 @@ namespace MultiPullObjectModelSpotLight.console
         public ReadOnlyCollection<Message> DB;
         private Queue recievedDataSyncdQ;
         /// <summary>
-        /// Timeout for pending guesses, passed to checkForTimeExeced; likely milliseconds, but the
-        /// unit is set by GuessMessageHelper.
+        /// Timeout in milliseconds for pending guesses, passed to checkForTimeExeced.
         /// </summary>
         private const int MAX_GUESS_MESSAGE_WAITING = 3000;
         private GuessMessageHelper GuessMessage;

@@ -86,7 +86,7 @@ namespace MultiPullObjectModelSpotLight.console
             MF.onReceiveMessage += new EventHandler<MultiPullMessage.ReceiveMessageEventArgs>(GenerateInternalMessage);
         }
         /// <summary>
-        /// Disopnse USB-MESH
+        /// Dispose USB-MESH
         /// </summary>
         public void Dispose()
         {
@@ -690,7 +690,7 @@ namespace MultiPullObjectModelSpotLight.console
                 bool keepgoing = true;
                 MeshIsOpen = false;
                 // The device is opened on the worker thread itself. A failed open leaves
-                // MeshIsOpen false and the reopen wait above applies.
+                // MeshIsOpen false and the reopen wait below applies.
                 MeshInizialized();
                 while (keepgoing)
                 {

@@ -11,9 +11,8 @@ namespace MultiPullMessage.db
         /// </summary>
         private void ActorsFactory()
         {
-            // Keys are the actor codes carried in messages, numbered 0 to 8 with no gaps. If the
-            // table type is a Dictionary, Add throws on a duplicate key, so this factory must run
-            // only once per instance.
+            // Keys are the actor codes carried in messages, numbered 0 to 8 with no gaps. Dictionary.Add
+            // throws on a duplicate key, so this factory must run only once per instance.
             actors.Add(0, "Centralina on-field");
             actors.Add(1, "Concentratore Dati CD");
             actors.Add(2, "StoryBoard su Tab Remoto Grafico");
