@@ -1,9 +1,8 @@
 Imports Resources.Master.Resources.stringhe
 
-' Build the finals from the ranking (Button6). The handler stood only in the BeldaDex copy of this
-' form, which stays out of the build; its squad inserts now pass the points and SS-code arguments
-' that insert_squadra takes, and the semifinal and medal-match squads take criterion, nation and
-' team from the ranked row they place.
+' Build the finals from the ranking (Button6). The squad inserts pass the points and SS-code
+' arguments that insert_squadra takes, and the semifinal and medal-match squads take criterion,
+' nation and team from the ranked row they place.
 Partial Public Class F_G_Classifiche_Fitasc
     Inherits System.Windows.Forms.Form
 
