@@ -152,7 +152,7 @@ Partial Public Class F_G_Classifiche_Fitasc
                             Exit For
                         End If
                     Next
-                    setting.query_operate = "UPDATE tab_tiratori SET bib_finale = " & CInt(valore_pedana_da_spostare) & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & CInt(pettorale_appoggio1)
+                    setting.query_operate = "UPDATE tab_tiratori SET bib_finale = " & valore_pedana_da_spostare & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & pettorale_appoggio1
                     operate_db_multi(setting)
 
                     For i = 0 To ds_tiratori.Rows.Count - 1
@@ -162,15 +162,15 @@ Partial Public Class F_G_Classifiche_Fitasc
                             Exit For
                         End If
                     Next
-                    setting.query_operate = "UPDATE tab_tiratori SET bib_finale = " & CInt(valore_pedana_da_muovere) & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & CInt(pettorale_appoggio2)
+                    setting.query_operate = "UPDATE tab_tiratori SET bib_finale = " & valore_pedana_da_muovere & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & pettorale_appoggio2
                     operate_db_multi(setting)
                 Else
 
                     ' On this branch only the database is written. ds_tiratori is not touched.
-                    setting.query_operate = "UPDATE tab_tiratori_mix SET bib_finale = " & CInt(valore_pedana_da_muovere) & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & CInt(pettorale_appoggio2)
+                    setting.query_operate = "UPDATE tab_tiratori_mix SET bib_finale = " & valore_pedana_da_muovere & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & pettorale_appoggio2
                     operate_db_multi(setting)
 
-                    setting.query_operate = "UPDATE tab_tiratori_mix SET bib_finale = " & CInt(valore_pedana_da_spostare) & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & CInt(pettorale_appoggio1)
+                    setting.query_operate = "UPDATE tab_tiratori_mix SET bib_finale = " & valore_pedana_da_spostare & " WHERE gara =" & vg_gara_sel & " AND pettorale= " & pettorale_appoggio1
                     operate_db_multi(setting)
 
                 End If
