@@ -613,12 +613,12 @@ getnumber:
             ' The help file is Italian when vg_lingua is 1 and English otherwise. If the file is
             ' missing, nothing happens.
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                Dim topicID As String = CStr(245)
+                Dim topicID As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_SQUADRE_1)
                 Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, topicID)
             End If
         Else
             If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim topicID As String = CStr(245)
+                Dim topicID As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_SQUADS_1)
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, topicID)
             End If
         End If

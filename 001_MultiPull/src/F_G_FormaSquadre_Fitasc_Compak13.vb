@@ -193,12 +193,12 @@ Public Class F_G_FormaSquadre_Fitasc_Compak13
         Select Case Module1.vg_lingua
             Case Lingue.ITA
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ITA.chm"))) Then
-                    Dim nTopic As String = CStr(465)
+                    Dim nTopic As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_GARE_FITASC___ONLINE)
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ITA.chm")), HelpNavigator.TopicId, nTopic)
                 End If
             Case Else
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ENG.chm"))) Then
-                    Dim nTopic As String = CStr(465)
+                    Dim nTopic As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_FITASC_COMPETITION___ONLINE)
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & ("\Help\MultiPullHelp-ENG.chm")), HelpNavigator.TopicId, nTopic)
                 End If
         End Select

@@ -113,14 +113,14 @@ Public Class F_G_FormaSquadre_Fitasc_Exc
             Case 1
                 If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
 
-                    Dim topicId As String = CStr(438)
+                    Dim topicId As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_SCAMBIO_TIRATORI)
                     Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, topicId)
 
                 End If
             Case Else
                 If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
 
-                    Dim topicId As String = CStr(438)
+                    Dim topicId As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_EXCHANGE)
                     Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, topicId)
                 End If
         End Select

@@ -246,13 +246,13 @@ Public Class F_G_FormaSquadre_Fitasc_Rot
         If vg_lingua = 1 Then
             Dim PathAndFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")
             If System.IO.File.Exists(PathAndFile) Then
-                Dim idString As String = CStr(464)
+                Dim idString As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_GARE_FITASC___A_SQUADRE)
                 Help.ShowHelp(Me, System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, idString)
             End If
         Else
             Dim PathAndFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")
             If System.IO.File.Exists(PathAndFile) Then
-                Dim idString As String = CStr(464)
+                Dim idString As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_FITASC_COMPETITION___BY_SQUAD)
                 Help.ShowHelp(Me, System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, idString)
             End If
         End If

@@ -1117,12 +1117,12 @@ Public Class F_G_FormaSquadre_scorrere_rot
         If vg_lingua = 1 Then
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm")) Then
                 ' ShowHelp takes the topic id as a string.
-                Dim HIndex As String = CStr(646)
+                Dim HIndex As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_REGOLE_SCORRIMENTO)
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, HIndex)
             End If
         Else
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim HIndex As String = CStr(436)
+                Dim HIndex As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_RULES_FOR_SHOOTERS)
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, HIndex)
             End If
         End If

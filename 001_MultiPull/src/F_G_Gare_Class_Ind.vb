@@ -769,13 +769,13 @@ Public Class F_G_Gare_Class_Ind
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If vg_lingua = 1 Then
             If System.IO.File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ITA.chm")) Then
-                Dim helpId As String = 836
+                Dim helpId As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_INDIVIDUALI___STANDARD)
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, helpId)
 
             End If
         Else
             If System.IO.File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ENG.chm")) Then
-                Dim helpId As String = 836
+                Dim helpId As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_INDIVIDUAL___STANDARD)
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, helpId)
 
             End If

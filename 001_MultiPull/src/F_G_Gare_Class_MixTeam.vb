@@ -580,14 +580,14 @@ Public Class F_G_Gare_Class_MixTeam
         If vg_lingua = 1 Then
             str_percorso_default = System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"
             If System.IO.File.Exists(System.IO.Path.Combine(str_percorso_default)) Then
-                Dim Ide As String = CStr(841)
+                Dim Ide As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TEAM___GARE_MIX_TEAM)
                 ' Selects the namespace as the helpfile to browse 
                 Help.ShowHelp(Me, System.IO.Path.Combine(str_percorso_default), HelpNavigator.TopicId, Ide)
             End If
         Else
             str_percorso_default = System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"
             If System.IO.File.Exists(System.IO.Path.Combine(str_percorso_default)) Then
-                Dim Ide As String = CStr(841)
+                Dim Ide As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_TEAM___MIX_TEAM_COMPETITION)
                 ' Selects the namespace as the helpfile to browse 
                 Help.ShowHelp(Me, System.IO.Path.Combine(str_percorso_default), HelpNavigator.TopicId, Ide)
             End If

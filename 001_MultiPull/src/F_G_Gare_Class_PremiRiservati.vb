@@ -804,13 +804,13 @@ Public Class F_G_Gare_Class_PremiRiservati
         If vg_lingua = 1 Then
             Dim fileto_del_help As String = String.Format("{0}\Help\MultiPullHelp-ITA.chm", AppDomain.CurrentDomain.BaseDirectory)
             If File.Exists(Path.Combine(fileto_del_help)) Then
-                Dim c As String = CStr(838)
+                Dim c As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_PREMI_RISERVATI)
                 Help.ShowHelp(Me, Path.Combine(fileto_del_help), HelpNavigator.TopicId, c)
             End If
         Else
             Dim fileto_del_help As String = String.Format("{0}\Help\MultiPullHelp-ENG.chm", AppDomain.CurrentDomain.BaseDirectory)
             If File.Exists(Path.Combine(fileto_del_help)) Then
-                Dim c As String = CStr(838)
+                Dim c As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_RESERVED_AWARDS)
                 Help.ShowHelp(Me, Path.Combine(fileto_del_help), HelpNavigator.TopicId, c)
             End If
         End If

@@ -469,14 +469,14 @@ Public Class F_G_Gare_Class_PremiRiservati_adjust
         If vg_lingua = 1 Then
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
 
-                soglia_help = 838
+                soglia_help = HelpTopicIds_ita.IDH_TOPIC_PREMI_RISERVATI
                 Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, CStr(soglia_help))
 
             End If
         Else
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
 
-                soglia_help = 938
+                soglia_help = HelpTopicIds_eng.IDH_TOPIC_MANUAL_ASSIGNMENT
                 Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, CStr(soglia_help))
 
             End If

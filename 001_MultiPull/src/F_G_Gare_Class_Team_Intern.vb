@@ -548,13 +548,13 @@ Public Class F_G_Gare_Class_Team_Intern
             Case 1
                 If System.IO.File.Exists(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) = True Then
                     ' The same topic id is used for both help files.
-                    Dim context As String = 839
+                    Dim context As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TEAM___GARE_INTERNAZIONALI)
                     Help.ShowHelp(Me, System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, context)
                 End If
 
             Case Else
                 If System.IO.File.Exists(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) = True Then
-                    Dim context As String = 839
+                    Dim context As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_TEAM___INTERNATIONAL_COMPETITION)
                     Help.ShowHelp(Me, System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, context)
                 End If
 

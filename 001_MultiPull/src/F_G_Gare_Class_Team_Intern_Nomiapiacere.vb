@@ -253,12 +253,12 @@ Public Class F_G_Gare_Class_Team_Intern_Nomiapiacere
         If vg_lingua = 1 Then
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ITA.chm")) Then
                 ' The same topic id is passed to both help files.
-                Dim NavigateTo As String = CStr(879)
+                Dim NavigateTo As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TEAMS_MULTIPLI)
                 System.Windows.Forms.Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, NavigateTo)
             End If
         Else
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ENG.chm")) Then
-                Dim NavigateTo As String = CStr(879)
+                Dim NavigateTo As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MULTIPLE_INTERNATIONAL_TEAMS)
                 System.Windows.Forms.Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\" & "MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, NavigateTo)
             End If
         End If

@@ -761,9 +761,9 @@ Public Class F_G_Gare_Class_Team_Naz
                     Dim key_topic As String
                     ' The help topic follows the fixed or open team choice.
                     If RadioButton1.Checked Then
-                        key_topic = CStr(901)
+                        key_topic = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TEAM_FISSI___GARE_NAZIONALI)
                     Else
-                        key_topic = CStr(902)
+                        key_topic = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TEAM_APERTI___GARE_NAZIONALI)
                     End If
                     Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, key_topic)
                 End If
@@ -774,9 +774,9 @@ Public Class F_G_Gare_Class_Team_Naz
                     ' The topic choice here is the same as in the Italian branch.
                     Dim key_topic As String
                     If RadioButton1.Checked Then
-                        key_topic = CStr(901)
+                        key_topic = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_TEAM___NATIONAL_COMPETITION_FIXED)
                     Else
-                        key_topic = CStr(902)
+                        key_topic = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_TEAM___NATIONAL_COMPETITION_OPEN)
                     End If
                     Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, key_topic)
                 End If

@@ -243,13 +243,13 @@ fine:
             nomemanuale = System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"
 
             If File.Exists(Path.Combine(nomemanuale)) Then
-                Dim whelp As String = CStr(131)
+                Dim whelp As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_IMPOSTAZIONE_GARA)
                 Help.ShowHelp(Me, Path.Combine(nomemanuale), HelpNavigator.TopicId, whelp)
             End If
         Else
             nomemanuale = System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"
             If File.Exists(Path.Combine(nomemanuale)) Then
-                Dim whelp As String = CStr(131)
+                Dim whelp As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_COMPETITION_SETUP)
                 Help.ShowHelp(Me, Path.Combine(nomemanuale), HelpNavigator.TopicId, whelp)
             End If
         End If

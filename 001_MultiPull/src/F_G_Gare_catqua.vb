@@ -584,14 +584,14 @@ Public Class F_G_Gare_catqua
             Dim Help_File_Path As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")
 
             If File.Exists(Help_File_Path) Then
-                Dim id As String = CStr(213)
+                Dim id As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TIPOLOGIE)
                 Help.ShowHelp(Me, Help_File_Path, HelpNavigator.TopicId, id)
             End If
         Else
             Dim Help_File_Path As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")
 
             If File.Exists(Help_File_Path) Then
-                Dim id As String = CStr(213)
+                Dim id As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MENU_BAR___TYPES)
                 Help.ShowHelp(Me, Help_File_Path, HelpNavigator.TopicId, id)
             End If
 

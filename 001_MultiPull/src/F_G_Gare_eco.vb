@@ -524,13 +524,13 @@ Public Class F_G_Gare_eco
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If vg_lingua = 1 Then
             If File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                Dim topicID As String = CStr(206)
+                Dim topicID As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_ECONOMICO)
 
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, topicID)
             End If
         Else
             If File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim topicID As String = CStr(206)
+                Dim topicID As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MENU_BAR___ECONOMICAL)
 
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, topicID)
             End If

@@ -85,12 +85,12 @@ Partial Public Class F_G_Gare_ranges
             If IO.File.Exists(IO.Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"))) Then
                 ' Both languages open the same topic id, so the two help files must keep this
                 ' topic under the same number.
-                Dim indice As String = CStr(192)
+                Dim indice As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_SCELTA_CAMPI)
                 Help.ShowHelp(Me, IO.Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")), HelpNavigator.TopicId, indice)
             End If
         Else
             If IO.File.Exists(IO.Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"))) Then
-                Dim indice As String = CStr(192)
+                Dim indice As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MENU_BAR___RANGES)
                 Help.ShowHelp(Me, IO.Path.Combine((AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")), HelpNavigator.TopicId, indice)
             End If
         End If

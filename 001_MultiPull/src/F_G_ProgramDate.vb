@@ -208,12 +208,12 @@ Public Class F_G_ProgramDate
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If vg_lingua = 1 Then
             If System.IO.File.Exists(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                Dim sss As String = 248
+                Dim sss As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_DATA_DELLA_GARA)
                 Help.ShowHelp(Me, System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, sss)
             End If
         Else
             If System.IO.File.Exists(System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim sss As String = 248
+                Dim sss As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_DATE_OF_COMPETITION)
                 Help.ShowHelp(Me, System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, sss)
             End If
         End If

@@ -741,13 +741,13 @@ ricerca_nome:
         If vg_lingua = 1 Then
             Dim path_help As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm")
             If System.IO.File.Exists(path_help) Then
-                Dim helpId As String = CStr(317)
+                Dim helpId As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_SHOOT_OFF)
                 Help.ShowHelp(Me, Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, helpId)
             End If
         Else
             Dim path_help As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm")
             If System.IO.File.Exists(path_help) Then
-                Dim helpId As String = CStr(317)
+                Dim helpId As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_SHOOT_OFF)
                 Help.ShowHelp(Me, Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, helpId)
             End If
         End If

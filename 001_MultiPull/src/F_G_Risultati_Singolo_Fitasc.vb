@@ -426,12 +426,12 @@ salto0:
             Case 1
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
                     ' Topic 316 is used for both help files.
-                    Dim iHelp As String = CStr(316)
+                    Dim iHelp As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TIRATORE)
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, iHelp)
                 End If
             Case Else
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                    Dim iHelp As String = CStr(316)
+                    Dim iHelp As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_SHOOTER)
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, iHelp)
                 End If
         End Select

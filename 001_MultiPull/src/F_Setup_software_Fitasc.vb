@@ -80,13 +80,13 @@ Public Class F_Setup_software_Fitasc
         Select Case vg_lingua
             Case Lingue.ITA
                 If File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm")) = True Then
-                    Dim topicId As String = CStr(800)
+                    Dim topicId As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_REGOLE_PER_CATEGORIE)
                     Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, topicId)
                 End If
 
             Case Else
                 If File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm")) = True Then
-                    Dim topicId As String = CStr(800)
+                    Dim topicId As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_RULES_FOR_CATEGORIES)
                     Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, topicId)
                 End If
 

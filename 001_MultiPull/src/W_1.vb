@@ -899,12 +899,12 @@ Public Class W_1
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If vg_lingua = 1 Then
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                Dim h As String = CStr(401)
+                Dim h As String = CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_WIZARD)
                 Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, h)
             End If
         Else
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim h As String = CStr(401)
+                Dim h As String = CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MENU_BAR___WIZARD)
                 Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, h)
             End If
         End If
