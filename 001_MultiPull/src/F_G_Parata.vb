@@ -482,7 +482,7 @@ Public Class F_G_Parata
 
     Private Sub ButtonMute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMute.Click
         If Muted = False Then
-            ' SetAudioOff and SetAudioOn are separate from Volume, which DrawSomething keeps
+            ' SetAudioOff and SetAudioOn are separate from Volume, which DrawVolumeBars keeps
             ' rewriting during playback.
             player.SetAudioOff()
             ButtonMute.Image = ImageList1.Images.Item(5)
@@ -584,7 +584,7 @@ Public Class F_G_Parata
 
         ' The visualiser is drawn only in the Normal window state. The position slider and the
         ' time label still update otherwise.
-        If Me.WindowState = FormWindowState.Normal Then DrawSomething()
+        If Me.WindowState = FormWindowState.Normal Then DrawVolumeBars()
 
         ' The end-of-track reset runs only when the reported position equals Duration exactly.
         If e.NewPosition = player.Duration() Then
@@ -626,7 +626,7 @@ Public Class F_G_Parata
         myBitmap = Nothing
     End Sub
 
-    Private Sub DrawSomething()
+    Private Sub DrawVolumeBars()
 
         Dim w As Integer = PicView.Width
         Dim h As Integer = PicView.Height
