@@ -4,7 +4,7 @@ Public Class C_Target1_FGS
     ''' Must be set before Valore_piattello: this setter does not repaint, so a later mode change
     ''' leaves the colours stale until the next value set or Load.
     ''' </summary>
-    Private _flag_discpilina As Integer ' Operatività del target: 1 vale disciplina 1 pistola, 2 vale disciplina 2 pistole
+    Private _flag_disciplina As Integer ' Operatività del target: 1 vale disciplina 1 pistola, 2 vale disciplina 2 pistole
     Private _valore_piattello As String
 
     Private _n_posizione As Integer
@@ -29,12 +29,12 @@ Public Class C_Target1_FGS
 
 #Region "properties"
 
-    Public Property Flag_discpilina As Integer
+    Public Property Flag_disciplina As Integer
         Get
-            Return _flag_discpilina
+            Return _flag_disciplina
         End Get
         Set(ByVal value As Integer)
-            _flag_discpilina = value
+            _flag_disciplina = value
         End Set
     End Property
 
@@ -70,15 +70,15 @@ Public Class C_Target1_FGS
 
         ' Chiamata richiesta da Progettazione Windows Form.
         InitializeComponent()
-        Me.Flag_discpilina = 1
-        ' Set after Flag_discpilina so the default matches one-gun mode.
+        Me.Flag_disciplina = 1
+        ' Set after Flag_disciplina so the default matches one-gun mode.
         Me.Valore_piattello = "2" 'lo stato di default è a metà da entrambe le parti
 
         aggiornaLayout()
 
     End Sub
     Private Sub aggiornaLayout()
-        Select Case Flag_discpilina
+        Select Case Flag_disciplina
             Case 1
                 'le x non esistono in questa modalità quindi, se il cane non è girato entrambi i piattelli sono grigi, se è girato d'entrambe le parti sono rossi
                 Select Case Valore_piattello
@@ -123,13 +123,13 @@ Public Class C_Target1_FGS
         'gestisco il cambiamento di stato del piattello
 
         If Me.Valore_piattello Is Nothing Then
-            If Me.Flag_discpilina = 1 Then
+            If Me.Flag_disciplina = 1 Then
                 Me.Valore_piattello = "2"
             Else
                 Me.Valore_piattello = "22"
             End If
         End If
-        Select Case Me.Flag_discpilina
+        Select Case Me.Flag_disciplina
             Case 1
                 ' il piattello variabile
                 Select Case Me.Valore_piattello
@@ -168,7 +168,7 @@ Public Class C_Target1_FGS
     ''' </summary>
     Public Function getPunti() As Integer
         'torno il punteggio del singolo target: 2 se palla grande 1 se piccola 0 se miss
-        Select Case Me.Flag_discpilina
+        Select Case Me.Flag_disciplina
             Case 1
                 Select Case Me.Valore_piattello
                     Case "2"

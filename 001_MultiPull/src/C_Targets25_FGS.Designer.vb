@@ -57,7 +57,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target125
         '
-        Me.C_Target125.Flag_discpilina = 1
+        Me.C_Target125.Flag_disciplina = 1
         Me.C_Target125.Location = New System.Drawing.Point(744, 0)
         Me.C_Target125.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target125.N_posizione = 25
@@ -69,7 +69,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target124
         '
-        Me.C_Target124.Flag_discpilina = 1
+        Me.C_Target124.Flag_disciplina = 1
         Me.C_Target124.Location = New System.Drawing.Point(727, 0)
         Me.C_Target124.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target124.N_posizione = 24
@@ -81,7 +81,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target123
         '
-        Me.C_Target123.Flag_discpilina = 1
+        Me.C_Target123.Flag_disciplina = 1
         Me.C_Target123.Location = New System.Drawing.Point(710, 0)
         Me.C_Target123.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target123.N_posizione = 23
@@ -93,7 +93,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target122
         '
-        Me.C_Target122.Flag_discpilina = 1
+        Me.C_Target122.Flag_disciplina = 1
         Me.C_Target122.Location = New System.Drawing.Point(693, 0)
         Me.C_Target122.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target122.N_posizione = 22
@@ -105,7 +105,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target121
         '
-        Me.C_Target121.Flag_discpilina = 1
+        Me.C_Target121.Flag_disciplina = 1
         Me.C_Target121.Location = New System.Drawing.Point(676, 0)
         Me.C_Target121.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target121.N_posizione = 21
@@ -117,7 +117,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target120
         '
-        Me.C_Target120.Flag_discpilina = 1
+        Me.C_Target120.Flag_disciplina = 1
         Me.C_Target120.Location = New System.Drawing.Point(649, 0)
         Me.C_Target120.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target120.N_posizione = 20
@@ -129,7 +129,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target119
         '
-        Me.C_Target119.Flag_discpilina = 1
+        Me.C_Target119.Flag_disciplina = 1
         Me.C_Target119.Location = New System.Drawing.Point(632, 0)
         Me.C_Target119.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target119.N_posizione = 19
@@ -141,7 +141,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target118
         '
-        Me.C_Target118.Flag_discpilina = 1
+        Me.C_Target118.Flag_disciplina = 1
         Me.C_Target118.Location = New System.Drawing.Point(615, 0)
         Me.C_Target118.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target118.N_posizione = 18
@@ -153,7 +153,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target117
         '
-        Me.C_Target117.Flag_discpilina = 1
+        Me.C_Target117.Flag_disciplina = 1
         Me.C_Target117.Location = New System.Drawing.Point(598, 0)
         Me.C_Target117.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target117.N_posizione = 17
@@ -165,7 +165,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target116
         '
-        Me.C_Target116.Flag_discpilina = 1
+        Me.C_Target116.Flag_disciplina = 1
         Me.C_Target116.Location = New System.Drawing.Point(581, 0)
         Me.C_Target116.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target116.N_posizione = 16
@@ -177,7 +177,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target115
         '
-        Me.C_Target115.Flag_discpilina = 1
+        Me.C_Target115.Flag_disciplina = 1
         Me.C_Target115.Location = New System.Drawing.Point(554, 0)
         Me.C_Target115.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target115.N_posizione = 15
@@ -189,7 +189,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target114
         '
-        Me.C_Target114.Flag_discpilina = 1
+        Me.C_Target114.Flag_disciplina = 1
         Me.C_Target114.Location = New System.Drawing.Point(537, 0)
         Me.C_Target114.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target114.N_posizione = 14
@@ -201,7 +201,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target113
         '
-        Me.C_Target113.Flag_discpilina = 1
+        Me.C_Target113.Flag_disciplina = 1
         Me.C_Target113.Location = New System.Drawing.Point(520, 0)
         Me.C_Target113.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target113.N_posizione = 13
@@ -213,7 +213,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target112
         '
-        Me.C_Target112.Flag_discpilina = 1
+        Me.C_Target112.Flag_disciplina = 1
         Me.C_Target112.Location = New System.Drawing.Point(503, 0)
         Me.C_Target112.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target112.N_posizione = 12
@@ -225,7 +225,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target111
         '
-        Me.C_Target111.Flag_discpilina = 1
+        Me.C_Target111.Flag_disciplina = 1
         Me.C_Target111.Location = New System.Drawing.Point(486, 0)
         Me.C_Target111.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target111.N_posizione = 11
@@ -237,7 +237,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target110
         '
-        Me.C_Target110.Flag_discpilina = 1
+        Me.C_Target110.Flag_disciplina = 1
         Me.C_Target110.Location = New System.Drawing.Point(459, 0)
         Me.C_Target110.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target110.N_posizione = 10
@@ -249,7 +249,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target19
         '
-        Me.C_Target19.Flag_discpilina = 1
+        Me.C_Target19.Flag_disciplina = 1
         Me.C_Target19.Location = New System.Drawing.Point(442, 0)
         Me.C_Target19.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target19.N_posizione = 9
@@ -261,7 +261,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target18
         '
-        Me.C_Target18.Flag_discpilina = 1
+        Me.C_Target18.Flag_disciplina = 1
         Me.C_Target18.Location = New System.Drawing.Point(425, 0)
         Me.C_Target18.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target18.N_posizione = 8
@@ -273,7 +273,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target17
         '
-        Me.C_Target17.Flag_discpilina = 1
+        Me.C_Target17.Flag_disciplina = 1
         Me.C_Target17.Location = New System.Drawing.Point(408, 0)
         Me.C_Target17.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target17.N_posizione = 7
@@ -285,7 +285,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target16
         '
-        Me.C_Target16.Flag_discpilina = 1
+        Me.C_Target16.Flag_disciplina = 1
         Me.C_Target16.Location = New System.Drawing.Point(391, 0)
         Me.C_Target16.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target16.N_posizione = 6
@@ -297,7 +297,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target15
         '
-        Me.C_Target15.Flag_discpilina = 1
+        Me.C_Target15.Flag_disciplina = 1
         Me.C_Target15.Location = New System.Drawing.Point(364, 0)
         Me.C_Target15.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target15.N_posizione = 5
@@ -309,7 +309,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target14
         '
-        Me.C_Target14.Flag_discpilina = 1
+        Me.C_Target14.Flag_disciplina = 1
         Me.C_Target14.Location = New System.Drawing.Point(347, 0)
         Me.C_Target14.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target14.N_posizione = 4
@@ -321,7 +321,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target13
         '
-        Me.C_Target13.Flag_discpilina = 1
+        Me.C_Target13.Flag_disciplina = 1
         Me.C_Target13.Location = New System.Drawing.Point(330, 0)
         Me.C_Target13.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target13.N_posizione = 3
@@ -333,7 +333,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target12
         '
-        Me.C_Target12.Flag_discpilina = 1
+        Me.C_Target12.Flag_disciplina = 1
         Me.C_Target12.Location = New System.Drawing.Point(313, 0)
         Me.C_Target12.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target12.N_posizione = 2
@@ -345,7 +345,7 @@ Partial Class C_Targets25_FGS
         '
         'C_Target11
         '
-        Me.C_Target11.Flag_discpilina = 1
+        Me.C_Target11.Flag_disciplina = 1
         Me.C_Target11.Location = New System.Drawing.Point(296, 0)
         Me.C_Target11.Margin = New System.Windows.Forms.Padding(0)
         Me.C_Target11.N_posizione = 1

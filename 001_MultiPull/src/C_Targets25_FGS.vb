@@ -123,7 +123,7 @@ Public Class C_Targets25_FGS
                                                                           '
                                                                           'imposta la disciplina e il valore del piattello
                                                                           '
-                                                                          X.Flag_discpilina = tipo_disciplina
+                                                                          X.Flag_disciplina = tipo_disciplina
                                                                           ' spot_s is indexed by N_posizione - 1, so it needs
                                                                           ' at least 25 entries. With discipline 2 the string
                                                                           ' must be at least 50 characters, and with
