@@ -163,11 +163,11 @@ Public Class F_G_Gare_Class_Team_Naz
         End If
         DataGridView1.Columns.Clear()
         U_UtilitaGrid.crea_colonne(DataGridView1, 1, "cod_class;gruppo", stringhe.intest_cod & ";" & stringhe.Generic_Nome, "40;90", 1)
-        Dim column999 As New DataGridViewCheckBoxColumn
-        DataGridView1.Columns.Add(column999)
-        column999.HeaderText = stringhe.intest_usata
-        column999.Name = "chk"
-        column999.Width = 70
+        Dim CheckBoxColumn As New DataGridViewCheckBoxColumn
+        DataGridView1.Columns.Add(CheckBoxColumn)
+        CheckBoxColumn.HeaderText = stringhe.intest_usata
+        CheckBoxColumn.Name = "chk"
+        CheckBoxColumn.Width = 70
         If dt_classifiche_pri.Rows.Count > 0 Then
             For k As Integer = 0 To dt_classifiche_pri.Rows.Count - 1
                 Dim row As String() = New String() _

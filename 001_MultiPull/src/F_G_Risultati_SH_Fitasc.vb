@@ -240,11 +240,11 @@ Public Class F_G_Risultati_SH_Fitasc
         ' Column 0 always holds the code, whether cod_class or cod_team. CellClick reads it from
         ' there.
         crea_colonne(DataGridView1, 1, "cod_class;gruppo", Resources.Master.Resources.stringhe.intest_cod & ";" & Resources.Master.Resources.stringhe.Generic_Nome, "40;90", 1)
-        Dim if_pvoida As New DataGridViewCheckBoxColumn
-        DataGridView1.Columns.Add(if_pvoida)
-        if_pvoida.HeaderText = Resources.Master.Resources.stringhe.intest_usata
-        if_pvoida.Name = "chk"
-        if_pvoida.Width = 70
+        Dim CheckBoxColumn As New DataGridViewCheckBoxColumn
+        DataGridView1.Columns.Add(CheckBoxColumn)
+        CheckBoxColumn.HeaderText = Resources.Master.Resources.stringhe.intest_usata
+        CheckBoxColumn.Name = "chk"
+        CheckBoxColumn.Width = 70
         ' Grid rows are added in dt_1 order, so grid row i matches dt_1 row i. That is what lets
         ' Cells(2) of row i be set from dt_1 row i.
         If dt_1.Rows.Count > 0 Then
