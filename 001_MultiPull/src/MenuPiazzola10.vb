@@ -214,15 +214,15 @@ Public Class MenuPiazzola10
         txttipo_lancio91.Visible = False
         txttipo_lancio101.Visible = False
         Dim myArray() As String
-        Dim noaparto As String = ""
-        Dim aparto As String = ""
+        Dim testo_singolo As String = ""
+        Dim testo_doppietta As String = ""
 
         ' The station caption is rebuilt from the localized resource on every record, replacing
         ' the designer text "Pedana N.:".
         Label4.Text = Resources.Master.Resources.stringhe.Generic_Piazzola & " n.:"
 
-        noaparto = Resources.Master.Resources.stringhe.F_Setup_load25
-        aparto = Resources.Master.Resources.stringhe.F_Setup_load26
+        testo_singolo = Resources.Master.Resources.stringhe.F_Setup_load25
+        testo_doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
 
         ' Each hidden tipo_lancio field holds an index into the ";"-separated list of target
         ' types. Its text is converted to an integer on use, so a non-numeric value or an index
@@ -242,93 +242,93 @@ Public Class MenuPiazzola10
         'piattello 1
         If Label5.Text = "-" Then
             ' A "-" entry means the type comes from the target code's length. A one-character code
-            ' such as "A" gets noaparto, and anything longer, such as "AE", gets aparto. An empty
-            ' code also gets aparto.
+            ' such as "A" gets testo_singolo, and anything longer, such as "AE", gets
+            ' testo_doppietta. An empty code also gets testo_doppietta.
             If Len(txtpiattello11.Text) = 1 Then
-                Label5.Text = noaparto
+                Label5.Text = testo_singolo
             Else
-                Label5.Text = aparto
+                Label5.Text = testo_doppietta
             End If
         End If
 
         'piattello 2
         If Label6.Text = "-" Then
             If Len(txtpiattello21.Text) = 1 Then
-                Label6.Text = noaparto
+                Label6.Text = testo_singolo
             Else
-                Label6.Text = aparto
+                Label6.Text = testo_doppietta
             End If
         End If
 
         'piattello 3
         If Label7.Text = "-" Then
             If Len(txtpiattello31.Text) = 1 Then
-                Label7.Text = noaparto
+                Label7.Text = testo_singolo
             Else
-                Label7.Text = aparto
+                Label7.Text = testo_doppietta
             End If
         End If
 
         'piattello 4
         If Label8.Text = "-" Then
             If Len(txtpiattello41.Text) = 1 Then
-                Label8.Text = noaparto
+                Label8.Text = testo_singolo
             Else
-                Label8.Text = aparto
+                Label8.Text = testo_doppietta
             End If
         End If
 
         'piattello 5
         If Label9.Text = "-" Then
             If Len(txtpiattello51.Text) = 1 Then
-                Label9.Text = noaparto
+                Label9.Text = testo_singolo
             Else
-                Label9.Text = aparto
+                Label9.Text = testo_doppietta
             End If
         End If
 
         'piattello 6
         If Label10.Text = "-" Then
             If Len(txtpiattello61.Text) = 1 Then
-                Label10.Text = noaparto
+                Label10.Text = testo_singolo
             Else
-                Label10.Text = aparto
+                Label10.Text = testo_doppietta
             End If
         End If
 
         'piattello 7
         If Label11.Text = "-" Then
             If Len(txtpiattello71.Text) = 1 Then
-                Label11.Text = noaparto
+                Label11.Text = testo_singolo
             Else
-                Label11.Text = aparto
+                Label11.Text = testo_doppietta
             End If
         End If
 
         'piattello 8
         If Label12.Text = "-" Then
             If Len(txtpiattello81.Text) = 1 Then
-                Label12.Text = noaparto
+                Label12.Text = testo_singolo
             Else
-                Label12.Text = aparto
+                Label12.Text = testo_doppietta
             End If
         End If
 
         'piattello 9
         If Label13.Text = "-" Then
             If Len(txtpiattello91.Text) = 1 Then
-                Label13.Text = noaparto
+                Label13.Text = testo_singolo
             Else
-                Label13.Text = aparto
+                Label13.Text = testo_doppietta
             End If
         End If
 
         'piattello 10
         If Label14.Text = "-" Then
             If Len(txtpiattello101.Text) = 1 Then
-                Label14.Text = noaparto
+                Label14.Text = testo_singolo
             Else
-                Label14.Text = aparto
+                Label14.Text = testo_doppietta
             End If
         End If
 

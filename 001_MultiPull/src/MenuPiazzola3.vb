@@ -187,14 +187,14 @@ Public Class MenuPiazzola3
         txttipo_lancio31.Visible = False
 
 
-        Dim contafraz1 As String = ""
-        Dim stringa As String = ""
+        Dim testo_singolo As String = ""
+        Dim testo_doppietta As String = ""
 
 
         Label4.Text = Resources.Master.Resources.stringhe.Generic_Piazzola & " n.:"
 
-        contafraz1 = Resources.Master.Resources.stringhe.F_Setup_load25
-        stringa = Resources.Master.Resources.stringhe.F_Setup_load26
+        testo_singolo = Resources.Master.Resources.stringhe.F_Setup_load25
+        testo_doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
 
         Dim filestring() As String
         filestring = Split(stringa_elenco_tipi_clays, ";")
@@ -208,25 +208,25 @@ Public Class MenuPiazzola3
         ' first fallback text, and a longer code such as "A-A" gets the second.
         If Label5.Text = "-" Then
             If Len(txtpiattello11.Text) = 1 Then
-                Label5.Text = contafraz1
+                Label5.Text = testo_singolo
             Else
-                Label5.Text = stringa
+                Label5.Text = testo_doppietta
             End If
         End If
 
         If Label6.Text = "-" Then
             If Len(txtpiattello21.Text) = 1 Then
-                Label6.Text = contafraz1
+                Label6.Text = testo_singolo
             Else
-                Label6.Text = stringa
+                Label6.Text = testo_doppietta
             End If
         End If
 
         If Label7.Text = "-" Then
             If Len(txtpiattello31.Text) = 1 Then
-                Label7.Text = contafraz1
+                Label7.Text = testo_singolo
             Else
-                Label7.Text = stringa
+                Label7.Text = testo_doppietta
             End If
         End If
 

@@ -181,13 +181,13 @@ Public Class MenuPiazzola4
         txttipo_lancio31.Visible = False
         txttipo_lancio41.Visible = False
         Dim vstringa() As String
-        Dim stringadascomporre As String = ""
-        Dim lettera_stringa As String = ""
+        Dim testo_singolo As String = ""
+        Dim testo_doppietta As String = ""
         ' Captions are set for every detail record from the localized string resources, so they
         ' follow the current language.
         Label4.Text = Resources.Master.Resources.stringhe.Generic_Piazzola + " n.:"
-        stringadascomporre = Resources.Master.Resources.stringhe.F_Setup_load25
-        lettera_stringa = Resources.Master.Resources.stringhe.F_Setup_load26
+        testo_singolo = Resources.Master.Resources.stringhe.F_Setup_load25
+        testo_doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
         vstringa = Split(stringa_elenco_tipi_clays, ";")
         ' The hidden box holds the bound tipo_lancio value, used here as an index into the
         ' semicolon list. It must be a whole number from zero to the list length minus one, or the
@@ -202,30 +202,30 @@ Public Class MenuPiazzola4
         ' F_Setup_load26.
         If Label5.Text = "-" Then
             If Len(txtpiattello11.Text) = 1 Then
-                Label5.Text = stringadascomporre
+                Label5.Text = testo_singolo
             Else
-                Label5.Text = lettera_stringa
+                Label5.Text = testo_doppietta
             End If
         End If
         If Label6.Text = "-" Then
             If Len(txtpiattello21.Text) = 1 Then
-                Label6.Text = stringadascomporre
+                Label6.Text = testo_singolo
             Else
-                Label6.Text = lettera_stringa
+                Label6.Text = testo_doppietta
             End If
         End If
         If Label7.Text = "-" Then
             If Len(txtpiattello31.Text) = 1 Then
-                Label7.Text = stringadascomporre
+                Label7.Text = testo_singolo
             Else
-                Label7.Text = lettera_stringa
+                Label7.Text = testo_doppietta
             End If
         End If
         If Label8.Text = "-" Then
             If Len(txtpiattello41.Text) = 1 Then
-                Label8.Text = stringadascomporre
+                Label8.Text = testo_singolo
             Else
-                Label8.Text = lettera_stringa
+                Label8.Text = testo_doppietta
             End If
         End If
 

@@ -215,16 +215,16 @@ Public Class MenuPiazzola5
         txttipo_lancio41.Visible = False
         txttipo_lancio51.Visible = False
 
-        Dim stringaPiattelloVuoto As String = ""
-        Dim stringaPiattelloVuoto_Doppietta As String = ""
+        Dim testo_singolo As String = ""
+        Dim testo_doppietta As String = ""
         Dim split_stringa_elenco_tipi_clays As String()
 
 
         ' The designer text is replaced on every record with the localized label.
         Me.Label4.Text = Resources.Master.Resources.stringhe.Generic_Piazzola & " n.:"
 
-        stringaPiattelloVuoto = Resources.Master.Resources.stringhe.F_Setup_load25
-        stringaPiattelloVuoto_Doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
+        testo_singolo = Resources.Master.Resources.stringhe.F_Setup_load25
+        testo_doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
 
         ' The position of each entry in this list is the code stored in the tipo_lancio fields.
         split_stringa_elenco_tipi_clays = Split(stringa_elenco_tipi_clays, ";", , CompareMethod.Binary)
@@ -243,24 +243,24 @@ Public Class MenuPiazzola5
         ' the length of the clay code. A one-character code such as "A" gets the single-clay text.
         ' Anything longer, such as "A-F", gets the doubles text.
         If Me.Label5.Text = "-" Then
-            If (Len(txtpiattello11.Text) = 1) Then Me.Label5.Text = stringaPiattelloVuoto Else Me.Label5.Text = stringaPiattelloVuoto_Doppietta
+            If (Len(txtpiattello11.Text) = 1) Then Me.Label5.Text = testo_singolo Else Me.Label5.Text = testo_doppietta
         End If
 
         If Me.Label6.Text = "-" Then
-            If (Len(txtpiattello21.Text) = 1) Then Me.Label6.Text = stringaPiattelloVuoto Else Me.Label6.Text = stringaPiattelloVuoto_Doppietta
+            If (Len(txtpiattello21.Text) = 1) Then Me.Label6.Text = testo_singolo Else Me.Label6.Text = testo_doppietta
         End If
 
 
         If Me.Label7.Text = "-" Then
-            If (Len(txtpiattello31.Text) = 1) Then Me.Label7.Text = stringaPiattelloVuoto Else Me.Label7.Text = stringaPiattelloVuoto_Doppietta
+            If (Len(txtpiattello31.Text) = 1) Then Me.Label7.Text = testo_singolo Else Me.Label7.Text = testo_doppietta
         End If
 
         If Me.Label8.Text = "-" Then
-            If (Len(txtpiattello41.Text) = 1) Then Me.Label8.Text = stringaPiattelloVuoto Else Me.Label8.Text = stringaPiattelloVuoto_Doppietta
+            If (Len(txtpiattello41.Text) = 1) Then Me.Label8.Text = testo_singolo Else Me.Label8.Text = testo_doppietta
         End If
 
         If Me.Label9.Text = "-" Then
-            If (Len(txtpiattello51.Text) = 1) Then Me.Label9.Text = stringaPiattelloVuoto Else Me.Label9.Text = stringaPiattelloVuoto_Doppietta
+            If (Len(txtpiattello51.Text) = 1) Then Me.Label9.Text = testo_singolo Else Me.Label9.Text = testo_doppietta
         End If
         ' Break after every record so each station prints on its own sheet.
         Detail1.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After

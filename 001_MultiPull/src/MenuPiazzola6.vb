@@ -191,13 +191,13 @@ Public Class MenuPiazzola6
         txttipo_lancio61.Visible = False
 
         Dim arr_tipo_lancio() As String
-        Dim testo_piattello_vuoto As String = ""
-        Dim testo_piattello_non_vuoto As String = ""
+        Dim testo_singolo As String = ""
+        Dim testo_doppietta As String = ""
         ' This replaces the designer text "Pedana N.:" with the localized word, and it does so on
         ' every record.
         Label4.Text = Resources.Master.Resources.stringhe.Generic_Piazzola + " n.:"
-        testo_piattello_vuoto = Resources.Master.Resources.stringhe.F_Setup_load25
-        testo_piattello_non_vuoto = Resources.Master.Resources.stringhe.F_Setup_load26
+        testo_singolo = Resources.Master.Resources.stringhe.F_Setup_load25
+        testo_doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
         arr_tipo_lancio = Split(stringa_elenco_tipi_clays, ";")
         ' The bound text of tipo_lancio1 is converted to an Integer and used as an index into the
         ' semicolon-separated type list, so it must hold a whole number from 0 to the list length
@@ -214,45 +214,45 @@ Public Class MenuPiazzola6
         ' two resource texts, picked by whether the target text is exactly one character long.
         If Label5.Text = "-" Then
             If Len(txtpiattello11.Text) = 1 Then
-                Label5.Text = testo_piattello_vuoto
+                Label5.Text = testo_singolo
             Else
-                Label5.Text = testo_piattello_non_vuoto
+                Label5.Text = testo_doppietta
             End If
         End If
 
         If Label6.Text = "-" Then
             If Len(txtpiattello21.Text) = 1 Then
-                Label6.Text = testo_piattello_vuoto
+                Label6.Text = testo_singolo
             Else
-                Label6.Text = testo_piattello_non_vuoto
+                Label6.Text = testo_doppietta
             End If
         End If
         If Label7.Text = "-" Then
             If Len(txtpiattello31.Text) = 1 Then
-                Label7.Text = testo_piattello_vuoto
+                Label7.Text = testo_singolo
             Else
-                Label7.Text = testo_piattello_non_vuoto
+                Label7.Text = testo_doppietta
             End If
         End If
         If Label8.Text = "-" Then
             If Len(txtpiattello41.Text) = 1 Then
-                Label8.Text = testo_piattello_vuoto
+                Label8.Text = testo_singolo
             Else
-                Label8.Text = testo_piattello_non_vuoto
+                Label8.Text = testo_doppietta
             End If
         End If
         If Label9.Text = "-" Then
             If Len(txtpiattello51.Text) = 1 Then
-                Label9.Text = testo_piattello_vuoto
+                Label9.Text = testo_singolo
             Else
-                Label9.Text = testo_piattello_non_vuoto
+                Label9.Text = testo_doppietta
             End If
         End If
         If Label10.Text = "-" Then
             If Len(txtpiattello61.Text) = 1 Then
-                Label10.Text = testo_piattello_vuoto
+                Label10.Text = testo_singolo
             Else
-                Label10.Text = testo_piattello_non_vuoto
+                Label10.Text = testo_doppietta
             End If
         End If
 

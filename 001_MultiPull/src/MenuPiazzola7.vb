@@ -189,13 +189,13 @@ Partial Public Class MenuPiazzola7
     'qui traduco da codice a descrizione tipo lancio....prima decodifico array
     Dim vl_tipo_lancio() As String
 
-    Dim wsdescr1 As String = ""
-    Dim wsdescr2 As String = ""
+    Dim testo_singolo As String = ""
+    Dim testo_doppietta As String = ""
     ' This replaces the designer text "Pedana N.:" with the localized station caption on every
     ' record.
     Label4.Text = Resources.Master.Resources.stringhe.Generic_Piazzola & " n.:"
-    wsdescr1 = Resources.Master.Resources.stringhe.F_Setup_load25
-    wsdescr2 = Resources.Master.Resources.stringhe.F_Setup_load26
+    testo_singolo = Resources.Master.Resources.stringhe.F_Setup_load25
+    testo_doppietta = Resources.Master.Resources.stringhe.F_Setup_load26
 
     ' Each tipo_lancio box holds a zero-based index into this ";"-separated list. With the list
     ' "a;b;-", code "2" selects "-". A code that is not numeric, or is past the last entry,
@@ -214,55 +214,55 @@ Partial Public Class MenuPiazzola7
     ' takes F_Setup_load26.
     If Label5.Text = "-" Then
       If Len(txtpiattello11.Text) = 1 Then
-        Label5.Text = wsdescr1
+        Label5.Text = testo_singolo
       Else
-        Label5.Text = wsdescr2
+        Label5.Text = testo_doppietta
       End If
     End If
 
     If Label6.Text = "-" Then
       If Len(txtpiattello21.Text) = 1 Then
-        Label6.Text = wsdescr1
+        Label6.Text = testo_singolo
       Else
-        Label6.Text = wsdescr2
+        Label6.Text = testo_doppietta
       End If
     End If
 
     If Label7.Text = "-" Then
       If Len(txtpiattello31.Text) = 1 Then
-        Label7.Text = wsdescr1
+        Label7.Text = testo_singolo
       Else
-        Label7.Text = wsdescr2
+        Label7.Text = testo_doppietta
       End If
     End If
 
     If Label8.Text = "-" Then
       If Len(txtpiattello41.Text) = 1 Then
-        Label8.Text = wsdescr1
+        Label8.Text = testo_singolo
       Else
-        Label8.Text = wsdescr2
+        Label8.Text = testo_doppietta
       End If
     End If
 
     If Label9.Text = "-" Then
       If Len(txtpiattello51.Text) = 1 Then
-        Label9.Text = wsdescr1
+        Label9.Text = testo_singolo
       Else
-        Label9.Text = wsdescr2
+        Label9.Text = testo_doppietta
       End If
     End If
     If Label10.Text = "-" Then
       If Len(txtpiattello61.Text) = 1 Then
-        Label10.Text = wsdescr1
+        Label10.Text = testo_singolo
       Else
-        Label10.Text = wsdescr2
+        Label10.Text = testo_doppietta
       End If
     End If
     If Label11.Text = "-" Then
       If Len(txtpiattello71.Text) = 1 Then
-        Label11.Text = wsdescr1
+        Label11.Text = testo_singolo
       Else
-        Label11.Text = wsdescr2
+        Label11.Text = testo_doppietta
       End If
     End If
 

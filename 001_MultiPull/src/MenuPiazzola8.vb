@@ -201,14 +201,14 @@ Public Class MenuPiazzola8
         txttipo_lancio71.Visible = False
         txttipo_lancio81.Visible = False
         Dim stringa_array() As String
-        Dim msg_doubles As String = ""
-        Dim msg_clays As String = ""
+        Dim testo_singolo As String = ""
+        Dim testo_doppietta As String = ""
 
         ' This replaces the designer caption "Pedana N.:" with the localized word, and does so
         ' again on every record.
         Label4.Text = stringhe.Generic_Piazzola & " n.:"
-        msg_doubles = stringhe.F_Setup_load25
-        msg_clays = stringhe.F_Setup_load26
+        testo_singolo = stringhe.F_Setup_load25
+        testo_doppietta = stringhe.F_Setup_load26
 
         stringa_array = Split(stringa_elenco_tipi_clays, ";")
         ' The hidden tipo_lancio boxes carry the bound launch-type code. Each code must be an
@@ -227,58 +227,58 @@ Public Class MenuPiazzola8
         ' including an empty value, gets F_Setup_load26. The same rule repeats for all eight rows.
         If Label5.Text = "-" Then
             If Len(Me.txtpiattello11.Text) = 1 Then
-                Label5.Text = (msg_doubles)
+                Label5.Text = (testo_singolo)
             Else
-                Label5.Text = (msg_clays)
+                Label5.Text = (testo_doppietta)
             End If
         End If
         If Label6.Text = "-" Then
             If Len(Me.txtpiattello21.Text) = 1 Then
-                Label6.Text = (msg_doubles)
+                Label6.Text = (testo_singolo)
             Else
-                Label6.Text = (msg_clays)
+                Label6.Text = (testo_doppietta)
             End If
         End If
         If Label7.Text = "-" Then
             If Len(Me.txtpiattello31.Text) = 1 Then
-                Label7.Text = (msg_doubles)
+                Label7.Text = (testo_singolo)
             Else
-                Label7.Text = (msg_clays)
+                Label7.Text = (testo_doppietta)
             End If
         End If
         If Label8.Text = "-" Then
             If Len(Me.txtpiattello41.Text) = 1 Then
-                Label8.Text = (msg_doubles)
+                Label8.Text = (testo_singolo)
             Else
-                Label8.Text = (msg_clays)
+                Label8.Text = (testo_doppietta)
             End If
         End If
         If Label9.Text = "-" Then
             If Len(Me.txtpiattello51.Text) = 1 Then
-                Label9.Text = (msg_doubles)
+                Label9.Text = (testo_singolo)
             Else
-                Label9.Text = (msg_clays)
+                Label9.Text = (testo_doppietta)
             End If
         End If
         If Label10.Text = "-" Then
             If Len(Me.txtpiattello61.Text) = 1 Then
-                Label10.Text = (msg_doubles)
+                Label10.Text = (testo_singolo)
             Else
-                Label10.Text = (msg_clays)
+                Label10.Text = (testo_doppietta)
             End If
         End If
         If Label11.Text = "-" Then
             If Len(Me.txtpiattello71.Text) = 1 Then
-                Label11.Text = (msg_doubles)
+                Label11.Text = (testo_singolo)
             Else
-                Label11.Text = (msg_clays)
+                Label11.Text = (testo_doppietta)
             End If
         End If
         If Label12.Text = "-" Then
             If Len(Me.txtpiattello81.Text) = 1 Then
-                Label12.Text = (msg_doubles)
+                Label12.Text = (testo_singolo)
             Else
-                Label12.Text = (msg_clays)
+                Label12.Text = (testo_doppietta)
             End If
         End If
 

@@ -201,14 +201,14 @@ Public Class MenuPiazzola9
         txttipo_lancio81.Visible = False
         txttipo_lancio91.Visible = False
         Dim appt As String()
-        Dim Generic_Piazzola = ""
-        Dim errore = ""
+        Dim testo_singolo = ""
+        Dim testo_doppietta = ""
 
         ' This overwrites the designer text with the localized stand caption, once for each
         ' record.
         Label4.Text = Global.Resources.Master.Resources.stringhe.Generic_Piazzola & " n.:"
-        Generic_Piazzola = Global.Resources.Master.Resources.stringhe.F_Setup_load25
-        errore = Global.Resources.Master.Resources.stringhe.F_Setup_load26
+        testo_singolo = Global.Resources.Master.Resources.stringhe.F_Setup_load25
+        testo_doppietta = Global.Resources.Master.Resources.stringhe.F_Setup_load26
 
         appt = Split(stringa_elenco_tipi_clays, ";")
         ' Each bound tipo_lancio box holds a zero-based index into the semicolon-separated list.
@@ -226,68 +226,68 @@ Public Class MenuPiazzola9
         Label13.Text = appt(txttipo_lancio91.Text)
 
         ' A "-" entry means the throw type has no name. A one-character target code then gets the
-        ' generic stand text, and any other length gets the error text.
+        ' single caption (F_Setup_load25), and any other length gets the double one (F_Setup_load26).
         If Label5.Text = "-" Then
             If Len(txtpiattello11.Text) = 1 Then
-                Label5.Text = Generic_Piazzola
+                Label5.Text = testo_singolo
             Else
-                Label5.Text = errore
+                Label5.Text = testo_doppietta
             End If
         End If
         If Label6.Text = "-" Then
             If Len(txtpiattello21.Text) = 1 Then
-                Label6.Text = Generic_Piazzola
+                Label6.Text = testo_singolo
             Else
-                Label6.Text = errore
+                Label6.Text = testo_doppietta
             End If
         End If
         If Label7.Text = "-" Then
             If Len(txtpiattello31.Text) = 1 Then
-                Label7.Text = Generic_Piazzola
+                Label7.Text = testo_singolo
             Else
-                Label7.Text = errore
+                Label7.Text = testo_doppietta
             End If
         End If
         If Label8.Text = "-" Then
             If Len(txtpiattello41.Text) = 1 Then
-                Label8.Text = Generic_Piazzola
+                Label8.Text = testo_singolo
             Else
-                Label8.Text = errore
+                Label8.Text = testo_doppietta
             End If
         End If
         If Label9.Text = "-" Then
             If Len(txtpiattello51.Text) = 1 Then
-                Label9.Text = Generic_Piazzola
+                Label9.Text = testo_singolo
             Else
-                Label9.Text = errore
+                Label9.Text = testo_doppietta
             End If
         End If
         If Label10.Text = "-" Then
             If Len(txtpiattello61.Text) = 1 Then
-                Label10.Text = Generic_Piazzola
+                Label10.Text = testo_singolo
             Else
-                Label10.Text = errore
+                Label10.Text = testo_doppietta
             End If
         End If
         If Label11.Text = "-" Then
             If Len(txtpiattello71.Text) = 1 Then
-                Label11.Text = Generic_Piazzola
+                Label11.Text = testo_singolo
             Else
-                Label11.Text = errore
+                Label11.Text = testo_doppietta
             End If
         End If
         If Label12.Text = "-" Then
             If Len(txtpiattello81.Text) = 1 Then
-                Label12.Text = Generic_Piazzola
+                Label12.Text = testo_singolo
             Else
-                Label12.Text = errore
+                Label12.Text = testo_doppietta
             End If
         End If
         If Label13.Text = "-" Then
             If Len(txtpiattello91.Text) = 1 Then
-                Label13.Text = Generic_Piazzola
+                Label13.Text = testo_singolo
             Else
-                Label13.Text = errore
+                Label13.Text = testo_doppietta
             End If
         End If
 
