@@ -66,29 +66,29 @@ Partial Public Class Evaluation
 
         '******** blocco compensazione linee inferiori
 
-        Dim tpratpo_gara As Integer
-        Dim temponalegaraflrarup5 As Integer
-        Dim tempol1flarupspec As Integer
+        Dim serie_gara As Integer
+        Dim tempo_disponibile As Integer
+        Dim tempo_netto As Integer
 
         ' The quotient is rounded to a whole number when it is stored in an Integer, with halves
         ' going to even (2.5 becomes 2, 3.5 becomes 4). That rounded value then divides every
         ' shooter cell below, so a value of zero here makes the divisor zero in every cell.
-        tpratpo_gara = _stringa_aggiuntiva_mask10 / _stringa_aggiuntiva_mask1_gare
+        serie_gara = _stringa_aggiuntiva_mask10 / _stringa_aggiuntiva_mask1_gare
 
         ' These are the net minutes of the sheet: mask2:mask3 in minutes less mask5:mask4 in
         ' minutes. For example, 4 h 30 and 0 h 15 give 270 − 15 = 255. Every shooter cell starts
         ' from this value plus its line's offset.
-        tempol1flarupspec = _stringa_aggiuntiva_mask2 * 60 + _stringa_aggiuntiva_mask3 - (_stringa_aggiuntiva_mask5 * 60 + _stringa_aggiuntiva_mask4)
+        tempo_netto = _stringa_aggiuntiva_mask2 * 60 + _stringa_aggiuntiva_mask3 - (_stringa_aggiuntiva_mask5 * 60 + _stringa_aggiuntiva_mask4)
 
         ' These are the mask2:mask3 minutes without the mask5:mask4 deduction, used only for the
         ' end times. An end time is start + mask5:mask4 + these minutes + the line's offset. For
         ' example, 9:45 + 0:15 + (270 − 60) min gives 13:30.
-        temponalegaraflrarup5 = _stringa_aggiuntiva_mask2 * 60 + _stringa_aggiuntiva_mask3
+        tempo_disponibile = _stringa_aggiuntiva_mask2 * 60 + _stringa_aggiuntiva_mask3
 
-        ' Each shooter cell is Int((net + offset) * numerojumpers * tempopunto / (tpratpo_gara *
+        ' Each shooter cell is Int((net + offset) * numerojumpers * tempopunto / (serie_gara *
         ' (rate + k))). The offset runs −60, −40, −20, 0, +20, +40, +60 minutes from L1 to L7, and
         ' k runs from +4 in column 1 down to −4 in column 9. For example, net 255, numerojumpers
-        ' 5, tempopunto 10, tpratpo_gara 25 and rate 8 give 12750 / 200 = 63.75, shown as 63.
+        ' 5, tempopunto 10, serie_gara 25 and rate 8 give 12750 / 200 = 63.75, shown as 63.
         Dim numerojumpers As Integer
         Dim tempopunto As Integer
         Dim rapiditypunto As Integer
@@ -123,26 +123,26 @@ Partial Public Class Evaluation
         '_____________________________________________________compensazione linee destra_________________________________________________________________
 
 
-        L1Tir1.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L1Tir1.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         ' Squads are read back from the displayed count, which is already rounded down, and are
         ' rounded up in sixes. So 63 shooters give 10.5, shown as 11, while an exact multiple such
         ' as 48 gives 8 with no extra squad.
         L1Squ1.Text = Math.Ceiling(L1Tir1.Text / 6)
 
-        L1Tir2.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L1Tir2.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L1Squ2.Text = Math.Ceiling(L1Tir2.Text / 6)
 
-        L1Tir3.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L1Tir3.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L1Squ3.Text = Math.Ceiling(L1Tir3.Text / 6)
 
-        L1Tir4.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L1Tir4.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L1Squ4.Text = Math.Ceiling(L1Tir4.Text / 6)
 
-        L1Tir5.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * rapiditypunto))
+        L1Tir5.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * rapiditypunto))
 
         L1Squ5.Text = Math.Ceiling(L1Tir5.Text / 6)
 
@@ -150,7 +150,7 @@ Partial Public Class Evaluation
         Dim tempopartenza As Integer
         ' This −60 must match the −60 in this line's shooter cells. Each line repeats its own
         ' offset in both places: −40, −20, +20, +40 and +60 in the other lines.
-        tempopartenza = temponalegaraflrarup5 - 60
+        tempopartenza = tempo_disponibile - 60
         Dim minuti2 As Integer
         minuti2 = 0
 
@@ -215,47 +215,47 @@ Partial Public Class Evaluation
         Label35.Text = "- - - - - - - - - - - - - - - - - - - - - - -   " & stringatotale & "   - - - - - - - - - - - - - - - - - - - - - - -"
         '________________________________________________________________________________________________________________________________________
 
-        L1Tir6.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L1Tir6.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L1Squ6.Text = Math.Ceiling(L1Tir6.Text / 6)
 
-        L1Tir7.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L1Tir7.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L1Squ7.Text = Math.Ceiling(L1Tir7.Text / 6)
 
-        L1Tir8.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L1Tir8.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L1Squ8.Text = Math.Ceiling(L1Tir8.Text / 6)
 
-        L1Tir9.Text = Int((tempol1flarupspec - 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L1Tir9.Text = Int((tempo_netto - 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L1Squ9.Text = Math.Ceiling(L1Tir9.Text / 6)
 
         '________________________________________________________________________________________________________________________________________
 
-        L2Tir1.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L2Tir1.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         L2Squ1.Text = Math.Ceiling(L2Tir1.Text / 6)
 
-        L2Tir2.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L2Tir2.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L2Squ2.Text = Math.Ceiling(L2Tir2.Text / 6)
 
-        L2Tir3.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L2Tir3.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L2Squ3.Text = Math.Ceiling(L2Tir3.Text / 6)
 
-        L2Tir4.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L2Tir4.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L2Squ4.Text = Math.Ceiling(L2Tir4.Text / 6)
 
-        L2Tir5.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * rapiditypunto))
+        L2Tir5.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * rapiditypunto))
 
         L2Squ5.Text = Math.Ceiling(L2Tir5.Text / 6)
 
 
         'compensazione tempo al tiro dal punto di partenza
-        tempopartenza = temponalegaraflrarup5 - 40
+        tempopartenza = tempo_disponibile - 40
         ' The reset is needed because minuti2 is shared by all lines. Without it, the hours of the
         ' previous line would be added again.
         minuti2 = 0
@@ -302,45 +302,45 @@ Partial Public Class Evaluation
         'compensazione tempo al tiro dal punto
         '________________________________________________________________________________________________________________________________________
 
-        L2Tir6.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L2Tir6.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L2Squ6.Text = Math.Ceiling(L2Tir6.Text / 6)
 
-        L2Tir7.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L2Tir7.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L2Squ7.Text = Math.Ceiling(L2Tir7.Text / 6)
 
-        L2Tir8.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L2Tir8.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L2Squ8.Text = Math.Ceiling(L2Tir8.Text / 6)
 
-        L2Tir9.Text = Int((tempol1flarupspec - 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L2Tir9.Text = Int((tempo_netto - 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L2Squ9.Text = Math.Ceiling(L2Tir9.Text / 6)
 
         '______________________________________________________________________________________________________________________________________
 
-        L3Tir1.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L3Tir1.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         L3Squ1.Text = Math.Ceiling(L3Tir1.Text / 6)
 
-        L3Tir2.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L3Tir2.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L3Squ2.Text = Math.Ceiling(L3Tir2.Text / 6)
 
-        L3Tir3.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L3Tir3.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L3Squ3.Text = Math.Ceiling(L3Tir3.Text / 6)
 
-        L3Tir4.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L3Tir4.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L3Squ4.Text = Math.Ceiling(L3Tir4.Text / 6)
 
-        L3Tir5.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * rapiditypunto))
+        L3Tir5.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * rapiditypunto))
 
         L3Squ5.Text = Math.Ceiling(L3Tir5.Text / 6)
 
-        tempopartenza = temponalegaraflrarup5 - 20
+        tempopartenza = tempo_disponibile - 20
         minuti2 = 0
 
         Do Until tempopartenza < 60
@@ -384,38 +384,38 @@ Partial Public Class Evaluation
 
         '__________________________________________________________________________________________________________________________________________
 
-        L3Tir6.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L3Tir6.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L3Squ6.Text = Math.Ceiling(L3Tir6.Text / 6)
 
-        L3Tir7.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L3Tir7.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L3Squ7.Text = Math.Ceiling(L3Tir7.Text / 6)
 
-        L3Tir8.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L3Tir8.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L3Squ8.Text = Math.Ceiling(L3Tir8.Text / 6)
 
-        L3Tir9.Text = Int((tempol1flarupspec - 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L3Tir9.Text = Int((tempo_netto - 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L3Squ9.Text = Math.Ceiling(L3Tir9.Text / 6)
 
         '____________________________________________________________________________________________________________________________________________
 
         'plancia
-        L4Tir1.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L4Tir1.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         L4Squ1.Text = Math.Ceiling(L4Tir1.Text / 6)
 
-        L4Tir2.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L4Tir2.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L4Squ2.Text = Math.Ceiling(L4Tir2.Text / 6)
 
-        L4Tir3.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L4Tir3.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L4Squ3.Text = Math.Ceiling(L4Tir3.Text / 6)
 
-        L4Tir4.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L4Tir4.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L4Squ4.Text = Math.Ceiling(L4Tir4.Text / 6)
 
@@ -464,46 +464,46 @@ Partial Public Class Evaluation
         Label38.Text = "- - - - - - - - - - - - - - - - - - - - - - -   " & stringatotale & "   - - - - - - - - - - - - - - - - - - - - - - -"
         '___________________________________________________________________________________________________________________________________
 
-        L4Tir6.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L4Tir6.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L4Squ6.Text = Math.Ceiling(L4Tir6.Text / 6)
 
-        L4Tir7.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L4Tir7.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L4Squ7.Text = Math.Ceiling(L4Tir7.Text / 6)
 
-        L4Tir8.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L4Tir8.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L4Squ8.Text = Math.Ceiling(L4Tir8.Text / 6)
 
-        L4Tir9.Text = Int(tempol1flarupspec * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L4Tir9.Text = Int(tempo_netto * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L4Squ9.Text = Math.Ceiling(L4Tir9.Text / 6)
 
 
         '__________________________________________________________________________________________________________________
 
-        L5Tir1.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L5Tir1.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         L5Squ1.Text = Math.Ceiling(L5Tir1.Text / 6)
 
-        L5Tir2.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L5Tir2.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L5Squ2.Text = Math.Ceiling(L5Tir2.Text / 6)
 
-        L5Tir3.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L5Tir3.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L5Squ3.Text = Math.Ceiling(L5Tir3.Text / 6)
 
-        L5Tir4.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L5Tir4.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L5Squ4.Text = Math.Ceiling(L5Tir4.Text / 6)
 
-        L5Tir5.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * rapiditypunto))
+        L5Tir5.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * rapiditypunto))
 
         L5Squ5.Text = Math.Ceiling(L5Tir5.Text / 6)
 
-        tempopartenza = temponalegaraflrarup5 + 20
+        tempopartenza = tempo_disponibile + 20
         minuti2 = 0
 
         Do Until tempopartenza < 60
@@ -547,45 +547,45 @@ Partial Public Class Evaluation
 
         '__________________________________________________________________________________________________________________________
 
-        L5Tir6.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L5Tir6.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L5Squ6.Text = Math.Ceiling(L5Tir6.Text / 6)
 
-        L5Tir7.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L5Tir7.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L5Squ7.Text = Math.Ceiling(L5Tir7.Text / 6)
 
-        L5Tir8.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L5Tir8.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L5Squ8.Text = Math.Ceiling(L5Tir8.Text / 6)
 
-        L5Tir9.Text = Int((tempol1flarupspec + 20) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L5Tir9.Text = Int((tempo_netto + 20) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L5Squ9.Text = Math.Ceiling(L5Tir9.Text / 6)
 
         '_____________________________________________________________________________________________________________________
 
-        L6Tir1.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L6Tir1.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         L6Squ1.Text = Math.Ceiling(L6Tir1.Text / 6)
 
-        L6Tir2.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L6Tir2.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L6Squ2.Text = Math.Ceiling(L6Tir2.Text / 6)
 
-        L6Tir3.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L6Tir3.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L6Squ3.Text = Math.Ceiling(L6Tir3.Text / 6)
 
-        L6Tir4.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L6Tir4.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L6Squ4.Text = Math.Ceiling(L6Tir4.Text / 6)
 
-        L6Tir5.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * rapiditypunto))
+        L6Tir5.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * rapiditypunto))
 
         L6Squ5.Text = Math.Ceiling(L6Tir5.Text / 6)
 
-        tempopartenza = temponalegaraflrarup5 + 40
+        tempopartenza = tempo_disponibile + 40
         minuti2 = 0
 
         Do Until tempopartenza < 60
@@ -629,45 +629,45 @@ Partial Public Class Evaluation
 
         '_______________________________________________________________________________________________________________________
 
-        L6Tir6.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L6Tir6.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L6Squ6.Text = Math.Ceiling(L6Tir6.Text / 6)
 
-        L6Tir7.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L6Tir7.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L6Squ7.Text = Math.Ceiling(L6Tir7.Text / 6)
 
-        L6Tir8.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L6Tir8.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L6Squ8.Text = Math.Ceiling(L6Tir8.Text / 6)
 
-        L6Tir9.Text = Int((tempol1flarupspec + 40) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L6Tir9.Text = Int((tempo_netto + 40) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L6Squ9.Text = Math.Ceiling(L6Tir9.Text / 6)
 
         '_____________________________________________________________________________________________________________________-
 
-        L7Tir1.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 4)))
+        L7Tir1.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 4)))
 
         L7Squ1.Text = Math.Ceiling(L7Tir1.Text / 6)
 
-        L7Tir2.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 3)))
+        L7Tir2.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 3)))
 
         L7Squ2.Text = Math.Ceiling(L7Tir2.Text / 6)
 
-        L7Tir3.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 2)))
+        L7Tir3.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 2)))
 
         L7Squ3.Text = Math.Ceiling(L7Tir3.Text / 6)
 
-        L7Tir4.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto + 1)))
+        L7Tir4.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto + 1)))
 
         L7Squ4.Text = Math.Ceiling(L7Tir4.Text / 6)
 
-        L7Tir5.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * rapiditypunto))
+        L7Tir5.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * rapiditypunto))
 
         L7Squ5.Text = Math.Ceiling(L7Tir5.Text / 6)
 
-        tempopartenza = temponalegaraflrarup5 + 60
+        tempopartenza = tempo_disponibile + 60
         minuti2 = 0
 
         Do Until tempopartenza < 60
@@ -709,19 +709,19 @@ Partial Public Class Evaluation
 
         Label41.Text = "- - - - - - - - - - - - - - - - - - - - - - -   " & stringatotale & "   - - - - - - - - - - - - - - - - - - - - - - -"
 
-        L7Tir6.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 1)))
+        L7Tir6.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 1)))
 
         L7Squ6.Text = Math.Ceiling(L7Tir6.Text / 6)
 
-        L7Tir7.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 2)))
+        L7Tir7.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 2)))
 
         L7Squ7.Text = Math.Ceiling(L7Tir7.Text / 6)
 
-        L7Tir8.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 3)))
+        L7Tir8.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 3)))
 
         L7Squ8.Text = Math.Ceiling(L7Tir8.Text / 6)
 
-        L7Tir9.Text = Int((tempol1flarupspec + 60) * numerojumpers * tempopunto / (tpratpo_gara * (rapiditypunto - 4)))
+        L7Tir9.Text = Int((tempo_netto + 60) * numerojumpers * tempopunto / (serie_gara * (rapiditypunto - 4)))
 
         L7Squ9.Text = Math.Ceiling(L7Tir9.Text / 6)
 
