@@ -73,9 +73,9 @@ Partial Public Class Evaluation
         End If
 
         'GARA DESCRIZIONE 
-        Dim plCLUB As New GrapeCity.ActiveReports.SectionReportModel.Label
-        plCLUB = Me.Sections("ReportHeader1").Controls("Label2")
-        plCLUB.Text = vg_desgara
+        Dim nome_gara As New GrapeCity.ActiveReports.SectionReportModel.Label
+        nome_gara = Me.Sections("ReportHeader1").Controls("Label2")
+        nome_gara.Text = vg_desgara
 
         ' IMMAGINE TERMINALE CLUB
         Dim pbP As New GrapeCity.ActiveReports.SectionReportModel.Picture

@@ -48,9 +48,9 @@ Partial Public Class Medals
             logo_fed.Visible = False
         End If
 
-        Dim intest_fed As SectionReportModel.Label = New SectionReportModel.Label
-        intest_fed = CType(Me.Sections("ReportHeader1").Controls("Label2"), SectionReportModel.Label)
-        intest_fed.Text = vg_desgara
+        Dim nome_gara As SectionReportModel.Label = New SectionReportModel.Label
+        nome_gara = CType(Me.Sections("ReportHeader1").Controls("Label2"), SectionReportModel.Label)
+        nome_gara.Text = vg_desgara
 
         Dim logo_dx As Picture = New Picture
         logo_dx = CType(Me.Sections("PageFooter1").Controls("Picture3"), SectionReportModel.Picture)

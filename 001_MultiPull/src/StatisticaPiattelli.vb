@@ -59,9 +59,9 @@ Public Class StatisticaPiattelli
         ' -------------------------------------------------------------
         ' Impostazioni di stampa titolo del report
         ' -------------------------------------------------------------
-        Dim canvas As New GrapeCity.ActiveReports.SectionReportModel.Label
-        canvas = Me.Sections("ReportHeader1").Controls("Label1")
-        canvas.Text = vg_desgara
+        Dim nome_gara As New GrapeCity.ActiveReports.SectionReportModel.Label
+        nome_gara = Me.Sections("ReportHeader1").Controls("Label1")
+        nome_gara.Text = vg_desgara
 
         ' -------------------------------------------------------------
         ' Impostazioni di stampa logo a destra del page footer

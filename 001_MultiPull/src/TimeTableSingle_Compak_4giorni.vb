@@ -53,9 +53,9 @@ Public Class TimeTableSingle_Compak_4giorni
 
         '------------------
 
-        Dim etichettafoto5 As New Label
-        etichettafoto5 = Me.Sections("PageHeader1").Controls("Label14")
-        etichettafoto5.Text = vg_desgara
+        Dim nome_gara As New Label
+        nome_gara = Me.Sections("PageHeader1").Controls("Label14")
+        nome_gara.Text = vg_desgara
 
 
         '-------------------

@@ -51,9 +51,9 @@ Public Class TimeTableSingle_ISSF_2giorni_32serie
             imageObject13.Visible = False
         End If
         '
-        Dim imageobjectNomegara As New GrapeCity.ActiveReports.SectionReportModel.Label
-        imageobjectNomegara = DirectCast(sections("PageHeader1").Controls("Label14"), GrapeCity.ActiveReports.SectionReportModel.Label)
-        imageobjectNomegara.Text = vg_desgara
+        Dim nome_gara As New GrapeCity.ActiveReports.SectionReportModel.Label
+        nome_gara = DirectCast(sections("PageHeader1").Controls("Label14"), GrapeCity.ActiveReports.SectionReportModel.Label)
+        nome_gara.Text = vg_desgara
 
         Dim imageObjectClub As New GrapeCity.ActiveReports.SectionReportModel.Picture
         imageObjectClub = DirectCast(sections("PageFooter1").Controls("Picture3"), GrapeCity.ActiveReports.SectionReportModel.Picture)
