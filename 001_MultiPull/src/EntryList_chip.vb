@@ -42,10 +42,10 @@ Public Class EntryList_chip
             FedLogo.Visible = False
         End If
 
-        Dim gestorubrica As New GrapeCity.ActiveReports.SectionReportModel.Label
-        gestorubrica = Me.Sections("ReportHeader1").Controls("Label2")
+        Dim titolo As New GrapeCity.ActiveReports.SectionReportModel.Label
+        titolo = Me.Sections("ReportHeader1").Controls("Label2")
         ' This replaces the designer text of Label2 for every run.
-        gestorubrica.Text = "Multi-Pull - Chip Card System"
+        titolo.Text = "Multi-Pull - Chip Card System"
 
         Dim LogoFilePath As String
 

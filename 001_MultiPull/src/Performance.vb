@@ -173,16 +173,16 @@ Partial Public Class Performance
         End If
 
 
-        Dim Logo404 As New GrapeCity.ActiveReports.SectionReportModel.Picture
-        Logo404 = Me.Sections("PageFooter1").Controls("Picture2")
+        Dim LogoFooter As New GrapeCity.ActiveReports.SectionReportModel.Picture
+        LogoFooter = Me.Sections("PageFooter1").Controls("Picture2")
         ' The application logo is looked up under the program's base directory and is hidden if it
         ' is not there.
         Dim pathLogo As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
         If IO.File.Exists(pathLogo) Then
-            Logo404.Visible = True
-            Logo404.Image = Generiche_Tutte.carico_immagine(pathLogo)
+            LogoFooter.Visible = True
+            LogoFooter.Image = Generiche_Tutte.carico_immagine(pathLogo)
         Else
-            Logo404.Visible = False
+            LogoFooter.Visible = False
         End If
 
         Dim label4 As New GrapeCity.ActiveReports.SectionReportModel.Label

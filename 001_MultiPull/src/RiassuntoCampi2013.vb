@@ -189,14 +189,14 @@ Public Class RiassuntoCampi2013
         Dim pic2 As New GrapeCity.ActiveReports.SectionReportModel.Picture
         pic2 = Sections("PageFooter1").Controls("Picture2")
 
-        Dim sfondo As String
+        Dim path_logo_footer As String
         ' Path.Combine is given a single, already concatenated string. The result therefore
         ' depends on BaseDirectory ending with a separator.
-        sfondo = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
+        path_logo_footer = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
 
-        If System.IO.File.Exists(sfondo) = True Then
+        If System.IO.File.Exists(path_logo_footer) = True Then
             pic2.Visible = True
-            pic2.Image = New System.Drawing.Bitmap(sfondo)
+            pic2.Image = New System.Drawing.Bitmap(path_logo_footer)
         Else
             pic2.Visible = False
         End If

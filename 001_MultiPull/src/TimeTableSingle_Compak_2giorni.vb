@@ -181,11 +181,11 @@ Public Class TimeTableSingle_Compak_2giorni
         ' slot is hidden.
         Dim myimmagine_linking As New GrapeCity.ActiveReports.SectionReportModel.Picture
         myimmagine_linking = Me.Sections("PageFooter1").Controls("Picture2")
-        Dim dfg_linking As String = System.IO.Path.Combine((AppDomain.CurrentDomain.BaseDirectory) + "Miscellaneus/MultiPullbyEP1.png")
-        If System.IO.File.Exists(dfg_linking) = True Then
+        Dim path_immagine_linking As String = System.IO.Path.Combine((AppDomain.CurrentDomain.BaseDirectory) + "Miscellaneus/MultiPullbyEP1.png")
+        If System.IO.File.Exists(path_immagine_linking) = True Then
             myimmagine_linking.Visible = True
             Dim myimmagine As Image
-            myimmagine = New Bitmap(dfg_linking)
+            myimmagine = New Bitmap(path_immagine_linking)
 
             myimmagine_linking.Image = myimmagine
         Else

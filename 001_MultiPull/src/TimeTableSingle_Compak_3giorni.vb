@@ -153,16 +153,16 @@ Public Class TimeTableSingle_Compak_3giorni
         End If
 
         '   aggiunto foraggio via codice per gestione left
-        Dim vl_foraggio As New GrapeCity.ActiveReports.SectionReportModel.Picture
-        vl_foraggio = Sections("PageFooter1").Controls("Picture2")
+        Dim vl_logo_footer As New GrapeCity.ActiveReports.SectionReportModel.Picture
+        vl_logo_footer = Sections("PageFooter1").Controls("Picture2")
         ' The file is looked up under Miscellaneus in the application base directory, and the
         ' picture is hidden if it is absent.
-        Dim vl_path_foraggio As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
-        If System.IO.File.Exists(vl_path_foraggio) Then
-            vl_foraggio.Visible = True
-            vl_foraggio.Image = New Bitmap(vl_path_foraggio)
+        Dim vl_path_logo_footer As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "Miscellaneus/MultiPullbyEP1.png")
+        If System.IO.File.Exists(vl_path_logo_footer) Then
+            vl_logo_footer.Visible = True
+            vl_logo_footer.Image = New Bitmap(vl_path_logo_footer)
         Else
-            vl_foraggio.Visible = False
+            vl_logo_footer.Visible = False
         End If
         '
         Dim vl_labelbib As New GrapeCity.ActiveReports.SectionReportModel.Label
