@@ -809,20 +809,20 @@ Partial Public Class GestioneClassifiche
 
 
                                         'create vettore per indicare per ogni setup l'ordine del flag CB
-                                        Dim MY_test As String = "00;00;00;00;00;00;00;00"
+                                        Dim elenco_campi_usati As String = "00;00;00;00;00;00;00;00"
                                         Dim ic As Integer = 100 'init
                                         Dim il As Integer = 1
                                         ' Packs the non-zero campo1 to campo8 values, in order, as
-                                        ' two-digit entries into MY_test. il ends as one more than
-                                        ' the number of fields used, and ic is the 1-based
+                                        ' two-digit entries into elenco_campi_usati. il ends as one
+                                        ' more than the number of fields used, and ic is the 1-based
                                         ' position of campo_rif among them. Field numbers must fit
                                         ' in two digits, because each entry is written into a
                                         ' three-character slot.
                                         If xx1 > 0 Then
                                             If xx1 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx1 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx1 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx1 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx1 & ";"
                                             End If
                                             If xx13 = xx1 Then
                                                 ic = il
@@ -831,9 +831,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx2 > 0 Then
                                             If xx2 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx2 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx2 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx2 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx2 & ";"
                                             End If
                                             If xx13 = xx2 Then
                                                 ic = il
@@ -842,9 +842,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx3 > 0 Then
                                             If xx3 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx3 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx3 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx3 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx3 & ";"
                                             End If
                                             If xx13 = xx3 Then
                                                 ic = il
@@ -855,9 +855,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx4 > 0 Then
                                             If xx4 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx4 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx4 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx4 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx4 & ";"
                                             End If
                                             If xx13 = xx4 Then
                                                 ic = il
@@ -867,9 +867,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx5 > 0 Then
                                             If xx5 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx5 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx5 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx5 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx5 & ";"
                                             End If
                                             If xx13 = xx5 Then
                                                 ic = il
@@ -878,9 +878,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx6 > 0 Then
                                             If xx6 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx6 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx6 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx6 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx6 & ";"
                                             End If
                                             If xx13 = xx6 Then
                                                 ic = il
@@ -890,9 +890,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx7 > 0 Then
                                             If xx7 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx7 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx7 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx7 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx7 & ";"
                                             End If
                                             If xx13 = xx7 Then
                                                 ic = il
@@ -901,9 +901,9 @@ Partial Public Class GestioneClassifiche
                                         End If
                                         If xx8 > 0 Then
                                             If xx8 < 10 Then
-                                                Mid(MY_test, il * 3 - 2, 3) = "0" & xx8 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = "0" & xx8 & ";"
                                             Else
-                                                Mid(MY_test, il * 3 - 2, 3) = xx8 & ";"
+                                                Mid(elenco_campi_usati, il * 3 - 2, 3) = xx8 & ";"
                                             End If
                                             If xx13 = xx8 Then
                                                 ic = il
@@ -915,7 +915,7 @@ Partial Public Class GestioneClassifiche
                                         If ic = 100 Then ic = il - 1
                                         Dim flagCB(8) As Integer
                                         Dim xxq() As String = New String(8) {}
-                                        xxq = Split(MY_test, ";")
+                                        xxq = Split(elenco_campi_usati, ";")
                                         Dim cp As Integer = ic
                                         ' Walks the used fields backwards from the reference field
                                         ' and wraps round, so the reference field ends in the last
