@@ -36,7 +36,7 @@ Partial Public Class Medals
                     _StatinoSubReport255 = New Medals_16
                     ' The report must be assigned first, because SubReport5.Report is read on the
                     ' next line to set the data source.
-                    SubReport5.Report = CType(_StatinoSubReport255, GrapeCity.ActiveReports.SectionReport)
+                    SubReport5.Report = _StatinoSubReport255
                     SubReport5.Report.DataSource = Module1.dt_medals_piattelli5
                 End If
 
@@ -54,7 +54,7 @@ Partial Public Class Medals
 
                 If _StatinoSubReport256 Is Nothing Then
                     _StatinoSubReport256 = New Medals_16
-                    SubReport6.Report = CType(_StatinoSubReport256, GrapeCity.ActiveReports.SectionReport)
+                    SubReport6.Report = _StatinoSubReport256
                     SubReport6.Report.DataSource = Module1.dt_medals_piattelli6
                 End If
 
@@ -72,7 +72,7 @@ Partial Public Class Medals
 
                 If _StatinoSubReport257 Is Nothing Then
                     _StatinoSubReport257 = New Medals_16
-                    SubReport7.Report = CType(_StatinoSubReport257, GrapeCity.ActiveReports.SectionReport)
+                    SubReport7.Report = _StatinoSubReport257
                     SubReport7.Report.DataSource = Module1.dt_medals_piattelli7
                 End If
 
@@ -90,7 +90,7 @@ Partial Public Class Medals
 
                 If _StatinoSubReport258 Is Nothing Then
                     _StatinoSubReport258 = New Medals_16
-                    SubReport8.Report = CType(_StatinoSubReport258, GrapeCity.ActiveReports.SectionReport)
+                    SubReport8.Report = _StatinoSubReport258
                     SubReport8.Report.DataSource = Module1.dt_medals_piattelli8
                 End If
 
@@ -108,7 +108,7 @@ Partial Public Class Medals
 
                 If _StatinoSubReport259 Is Nothing Then
                     _StatinoSubReport259 = New Medals_16
-                    SubReport9.Report = CType(_StatinoSubReport259, GrapeCity.ActiveReports.SectionReport)
+                    SubReport9.Report = _StatinoSubReport259
                     SubReport9.Report.DataSource = Module1.dt_medals_piattelli9
                 End If
 
@@ -126,7 +126,7 @@ Partial Public Class Medals
 
                 If _StatinoSubReport2510 Is Nothing Then
                     _StatinoSubReport2510 = New Medals_16
-                    SubReport10.Report = CType(_StatinoSubReport2510, GrapeCity.ActiveReports.SectionReport)
+                    SubReport10.Report = _StatinoSubReport2510
                     SubReport10.Report.DataSource = Module1.dt_medals_piattelli10
                 End If
 
