@@ -757,10 +757,10 @@ Partial Public Class StatinoMedals
 		Me.Shape9.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
 		Me.Shape9.Top = 1.919291!
 		Me.Shape9.Width = 0.7874016!
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeFirstAndSecondTargetRowLayout()
+        InitializeSecondAndThirdTargetRowLayout()
+        InitializeThirdAndFourthTargetRowLayout()
+        InitializeShootOffAndPageFooterLayout()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Public Class StatinoMedals
 	'It can be modified using the ActiveReports Designer.
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeSecondAndThirdTargetRowLayout()
         Me.Shape71.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
         Me.Shape71.Top = 0.738189!
         Me.Shape71.Width = 0.1968504!

@@ -2,7 +2,7 @@ Partial Public Class StatinoMedals
     Inherits GrapeCity.ActiveReports.SectionReport
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeShootOffAndPageFooterLayout()
         CType(Me.Shape210,GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.1968504!
         CType(Me.Shape211,GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1968504!
         CType(Me.Shape211,GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.118113!

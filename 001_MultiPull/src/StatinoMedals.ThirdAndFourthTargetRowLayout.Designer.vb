@@ -2,7 +2,7 @@ Partial Public Class StatinoMedals
     Inherits GrapeCity.ActiveReports.SectionReport
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeThirdAndFourthTargetRowLayout()
         CType(Me.Shape152,GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 2.017323!
         CType(Me.Shape152,GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.1968504!
         CType(Me.Shape153,GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1968504!
