@@ -775,14 +775,14 @@ Public Class F_T_wifi
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click  'invio reset
-        Dim pippo As String = ""                                                                                 'nome
-        Dim squadre_con_cui_si_identifica_gruppo As Integer = 3                                                  '1 = gialla - 2 = verde - 3 = gialla+verde e a seconda di clvaschip scrive o su archvivio sia tab_ep_ritsultati che ch_tab_report o solo su chip_tab_report
+        Dim titolo As String = ""                                                                                'nome
+        Dim grandezza As Integer = 3                                                                             'dimensione della finestra, come in U_MsgBox_ok
         Dim messaggio1 As String = Resources.Master.Resources.stringhe.F_Setup_msg1                 'lo resetto?
         Dim messaggio2 As String = Resources.Master.Resources.stringhe.epmenu_msgprocedere         'Vuoi proseguire? La cancellazione è irreversibile
         Dim tasto_cnf As String = Resources.Master.Resources.stringhe.DC_Squadre_msg5                             'TASTO          'Conferma            SI
         Dim tasto_esc As String = Resources.Master.Resources.stringhe.DC_Squadre_msg4                             'TASTO          'Esci                NO
 
-        Dim msg As New U_MsgBox_sino(pippo, squadre_con_cui_si_identifica_gruppo, messaggio1, messaggio2, tasto_cnf, tasto_esc)
+        Dim msg As New U_MsgBox_sino(titolo, grandezza, messaggio1, messaggio2, tasto_cnf, tasto_esc)
         Call msg.ShowDialog()
         Me.Refresh()           'serve a ripulire la form (togliere la barra indicatore di avanzamento)
         ' The dialog's answer is read back from appo_num, and 1 stops before anything is sent.
