@@ -81,17 +81,17 @@ Public Class Chip_Archivio
         TextBox4.Text = ""
 		TextBox6.Text = ""
 		TextBox7.Text = ""
-		Dim giz As String
-        Dim messe As String
+		Dim gg As String
+        Dim mm As String
 		Dim dataoggi As Date = DateTime.Now
-		giz = dataoggi.Day
-        messe = dataoggi.Month
+		gg = dataoggi.Day
+        mm = dataoggi.Month
         ' Day and month are padded to two characters, so the three masks always join into
         ' ddmmyyyy.
-        If Len(giz) < 2 Then giz = "0" & giz
-        If Len(messe) < 2 Then messe = "0" & messe
-        C_Mask4.MaskedTextBox1.Text = giz
-        C_Mask5.MaskedTextBox1.Text = messe
+        If Len(gg) < 2 Then gg = "0" & gg
+        If Len(mm) < 2 Then mm = "0" & mm
+        C_Mask4.MaskedTextBox1.Text = gg
+        C_Mask5.MaskedTextBox1.Text = mm
         C_Mask6.MaskedTextBox1.Text = dataoggi.Year
 
 		Dim dt_tipol As DataTable = apri_tab_chip("SELECT * FROM chip_tab_tipologie")
@@ -597,16 +597,16 @@ Public Class Chip_Archivio
                                     Dim giorno As DateTime = DateTime.Now
 
                                     Dim adata As String
-                                    Dim giz As String
-                                    Dim messe As String
-                                    giz = giorno.Day
-                                    If Len(giz) = 1 Then giz = "0" & giz
-                                    messe = giorno.Month
-                                    If Len(messe) = 1 Then messe = "0" & messe
+                                    Dim gg As String
+                                    Dim mm As String
+                                    gg = giorno.Day
+                                    If Len(gg) = 1 Then gg = "0" & gg
+                                    mm = giorno.Month
+                                    If Len(mm) = 1 Then mm = "0" & mm
                                     ' The date is stored as ddmmyyyy text. Day 7 of month 9 gives
                                     ' "0709" followed by the four-digit year, the same layout
                                     ' Button1_Click builds from the three masks.
-                                    adata = giz & messe & giorno.Year
+                                    adata = gg & mm & giorno.Year
                                     ' The code written here is the CSV row index plus one, not a
                                     ' value from the file. Rows skipped for an empty surname leave
                                     ' gaps in the numbering.
