@@ -339,16 +339,16 @@ Public Class Chip_Archivio
 	End Sub
 	Private Sub ExportToExcel(ByVal objDT As DataTable, ByVal nome_file As String)
 
-		Dim app47 As Object = CreateObject("Excel.Application")
+		Dim excel_app As Object = CreateObject("Excel.Application")
 		Dim coldef As Integer
 		Dim rigdef As Integer
 		Dim salvataggio As String
 
 		salvataggio = nome_file
-		If app47 Is Nothing Then Exit Sub
+		If excel_app Is Nothing Then Exit Sub
 
 		Try
-			With app47
+			With excel_app
 				.SheetsInNewWorkbook = 1
 				.Workbooks.Add()
 				.Worksheets(1).Select()
@@ -383,8 +383,8 @@ Public Class Chip_Archivio
 				.ActiveCell.Worksheet.SaveAs(salvataggio)
 			End With
 			' Only a COM Excel is released; the Excel.Application stand-in is a plain object.
-			If System.Runtime.InteropServices.Marshal.IsComObject(app47) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(app47)
-			app47 = Nothing
+			If System.Runtime.InteropServices.Marshal.IsComObject(excel_app) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
+			excel_app = Nothing
 		Catch e As Exception
 			MsgBox(e.Message)
 		End Try
