@@ -455,7 +455,7 @@ Public Class F_DC_Risultati
         Dim codice_disciplina As Integer = Convert.ToInt32(Mid(buffer_in, 621, 2), 16)
 
         Dim cod_class_SQSF As String = ""
-        Dim sqsq As Integer = 9999
+        Dim squadra As Integer = 9999
 
         For k = 1 To 6
             array_pettorali(k) = 0
@@ -496,7 +496,7 @@ Public Class F_DC_Risultati
             End If
 
             If Not IsDBNull(ds_query_tab.Rows(0)("squadra")) Then
-                sqsq = CInt(ds_query_tab.Rows(0)("squadra"))
+                squadra = CInt(ds_query_tab.Rows(0)("squadra"))
             End If
 
             If serie_del_campo = "SQ" Then
@@ -617,13 +617,13 @@ Public Class F_DC_Risultati
                 ' Inserted columns depend on the series: SQ adds cod_class_SQ, SF adds
                 ' cod_class_SF, and any other series adds neither.
                 If serie_del_campo = "SQ" Then
-                    parametri_scrittura1.query_operate = "INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, macchine, delay, rt1, rt2, disciplina, flag, desgara, gara, cod_class_SQ, squadra_F) values (" & Val(C_Mask1.MaskedTextBox1.Text) & ", " & batteria_ris & ", " & array_pettorali(chiave_cat_tiro) & ", " & chiave_cat_tiro & ", '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", '" & desgara_sql & "', " & codice_gara & ",'" & cod_class_sql & "'," & sqsq & ")"
+                    parametri_scrittura1.query_operate = "INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, macchine, delay, rt1, rt2, disciplina, flag, desgara, gara, cod_class_SQ, squadra_F) values (" & Val(C_Mask1.MaskedTextBox1.Text) & ", " & batteria_ris & ", " & array_pettorali(chiave_cat_tiro) & ", " & chiave_cat_tiro & ", '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", '" & desgara_sql & "', " & codice_gara & ",'" & cod_class_sql & "'," & squadra & ")"
                 End If
                 If serie_del_campo = "SF" Then
-                    parametri_scrittura1.query_operate = "INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, macchine, delay, rt1, rt2, disciplina, flag, desgara, gara, cod_class_SF, squadra_F) values (" & Val(C_Mask1.MaskedTextBox1.Text) & ", " & batteria_ris & ", " & array_pettorali(chiave_cat_tiro) & ", " & chiave_cat_tiro & ", '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", '" & desgara_sql & "', " & codice_gara & ",'" & cod_class_sql & "'," & sqsq & ")"
+                    parametri_scrittura1.query_operate = "INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, macchine, delay, rt1, rt2, disciplina, flag, desgara, gara, cod_class_SF, squadra_F) values (" & Val(C_Mask1.MaskedTextBox1.Text) & ", " & batteria_ris & ", " & array_pettorali(chiave_cat_tiro) & ", " & chiave_cat_tiro & ", '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", '" & desgara_sql & "', " & codice_gara & ",'" & cod_class_sql & "'," & squadra & ")"
                 End If
                 If serie_del_campo <> "SQ" And serie_del_campo <> "SF" Then
-                    parametri_scrittura1.query_operate = "INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, macchine, delay, rt1, rt2, disciplina, flag, desgara, gara, squadra_F) values (" & Val(C_Mask1.MaskedTextBox1.Text) & ", " & batteria_ris & ", " & array_pettorali(chiave_cat_tiro) & ", " & chiave_cat_tiro & ", '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", '" & desgara_sql & "', " & codice_gara & "," & sqsq & ")"
+                    parametri_scrittura1.query_operate = "INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, macchine, delay, rt1, rt2, disciplina, flag, desgara, gara, squadra_F) values (" & Val(C_Mask1.MaskedTextBox1.Text) & ", " & batteria_ris & ", " & array_pettorali(chiave_cat_tiro) & ", " & chiave_cat_tiro & ", '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", '" & desgara_sql & "', " & codice_gara & "," & squadra & ")"
                 End If
 
                 U_OpenDB.operate_db_multi(parametri_scrittura1)
@@ -688,7 +688,7 @@ Public Class F_DC_Risultati
                     If serie_del_campo = "SF" Then
                         nuovaRiga("cod_class_SF") = cod_class_SQSF
                     End If
-                    nuovaRiga("squadra_F") = sqsq
+                    nuovaRiga("squadra_F") = squadra
                     ds_risultati.Rows.Add(nuovaRiga)
 
                     ds_risultati.AcceptChanges()
@@ -702,13 +702,13 @@ Public Class F_DC_Risultati
                     U_OpenDB.operate_db_multi(parametri_scrittura)
                 Else
                     If serie_del_campo = "SQ" Then
-                        parametri_scrittura1.query_operate = "INSERT INTO tab_risultati (gara, pettorale, serie, totale, piattelli, macchine, delay, rt1, rt2, codice_disciplina, flag, flag_perf, cod_class_SQ, squadra_F) values (" & codice_gara & ", " & array_pettorali(chiave_cat_tiro) & ", '" & serie_sql & "', '" & totale_conv_nocheck & "', '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", " & 1 & ",'" & cod_class_sql & "'," & sqsq & ")"
+                        parametri_scrittura1.query_operate = "INSERT INTO tab_risultati (gara, pettorale, serie, totale, piattelli, macchine, delay, rt1, rt2, codice_disciplina, flag, flag_perf, cod_class_SQ, squadra_F) values (" & codice_gara & ", " & array_pettorali(chiave_cat_tiro) & ", '" & serie_sql & "', '" & totale_conv_nocheck & "', '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", " & 1 & ",'" & cod_class_sql & "'," & squadra & ")"
                     End If
                     If serie_del_campo = "SF" Then
-                        parametri_scrittura1.query_operate = "INSERT INTO tab_risultati (gara, pettorale, serie, totale, piattelli, macchine, delay, rt1, rt2, codice_disciplina, flag, flag_perf, cod_class_SF, squadra_F) values (" & codice_gara & ", " & array_pettorali(chiave_cat_tiro) & ", '" & serie_sql & "', '" & totale_conv_nocheck & "', '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", " & 1 & ",'" & cod_class_sql & "'," & sqsq & ")"
+                        parametri_scrittura1.query_operate = "INSERT INTO tab_risultati (gara, pettorale, serie, totale, piattelli, macchine, delay, rt1, rt2, codice_disciplina, flag, flag_perf, cod_class_SF, squadra_F) values (" & codice_gara & ", " & array_pettorali(chiave_cat_tiro) & ", '" & serie_sql & "', '" & totale_conv_nocheck & "', '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", " & 1 & ",'" & cod_class_sql & "'," & squadra & ")"
                     End If
                     If serie_del_campo <> "SQ" And serie_del_campo <> "SF" Then
-                        parametri_scrittura1.query_operate = "INSERT INTO tab_risultati (gara, pettorale, serie, totale, piattelli, macchine, delay, rt1, rt2, codice_disciplina, flag, flag_perf, squadra_F) values (" & codice_gara & ", " & array_pettorali(chiave_cat_tiro) & ", '" & serie_sql & "', '" & totale_conv_nocheck & "', '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", " & 1 & "," & sqsq & ")"
+                        parametri_scrittura1.query_operate = "INSERT INTO tab_risultati (gara, pettorale, serie, totale, piattelli, macchine, delay, rt1, rt2, codice_disciplina, flag, flag_perf, squadra_F) values (" & codice_gara & ", " & array_pettorali(chiave_cat_tiro) & ", '" & serie_sql & "', '" & totale_conv_nocheck & "', '" & piattelli_vuota & "', '" & macchine_vuota & "', '" & delay_vuota & "', '" & rt1_vuota & "', '" & rt2_vuota & "', " & codice_disciplina & ", " & 1 & ", " & 1 & "," & squadra & ")"
                     End If
                     U_OpenDB.operate_db_multi(parametri_scrittura1)
                 End If
