@@ -303,9 +303,9 @@ Public Class F_R_Performances
         ' an extra 10 px before each new group of 5. Shot 5 gives 112. Shot 6 gives 44+85+10 =
         ' 139. Shot 11 gives 44+170+20 = 234.
         Dim start_x As Integer = 44 + (n_tiro - 1) * 17
-        Dim pano As Integer = n_tiro
-        Do Until pano < 6
-            pano = pano - 5
+        Dim tiro_nel_gruppo As Integer = n_tiro
+        Do Until tiro_nel_gruppo < 6
+            tiro_nel_gruppo = tiro_nel_gruppo - 5
             start_x = start_x + 10
         Loop
         Label22.Location = New Point(start_x, 159)
