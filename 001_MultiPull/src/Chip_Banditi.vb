@@ -313,12 +313,12 @@ salta:
         ' Opens the same topic id in either language file. Nothing happens if the file is missing.
         If vg_lingua = 1 Then
             If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                Dim AssignedTopicID As String = CStr(356)
+                Dim AssignedTopicID As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_LISTA_NERA
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, AssignedTopicID)
             End If
         Else
             If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim AssignedTopicID As String = CStr(356)
+                Dim AssignedTopicID As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_BLACK_LIST
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, AssignedTopicID)
             End If
         End If

@@ -908,12 +908,12 @@ Public Class Chip_Reports
         If vg_lingua = 1 Then
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
                 Dim helpFile As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")
-                System.Windows.Forms.Help.ShowHelp(Me, helpFile, HelpNavigator.TopicId, CStr(355))
+                System.Windows.Forms.Help.ShowHelp(Me, helpFile, HelpNavigator.TopicId, CStr(TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_RAPPORTI))
             End If
         Else
             If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
                 Dim helpFile As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")
-                System.Windows.Forms.Help.ShowHelp(Me, helpFile, HelpNavigator.TopicId, CStr(355))
+                System.Windows.Forms.Help.ShowHelp(Me, helpFile, HelpNavigator.TopicId, CStr(TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_REPORTS_2))
             End If
         End If
     End Sub

@@ -634,12 +634,12 @@ Public Class Chip_Setup
         Select Case vg_lingua
             Case 1
                 If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                    Dim mystring As String = CStr(351)
+                    Dim mystring As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_IMPOSTAZIONI_2
                     Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, mystring)
                 End If
             Case Else
                 If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                    Dim mystring As String = CStr(351)
+                    Dim mystring As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_SETUP_2
                     Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, mystring)
                 End If
         End Select

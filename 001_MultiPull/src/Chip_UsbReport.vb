@@ -631,13 +631,13 @@ Public Class Chip_UsbReport
             Case Is = 1
                 '*** Inserimento Help ITA ***
                 If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                    Dim hID As String = 1034                         ' ID per ITA
+                    Dim hID As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_USB                         ' ID per ITA
                     Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, hID)
                 End If
             Case Else
                 '*** Inserimento Help ENG ***
                 If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                    Dim hID As String = 1029                         ' a common help topic id value.
+                    Dim hID As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_USB                         ' a common help topic id value.
                     Help.ShowHelp(Me, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, hID)
                 End If
 

@@ -1103,7 +1103,7 @@ Public Class F_DC_Sincro
         If vg_lingua = 1 Then
 
             If System.IO.File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                Dim IDH_TOPIC_SINCRO As String = CStr(278)
+                Dim IDH_TOPIC_SINCRO As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_SINCRO_1
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, IDH_TOPIC_SINCRO)
 
             End If
@@ -1111,7 +1111,7 @@ Public Class F_DC_Sincro
         Else
 
             If System.IO.File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                Dim IDH_TOPIC_SINCRO As String = CStr(278)
+                Dim IDH_TOPIC_SINCRO As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_SYNCRO
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, IDH_TOPIC_SINCRO)
 
             End If

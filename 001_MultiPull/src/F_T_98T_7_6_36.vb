@@ -1457,7 +1457,7 @@ Public Class F_T_98T_7_6_36
             If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm")) Then
 
                 Dim helpTopicItemId As String
-                helpTopicItemId = 700
+                helpTopicItemId = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_TABELLONI_QUALIFICA_EP098TBH_7_6_36
 
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, helpTopicItemId)
 
@@ -1467,7 +1467,7 @@ Public Class F_T_98T_7_6_36
         Else
             If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm")) Then
                 Dim helpTopicItemId As String
-                helpTopicItemId = 700
+                helpTopicItemId = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_QUALIFICATION_SCOREBOARD_EP098TBH_7_6_36
 
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, helpTopicItemId)
 

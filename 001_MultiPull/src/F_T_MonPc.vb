@@ -937,13 +937,13 @@ Public Class F_T_MonPc
         If vg_lingua = 1 Then
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help" + "\" + "MultiPullHelp-ITA.chm")) Then
                 ' The same topic id is used for both languages.
-                Dim res As String = 702
+                Dim res As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_MONITOR_CAMPO_EP096M_RC_
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help" + "\" + "MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, res)
 
             End If
         Else
             If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help" + "\" + "MultiPullHelp-ENG.chm")) Then
-                Dim res As String = 702
+                Dim res As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_RANGE_MONITOR_EP096M_PCRAS_
                 Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory + "\Help" + "\" + "MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, res)
 
             End If

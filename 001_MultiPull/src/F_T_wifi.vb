@@ -1081,14 +1081,14 @@ Public Class F_T_wifi
         Select Case vg_lingua
             Case 1  'ita
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")) Then
-                    Dim appo7 As String = 699
+                    Dim appo7 As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_CAMPI_MEMO
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, appo7)       'migliore perchè da sensibilita al contesto da form a form
 
                 End If
 
             Case Else   'inglese
                 If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")) Then
-                    Dim appo8 As String = 699
+                    Dim appo8 As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MEMO
                     Help.ShowHelp(Me, Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, appo8)
                 End If
         End Select

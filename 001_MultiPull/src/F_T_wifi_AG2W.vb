@@ -1239,13 +1239,13 @@ Public Class F_T_wifi_AG2W
         If vg_lingua = 1 Then
             Dim Help_Str As String = "MultiPullHelp-ITA.chm"
             If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\", Help_Str)) Then
-                Dim Help_Arg As String = "699"
+                Dim Help_Arg As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_CAMPI_MEMO
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\", Help_Str), HelpNavigator.TopicId, Help_Arg)
             End If
         Else
             Dim Help_Str As String = "MultiPullHelp-ENG.chm"
             If IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\", Help_Str)) Then
-                Dim Help_Arg As String = "699"
+                Dim Help_Arg As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_MEMO
                 Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\", Help_Str), HelpNavigator.TopicId, Help_Arg)
             End If
         End If
