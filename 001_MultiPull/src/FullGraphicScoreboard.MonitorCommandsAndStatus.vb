@@ -205,14 +205,14 @@ Partial Public Class FullGraphicScoreboard
         If vg_lingua = 1 Then
             Dim my_help_file As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm")
             If IO.File.Exists(my_help_file) Then
-                Dim creaPDF As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_FULL_GRAPHIC_SCOREBOARD
-                Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, creaPDF)
+                Dim topicID As String = TopicIds_ita.HelpTopicIds_ita.IDH_TOPIC_FULL_GRAPHIC_SCOREBOARD
+                Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ITA.chm"), HelpNavigator.TopicId, topicID)
             End If
         Else
             Dim my_help_file As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm")
             If IO.File.Exists(my_help_file) Then
-                Dim creaPDF As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_FULL_GRAPHIC_SCOREBOARD
-                Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, creaPDF)
+                Dim topicID As String = TopicIds_eng.HelpTopicIds_eng.IDH_TOPIC_FULL_GRAPHIC_SCOREBOARD
+                Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory & "\Help\MultiPullHelp-ENG.chm"), HelpNavigator.TopicId, topicID)
             End If
         End If
     End Sub
