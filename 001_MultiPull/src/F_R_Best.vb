@@ -189,7 +189,7 @@ Public Class F_R_Best
         If dat_t.Rows.Count > 0 Then
             valore_codice = dat_t.Rows.Count + 1
             For i = 0 To dat_t.Rows.Count - 1
-                Dim result = DirectCast(dat_t.Select("codice=" + (i + 1).ToString), DataRow())
+                Dim result = dat_t.Select("codice=" + (i + 1).ToString)
                 If result.Count = 0 Then
                     valore_codice = i + 1
                     Exit For
@@ -348,7 +348,7 @@ Public Class F_R_Best
                 ' other rule value, scores 0.
                 Dim dat As DataTable = U_OpenDB.GetTable("Select * FROM tab_best_punti WHERE regola_best=" + regola.ToString + " ORDER BY rank ASC")
                 If dat.Rows.Count > 0 Then
-                    Dim result = DirectCast(dat.Select("rank=" + rank.ToString), DataRow())
+                    Dim result = dat.Select("rank=" + rank.ToString)
                     If result.Length > 0 Then
                         punti = result(0).Item("punti")
                     End If

@@ -28,10 +28,10 @@ Public Class QRCode
         ' File.Exists returns False for an empty or missing path, so an unset club logo hides
         ' Picture3 instead of failing.
         If File.Exists(logopath) Then
-            CType(Pict, GrapeCity.ActiveReports.SectionReportModel.ARControl).Visible = True
+            Pict.Visible = True
             Pict.Image = New Bitmap(logopath)
         Else
-            CType(Pict, GrapeCity.ActiveReports.SectionReportModel.ARControl).Visible = False
+            Pict.Visible = False
         End If
 
         ' logo dello sviluppatore
@@ -44,10 +44,10 @@ Public Class QRCode
         logopath2 = Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory & "Miscellaneus/MultiPullbyEP1.png")
 
         If File.Exists(logopath2) Then
-            CType(Pict2, GrapeCity.ActiveReports.SectionReportModel.ARControl).Visible = True
+            Pict2.Visible = True
             Pict2.Image = New Bitmap(logopath2)
         Else
-            CType(Pict2, GrapeCity.ActiveReports.SectionReportModel.ARControl).Visible = False
+            Pict2.Visible = False
         End If
 
 
