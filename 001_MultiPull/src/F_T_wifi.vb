@@ -600,19 +600,19 @@ Public Class F_T_wifi
                                     ' the same charge twice.
                                     Dim array1 As DataTable = apri_tab_chip("SELECT * FROM db_chip.chip_tab_report WHERE codice_operazione=2 AND codice=" & bib_da_cercare & " ORDER BY data desc")
                                     Dim esiste1 As Integer = 0
-                                    Dim appoooo As String
-                                    Dim appoooo1() As String
+                                    Dim naz_speso As String
+                                    Dim parti() As String
                                     If array1.Rows.Count > 0 Then
 
                                         For i_primo1 = 0 To array1.Rows.Count - 1
                                             Dim imposta_data As String = "yyyy-MM-dd-HH-mm-ss"
-                                            Dim appoooo_trovato1 As String = Convert.ToDateTime(array1.Rows(i_primo1).Item("data")).ToString(imposta_data)
-                                            appoooo1 = Split(appoooo_trovato1, "-")
+                                            Dim data_trovata As String = Convert.ToDateTime(array1.Rows(i_primo1).Item("data")).ToString(imposta_data)
+                                            parti = Split(data_trovata, "-")
                                             ' orarioN holds a 12-digit yyMMddHHmmss stamp. Each
                                             ' pair is compared with the matching part of the
                                             ' stored date, and the year is compared by its last
                                             ' two digits.
-                                            If Mid(appoooo1(0), 3, 2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 1, 2) And appoooo1(1) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 3, 2) And appoooo1(2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 5, 2) And appoooo1(3) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 7, 2) And appoooo1(4) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 9, 2) And appoooo1(5) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 11, 2) Then
+                                            If Mid(parti(0), 3, 2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 1, 2) And parti(1) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 3, 2) And parti(2) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 5, 2) And parti(3) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 7, 2) And parti(4) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 9, 2) And parti(5) = Mid(dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k), 11, 2) Then
                                                 esiste1 = 1
                                             End If
                                             If esiste1 = 1 Then Exit For
@@ -624,10 +624,10 @@ Public Class F_T_wifi
                                             ' importo and importo_cassa, and the second part as
                                             ' saldo. CDbl parses both with the current culture's
                                             ' decimal separator.
-                                            appoooo = dt_nomi_remoto.Rows(conta_i).Item("naz_speso" & conta_k)                 'scompongo naz_speso1 = "12,34/ 0,33"
-                                            appoooo1 = Split(appoooo, "/")                                  ' -- appoooo1 = 12,34   appoooo1(1) = 0,33
-                                            Dim app_importo1 As String = conv_double_stringa_2dec(-CDbl(appoooo1(0)))
-                                            appo_naz_speso_wifi = conv_double_stringa_2dec(CDbl(appoooo1(1)))  '2 dec
+                                            naz_speso = dt_nomi_remoto.Rows(conta_i).Item("naz_speso" & conta_k)                 'scompongo naz_speso1 = "12,34/ 0,33"
+                                            parti = Split(naz_speso, "/")                                  ' -- parti = 12,34   parti(1) = 0,33
+                                            Dim app_importo1 As String = conv_double_stringa_2dec(-CDbl(parti(0)))
+                                            appo_naz_speso_wifi = conv_double_stringa_2dec(CDbl(parti(1)))  '2 dec
                                             ' The "20" prefix turns the 12-digit stamp into the 14
                                             ' digits that str_to_date expects for '%Y%m%d%H%i%s'.
                                             Dim strConvDT1 As String = "20" & dt_nomi_remoto.Rows(conta_i).Item("orario" & conta_k)
