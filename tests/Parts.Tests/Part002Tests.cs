@@ -178,6 +178,28 @@ namespace Parts.Tests
             }
         }
 
+        [Fact]
+        public void Part002_ComConsoleDecodesAnAckAfterAStrayStartByte()
+        {
+            // A stray 06 waits for its EOT; the next byte is another 06, then the real ACK 06 04.
+            var received = new BlockingCollection<string>();
+            var com = new RemoteMonitorConsoleCOM(4, 3, true);
+            com.onReceiveMessage += (s, e) => received.Add(e.message.name);
+            try
+            {
+                com.EnqueData(new byte[] { 0x06 });
+                Thread.Sleep(500);
+                com.EnqueData(new byte[] { 0x06, 0x04 });
+                string name;
+                Assert.True(received.TryTake(out name, TimeSpan.FromSeconds(2)), "the ACK waited for the guess to time out");
+                Assert.Equal("ACK", name);
+            }
+            finally
+            {
+                com.Dispose();
+            }
+        }
+
         private static T Next<T>(BlockingCollection<T> queue)
         {
             T item;

@@ -103,8 +103,9 @@ namespace MultiPullObjectModelSpotLight.console
                             List<Message> candidateMessages = new List<Message>();
 
                             // While guesses are pending, candidates come only from the guessed
-                            // names, not from the byte at the head of the queue. The guesses are
-                            // cleared only after a message is consumed or the wait times out.
+                            // names, not from the byte at the head of the queue. A guess whose
+                            // remaining identity bytes differ is dropped; the rest are cleared
+                            // after a message is consumed or the wait times out.
                             if (GuessMessage.count() > 0)
                             {
                                 candidateMessages.AddRange(
@@ -181,6 +182,7 @@ namespace MultiPullObjectModelSpotLight.console
                                         {
                                             log.Debug("Messaggio " + message.name + " eliminato perchè il resto identità non corrisponde.");
                                             candidateMessages.Remove(message);
+                                            GuessMessage.removeGuess(message.name);
                                         }
                                     }
                                 }
