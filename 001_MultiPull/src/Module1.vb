@@ -668,17 +668,17 @@ Module Module1
         Next
 
         ' tab_ep_nomi must be read before its own rows are deleted further down, because its
-        ' n_campo and batteria values are the only keys used to find the matching tab_ep_risultati
-        ' rows.
+        ' n_campo and batteria values, with gara, are the keys used to find the matching
+        ' tab_ep_risultati rows.
         Dim dt_appoggio As DataTable
         dt_appoggio = U_OpenDB.GetTable("SELECT * FROM tab_ep_nomi WHERE gara =" & gara & " AND squadra_F=" & squadra_f & " AND serie='" & testo_sql(serie) & "'")
 
         If dt_appoggio.Rows.Count > 0 Then
             For x As Integer = 0 To dt_appoggio.Rows.Count - 1
-                ' Result rows are matched here on field and round only, with no gara, squadra_F or
-                ' serie condition. Every tab_ep_risultati row for that n_campo/batteria pair is
-                ' removed.
-                parametri_operate_db_insert_multi.query_operate = "DELETE FROM tab_ep_risultati WHERE n_campo =" & dt_appoggio.Rows(x)("n_campo") & " AND batteria=" & dt_appoggio.Rows(x)("batteria")
+                ' Result rows are matched on gara, field and round, with no squadra_F or serie
+                ' condition. Every tab_ep_risultati row of this gara for that n_campo/batteria pair
+                ' is removed.
+                parametri_operate_db_insert_multi.query_operate = "DELETE FROM tab_ep_risultati WHERE gara =" & gara & " AND n_campo =" & dt_appoggio.Rows(x)("n_campo") & " AND batteria=" & dt_appoggio.Rows(x)("batteria")
                 U_OpenDB.operate_db_multi(parametri_operate_db_insert_multi)
             Next
         End If

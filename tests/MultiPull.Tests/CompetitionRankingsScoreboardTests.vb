@@ -108,6 +108,20 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>A final squad deleted takes no results of another competition on the same field and round.</summary>
+    <Fact>
+    Public Sub Deleting_a_final_squad_keeps_another_competitions_results()
+        Avvio(Sub(principale)
+                  Dim altra As Integer = ProgramHost.Gara("Altra", M.nome_disciplina(0), 25, 1)
+                  Dim gara As Integer = ProgramHost.Gara("Finale", M.nome_disciplina(0), 25, 1)
+                  Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, serie, squadra_F) VALUES (1, 1, @p0, 'F', 5)", gara)
+                  Esegui("INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, gara, squadra_F) VALUES (1, 1, 1, 1, @p0, 5)", gara)
+                  Esegui("INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, gara, squadra_F) VALUES (1, 1, 2, 1, @p0, 9999)", altra)
+                  M.cancello_squadra_fin_ed_annessi(gara, "F", 5)
+                  Assert.Equal({altra}, Leggi("SELECT gara FROM tab_ep_risultati").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("gara"))).ToArray())
+              End Sub)
+    End Sub
+
     ''' <summary>
     ''' A new unit cancelled leaves the current unit, under which the slides are saved (also when
     ''' the story's name holds an apostrophe).
