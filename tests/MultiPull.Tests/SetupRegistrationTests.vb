@@ -474,6 +474,23 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>A team competition's series 12 takes layout 9 on a single field, as an individual one does.</summary>
+    <Fact>
+    Public Sub Team_series_twelve_takes_the_last_single_digit_layout()
+        Dim campi As Integer = vg_config_campi
+        Try
+            ConProgramma(
+                Sub()
+                    Dim gara As Integer = NuovaGara("Team", 0, 25)
+                    Esegui("UPDATE tab_gare SET tipo_team=2 WHERE ID=@p0", gara)
+                    vg_config_campi = 1
+                    Assert.Equal(9, CInt(U_OpenDB.calcolo_codice_layout(gara, "12", 0)))
+                End Sub)
+        Finally
+            vg_config_campi = campi
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A later draw ends when an earlier squad holds more shooters than the squad size set since, and
     ''' adds no empty stations to it.
