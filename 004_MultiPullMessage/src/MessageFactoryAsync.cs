@@ -289,6 +289,7 @@ namespace MultiPullMessage
                       log.Debug("Messaggio " + db.name + " eliminato perchè il resto identità non corrisponde.");
                       //elimino il messaggio non più promuovibile perchè si scopre che è realmente differente
                       msgCandidati.Remove(db);
+                      GuessMessage.removeGuess(db.name);
                     }
                   }
                   #endregion

@@ -1,3 +1,5 @@
+using System;
+using System.Collections.Concurrent;
 using System.Collections.Generic;
 using System.Linq;
 using System.Text;
@@ -87,6 +89,28 @@ namespace Parts.Tests
                     Assert.Equal(new[] { "RISULTATI_TIPO_2", "ACK" }, received.Select(m => m.name));
                     Assert.Equal("42", MessageFactory.getFieldValueAsString(received[0], "BATTERIA"));
                 }
+            }
+            finally
+            {
+                mf.Dispose();
+            }
+        }
+
+        [Fact]
+        public void Part004_AsyncFactoryDecodesAnAckAfterAStrayStartByte()
+        {
+            // A stray 06 waits for its EOT; the next byte is another 06, then the real ACK 06 04.
+            var mf = new MessageFactoryAsync(4, -1, true);
+            var received = new BlockingCollection<string>();
+            mf.onReceiveMessage += (s, e) => received.Add(e.message.name);
+            try
+            {
+                mf.EnqueData(new byte[] { 0x06 });
+                Thread.Sleep(500);
+                mf.EnqueData(new byte[] { 0x06, 0x04 });
+                string name;
+                Assert.True(received.TryTake(out name, TimeSpan.FromSeconds(2)), "the ACK waited for the guess to time out");
+                Assert.Equal("ACK", name);
             }
             finally
             {
