@@ -107,8 +107,8 @@ Public Class Chip_Compak
         ' of failing.
         If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0).Item("n_giri")) Then
 
-            ' This applies the stored round count to the grid's enabled state only. NumericUpDown3
-            ' is not changed here.
+            ' This applies the stored round count to NumericUpDown3 and to the grid's enabled state.
+            NumericUpDown3.Value = dt.Rows(0).Item("n_giri")
             aggiorno_round_stand(dt.Rows(0).Item("n_giri"))
 
             ' Rounds 1 to 3 are always read from the row, because the minimum round count is 3.
@@ -136,6 +136,7 @@ Public Class Chip_Compak
         Else
             ' The empty default is 4 rounds with every field zero, the same values as the designer
             ' defaults.
+            NumericUpDown3.Value = 4
             aggiorno_round_stand(4)
             aggiorna_giro(1, "0000000000", "0000000000", "0000000000", "0000000000", "0000000000")
             aggiorna_giro(2, "0000000000", "0000000000", "0000000000", "0000000000", "0000000000")
@@ -324,9 +325,9 @@ Public Class Chip_Compak
     End Sub
 
     ''' <summary>
-    ''' Saves all 25 stand controls under the code in NumericUpDown1. If a row with that code exists
-    ''' it is updated, otherwise a new one is inserted. Rounds disabled by the round count are still
-    ''' read from their controls and saved.
+    ''' Saves the round count and all 25 stand controls under the code in NumericUpDown1. If a row
+    ''' with that code exists it is updated, otherwise a new one is inserted. Rounds disabled by the
+    ''' round count are still read from their controls and saved.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
@@ -1155,14 +1156,15 @@ Public Class Chip_Compak
 
         If dt.Rows.Count > 0 Then
             Dim pm As New parametri_operate_db
-            ' The UPDATE rewrites all 25 field columns of the existing row in a single statement.
-            pm.query_operate = "UPDATE tab_schemi_compak SET giro1piatt1 = '" & giro1piatt1 & "', giro1piatt2 = '" & giro1piatt2 & "', giro1delay1 = '" & giro1delay1 & "', giro1delay2 = '" & giro1delay2 & "', giro1delayafter = '" & giro1delayafter & "', giro2piatt1 = '" & giro2piatt1 & "', giro2piatt2 = '" & giro2piatt2 & "', giro2delay1 = '" & giro2delay1 & "', giro2delay2 = '" & giro2delay2 & "', giro2delayafter = '" & giro2delayafter & "', giro3piatt1 = '" & giro3piatt1 & "', giro3piatt2 = '" & giro3piatt2 & "', giro3delay1 = '" & giro3delay1 & "', giro3delay2 = '" & giro3delay2 & "', giro3delayafter = '" & giro3delayafter & "', giro4piatt1 = '" & giro4piatt1 & "', giro4piatt2 = '" & giro4piatt2 & "', giro4delay1 = '" & giro4delay1 & "', giro4delay2 = '" & giro4delay2 & "', giro4delayafter = '" & giro4delayafter & "', giro5piatt1 = '" & giro5piatt1 & "', giro5piatt2 = '" & giro5piatt2 & "', giro5delay1 = '" & giro5delay1 & "', giro5delay2 = '" & giro5delay2 & "', giro5delayafter = '" & giro5delayafter & "' WHERE codice = " & NumericUpDown1.Value
+            ' The UPDATE rewrites the round count and all 25 field columns of the existing row in a
+            ' single statement.
+            pm.query_operate = "UPDATE tab_schemi_compak SET n_giri = " & NumericUpDown3.Value & ", giro1piatt1 = '" & giro1piatt1 & "', giro1piatt2 = '" & giro1piatt2 & "', giro1delay1 = '" & giro1delay1 & "', giro1delay2 = '" & giro1delay2 & "', giro1delayafter = '" & giro1delayafter & "', giro2piatt1 = '" & giro2piatt1 & "', giro2piatt2 = '" & giro2piatt2 & "', giro2delay1 = '" & giro2delay1 & "', giro2delay2 = '" & giro2delay2 & "', giro2delayafter = '" & giro2delayafter & "', giro3piatt1 = '" & giro3piatt1 & "', giro3piatt2 = '" & giro3piatt2 & "', giro3delay1 = '" & giro3delay1 & "', giro3delay2 = '" & giro3delay2 & "', giro3delayafter = '" & giro3delayafter & "', giro4piatt1 = '" & giro4piatt1 & "', giro4piatt2 = '" & giro4piatt2 & "', giro4delay1 = '" & giro4delay1 & "', giro4delay2 = '" & giro4delay2 & "', giro4delayafter = '" & giro4delayafter & "', giro5piatt1 = '" & giro5piatt1 & "', giro5piatt2 = '" & giro5piatt2 & "', giro5delay1 = '" & giro5delay1 & "', giro5delay2 = '" & giro5delay2 & "', giro5delayafter = '" & giro5delayafter & "' WHERE codice = " & NumericUpDown1.Value
             operate_db_multi(pm)
         Else
             Dim pm As New parametri_operate_db
-            ' The column list and the value list must stay in the same order: codice first, then
-            ' round 1 to 5, each with piatt1, piatt2, delay1, delay2, delayafter.
-            pm.query_operate = "INSERT INTO tab_schemi_compak (codice, giro1piatt1, giro1piatt2, giro1delay1, giro1delay2, giro1delayafter, giro2piatt1, giro2piatt2, giro2delay1, giro2delay2, giro2delayafter, giro3piatt1, giro3piatt2, giro3delay1, giro3delay2, giro3delayafter, giro4piatt1, giro4piatt2, giro4delay1, giro4delay2, giro4delayafter, giro5piatt1, giro5piatt2, giro5delay1, giro5delay2, giro5delayafter) values (" & NumericUpDown1.Value & ", '" & giro1piatt1 & "','" & giro1piatt2 & "', '" & giro1delay1 & "', '" & giro1delay2 & "', '" & giro1delayafter & "', '" & giro2piatt1 & "', '" & giro2piatt2 & "', '" & giro2delay1 & "', '" & giro2delay2 & "', '" & giro2delayafter & "', '" & giro3piatt1 & "', '" & giro3piatt2 & "', '" & giro3delay1 & "', '" & giro3delay2 & "', '" & giro3delayafter & "', '" & giro4piatt1 & "', '" & giro4piatt2 & "', '" & giro4delay1 & "', '" & giro4delay2 & "', '" & giro4delayafter & "', '" & giro5piatt1 & "', '" & giro5piatt2 & "', '" & giro5delay1 & "', '" & giro5delay2 & "', '" & giro5delayafter & "' )"
+            ' The column list and the value list must stay in the same order: codice and n_giri
+            ' first, then round 1 to 5, each with piatt1, piatt2, delay1, delay2, delayafter.
+            pm.query_operate = "INSERT INTO tab_schemi_compak (codice, n_giri, giro1piatt1, giro1piatt2, giro1delay1, giro1delay2, giro1delayafter, giro2piatt1, giro2piatt2, giro2delay1, giro2delay2, giro2delayafter, giro3piatt1, giro3piatt2, giro3delay1, giro3delay2, giro3delayafter, giro4piatt1, giro4piatt2, giro4delay1, giro4delay2, giro4delayafter, giro5piatt1, giro5piatt2, giro5delay1, giro5delay2, giro5delayafter) values (" & NumericUpDown1.Value & ", " & NumericUpDown3.Value & ", '" & giro1piatt1 & "','" & giro1piatt2 & "', '" & giro1delay1 & "', '" & giro1delay2 & "', '" & giro1delayafter & "', '" & giro2piatt1 & "', '" & giro2piatt2 & "', '" & giro2delay1 & "', '" & giro2delay2 & "', '" & giro2delayafter & "', '" & giro3piatt1 & "', '" & giro3piatt2 & "', '" & giro3delay1 & "', '" & giro3delay2 & "', '" & giro3delayafter & "', '" & giro4piatt1 & "', '" & giro4piatt2 & "', '" & giro4delay1 & "', '" & giro4delay2 & "', '" & giro4delayafter & "', '" & giro5piatt1 & "', '" & giro5piatt2 & "', '" & giro5delay1 & "', '" & giro5delay2 & "', '" & giro5delayafter & "' )"
             operate_db_multi(pm)
         End If
 

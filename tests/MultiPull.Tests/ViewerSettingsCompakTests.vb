@@ -69,4 +69,23 @@ Public Class ViewerSettingsCompakTests
               End Sub)
     End Sub
 
+    ''' <summary>Scheme 8 saved with 5 rounds loads back with 5 rounds and its round-5 delay-after.</summary>
+    <Fact>
+    Public Sub Compak_scheme_saved_with_five_rounds_loads_them_back()
+        Avvio(Sub(principale)
+                  Dim designer As Multi_Pull.Chip_Compak = Multi_Pull.My.MyProject.Forms.Chip_Compak
+                  designer.Show()
+                  Application.DoEvents()
+                  designer.NumericUpDown1.Value = 8
+                  designer.NumericUpDown3.Value = 5
+                  designer.Compak_sel21.ComboBox7.SelectedIndex = 6
+                  designer.Button2.PerformClick()
+                  designer.NumericUpDown3.Value = 3
+                  designer.carico_schema(8)
+                  Assert.Equal(5, CInt(designer.NumericUpDown3.Value))
+                  Assert.Equal(6, designer.Compak_sel21.ComboBox7.SelectedIndex)
+                  designer.Close()
+              End Sub)
+    End Sub
+
 End Class
