@@ -441,8 +441,9 @@ Public Class Chip_Archivio
 							' Apostrophes are replaced with spaces, which leaves testo_sql nothing
 							' to escape in these names. Surname and name are cut to 50 characters,
 							' the MaxLength of the matching text boxes.
-							Dim acog As String = Replace(dt_p.Rows(i).Item("cognome"), "'", " ")
-							Dim anome As String = Replace(dt_p.Rows(i).Item("nome"), "'", " ")
+							' A null surname or name is taken as empty, as the other columns are.
+							Dim acog As String = Replace(dt_p.Rows(i).Item("cognome").ToString, "'", " ")
+							Dim anome As String = Replace(dt_p.Rows(i).Item("nome").ToString, "'", " ")
 							acog = Mid(acog, 1, 50)
 							anome = Mid(anome, 1, 50)
 							' Upper-case surname and proper-case name, the same forms
@@ -462,7 +463,7 @@ Public Class Chip_Archivio
 						If dt_t.Rows.Count > 0 Then
 							update_delete_insert_db_chip("DELETE FROM chip_tab_tipologie")
 							For i = 0 To dt_t.Rows.Count - 1
-								Dim ATIP As String = Replace(dt_t.Rows(i).Item("tipologia"), "'", " ")
+								Dim ATIP As String = Replace(dt_t.Rows(i).Item("tipologia").ToString, "'", " ")
 								update_delete_insert_db_chip("INSERT INTO chip_tab_tipologie (tipologia, codice) values ('" & testo_sql(ATIP) & "', " & CLng(Val(dt_t.Rows(i).Item("codice").ToString)) & ")")
 							Next
 
@@ -474,7 +475,7 @@ Public Class Chip_Archivio
 						If dt_u.Rows.Count > 0 Then
 							update_delete_insert_db_chip("DELETE FROM chip_tab_discipline")
 							For i = 0 To dt_u.Rows.Count - 1
-								Dim AUNIVERSITA As String = Replace(dt_u.Rows(i).Item("disciplina"), "'", " ")
+								Dim AUNIVERSITA As String = Replace(dt_u.Rows(i).Item("disciplina").ToString, "'", " ")
 								update_delete_insert_db_chip("INSERT INTO chip_tab_discipline (disciplina, codice) values ('" & testo_sql(AUNIVERSITA) & "', " & CLng(Val(dt_u.Rows(i).Item("codice").ToString)) & ")")
 							Next
 
