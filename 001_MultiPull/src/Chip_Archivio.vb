@@ -273,7 +273,9 @@ Public Class Chip_Archivio
 		' Extra fields are read from a fresh copy of the full table by code, because the grid may
 		' be showing a filtered search result.
 		dt_iscritti = apri_tab_chip("SELECT * FROM chip_tab_iscritti")
-		If dt_iscritti.Rows.Count > 0 Then
+		' A search with no match leaves the grid without a current row, and then there is
+		' nothing to show.
+		If dt_iscritti.Rows.Count > 0 AndAlso DataGridView1.CurrentRow IsNot Nothing Then
 			pulizia_iscrizioni()
 			Label5.Text = DataGridView1(0, DataGridView1.CurrentRow.Index).Value.ToString
 			TextBox5.Text = DataGridView1(1, DataGridView1.CurrentRow.Index).Value.ToString

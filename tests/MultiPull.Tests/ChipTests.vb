@@ -143,9 +143,12 @@ Public Class ChipTests
                     Assert.Equal(tipo("tipologia"), salvato.Rows(0)("tipologia"))
                     Assert.Equal(tipo("codice"), salvato.Rows(0)("cod_tip"))
 
+                    Dim griglia As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                    Controllo(Of TextBox)(f, "TextBox5").Text = "NESSUNO"
+                    Controllo(Of Button)(f, "Button7").PerformClick()
+                    DoppioClic(griglia)
                     Controllo(Of TextBox)(f, "TextBox5").Text = "PROVACH"
                     Controllo(Of Button)(f, "Button7").PerformClick()
-                    Dim griglia As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
                     Assert.Equal(1, griglia.Rows.Count)
                     Assert.Equal("1", Controllo(Of Label)(f, "Label18").Text)
 
