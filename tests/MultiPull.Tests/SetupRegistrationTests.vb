@@ -564,7 +564,8 @@ Public Class SetupRegistrationTests
     End Sub
 
     ''' <summary>
-    ''' A mixed-team draw ends when a team member has no partner; the pairs are placed together.
+    ''' A mixed-team draw where the last team member has no partner ends with a message and leaves
+    ''' no one drawn, rather than drawing the pairs and leaving that member out.
     ''' </summary>
     <Fact>
     Public Sub Mixed_team_draw_ends_when_a_member_has_no_partner()
@@ -580,9 +581,8 @@ Public Class SetupRegistrationTests
                 Next
                 ConfigHelper.setto_giorno()
                 Sorteggio()
-                Dim coppia As DataTable = U_OpenDB.GetTable("SELECT squadra FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND pettorale IN (1, 2)")
-                Assert.Equal(2, coppia.Rows.Count)
-                Assert.Equal(coppia.Rows(0)("squadra"), coppia.Rows(1)("squadra"))
+                Assert.Equal("U_MsgBox_ok", Risposte.Last())
+                Assert.Equal(0, Conta("SELECT * FROM tab_squadre WHERE gara=" & gara & " AND serie='1' AND pettorale IN (1, 2, 3)"))
             End Sub)
     End Sub
 
