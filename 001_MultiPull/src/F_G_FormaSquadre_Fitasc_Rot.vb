@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Settings window for squad rotation. Rotation, compaction and judges come from tab_gare, and
-''' per-day series counts come from tab_gare_giorni. Day counts are saved when the day changes;
-''' everything else is saved on close.
+''' per-day series counts come from tab_gare_giorni. The shown day's count is saved when the day
+''' changes and on close, as is everything else.
 ''' </summary>
 Public Class F_G_FormaSquadre_Fitasc_Rot
     ''' <summary>
@@ -259,6 +259,7 @@ Public Class F_G_FormaSquadre_Fitasc_Rot
     End Sub
 
     Private Sub F_G_FormaSquadre_Fitasc_Rot_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If C_Mask1.MaskedTextBox1.Text <> "" Then salvo_serie()
         Dim parametri_db As New parametri_operate_db
         Dim tableD As DataTable = GetTable("SELECT * FROM tab_gare WHERE ID=" & vg_gara_sel)
         ' Rotation, compaction and judges are written only if the competition row exists.

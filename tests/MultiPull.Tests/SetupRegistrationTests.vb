@@ -544,6 +544,22 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>The day's series count edited on the rotation screen is kept when the screen is closed.</summary>
+    <Fact>
+    Public Sub Series_count_edited_then_rotation_screen_closed_is_saved()
+        ConProgramma(
+            Sub()
+                Dim gara As Integer = NuovaGara("SERIE", 0, 50)
+                Dim rotazione As F_G_FormaSquadre_Fitasc_Rot = Multi_Pull.My.MyProject.Forms.F_G_FormaSquadre_Fitasc_Rot
+                rotazione.Show()
+                Application.DoEvents()
+                rotazione.C_Mask1.MaskedTextBox1.Focus()
+                rotazione.C_Mask1.MaskedTextBox1.Text = "3"
+                rotazione.Close()
+                Assert.Equal(3, CInt(U_OpenDB.GetTable("SELECT serie FROM tab_gare_giorni WHERE gara=" & gara).Rows(0)(0)))
+            End Sub)
+    End Sub
+
     ''' <summary>
     ''' The rolling-squad fields dialog, opened and closed on a squad with its own saved fields,
     ''' keeps them rather than the lowest squad's.
