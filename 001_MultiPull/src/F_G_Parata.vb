@@ -214,9 +214,9 @@ Public Class F_G_Parata
                             drNew.Item("descrizione") = desc
                             drNew.Item("bandiera") = bnd
                             drNew.Item("chk") = IO.File.ReadAllBytes(ImmaginePresente)
-                            ' Rows.Add appends, so the club's nation is rebuilt as the last row of
-                            ' the ordered table, with its "chk" image reset to the unticked one.
-                            dt_nazioni_ordered.Rows.Add(drNew)
+                            ' InsertAt 0 rebuilds the club's nation as the first row of the ordered
+                            ' table, with its "chk" image reset to the unticked one.
+                            dt_nazioni_ordered.Rows.InsertAt(drNew, 0)
                             ' AcceptChanges removes the deleted row and shifts the later indices,
                             ' so the loop must exit straight after.
                             dt_nazioni_ordered.AcceptChanges()

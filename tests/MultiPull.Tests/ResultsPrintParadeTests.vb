@@ -203,4 +203,22 @@ Public Class ResultsPrintParadeTests
                 End Sub)
     End Sub
 
+    ''' <summary>The opening ceremony lists the club's own nation first, then the others by name.</summary>
+    <Fact>
+    Public Sub Opening_ceremony_lists_the_club_nation_first()
+        ConGara(Sub(gara)
+                    Dim club As String = M.vg_club_nazione
+                    M.vg_club_nazione = "ITA"
+                    Dim nazioni As String() = Nothing
+                    Risposta = Function(f)
+                                   If TypeOf f IsNot Multi_Pull.F_G_Parata Then Return False
+                                   nazioni = DirectCast(Controllo(Of DataGridView)(f, "DataGridView1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("naz").ToString).ToArray()
+                                   Return True
+                               End Function
+                    Principale.AperturaToolStripMenuItem.PerformClick()
+                    M.vg_club_nazione = club
+                    Assert.Equal({"ITA", "FRA"}, nazioni)
+                End Sub)
+    End Sub
+
 End Class
