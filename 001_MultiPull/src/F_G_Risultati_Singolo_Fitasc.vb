@@ -273,10 +273,12 @@ salto0:
             If TextBox1.Text <> "" And TextBox2.Text <> "" Then
                 'Cerco il nome all'interno del data tabella tiratori
                 Dim rowArray_nome() As DataRow = ds_tiratori.Select("gara=" & vg_gara_sel & " AND nome=" & "'" & Replace(nome_setting, "'", "''") & "'")
-                ' Exactly one match goes straight back to the bib search. No match or several open
+                ' Exactly one match goes straight back to the bib search, unless that bib was just
+                ' searched without a squad in the series. No match or several open
                 ' F_G_Tiratori_db, which hands its choice back through nome_db; if that is left
                 ' empty, nothing more happens.
                 If rowArray_nome.Length = 1 Then
+                    If bib_setting = rowArray_nome(0)("bib") Then Exit Sub
                     bib_setting = rowArray_nome(0)("bib")
                     GoTo salto
                 Else

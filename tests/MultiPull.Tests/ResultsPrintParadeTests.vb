@@ -42,6 +42,34 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
+    ''' A search by surname that finds one shooter with no squad in the series asked ends with the
+    ''' panel left empty, under a watch that stops a search that never ends.
+    ''' </summary>
+    <Fact>
+    Public Sub Single_shooter_surname_search_without_a_squad_in_the_series_ends()
+        ConGara(Sub(gara)
+                    Dim finito As Boolean = False
+                    Risposta = Function(f)
+                                   If TypeOf f IsNot Multi_Pull.F_G_Risultati_Singolo_Fitasc Then Return False
+                                   Controllo(Of TextBox)(f, "TextBox1").Text = "3"
+                                   Controllo(Of TextBox)(f, "TextBox2").Text = "ROSSI MARIO"
+                                   Dim prova As Threading.Thread = Threading.Thread.CurrentThread
+                                   Using guardia As New Threading.Timer(Sub() If Not finito Then prova.Abort(), Nothing, 10000, Threading.Timeout.Infinite)
+                                       Try
+                                           Controllo(Of Button)(f, "Button1").PerformClick()
+                                           finito = True
+                                       Catch ex As Threading.ThreadAbortException
+                                           Threading.Thread.ResetAbort()
+                                       End Try
+                                   End Using
+                                   Return True
+                               End Function
+                    Principale.RisultatiSingoloToolStripMenuItem.PerformClick()
+                    Assert.True(finito, "the search never ended")
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Prints → score sheets → field 1, qualification, on the competition's day: the sheets
     ''' name the shooters of the field's squads, also on a Sporting field whose scheme parts its
     ''' targets into more than eight groups.
