@@ -117,7 +117,7 @@ Partial Public Class F_G_Tiratori_Fitasc
 
         Dim tmp As String
 
-        If TextBox1.Text = "" Then
+        If TextBox1.Text = "" Or DataGridView4.CurrentRow Is Nothing Then
             Exit Sub
         End If
 
@@ -202,7 +202,7 @@ Partial Public Class F_G_Tiratori_Fitasc
 
         Dim tmp As String
 
-        If TextBox1.Text = "" Then
+        If TextBox1.Text = "" Or DataGridView5.CurrentRow Is Nothing Then
             Exit Sub
         End If
 
@@ -275,7 +275,7 @@ Partial Public Class F_G_Tiratori_Fitasc
 
         Dim tmp As String
 
-        If TextBox1.Text = "" Then
+        If TextBox1.Text = "" Or DataGridView6.CurrentRow Is Nothing Then
             Exit Sub
         End If
 
@@ -362,7 +362,7 @@ Partial Public Class F_G_Tiratori_Fitasc
 
         Dim tmp As String
 
-        If TextBox1.Text = "" Then
+        If TextBox1.Text = "" Or DataGridView7.CurrentRow Is Nothing Then
             Exit Sub
         End If
 

@@ -5,6 +5,7 @@ Partial Public Class F_G_Tiratori_Fitasc
     Dim pettorale_tiratore As Integer
 
     Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim num_pett As Integer = DataGridView1.Item(3, DataGridView1.CurrentRow.Index).Value
         Dim nome As String = DataGridView1.Item(1, DataGridView1.CurrentRow.Index).Value.ToString
         If nome <> "" Then
@@ -262,7 +263,7 @@ Partial Public Class F_G_Tiratori_Fitasc
     End Sub
 
     Private Sub DataGridView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete And DataGridView1.CurrentRow IsNot Nothing Then
             Dim MsgBoxSiNO As New U_MsgBox_sino(Global.Resources.Master.Resources.stringhe.epmenu_msgrichiesta, 3, Global.Resources.Master.Resources.stringhe.F_G_Tiratori_msg2 & ": " & DataGridView1.Item(1, DataGridView1.CurrentRow.Index).Value.ToString & "?", Global.Resources.Master.Resources.stringhe.epmenu_msgprocedere, Global.Resources.Master.Resources.stringhe.DC_Squadre_msg5, Global.Resources.Master.Resources.stringhe.DC_Squadre_msg4)
             MsgBoxSiNO.ShowDialog()
             Me.Refresh()
@@ -328,7 +329,7 @@ Partial Public Class F_G_Tiratori_Fitasc
         End If
     End Sub
     Private Sub DataGridView1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseClick
-        If e.Button = Windows.Forms.MouseButtons.Left Then
+        If e.Button = Windows.Forms.MouseButtons.Left And DataGridView1.CurrentRow IsNot Nothing Then
             Dim ris As New riga_selezionata
             ris.n_riga = DataGridView1.CurrentRow.Index
             ris.colore = "giallo"

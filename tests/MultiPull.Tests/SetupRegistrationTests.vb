@@ -396,6 +396,26 @@ Public Class SetupRegistrationTests
             End Sub)
     End Sub
 
+    ''' <summary>Clicks on the empty lists of the entry screen of a new competition pick nothing and raise nothing.</summary>
+    <Fact>
+    Public Sub Clicks_on_the_empty_lists_of_the_entry_screen_pick_nothing()
+        ConProgramma(
+            Sub()
+                NuovaGara("VUOTA", 0, 50)
+                Dim form As New F_G_Tiratori_Fitasc()
+                form.Show()
+                Application.DoEvents()
+                form.TextBox1.Text = "ROSSI"
+                For Each griglia As DataGridView In {form.DataGridView1, form.DataGridView3, form.DataGridView4, form.DataGridView5, form.DataGridView6, form.DataGridView7}
+                    Assert.Equal(0, griglia.Rows.Count)
+                    DoppioClic(griglia)
+                Next
+                Evento(form.DataGridView1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Evento(form.DataGridView1, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+                form.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>In rolling competitions, each new entry takes the next station of the open squad.</summary>
     <Fact>
     Public Sub Rolling_entries_fill_the_open_squad_station_by_station()
