@@ -45,6 +45,7 @@ Partial Public Class GestioneClassifiche
                 Else
                     ' Rows with a qualification total of zero never get a note.
                     If dt_lavorazione.Rows(i)("tot_qualifica") > 0 Then
+                        ok_qualifica = 1
                         If dt_lavorazione.Rows(i)("tot_qualifica") = dt_lavorazione.Rows(i + 1)("tot_qualifica") Then
 
                             ' Count-back is consulted only when the totals and all eight series

@@ -119,6 +119,23 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Count-back notes: the fully tied pair ROSSI and BIANCHI (24+24) is marked "AT", and VERDI
+    ''' next, on the same total with other series (25+23), is not.
+    ''' </summary>
+    <Fact>
+    Public Sub Countback_notes_mark_only_the_fully_tied_pair()
+        ConGara(Sub(gara)
+                    Serie(gara, 1, "1", 24) : Serie(gara, 1, "2", 24)
+                    Serie(gara, 2, "1", 24) : Serie(gara, 2, "2", 24)
+                    Serie(gara, 3, "1", 25) : Serie(gara, 3, "2", 23)
+                    Esegui("INSERT INTO tab_gare_classifiche_tipo (cod_class, gruppo, n_tiratori, cb, finale) VALUES (0, 'Open', 1, 1, 0)")
+                    Dim note = Classifica(gara, 1000).Rows.Cast(Of DataRow).ToDictionary(Function(r) r("nome").ToString, Function(r) r("note").ToString)
+                    Assert.Equal("AT", note("ROSSI MARIO"))
+                    Assert.NotEqual("AT", note("VERDI ANNA"))
+                End Sub)
+    End Sub
+
     ''' <summary>The three shooters' series 1 and 2: ROSSI 20+25, BIANCHI 24+24, VERDI 25+19.</summary>
     Friend Shared Sub Risultati(gara As Integer)
         Serie(gara, 1, "1", 20) : Serie(gara, 1, "2", 25)
