@@ -932,10 +932,8 @@ Public Class GestioneFgs
 
                         Dim message As Object
                         ' The item to replace is found by name: the first 15 characters of
-                        ' nome_story, "_" and the posizione column. GenerateSimpleStoryboard names
-                        ' each item with the row's index in the same table plus one. So posizione
-                        ' has to equal that 1-based index for the replacement to land, e.g. the
-                        ' third row of t must have posizione 3.
+                        ' nome_story, "_" and the posizione column, as GenerateSimpleStoryboard
+                        ' names each item.
                         message = MultiPullObjectModelSpotLight.helpers.StoryBoardManager.getMessageGatheringItemBeforeReplace(storyBoard_fin,
                             New RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_FINAL,
                                                       .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.FINAL_LIST,
@@ -989,10 +987,8 @@ Public Class GestioneFgs
 
                 Dim sb As New MultiPullObjectModelSpotLight.model.MessageGathering
 
-                ' The suffix is the row's index in the whole table plus one, not a count of items
-                ' in this storyboard, so rows belonging to other storyboards shift it.
-                ' aggiorna_FGS_tiro rebuilds the same name from the posizione column.
-                sb.name = Mid(nome_storyboard, 1, 15) & "_" & i + 1
+                ' The suffix is the row's posizione, as aggiorna_FGS_tiro rebuilds the name.
+                sb.name = Mid(nome_storyboard, 1, 15) & "_" & dt.Rows(i)("posizione")
                 sb.rmessage = New List(Of MultiPullObjectModelSpotLight.model.RemoteMessage)
 
                 ' A tipo not listed here still adds an item, with an empty message list. Most

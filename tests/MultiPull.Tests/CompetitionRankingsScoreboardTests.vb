@@ -172,4 +172,18 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A storyboard whose slides follow another's in the presentation names each item by its
+    ''' position, as the live final's replacement looks it up.
+    ''' </summary>
+    <Fact>
+    Public Sub Storyboard_items_are_named_by_their_position()
+        Avvio(Sub(principale)
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'time', 0, 10, 1, 'Time', 0, 1)")
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.2', 'Tab2', 'Notte', 'time', 0, 10, 1, 'Time', 0, 1)")
+                  Dim storia = Multi_Pull.GestioneFgs.GenerateSimpleStoryboard(Leggi("SELECT * FROM tab_FGS1 WHERE presentazione=1"), "Notte")
+                  Assert.Equal("Notte_1", storia.rgathering.Single().name)
+              End Sub)
+    End Sub
+
 End Class
