@@ -116,6 +116,10 @@ Public Class ResultsRankingTests
                     Multi_Pull.ConfigHelper.setto_giorno()
                     Dim team As DataTable = Multi_Pull.GestioneClassifiche.estrai_classifica(301, gara, 1000, "", "Team")
                     Assert.Equal(3, team.Select("pettorale > 0").Length)
+                    ' A drawn team ranking of a race other than the selected one names that race's teams.
+                    Esegui("INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) VALUES (@p0, 'ITA', 'Italia', 1)", gara)
+                    M.vg_gara_sel = gara + 1
+                    Assert.Equal("ITALIA", Multi_Pull.GestioneClassifiche.estrai_classifica(201, gara, 1000, "", "Team").Select("pettorale = 0")(0)("nome"))
                 End Sub)
     End Sub
 
