@@ -153,6 +153,20 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>Opened with no current unit, the screen shows the first unit's slides.</summary>
+    <Fact>
+    Public Sub First_start_shows_the_first_units_slides()
+        Avvio(Sub(principale)
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'time', 0, 10, 1, 'Time', 0, 0)")
+                  M.vg_FGS_IP = "" : M.vg_FGS_nome = "" : M.vg_FGS_story = ""
+                  Dim f As New Multi_Pull.FullGraphicScoreboard()
+                  f.Show()
+                  Application.DoEvents()
+                  Assert.Equal("10", Controllo(Of Control)(f, "MaskedTextBox1").Text)
+                  f.Close()
+              End Sub)
+    End Sub
+
     ''' <summary>A unit whose name holds a dash, deleted from the list, takes no other unit's slides with it.</summary>
     <Fact>
     Public Sub Deleting_a_unit_named_with_a_dash_keeps_the_other_units()
