@@ -127,6 +127,8 @@ Public Class F_DC_Sincro
         ' DoEvents and a second click could otherwise start a nested exchange. Every path past
         ' validation re-enables it at the end.
         disabilit_com()
+        ' Set back to 1 first, so only this exchange's confirmed sincro below leaves it at 0.
+        appo_num = 1
 
         If vg_config_campi = 1 Or vg_config_campi = 11 Then
 

@@ -122,6 +122,28 @@ Public Class FieldHardwareTests
                      End Sub)
     End Sub
 
+    ''' <summary>A sincro of range 11 whose STX goes unanswered records no relay, also after an earlier one was confirmed.</summary>
+    <Fact>
+    Public Sub Sincro_not_answered_keeps_the_current_relay()
+        AvvioCampi(Sub(principale, dispositivo)
+                         Risposta = AddressOf Si
+                         Dim f As New Multi_Pull.F_DC_Sincro(Nothing, Nothing)
+                         f.Show()
+                         Application.DoEvents()
+                         Scrivi(f, "C_Mask1", "11")
+                         Scrivi(f, "C_Mask2", "7")
+                         Controllo(Of Button)(f, "Button1").PerformClick()
+                         Assert.Equal(7, M.vg_batteria_corrente11)
+                         ' The concentrator's answers are no longer read.
+                         principale.USB_timer.Stop()
+                         Scrivi(f, "C_Mask2", "8")
+                         Controllo(Of Button)(f, "Button1").PerformClick()
+
+                         Assert.Equal(7, M.vg_batteria_corrente11)
+                         f.Close()
+                     End Sub)
+    End Sub
+
     ''' <summary>
     ''' The results of a squad on range 11 are asked for (range and relay as two digits each)
     ''' and stored, one tab_ep_risultati row a stand.
