@@ -830,8 +830,8 @@ Public Class F_T_MonPc
             End If
             invia_monpc(cmd, l_invio, n_seriale)
         End If
-        ' epmenu.Timer1 was turned off in Load. It is turned back on only when this handler runs
-        ' to the end.
+        ' epmenu.Timer1 was turned off in Load. It is turned back on when this handler runs to
+        ' the end, and on closing.
         flag_oncomm = 0
         epmenu.Timer1.Enabled = True
     End Sub
@@ -950,6 +950,7 @@ Public Class F_T_MonPc
         End If
     End Sub
     Private Sub F_T_MonPc_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        epmenu.Timer1.Enabled = True
         MyBase.Dispose()
     End Sub
 End Class

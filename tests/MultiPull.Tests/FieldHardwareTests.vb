@@ -168,11 +168,19 @@ Public Class FieldHardwareTests
                      End Sub)
     End Sub
 
-    ''' <summary>The PC monitor of range 11 is switched to match view with its frame.</summary>
+    ''' <summary>
+    ''' The PC monitor of range 11 is switched to match view with its frame; closed without a
+    ''' command, its screen leaves the main window's poll running.
+    ''' </summary>
     <Fact>
     Public Sub Monitor_display_mode_frame_is_built_for_its_range()
         AvvioCampi(Sub(principale, dispositivo)
                          Dim f As New Multi_Pull.F_T_MonPc(11, Nothing, Nothing, 1)
+                         f.Show()
+                         Application.DoEvents()
+                         f.Close()
+                         Assert.True(principale.Timer1.Enabled)
+                         f = New Multi_Pull.F_T_MonPc(11, Nothing, Nothing, 1)
                          f.Show()
                          Application.DoEvents()
                          Controllo(Of RadioButton)(f, "RadioButton8").Checked = True
