@@ -527,8 +527,9 @@ Public Class F_DC_Sincro
 
         C.query_operate = "DELETE tab_ep_risultati WHERE n_campo =" & campo & " AND batteria = " & batteria
         ' Rows already stored under the new battery are removed first, so after the UPDATE the new
-        ' battery holds only the rows moved from the old one, with no duplicates per position.
-        operate_db_multi(C)
+        ' battery holds only the rows moved from the old one, with no duplicates per position. When
+        ' the battery is unchanged those rows are the ones to move, so they stay.
+        If batteria <> batteria_precedente Then operate_db_multi(C)
 
         ' Moves the old battery's rows to the new one and sets their flag to 1.
         B.query_operate = "UPDATE tab_ep_risultati SET flag= " & 1 & ", batteria=" & batteria & " WHERE n_campo =" & campo & " AND batteria = " & batteria_precedente

@@ -144,6 +144,27 @@ Public Class FieldHardwareTests
                      End Sub)
     End Sub
 
+    ''' <summary>Range 11 synced again to the relay it shows, moving results: the relay keeps its stored results.</summary>
+    <Fact>
+    Public Sub Sincro_to_the_same_relay_keeps_its_results()
+        AvvioCampi(Sub(principale, dispositivo)
+                         Risposta = AddressOf Si
+                         Squadra(11, 7, 0, 12, "ROSSI MARIO")
+                         Esegui("INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, disciplina, flag) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)",
+                                11, 7, 12, 1, "11011111111111111111111112222222222222222222222222", 0, 0)
+                         M.vg_batteria_corrente11 = 7
+                         Dim f As New Multi_Pull.F_DC_Sincro(Nothing, Nothing)
+                         f.Show()
+                         Application.DoEvents()
+                         Scrivi(f, "C_Mask1", "11")
+                         Scrivi(f, "C_Mask2", "7")
+                         Controllo(Of Button)(f, "Button1").PerformClick()
+
+                         Assert.Equal(1, Leggi("SELECT * FROM tab_ep_risultati WHERE n_campo=@p0 AND batteria=@p1 AND posizione=@p2", 11, 7, 1).Rows.Count)
+                         f.Close()
+                     End Sub)
+    End Sub
+
     ''' <summary>
     ''' The results of a squad on range 11 are asked for (range and relay as two digits each)
     ''' and stored, one tab_ep_risultati row a stand.
