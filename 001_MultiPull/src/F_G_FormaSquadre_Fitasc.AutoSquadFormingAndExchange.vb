@@ -591,7 +591,7 @@ pprima:                     For i = 0 To dt_da_associare.Rows.Count - 1
                                     End If
                                 End If
                             Next
-                            'l'ultima riga, se dispari, resta senza compagno
+                            ' An odd count leaves the last row without a partner.
                             If dtv_t.Rows.Count Mod 2 = 1 Then flag_iscritti_naz = 0
                             If flag_iscritti_naz = 0 Then
                                 ProgressBar1.Visible = False
