@@ -22,6 +22,17 @@ Public Class FieldHardwareTests
                campo, batteria, gara, batteria, "1", 25, nome, bib, bib, "ITA", "0")
     End Sub
 
+    ''' <summary>The sincro screen, opened and sent for the range and relay given.</summary>
+    Private Shared Function Sincro(campo As String, batteria As String) As Multi_Pull.F_DC_Sincro
+        Dim f As New Multi_Pull.F_DC_Sincro(Nothing, Nothing)
+        f.Show()
+        Application.DoEvents()
+        Scrivi(f, "C_Mask1", campo)
+        Scrivi(f, "C_Mask2", batteria)
+        Controllo(Of Button)(f, "Button1").PerformClick()
+        Return f
+    End Function
+
     ''' <summary>A SIUS message: what comes before its CR (CR LF counts as one end).</summary>
     Private Shared Function Messaggio(client As TcpClient) As String
         Dim testo As New Text.StringBuilder
@@ -127,12 +138,7 @@ Public Class FieldHardwareTests
     Public Sub Sincro_not_answered_keeps_the_current_relay()
         AvvioCampi(Sub(principale, dispositivo)
                          Risposta = AddressOf Si
-                         Dim f As New Multi_Pull.F_DC_Sincro(Nothing, Nothing)
-                         f.Show()
-                         Application.DoEvents()
-                         Scrivi(f, "C_Mask1", "11")
-                         Scrivi(f, "C_Mask2", "7")
-                         Controllo(Of Button)(f, "Button1").PerformClick()
+                         Dim f As Multi_Pull.F_DC_Sincro = Sincro("11", "7")
                          Assert.Equal(7, M.vg_batteria_corrente11)
                          ' The concentrator's answers are no longer read.
                          principale.USB_timer.Stop()
@@ -153,12 +159,7 @@ Public Class FieldHardwareTests
                          Esegui("INSERT INTO tab_ep_risultati (n_campo, batteria, pettorale, posizione, piattelli, disciplina, flag) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)",
                                 11, 7, 12, 1, "11011111111111111111111112222222222222222222222222", 0, 0)
                          M.vg_batteria_corrente11 = 7
-                         Dim f As New Multi_Pull.F_DC_Sincro(Nothing, Nothing)
-                         f.Show()
-                         Application.DoEvents()
-                         Scrivi(f, "C_Mask1", "11")
-                         Scrivi(f, "C_Mask2", "7")
-                         Controllo(Of Button)(f, "Button1").PerformClick()
+                         Dim f As Multi_Pull.F_DC_Sincro = Sincro("11", "7")
 
                          Assert.Equal(1, Leggi("SELECT * FROM tab_ep_risultati WHERE n_campo=@p0 AND batteria=@p1 AND posizione=@p2", 11, 7, 1).Rows.Count)
                          f.Close()

@@ -18,6 +18,18 @@ Public Class ResultsPrintParadeTests
         End Get
     End Property
 
+    ''' <summary>The nations that the parade screen opened from the menu item lists, in order.</summary>
+    Private Shared Function NazioniDellaParata(voce As ToolStripMenuItem) As String()
+        Dim nazioni As String() = Nothing
+        Risposta = Function(f)
+                       If TypeOf f IsNot Multi_Pull.F_G_Parata Then Return False
+                       nazioni = DirectCast(Controllo(Of DataGridView)(f, "DataGridView1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("naz").ToString).ToArray()
+                       Return True
+                   End Function
+        voce.PerformClick()
+        Return nazioni
+    End Function
+
     ''' <summary>
     ''' Results → Shooter opens on bib 1, series 1 (20 hits, target 3 hit); a click on target
     ''' 3 makes it a miss: the strip gets the new targets, the total shows 19 and tab_risultati keeps it.
@@ -248,13 +260,7 @@ Public Class ResultsPrintParadeTests
                     Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Classifica(gara, 1000), gara, 0)
                     Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Multi_Pull.GestioneClassifiche.estrai_classifica(1, gara, 1000, "", "Italia"), gara, 1)
                     Multi_Pull.GestioneClassifiche.salvo_classifica_approvata(Classifica(gara, 1000), gara, 0)
-                    Dim nazioni As String() = Nothing
-                    Risposta = Function(f)
-                                   If TypeOf f IsNot Multi_Pull.F_G_Parata Then Return False
-                                   nazioni = DirectCast(Controllo(Of DataGridView)(f, "DataGridView1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("naz").ToString).ToArray()
-                                   Return True
-                               End Function
-                    Principale.ParataFinaleToolStripMenuItem.PerformClick()
+                    Dim nazioni As String() = NazioniDellaParata(Principale.ParataFinaleToolStripMenuItem)
                     Assert.Equal({"ITA", "FRA"}, nazioni)
                 End Sub)
     End Sub
@@ -265,13 +271,7 @@ Public Class ResultsPrintParadeTests
         ConGara(Sub(gara)
                     Dim club As String = M.vg_club_nazione
                     M.vg_club_nazione = "ITA"
-                    Dim nazioni As String() = Nothing
-                    Risposta = Function(f)
-                                   If TypeOf f IsNot Multi_Pull.F_G_Parata Then Return False
-                                   nazioni = DirectCast(Controllo(Of DataGridView)(f, "DataGridView1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("naz").ToString).ToArray()
-                                   Return True
-                               End Function
-                    Principale.AperturaToolStripMenuItem.PerformClick()
+                    Dim nazioni As String() = NazioniDellaParata(Principale.AperturaToolStripMenuItem)
                     M.vg_club_nazione = club
                     Assert.Equal({"ITA", "FRA"}, nazioni)
                 End Sub)
