@@ -255,7 +255,9 @@ Friend Class SiusServer
             AsyncCallback(AddressOf ReadCallback), state)
 
         Catch ex As System.Net.Sockets.SocketException
-            client = Nothing
+            ' Only the connection still served is dropped: an older one, replaced by a later
+            ' accept, failing leaves the current device in place.
+            If client Is DirectCast(ar.AsyncState, StateObject).workSocket Then client = Nothing
             log.Error(ex)
         End Try
 
@@ -293,8 +295,9 @@ Friend Class SiusServer
             log.Debug("Ritorno OK da callBack, il messaggio è stato inviato al client Sius.")
 
         Catch ex As System.Net.Sockets.SocketException
-            ' Dropping client after a failed send makes getListnerStatus report False.
-            client = Nothing
+            ' Dropping client after a failed send makes getListnerStatus report False, unless a
+            ' later accept has already replaced the socket that failed.
+            If client Is ar.AsyncState Then client = Nothing
             log.Error(ex)
         End Try
 
