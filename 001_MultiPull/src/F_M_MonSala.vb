@@ -51,12 +51,12 @@ Public Class F_M_MonSala
         ' other than 0, 1, 11, 2 or 3 leaves comando_ok at 0 and is rejected below.
         Select Case vg_config_campi
             Case 0
-                If C_Mask2.MaskedTextBox1.Text > 0 And C_Mask2.MaskedTextBox1.Text < 7 Then
+                If Val(C_Mask2.MaskedTextBox1.Text) > 0 And Val(C_Mask2.MaskedTextBox1.Text) < 7 Then
                     cmd = "0" & C_Mask2.MaskedTextBox1.Text
                     comando_ok = 1
                 End If
             Case 1, 11
-                If C_Mask2.MaskedTextBox1.Text > 0 And C_Mask2.MaskedTextBox1.Text < 13 Then
+                If Val(C_Mask2.MaskedTextBox1.Text) > 0 And Val(C_Mask2.MaskedTextBox1.Text) < 13 Then
                     comando_ok = 1
                     If C_Mask2.MaskedTextBox1.Text < 10 Then
                         cmd = "0" & C_Mask2.MaskedTextBox1.Text
@@ -67,7 +67,7 @@ Public Class F_M_MonSala
                 End If
             Case 2
 
-                If C_Mask2.MaskedTextBox1.Text > 0 And C_Mask2.MaskedTextBox1.Text < 9 Then
+                If Val(C_Mask2.MaskedTextBox1.Text) > 0 And Val(C_Mask2.MaskedTextBox1.Text) < 9 Then
                     comando_ok = 1
                     ' Fields above 4 are announced on the second serial line.
                     If C_Mask2.MaskedTextBox1.Text > 4 Then
@@ -76,7 +76,7 @@ Public Class F_M_MonSala
                     cmd = "0" & C_Mask2.MaskedTextBox1.Text
                 End If
             Case 3
-                If C_Mask2.MaskedTextBox1.Text > 0 And C_Mask2.MaskedTextBox1.Text < 13 Then
+                If Val(C_Mask2.MaskedTextBox1.Text) > 0 And Val(C_Mask2.MaskedTextBox1.Text) < 13 Then
                     comando_ok = 1
                     If C_Mask2.MaskedTextBox1.Text > 6 Then
                         tmp_n = 2

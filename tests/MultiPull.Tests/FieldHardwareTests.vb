@@ -215,6 +215,21 @@ Public Class FieldHardwareTests
                      End Sub)
     End Sub
 
+    ''' <summary>The hall monitor screen, sent with its field number left empty, asks for one.</summary>
+    <Fact>
+    Public Sub Hall_monitor_sent_without_a_field_asks_for_one()
+        AvvioCampi(Sub(principale, dispositivo)
+                         Risposta = Function(dialogo) True
+                         Dim f As New Multi_Pull.F_M_MonSala(Nothing, Nothing)
+                         f.Show()
+                         Application.DoEvents()
+                         Controllo(Of Button)(f, "Button1").PerformClick()
+
+                         Assert.Single(Risposte)
+                         f.Close()
+                     End Sub)
+    End Sub
+
     ''' <summary>A unit's storyboard is sent to its full-graphic scoreboard.</summary>
     <Fact>
     Public Sub Storyboard_is_sent_to_the_scoreboard()
