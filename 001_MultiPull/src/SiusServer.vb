@@ -83,6 +83,7 @@ Friend Class SiusServer
             SocketWorker.CancelAsync()
             allDone.Reset()
             listener.Close()
+            If Not client Is Nothing Then client.Close()
             client = Nothing
 
         Catch ex As Exception
@@ -259,6 +260,8 @@ Friend Class SiusServer
             ' accept, failing leaves the current device in place.
             If client Is DirectCast(ar.AsyncState, StateObject).workSocket Then client = Nothing
             log.Error(ex)
+        Catch ex As ObjectDisposedException
+            ' StopListening closed the socket while this read was pending.
         End Try
 
     End Sub 'ReadCallback End
@@ -299,6 +302,8 @@ Friend Class SiusServer
             ' later accept has already replaced the socket that failed.
             If client Is ar.AsyncState Then client = Nothing
             log.Error(ex)
+        Catch ex As ObjectDisposedException
+            ' StopListening closed the socket while this send was pending.
         End Try
 
 

@@ -254,7 +254,7 @@ Public Class FieldHardwareTests
 
     ''' <summary>
     ''' With SIUS on in the settings, the program listens at the address they name, greets the
-    ''' SIUS client and sends it a shooter's series result.
+    ''' SIUS client and sends it a shooter's series result; stopping the server closes the connection.
     ''' </summary>
     <Fact>
     Public Sub Sius_client_is_greeted_and_gets_a_series_result()
@@ -285,6 +285,9 @@ Public Class FieldHardwareTests
                              Assert.Equal("MultiPull Connected...", Messaggio(client))
                              principale.Sius_risultato(21, "1")
                              Assert.Equal("21;1;24;1101111111111111111111111", Messaggio(client))
+                             ' Stopping the server ends the device's connection.
+                             M.Sserver.StopListening()
+                             Assert.Equal(-1, client.GetStream().ReadByte())
                          End Using
                      End Sub, cartella)
     End Sub
