@@ -124,6 +124,9 @@ namespace Parts.Tests
                 RemoteMessage command = Next(received);
                 Assert.Equal(37u, command.code);
                 Assert.Equal("Story", RemoteMessageContentType.deserializedGenObject(command.content));
+                // The final's shooters list is told apart from the content-less status messages by its content type.
+                rmc.sendCommandMonitor("127.0.0.1", new RemoteMessage { code = RemoteMonitorCommand.SEND_SHOOTHERS_FINAL, contentType = RemoteMessageContentType.SHOOTHERS_FINAL });
+                Assert.NotEqual(RemoteMessageContentType.NOTHING, Next(received).contentType);
                 Assert.Equal(RemoteMonitorStatus.ONLINE, rmc.getMonitorStatus("127.0.0.1"));
                 // The monitor's screen size reaches the console on its own receiving thread.
                 for (int i = 0; i < 50 && rmc.getMonitorResolution("127.0.0.1").Width == 0; i++) Thread.Sleep(100);

@@ -29,7 +29,7 @@ namespace MultiPullObjectModelSpotLight.console
         public const int VIDEO_FILE = 12;
         public const int WORKOUT_NOMI = 13;
         public const int WINNERS_LIST = 14;
-        public const int SHOOTHERS_FINAL = 15;
+        public const int SHOOTHERS_FINAL = 16;
 
         private sealed class RemoteTypeBinder : System.Runtime.Serialization.SerializationBinder
         {
