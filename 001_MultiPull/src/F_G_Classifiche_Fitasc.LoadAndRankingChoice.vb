@@ -150,7 +150,7 @@ Partial Public Class F_G_Classifiche_Fitasc
 
     Private Sub DataGridView2_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView2.DoubleClick
 
-        If vg_gara_sel > 0 Then
+        If vg_gara_sel > 0 AndAlso DataGridView2.CurrentRow IsNot Nothing Then
             ' Column indexes 0 to 5 follow the Nome_col order, so changing that order changes what
             ' is read here.
             vg_code_class_estratta = DataGridView2.Item(0, DataGridView2.CurrentRow.Index).Value

@@ -82,6 +82,25 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
+    ''' Rankings of a competition shown by nation, with no team rankings set: a double click on the
+    ''' empty rankings list does nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub Double_click_on_the_empty_rankings_list_does_nothing()
+        ConGara(Sub(gara)
+                    Esegui("UPDATE tab_gare SET tipo_vis=3 WHERE ID=@p0", gara)
+                    Multi_Pull.ConfigHelper.setto_gara()
+                    Dim f As Multi_Pull.F_G_Classifiche_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_Classifiche_Fitasc
+                    f.Show()
+                    Application.DoEvents()
+                    Dim elenco As DataGridView = Controllo(Of DataGridView)(f, "DataGridView2")
+                    Assert.Equal(0, elenco.Rows.Count)
+                    DoppioClic(elenco)
+                    f.Close()
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Prints → score sheets → field 1, qualification, on the competition's day: the sheets
     ''' name the shooters of the field's squads, also on a Sporting field whose scheme parts its
     ''' targets into more than eight groups.
