@@ -644,23 +644,10 @@ ricerca_nome:
                 codice_disciplina = scelgo_codice_disciplina_con_gara(vg_discipline_atene)
             End If
             Dim stringa_shootoff As String = ""
-            ' Scores are joined only up to the first blank box. For 3, blank, 5 the string is
-            ' "+3". The leading "+" matches the split used when loading.
-            If C_Mask2.MaskedTextBox1.Text <> "" Then
-                stringa_shootoff = "+" & C_Mask2.MaskedTextBox1.Text
-                If C_Mask3.MaskedTextBox1.Text <> "" Then
-                    stringa_shootoff = stringa_shootoff & "+" & C_Mask3.MaskedTextBox1.Text
-                    If C_Mask4.MaskedTextBox1.Text <> "" Then
-                        stringa_shootoff = stringa_shootoff & "+" & C_Mask4.MaskedTextBox1.Text
-                        If C_Mask5.MaskedTextBox1.Text <> "" Then
-                            stringa_shootoff = stringa_shootoff & "+" & C_Mask5.MaskedTextBox1.Text
-                            If C_Mask6.MaskedTextBox1.Text <> "" Then
-                                stringa_shootoff = stringa_shootoff & "+" & C_Mask6.MaskedTextBox1.Text
-                            End If
-                        End If
-                    End If
-                End If
-            End If
+            ' Each box keeps its place, a blank one as an empty part, so the scores stay paired
+            ' with the codes of their slot; blanks after the last score are dropped. For 3, blank,
+            ' 5 the string is "+3++5". The leading "+" matches the split used when loading.
+            stringa_shootoff = ("+" & C_Mask2.MaskedTextBox1.Text & "+" & C_Mask3.MaskedTextBox1.Text & "+" & C_Mask4.MaskedTextBox1.Text & "+" & C_Mask5.MaskedTextBox1.Text & "+" & C_Mask6.MaskedTextBox1.Text).TrimEnd("+"c)
             ' Codes are joined with ";A;" between slots. For slot 0 = "3;7" and slot 2 = "12" this
             ' gives "3;7;A;;A;12;A;;A;".
             getF_G_Risultati_Fitasc().inserisci_risultati(vg_gara_sel, memo_pettorale, serie, piattelli_vuota, macchine_vuota, delay_vuota, rt_vuota, rt_vuota, codice_disciplina, 1, 1, "Shoot-off", stringa_shootoff, 1, codice_sh_singolo(0) & ";A;" & codice_sh_singolo(1) & ";A;" & codice_sh_singolo(2) & ";A;" & codice_sh_singolo(3) & ";A;" & codice_sh_singolo(4), 0)

@@ -82,6 +82,37 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
+    ''' Results → Shoot-off, ROSSI (bib 1): shoot-offs 1 and 3 of the SEN ranking saved with 3 and 5, the
+    ''' second left blank; searched again, the screen shows 5 in the third box.
+    ''' </summary>
+    <Fact>
+    Public Sub Shoot_off_saved_with_a_blank_box_between_keeps_the_later_score()
+        ConGara(Sub(gara)
+                    Esegui("INSERT INTO tab_gare_classifiche_tipo (cod_class, gruppo, tipo_criterio, cod_criterio, n_tiratori, min, max, tipo_team, cb, finale) VALUES (1, 'SEN', 'CAT', 'SEN', 1, 1, 1, 0, 0, 0)")
+                    Esegui("INSERT INTO tab_gare_classifica (gara, cod_class, it) VALUES (@p0, 1, 0)", gara)
+                    Dim terzo As String = Nothing
+                    Risposta = Function(f)
+                                   If TypeOf f IsNot Multi_Pull.F_G_Risultati_SH_Fitasc Then Return False
+                                   Scrivi(f, "C_Mask1", "1")
+                                   Controllo(Of Button)(f, "Button1").PerformClick()
+                                   Dim griglia As DataGridView = Controllo(Of DataGridView)(f, "DataGridView1")
+                                   For Each casella In {({"C_Mask2", "3"}), ({"C_Mask4", "5"})}
+                                       Evento(Controllo(Of Control)(f, casella(0)), "OnEnter", EventArgs.Empty)
+                                       griglia.CurrentCell = griglia.Rows(0).Cells(2)
+                                       Chiamo(f, "DataGridView1_CellClick", griglia, New DataGridViewCellEventArgs(2, 0))
+                                       Scrivi(f, casella(0), casella(1))
+                                   Next
+                                   Controllo(Of Button)(f, "Button3").PerformClick()
+                                   Controllo(Of Button)(f, "Button1").PerformClick()
+                                   terzo = Controllo(Of Control)(Controllo(Of Control)(f, "C_Mask4"), "MaskedTextBox1").Text
+                                   Return True
+                               End Function
+                    Principale.ShootOffToolStripMenuItem.PerformClick()
+                    Assert.Equal("5", terzo)
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Rankings of a competition shown by nation, with no team rankings set: a double click on the
     ''' empty rankings list does nothing.
     ''' </summary>
