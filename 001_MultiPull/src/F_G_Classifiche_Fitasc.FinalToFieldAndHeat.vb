@@ -51,6 +51,20 @@ Partial Public Class F_G_Classifiche_Fitasc
             serie_finale = rows(0).Item("serie")
         End If
 
+        ' An individual final in series F of type 1 or 22 also takes the heats after the entered
+        ' one (F1, and F2 to F4 for discipline 7; see the end of this Sub), so they must be free
+        ' too. The final type is read as it is below.
+        If estrai_tipo_disciplina(vg_discipline_atene) = 0 And vg_tipo_team = 0 And serie_finale = "F" Then
+            tipo_finale = IIf(vg_code_class_estratta < 200, 0, 1)
+            If vg_code_class_estratta < 200 AndAlso Not IsDBNull(dt_classifica.Rows(0)("tipo_finale")) Then tipo_finale = dt_classifica.Rows(0)("tipo_finale")
+            If tipo_finale = 1 Or tipo_finale = 22 Then
+                dt = epmenu.leggo("SELECT * FROM tab_ep_nomi WHERE n_campo=@p0 AND batteria>@p1 AND batteria<=@p2", CInt(C_Mask1.MaskedTextBox1.Text), CInt(C_Mask2.MaskedTextBox1.Text), CInt(C_Mask2.MaskedTextBox1.Text) + IIf(vg_discipline_atene = nome_disciplina(7), 4, 1))
+                If dt.Rows.Count > 0 Then
+                    MsgBox(stringhe.F_G_FormaSquadre_msg9, vbInformation, "Multi-Pull")
+                    Return
+                End If
+            End If
+        End If
 
         '_________________________________________________
         ' insert in DB tab_odt 
@@ -296,7 +310,7 @@ Partial Public Class F_G_Classifiche_Fitasc
         ' Follow-up heats are only written for individual entries (vg_tipo_team = 0) in series F
         ' whose final type is 1 or 22. F1 goes on heat+1, and discipline 7 adds F2 to F4 on heat+2
         ' to heat+4. For example, heat 3 fills heats 4, 5, 6 and 7 on the same field. These heats
-        ' are not run through the duplicate check at the top.
+        ' were checked to be free before anything was written.
         If tipo_disciplina = 0 And (tipo_finale = 1 Or tipo_finale = 22) And vg_tipo_team = 0 And serie_finale = "F" Then
 
             query_odt = "INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata, squadravera, batteriavera, squadra_F) values (" & vg_gara_sel & ", " & C_Mask1.MaskedTextBox1.Text & ", " & C_Mask2.MaskedTextBox1.Text + 1 & "," & giorno_gara & ", " & numero_finale_in_vista & ",'" & "F1" & "', " & time_minuti * 60 & ", " & vg_durata_batteria_m * 60 & "," & numero_finale_in_vista & "," & C_Mask2.MaskedTextBox1.Text + 1 & "," & vg_code_class_estratta & ")"

@@ -132,6 +132,43 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
+    ''' The final of the SEN ranking (trap, with a final) put on field 1, heat 3, while heat 4 of
+    ''' field 1 holds another squad: the final, whose second heat goes on heat 4, is not booked.
+    ''' </summary>
+    <Fact>
+    Public Sub Final_on_a_field_takes_no_heat_already_held()
+        ConGara(Sub(gara)
+                    Risultati(gara)
+                    Esegui("INSERT INTO tab_gare_classifiche_tipo (cod_class, gruppo, tipo_criterio, cod_criterio, n_tiratori, min, max, tipo_team, cb, finale) VALUES (1, 'SEN', 'CAT', 'SEN', 1, 1, 1, 0, 0, 1)")
+                    Esegui("INSERT INTO tab_gare_classifica (gara, cod_class, it) VALUES (@p0, 1, 0)", gara)
+                    Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, serie, squadra, squadra_F) VALUES (1, 4, @p0, '1', 7, 9999)", gara)
+                    Dim f As Multi_Pull.F_G_Classifiche_Fitasc = Multi_Pull.My.MyProject.Forms.F_G_Classifiche_Fitasc
+                    f.Show()
+                    Application.DoEvents()
+                    DoppioClic(Controllo(Of DataGridView)(f, "DataGridView2"), 0)
+                    Controllo(Of CheckBox)(f, "CheckBox1").Checked = True
+                    Risposta = AddressOf Si
+                    Chiamo(f, "Button6_Click", f.Button6, EventArgs.Empty)
+                    Scrivi(f, "C_Mask1", "1")
+                    Scrivi(f, "C_Mask2", "3")
+                    Dim avviso As String = Nothing
+                    Risposta = Function(d)
+                                   avviso = Testo(d)
+                                   Return True
+                               End Function
+                    Chiamo(f, "Button2_Click", f.Button2, EventArgs.Empty)
+                    Assert.Equal(Resources.Master.Resources.stringhe.F_G_FormaSquadre_msg9, avviso)
+                    Dim finale = Function() Leggi("SELECT serie FROM tab_odt WHERE gara=@p0 AND campo=1 AND batteria>=3 ORDER BY batteria", gara).Rows.Cast(Of DataRow).Select(Function(r) r("serie").ToString).ToArray()
+                    Assert.Empty(finale())
+                    ' Once heat 4 is free, the final takes heats 3 and 4.
+                    Esegui("DELETE FROM tab_ep_nomi WHERE squadra=7")
+                    Chiamo(f, "Button2_Click", f.Button2, EventArgs.Empty)
+                    f.Close()
+                    Assert.Equal({"F", "F1"}, finale())
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Prints → score sheets → field 1, qualification, on the competition's day: the sheets
     ''' name the shooters of the field's squads, also on a Sporting field whose scheme parts its
     ''' targets into more than eight groups.
