@@ -190,7 +190,8 @@ Public Class F_R_Performances
 
     Private Sub DataGridView1_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView1.DoubleClick
         ' Cell index 3 holds pettorale and index 1 holds nome. Every field list in carico_iscritti
-        ' keeps them in those positions.
+        ' keeps them in those positions. A competition with no shooters leaves no current row.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         valore_pett = DataGridView1.Item(3, DataGridView1.CurrentRow.Index).Value
         Dim nominativo As String = DataGridView1.Item(1, DataGridView1.CurrentRow.Index).Value.ToString
         ' An empty name leaves the current display untouched.

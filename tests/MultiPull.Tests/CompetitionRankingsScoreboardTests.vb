@@ -33,6 +33,20 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>A double click on the list of a competition with no shooters does nothing.</summary>
+    <Fact>
+    Public Sub Performances_double_click_with_no_shooters_does_nothing()
+        Avvio(Sub(principale)
+                  ProgramHost.Gara("Vuota", M.nome_disciplina(3), 25, 1)
+                  Dim f As New Multi_Pull.F_R_Performances()
+                  f.Show()
+                  Application.DoEvents()
+                  DoppioClic(Controllo(Of DataGridView)(f, "DataGridView1"))
+                  Assert.Equal("", Controllo(Of Control)(f, "Label2").Text)
+                  f.Close()
+              End Sub)
+    End Sub
+
     ''' <summary>A range entered twice and a gap in the ranges each get their own message.</summary>
     <Fact>
     Public Sub Ranges_duplicate_and_gap_show_their_own_messages()
