@@ -101,6 +101,8 @@ Public Class F_R_Performances
         End If
     End Sub
     Private Sub aggiorno_form_con_gara_sel()
+        ' The shooter chosen belongs to the competition left, so none is chosen in the new one.
+        valore_pett = 0
         pulisci_perfo()
         carico_iscritti()
 

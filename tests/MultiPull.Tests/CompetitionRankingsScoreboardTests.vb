@@ -47,6 +47,35 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A shooter chosen, then another competition: the round buttons show nobody, not who holds
+    ''' the same bib there.
+    ''' </summary>
+    <Fact>
+    Public Sub Performances_forget_the_shooter_when_the_competition_changes()
+        Avvio(Sub(principale)
+                  Dim seconda As Integer = ProgramHost.Gara("Altra", M.nome_disciplina(3), 50, 2)
+                  Dim prima As Integer = ProgramHost.Gara("Prova", M.nome_disciplina(3), 50, 2)
+                  For Each g As Integer In {prima, seconda}
+                      Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", g)
+                  Next
+                  Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, '2', 1, 1, 1, '', 'ITA', '', 0, 9999)", seconda)
+                  Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, '2', 32400, 1800)", seconda)
+                  Multi_Pull.ConfigHelper.setto_giorno()
+
+                  Dim f As New Multi_Pull.F_R_Performances()
+                  f.Show()
+                  Application.DoEvents()
+                  DoppioClic(Controllo(Of DataGridView)(f, "DataGridView1"), 0)
+                  Dim gare As ComboBox = Controllo(Of ComboBox)(f, "ComboBox1")
+                  gare.SelectedIndex = gare.FindString(seconda & " - ")
+                  Evento(gare, "OnSelectionChangeCommitted", EventArgs.Empty)
+                  Controllo(Of Button)(f, "Button4").PerformClick()
+                  Assert.Equal("", Controllo(Of Control)(f, "Label17").Text)
+                  f.Close()
+              End Sub)
+    End Sub
+
     ''' <summary>A range entered twice and a gap in the ranges each get their own message.</summary>
     <Fact>
     Public Sub Ranges_duplicate_and_gap_show_their_own_messages()
