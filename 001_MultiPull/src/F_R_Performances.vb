@@ -637,6 +637,10 @@ Public Class F_R_Performances
                 Next
 
             Next
+            ' The loop left the last printed round in the form's round strings and schema, so the
+            ' round on screen is read again for the shot buttons.
+            estraggo_performances(valore_pett)
+            mostro_perfo()
 
             Dim stampa1 As ReportViewer = New ReportViewer("performance", valore_pett, "", "", "", "", "", "", "", "", dt_stampa, Nothing, 0, False)
             stampa1.ShowDialog()

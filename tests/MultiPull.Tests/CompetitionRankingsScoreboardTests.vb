@@ -33,6 +33,34 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>After the report is printed, the next shot shown is still of the round on screen.</summary>
+    <Fact>
+    Public Sub Performances_print_keeps_the_shown_round()
+        Avvio(Sub(principale)
+                  Dim gara As Integer = ProgramHost.Gara("Prova", M.nome_disciplina(3), 50, 2)
+                  Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", gara)
+                  For Each serie As String In {"1", "2"}
+                      Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, @p1, 1, 1, 1, '', 'ITA', '', 0, 9999)", gara, serie)
+                      Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, @p1, 32400, 1800)", gara, serie)
+                  Next
+                  Multi_Pull.ConfigHelper.setto_giorno()
+                  For Each serie As String In {"1", "2"}
+                      Dim rt As String = String.Concat(Enumerable.Repeat((CInt(serie) * 0.4).ToString("0.00"), 25)) & String.Concat(Enumerable.Repeat("0.00", 25))
+                      Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, 1, serie, New String("1"c, 25) & New String("2"c, 25), M.macchine_vuota, M.delay_vuota, rt, rt, 82, 0, 0, "normale", 0, 1, "", 9999)
+                  Next
+
+                  Dim f As New Multi_Pull.F_R_Performances()
+                  f.Show()
+                  Application.DoEvents()
+                  DoppioClic(Controllo(Of DataGridView)(f, "DataGridView1"), 0)
+                  Risposta = Function(dialogo) TypeOf dialogo Is Multi_Pull.ReportViewer
+                  Controllo(Of Button)(f, "Button2").PerformClick()
+                  Controllo(Of Button)(f, "Button8").PerformClick()
+                  Assert.Equal("Reaction Time1: " & (0.4).ToString("0.00") & " sec", Controllo(Of Control)(f, "Label20").Text)
+                  f.Close()
+              End Sub)
+    End Sub
+
     ''' <summary>A double click on the list of a competition with no shooters does nothing.</summary>
     <Fact>
     Public Sub Performances_double_click_with_no_shooters_does_nothing()
