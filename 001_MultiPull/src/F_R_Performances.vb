@@ -659,6 +659,7 @@ Public Class F_R_Performances
         schema_str = ""
         nome_disc_piatt = ""
         str_piattelli = piattelli_vuota
+        str_macchine = macchine_vuota
         str_delay = delay_vuota
         str_rt1 = rt_vuota
         str_rt2 = rt_vuota

@@ -188,6 +188,17 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
+    ''' <summary>A series not shot yet gives no machines, whatever the series read before it gave.</summary>
+    <Fact>
+    Public Sub Performance_of_a_series_not_shot_has_no_machines()
+        ConGara(Sub(gara)
+                    Dim perfo As Object = Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(Multi_Pull.F_R_Performances))
+                    Dim argomenti() As Object = {3, "2", "", "", 0, "", "", "", "0301", "", "", "", ""}
+                    Chiamo(perfo, "estraggo_perfo_serie", argomenti)
+                    Assert.Equal(M.macchine_vuota, CStr(argomenti(8)))
+                End Sub)
+    End Sub
+
     ''' <summary>
     ''' The print centre's entry list (one group) lists the competition's shooters and exports by
     ''' the name typed; the last of five groups keeps the remainder.
