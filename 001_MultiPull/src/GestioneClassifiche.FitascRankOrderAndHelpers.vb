@@ -478,7 +478,7 @@ Partial Public Class GestioneClassifiche
             tcpClient = New TcpClientWithTimeout(pHostName, pPort, connTimeoutMs).Connect
             Dim networkStream As Net.Sockets.NetworkStream = tcpClient.GetStream()
 
-            Dim rankingByte = New [Byte](Text.Encoding.Unicode.GetBytes(rankingJason).Length - 1) {}
+            Dim rankingByte = New [Byte](Text.Encoding.ASCII.GetBytes(rankingJason).Length - 1) {}
             Text.Encoding.ASCII.GetBytes(rankingJason).CopyTo(rankingByte, 0)
 
             networkStream.Write(rankingByte, 0, rankingByte.Length)

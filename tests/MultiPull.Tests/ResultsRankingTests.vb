@@ -275,6 +275,23 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
+    ''' <summary>A ranking sent to a display PC by the older protocol ends at its end command, with no bytes after it.</summary>
+    <Fact>
+    Public Sub Ranking_sent_by_the_older_protocol_ends_at_its_end_command()
+        Dim ascolto As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        ascolto.Start()
+        Dim ricevuto = Threading.Tasks.Task.Run(Function()
+                                                     Using client = ascolto.AcceptTcpClient(), letto As New MemoryStream
+                                                         client.GetStream().CopyTo(letto)
+                                                         Return letto.ToArray()
+                                                     End Using
+                                                 End Function)
+        Dim porta As Integer = DirectCast(ascolto.LocalEndpoint, Net.IPEndPoint).Port
+        Assert.Equal("00", Multi_Pull.GestioneClassifiche.ConnectAndSendVB6("127.0.0.1", porta, 2000, "ROSSI MARIO;45", "<>END<>"))
+        Assert.Equal("ROSSI MARIO;45<>END<>", Text.Encoding.ASCII.GetString(ricevuto.Result))
+        ascolto.Stop()
+    End Sub
+
     ''' <summary>
     ''' The target statistics of the main menu put each counted series on its field: field 1,
     ''' category SEN, 137 targets of 150 in 6 series.
