@@ -511,10 +511,9 @@ Partial Public Class GestioneClassifiche
                     End If
 
                 End If
-                ' This branch also runs when the note is null or the record is empty or null. A
-                ' row with a null note therefore ends with a null record, even if it had one
-                ' before.
-                If fl_record = 1 Then
+                ' The note takes the place of an empty or null record. A null note leaves the
+                ' record as it was.
+                If fl_record = 1 And Not IsDBNull(dt_lavorazione.Rows(i)("note")) Then
                     dt_lavorazione.Rows(i)("record") = dt_lavorazione.Rows(i)("note")
                 End If
             Next

@@ -140,6 +140,17 @@ Public Class ResultsRankingTests
                 End Sub)
     End Sub
 
+    ''' <summary>The notes go into the record column: a row with a record and no note keeps its record.</summary>
+    <Fact>
+    Public Sub Records_keep_a_record_that_has_no_note()
+        Dim righe As New DataTable
+        righe.Columns.Add("note") : righe.Columns.Add("record")
+        righe.Rows.Add(DBNull.Value, "WR")
+        righe.Rows.Add("AT", DBNull.Value)
+        Multi_Pull.GestioneClassifiche.serv_aggiorno_records(righe)
+        Assert.Equal({"WR", "AT"}, righe.Rows.Cast(Of DataRow).Select(Function(r) r("record").ToString).ToArray())
+    End Sub
+
     ''' <summary>The three shooters' series 1 and 2: ROSSI 20+25, BIANCHI 24+24, VERDI 25+19.</summary>
     Friend Shared Sub Risultati(gara As Integer)
         Serie(gara, 1, "1", 20) : Serie(gara, 1, "2", 25)
