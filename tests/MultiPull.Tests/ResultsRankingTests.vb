@@ -124,6 +124,29 @@ Public Class ResultsRankingTests
     End Sub
 
     ''' <summary>
+    ''' The gold match of a team final: FRANCIA's three shooters hit every target and ITALIA's none,
+    ''' so FRANCIA takes 2 points in each of the five rounds, though a shooter's row comes between
+    ''' the two team rows.
+    ''' </summary>
+    <Fact>
+    Public Sub Team_final_gold_match_gives_the_second_team_its_points()
+        ConGara(Sub(gara)
+                    Dim finale As New Multi_Pull.DataSet_mp.tab_classificheDataTable
+                    For Each riga In {({"ITALIA", 0}), ({"ROSSI MARIO", 1}), ({"FRANCIA", 0})}
+                        Dim r As DataRow = finale.NewRow()
+                        r("nome") = riga(0) : r("pettorale") = riga(1)
+                        finale.Rows.Add(r)
+                    Next
+                    Esegui("INSERT INTO tab_tiratori_mix (gara, pettorale, nome) VALUES (@p0, 9001, 'ITALIA'), (@p0, 9002, 'FRANCIA')", gara)
+                    For Each pettorale In {9001, 9501, 10001}
+                        Serie(gara, pettorale, "MG", 0) : Serie(gara, pettorale + 1, "MG", 25)
+                    Next
+                    Multi_Pull.GestioneClassifiche.serv_team_risfinali_FINALITEAM(finale, gara, 201, "")
+                    Assert.Equal(10, CInt(finale.Rows(2)("tot_MG")))
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Count-back notes: the fully tied pair ROSSI and BIANCHI (24+24) is marked "AT", and VERDI
     ''' next, on the same total with other series (25+23), is not.
     ''' </summary>
