@@ -372,10 +372,10 @@ Public Class GestioneFgs
         End If
 
 
-        ' The winners come from the in-memory ds_classifica for this competition and group, sorted
-        ' by rank.
+        ' The winners come from the ranking just extracted for this group, class and category,
+        ' sorted by rank.
         Dim rw() As DataRow
-        rw = ds_classifica.Select("gara=" & gara & " AND cod_gruppo=" & cod_gruppo)
+        rw = tb.Select()
 
 
         If rw.Length > 0 Then

@@ -257,6 +257,22 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>The winners of a team category are that category's, after another category was ranked.</summary>
+    <Fact>
+    Public Sub Winners_of_a_category_leave_out_the_other_categories()
+        ResultsRankingTests.ConGara(Sub(gara)
+                    ResultsRankingTests.Risultati(gara)
+                    Esegui("UPDATE tab_tiratori SET team='A' WHERE gara=@p0 AND pettorale=1", gara)
+                    Esegui("UPDATE tab_tiratori SET team='B' WHERE gara=@p0 AND pettorale>1", gara)
+                    Esegui("INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) VALUES (@p0, 'ITA', 'Italia', 1)", gara)
+                    Esegui("INSERT INTO tab_gare_criterio_speciale (gara, criterio, descrizione, n_team) VALUES (@p0, 'FRA', 'Francia', 1)", gara)
+                    Multi_Pull.ConfigHelper.setto_giorno()
+                    Multi_Pull.GestioneClassifiche.estrai_classifica(201, gara, 1000, "B", "Team - B")
+                    Dim vincitori = Multi_Pull.GestioneFgs.estrai_vincitori(gara, 201, "Team - A", "A")
+                    Assert.DoesNotContain("FRANCIA", {vincitori._nome1, vincitori._nome2, vincitori._nome3})
+                End Sub)
+    End Sub
+
     ''' <summary>
     ''' A storyboard whose slides follow another's in the presentation names each item by its
     ''' position, as the live final's replacement looks it up.
