@@ -1674,7 +1674,7 @@ Public Class GestioneFgs
 
                         sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SETUP_LAYOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject("Final")})
                         Dim nomi As WorkoutRows
-                        nomi = estrai_nomi_FGS(1, 1, 0)
+                        nomi = estrai_nomi_FGS(CInt(dt.Rows(i)("info1")), CInt(dt.Rows(i)("info3")), 0)
                         sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.SEND_WORKOUT, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.WORKOUT_NOMI, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(nomi)})
 
                         sb.rmessage.Add(New MultiPullObjectModelSpotLight.model.RemoteMessage() With {.code = MultiPullObjectModelSpotLight.console.RemoteMonitorCommand.ONLINE_EXPLICIT_TIMED_MESSAGE_GATHERING, .contentType = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.TEXT, .content = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.serializedGenObject(dt.Rows(i)("durata"))})

@@ -257,6 +257,19 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>A names item shows the shooters of the field and relay it is set to.</summary>
+    <Fact>
+    Public Sub Names_item_shows_its_own_fields_shooters()
+        ResultsRankingTests.ConGara(Sub(gara)
+                    Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, serie, squadra_F, pettorale1, pettorale2, pettorale3, pettorale4, pettorale5, pettorale6) VALUES (1, 1, @p0, 'F', 5, 2, 0, 0, 0, 0, 0)", gara)
+                    Esegui("INSERT INTO tab_ep_nomi (n_campo, batteria, gara, serie, squadra_F, pettorale1, pettorale2, pettorale3, pettorale4, pettorale5, pettorale6) VALUES (2, 1, @p0, 'F', 6, 1, 0, 0, 0, 0, 0)", gara)
+                    Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info3, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'names', @p0, 10, 1, 'Nomi', 2, '1', 0, 0)", gara)
+                    Dim storia = Multi_Pull.GestioneFgs.GenerateSimpleStoryboard(Leggi("SELECT * FROM tab_FGS1"), "Serata")
+                    Dim nomi = MultiPullObjectModelSpotLight.console.RemoteMessageContentType.deserializedGenObject(storia.rgathering.Single().rmessage(1).content)
+                    Assert.Equal("ROSSI MARIO", nomi._rows(0)._nome)
+                End Sub)
+    End Sub
+
     ''' <summary>The winners of a team category are that category's, after another category was ranked.</summary>
     <Fact>
     Public Sub Winners_of_a_category_leave_out_the_other_categories()
