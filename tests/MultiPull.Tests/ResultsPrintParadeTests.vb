@@ -209,24 +209,28 @@ Public Class ResultsPrintParadeTests
     End Sub
 
     ''' <summary>
-    ''' Score sheets of a Sporting field 9 whose scheme (field 7 has none) holds ten targets "A":
+    ''' Score sheets of a Sporting field 9 to 12 whose scheme (field 7 has none) holds ten targets "A":
     ''' each shooter's row shows those ten targets.
     ''' </summary>
-    <Fact>
-    Public Sub Score_sheets_of_field_9_follow_its_scheme()
+    <Theory>
+    <InlineData(9)>
+    <InlineData(10)>
+    <InlineData(11)>
+    <InlineData(12)>
+    Public Sub Score_sheets_of_fields_9_to_12_follow_their_scheme(campo As Integer)
         ConGara(Sub(gara)
                     Esegui("UPDATE tab_squadre SET tipo_finale=0, sottosquadra=0, sottopedana=0 WHERE gara=@p0", gara)
-                    Esegui("UPDATE tab_odt SET campo=9 WHERE gara=@p0", gara)
+                    Esegui("UPDATE tab_odt SET campo=@p1 WHERE gara=@p0", gara, campo)
                     Esegui("UPDATE tab_gare SET discipline_atene=@p1 WHERE ID=@p0", gara, M.nome_disciplina(1))
                     Multi_Pull.ConfigHelper.setto_gara()
-                    Esegui("INSERT INTO tab_gare_schemi (gara, giorno, campo9) VALUES (@p0, 1, 1)", gara)
+                    Esegui("INSERT INTO tab_gare_schemi (gara, giorno, campo" & campo & ") VALUES (@p0, 1, 1)", gara)
                     Esegui("INSERT INTO tab_schemi_sporting (codice, descrizione, " & String.Join(", ", Enumerable.Range(1, 10).Select(Function(i) "piattello" & i)) & ") VALUES (1, 'TEN', 'A', 'A', 'A', 'A', 'A', 'A', 'A', 'A', 'A', 'A')")
                     Risposta = Function(d)
                                    If TypeOf d IsNot Multi_Pull.F_G_DataStatini Then Return False
                                    Controllo(Of Button)(d, "Button1").PerformClick()
                                    Return True
                                End Function
-                    Dim fogli As New Multi_Pull.ReportViewer_sep("Statini", 9, "qua")
+                    Dim fogli As New Multi_Pull.ReportViewer_sep("Statini", campo, "qua")
                     fogli.Show()
                     Application.DoEvents()
                     Controllo(Of Button)(fogli, "Button3").PerformClick()
