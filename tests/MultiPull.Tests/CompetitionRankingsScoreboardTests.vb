@@ -257,6 +257,23 @@ Public Class CompetitionRankingsScoreboardTests
               End Sub)
     End Sub
 
+    ''' <summary>A winners item keeps its category when the storyboard is saved again.</summary>
+    <Fact>
+    Public Sub Winners_item_keeps_its_category_when_saved()
+        Avvio(Sub(principale)
+                  Esegui("INSERT INTO tab_FGS1 (IP, nome_tab, nome_story, tipo, gara, durata, posizione, nome_image, info1, info4, tcpusb, presentazione) VALUES ('127.0.0.1', 'Tab1', 'Serata', 'winners', 0, 10, 1, 'Team - A', 201, 'A', 0, 0)")
+                  M.vg_FGS_IP = "127.0.0.1" : M.vg_FGS_nome = "Tab1" : M.vg_FGS_story = "Serata"
+                  Dim f As New Multi_Pull.FullGraphicScoreboard()
+                  f.Show()
+                  Application.DoEvents()
+                  Dim durata As Control = Controllo(Of Control)(f, "MaskedTextBox1")
+                  durata.Text = "20"
+                  Evento(durata, "OnLeave", EventArgs.Empty)
+                  Assert.Equal("A", Leggi("SELECT info4 FROM tab_FGS1 WHERE tipo = 'winners'").Rows(0)(0).ToString())
+                  f.Close()
+              End Sub)
+    End Sub
+
     ''' <summary>A names item shows the shooters of the field and relay it is set to.</summary>
     <Fact>
     Public Sub Names_item_shows_its_own_fields_shooters()
