@@ -9,14 +9,21 @@ Imports M = Multi_Pull.Module1
 ''' </summary>
 Public Class CompetitionRankingsScoreboardTests
 
+    ''' <summary>ROSSI MARIO, bib 1, entered in the competition, in squad 1 on field 1 for each series named.</summary>
+    Private Shared Sub Rossi(gara As Integer, ParamArray serie() As String)
+        Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", gara)
+        For Each s As String In serie
+            Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, @p1, 1, 1, 1, '', 'ITA', '', 0, 9999)", gara, s)
+            Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, @p1, 32400, 1800)", gara, s)
+        Next
+    End Sub
+
     ''' <summary>The chart of a series shows all 25 reaction times, the 25th shot's too.</summary>
     <Fact>
     Public Sub Performances_chart_shows_the_25th_reaction_time()
         Avvio(Sub(principale)
                   Dim gara As Integer = ProgramHost.Gara("Prova", M.nome_disciplina(3), 25, 1)
-                  Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", gara)
-                  Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, '1', 1, 1, 1, '', 'ITA', '', 0, 9999)", gara)
-                  Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, '1', 32400, 1800)", gara)
+                  Rossi(gara, "1")
                   Multi_Pull.ConfigHelper.setto_giorno()
                   Dim rt As String = String.Concat(Enumerable.Repeat((0.41).ToString("0.00"), 24)) & (0.99).ToString("0.00") & String.Concat(Enumerable.Repeat("0.00", 25))
                   Multi_Pull.GenericRisultati.getF_G_Risultati_Fitasc().inserisci_risultati(gara, 1, "1", New String("1"c, 25) & New String("2"c, 25), M.macchine_vuota, M.delay_vuota, rt, rt, 82, 0, 0, "normale", 0, 1, "", 9999)
@@ -38,11 +45,7 @@ Public Class CompetitionRankingsScoreboardTests
     Public Sub Performances_print_keeps_the_shown_round()
         Avvio(Sub(principale)
                   Dim gara As Integer = ProgramHost.Gara("Prova", M.nome_disciplina(3), 50, 2)
-                  Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", gara)
-                  For Each serie As String In {"1", "2"}
-                      Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, @p1, 1, 1, 1, '', 'ITA', '', 0, 9999)", gara, serie)
-                      Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, @p1, 32400, 1800)", gara, serie)
-                  Next
+                  Rossi(gara, "1", "2")
                   Multi_Pull.ConfigHelper.setto_giorno()
                   For Each serie As String In {"1", "2"}
                       Dim rt As String = String.Concat(Enumerable.Repeat((CInt(serie) * 0.4).ToString("0.00"), 25)) & String.Concat(Enumerable.Repeat("0.00", 25))
@@ -84,11 +87,8 @@ Public Class CompetitionRankingsScoreboardTests
         Avvio(Sub(principale)
                   Dim seconda As Integer = ProgramHost.Gara("Altra", M.nome_disciplina(3), 50, 2)
                   Dim prima As Integer = ProgramHost.Gara("Prova", M.nome_disciplina(3), 50, 2)
-                  For Each g As Integer In {prima, seconda}
-                      Esegui("INSERT INTO tab_tiratori (gara, nome, cat, qua, naz, pettorale, bib, issf_id, attributo, team) VALUES (@p0, 'ROSSI MARIO', 'SEN', '1', 'ITA', 1, 1, '', 'Entry', '')", g)
-                  Next
-                  Esegui("INSERT INTO tab_squadre (gara, serie, squadra, pedana, pettorale, criterio, naz, team, orario, squadra_F) VALUES (@p0, '2', 1, 1, 1, '', 'ITA', '', 0, 9999)", seconda)
-                  Esegui("INSERT INTO tab_odt (gara, campo, batteria, giorno, squadra, serie, time, durata) VALUES (@p0, 1, 1, 1, 1, '2', 32400, 1800)", seconda)
+                  Rossi(prima)
+                  Rossi(seconda, "2")
                   Multi_Pull.ConfigHelper.setto_giorno()
 
                   Dim f As New Multi_Pull.F_R_Performances()
